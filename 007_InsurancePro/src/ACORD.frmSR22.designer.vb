@@ -1,0 +1,41 @@
+Partial Class frmSR22
+	Inherits InsurancePro.frmLegacyACORDForm
+    Public WithEvents _ctlLabel_201 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_202 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_203 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_204 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_205 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_206 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_207 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_208 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_209 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_210 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_211 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_212 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_213 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_214 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_215 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_216 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_217 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_218 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_219 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_220 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_221 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_222 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_223 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_224 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_225 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_226 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_227 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_228 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_229 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_230 As System.Windows.Forms.Label
+    Public WithEvents Check As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents ctlLabel As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents ctlLine As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+End Class

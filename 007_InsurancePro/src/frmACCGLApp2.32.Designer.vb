@@ -1,0 +1,842 @@
+Partial Class frmAccGLApp2
+	Inherits InsurancePro.frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart15()
+		_ctlLabel_664.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_664, CType(664, Short))
+		Me._ctlLabel_664.Location = New System.Drawing.Point(65, 844)
+		Me._ctlLabel_664.Name = "_ctlLabel_664"
+		Me._ctlLabel_664.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_664.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_664.TabIndex = 671
+		_ctlLabel_665.AutoSize = True
+		_ctlLabel_665.BackColor = System.Drawing.Color.White
+		_ctlLabel_665.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_665.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_665.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_665, CType(665, Short))
+		_ctlLabel_665.Location = New System.Drawing.Point(115, 844)
+		_ctlLabel_665.Name = "_ctlLabel_665"
+		_ctlLabel_665.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_665.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_665.TabIndex = 672
+		_ctlLabel_666.AutoSize = True
+		_ctlLabel_666.BackColor = System.Drawing.Color.White
+		_ctlLabel_666.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_666.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_666.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_666, CType(666, Short))
+		_ctlLabel_666.Location = New System.Drawing.Point(137, 844)
+		_ctlLabel_666.Name = "_ctlLabel_666"
+		_ctlLabel_666.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_666.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_666.TabIndex = 673
+		_ctlLabel_667.AutoSize = True
+		_ctlLabel_667.BackColor = System.Drawing.Color.White
+		_ctlLabel_667.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_667.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_667.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_667, CType(667, Short))
+		_ctlLabel_667.Location = New System.Drawing.Point(179, 844)
+		_ctlLabel_667.Name = "_ctlLabel_667"
+		_ctlLabel_667.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_667.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_667.TabIndex = 674
+		_ctlLabel_668.AutoSize = True
+		_ctlLabel_668.BackColor = System.Drawing.Color.White
+		_ctlLabel_668.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_668.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_668.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_668, CType(668, Short))
+		_ctlLabel_668.Location = New System.Drawing.Point(411, 841)
+		_ctlLabel_668.Name = "_ctlLabel_668"
+		_ctlLabel_668.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_668.Size = New System.Drawing.Size(100, 12)
+		_ctlLabel_668.TabIndex = 675
+		_ctlLabel_668.Text = "POLICY IN EFFECT ?"
+		_ctlLabel_669.AutoSize = True
+		_ctlLabel_669.BackColor = System.Drawing.Color.White
+		_ctlLabel_669.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_669.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_669.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_669, CType(669, Short))
+		_ctlLabel_669.Location = New System.Drawing.Point(448, 841)
+		_ctlLabel_669.Name = "_ctlLabel_669"
+		_ctlLabel_669.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_669.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_669.TabIndex = 676
+		_ctlLabel_670.AutoSize = True
+		_ctlLabel_670.BackColor = System.Drawing.Color.White
+		_ctlLabel_670.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_670.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_670.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_670, CType(670, Short))
+		_ctlLabel_670.Location = New System.Drawing.Point(461, 841)
+		_ctlLabel_670.Name = "_ctlLabel_670"
+		_ctlLabel_670.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_670.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_670.TabIndex = 677
+		_ctlLabel_671.AutoSize = True
+		_ctlLabel_671.BackColor = System.Drawing.Color.White
+		_ctlLabel_671.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_671.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_671.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_671, CType(671, Short))
+		_ctlLabel_671.Location = New System.Drawing.Point(495, 841)
+		_ctlLabel_671.Name = "_ctlLabel_671"
+		_ctlLabel_671.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_671.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_671.TabIndex = 678
+		_ctlLabel_672.AutoSize = True
+		_ctlLabel_672.BackColor = System.Drawing.Color.White
+		_ctlLabel_672.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_672.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_672.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_672, CType(672, Short))
+		_ctlLabel_672.Location = New System.Drawing.Point(11, 860)
+		_ctlLabel_672.Name = "_ctlLabel_672"
+		_ctlLabel_672.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_672.Size = New System.Drawing.Size(193, 12)
+		_ctlLabel_672.TabIndex = 679
+		_ctlLabel_672.Text = "9 . RECREATION FACILITIES PROVIDED ?"
+		_ctlLabel_673.AutoSize = True
+		_ctlLabel_673.BackColor = System.Drawing.Color.White
+		_ctlLabel_673.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_673.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_673.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_673, CType(673, Short))
+		_ctlLabel_673.Location = New System.Drawing.Point(17, 860)
+		_ctlLabel_673.Name = "_ctlLabel_673"
+		_ctlLabel_673.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_673.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_673.TabIndex = 680
+		_ctlLabel_674.AutoSize = True
+		_ctlLabel_674.BackColor = System.Drawing.Color.White
+		_ctlLabel_674.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_674.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_674.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_674, CType(674, Short))
+		_ctlLabel_674.Location = New System.Drawing.Point(23, 860)
+		_ctlLabel_674.Name = "_ctlLabel_674"
+		_ctlLabel_674.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_674.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_674.TabIndex = 681
+		_ctlLabel_675.AutoSize = True
+		_ctlLabel_675.BackColor = System.Drawing.Color.White
+		_ctlLabel_675.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_675.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_675.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_675, CType(675, Short))
+		_ctlLabel_675.Location = New System.Drawing.Point(86, 860)
+		_ctlLabel_675.Name = "_ctlLabel_675"
+		_ctlLabel_675.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_675.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_675.TabIndex = 682
+		_ctlLabel_676.AutoSize = True
+		_ctlLabel_676.BackColor = System.Drawing.Color.White
+		_ctlLabel_676.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_676.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_676.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_676, CType(676, Short))
+		_ctlLabel_676.Location = New System.Drawing.Point(139, 860)
+		_ctlLabel_676.Name = "_ctlLabel_676"
+		_ctlLabel_676.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_676.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_676.TabIndex = 683
+		_ctlLabel_677.AutoSize = True
+		_ctlLabel_677.BackColor = System.Drawing.Color.White
+		_ctlLabel_677.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_677.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_677.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_677, CType(677, Short))
+		_ctlLabel_677.Location = New System.Drawing.Point(187, 860)
+		_ctlLabel_677.Name = "_ctlLabel_677"
+		_ctlLabel_677.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_677.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_677.TabIndex = 684
+		_ctlLabel_678.AutoSize = True
+		_ctlLabel_678.BackColor = System.Drawing.Color.White
+		_ctlLabel_678.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_678.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_678.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_678, CType(678, Short))
+		_ctlLabel_678.Location = New System.Drawing.Point(395, 865)
+		_ctlLabel_678.Name = "_ctlLabel_678"
+		_ctlLabel_678.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_678.Size = New System.Drawing.Size(296, 12)
+		_ctlLabel_678.TabIndex = 685
+		_ctlLabel_678.Text = "20 . DOES THE BUSINESSES ' PROMOTIONAL LITERATURE MAKE"
+		_ctlLabel_679.AutoSize = True
+		_ctlLabel_679.BackColor = System.Drawing.Color.White
+		_ctlLabel_679.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_679.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_679.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_679, CType(679, Short))
+		_ctlLabel_679.Location = New System.Drawing.Point(407, 865)
+		_ctlLabel_679.Name = "_ctlLabel_679"
+		_ctlLabel_679.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_679.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_679.TabIndex = 686
+		_ctlLabel_680.AutoSize = True
+		_ctlLabel_680.BackColor = System.Drawing.Color.White
+		_ctlLabel_680.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_680.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_680.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_680, CType(680, Short))
+		_ctlLabel_680.Location = New System.Drawing.Point(413, 865)
+		_ctlLabel_680.Name = "_ctlLabel_680"
+		_ctlLabel_680.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_680.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_680.TabIndex = 687
+		_ctlLabel_681.AutoSize = True
+		_ctlLabel_681.BackColor = System.Drawing.Color.White
+		_ctlLabel_681.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_681.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_681.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_681, CType(681, Short))
+		_ctlLabel_681.Location = New System.Drawing.Point(442, 865)
+		_ctlLabel_681.Name = "_ctlLabel_681"
+		_ctlLabel_681.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_681.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_681.TabIndex = 688
+		_ctlLabel_682.AutoSize = True
+		_ctlLabel_682.BackColor = System.Drawing.Color.White
+		_ctlLabel_682.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_682.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_682.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_682, CType(682, Short))
+		_ctlLabel_682.Location = New System.Drawing.Point(464, 865)
+		_ctlLabel_682.Name = "_ctlLabel_682"
+		_ctlLabel_682.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_682.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_682.TabIndex = 689
+		_ctlLabel_683.AutoSize = True
+		_ctlLabel_683.BackColor = System.Drawing.Color.White
+		_ctlLabel_683.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_683.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_683.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_683, CType(683, Short))
+		_ctlLabel_683.Location = New System.Drawing.Point(522, 865)
+		_ctlLabel_683.Name = "_ctlLabel_683"
+		_ctlLabel_683.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_683.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_683.TabIndex = 690
+		_ctlLabel_684.AutoSize = True
+		_ctlLabel_684.BackColor = System.Drawing.Color.White
+		_ctlLabel_684.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_684.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_684.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_684, CType(684, Short))
+		_ctlLabel_684.Location = New System.Drawing.Point(528, 865)
+		_ctlLabel_684.Name = "_ctlLabel_684"
+		_ctlLabel_684.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_684.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_684.TabIndex = 691
+		_ctlLabel_685.AutoSize = True
+		_ctlLabel_685.BackColor = System.Drawing.Color.White
+		_ctlLabel_685.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_685.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_685.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_685, CType(685, Short))
+		_ctlLabel_685.Location = New System.Drawing.Point(602, 865)
+		_ctlLabel_685.Name = "_ctlLabel_685"
+		_ctlLabel_685.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_685.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_685.TabIndex = 692
+		_ctlLabel_686.AutoSize = True
+		_ctlLabel_686.BackColor = System.Drawing.Color.White
+		_ctlLabel_686.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_686.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_686.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_686, CType(686, Short))
+		_ctlLabel_686.Location = New System.Drawing.Point(662, 865)
+		_ctlLabel_686.Name = "_ctlLabel_686"
+		_ctlLabel_686.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_686.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_686.TabIndex = 693
+		_ctlLabel_687.AutoSize = True
+		_ctlLabel_687.BackColor = System.Drawing.Color.White
+		_ctlLabel_687.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_687.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_687.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_687, CType(687, Short))
+		_ctlLabel_687.Location = New System.Drawing.Point(6, 876)
+		_ctlLabel_687.Name = "_ctlLabel_687"
+		_ctlLabel_687.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_687.Size = New System.Drawing.Size(252, 12)
+		_ctlLabel_687.TabIndex = 694
+		_ctlLabel_687.Text = "10 . IS THERE A SWIMMING POOL ON THE PREMISES ?"
+		_ctlLabel_688.AutoSize = True
+		_ctlLabel_688.BackColor = System.Drawing.Color.White
+		_ctlLabel_688.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_688.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_688.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_688, CType(688, Short))
+		_ctlLabel_688.Location = New System.Drawing.Point(18, 876)
+		_ctlLabel_688.Name = "_ctlLabel_688"
+		_ctlLabel_688.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_688.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_688.TabIndex = 695
+		_ctlLabel_689.AutoSize = True
+		_ctlLabel_689.BackColor = System.Drawing.Color.White
+		_ctlLabel_689.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_689.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_689.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_689, CType(689, Short))
+		_ctlLabel_689.Location = New System.Drawing.Point(24, 876)
+		_ctlLabel_689.Name = "_ctlLabel_689"
+		_ctlLabel_689.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_689.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_689.TabIndex = 696
+		_ctlLabel_690.AutoSize = True
+		_ctlLabel_690.BackColor = System.Drawing.Color.White
+		_ctlLabel_690.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_690.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_690.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_690, CType(690, Short))
+		_ctlLabel_690.Location = New System.Drawing.Point(36, 876)
+		_ctlLabel_690.Name = "_ctlLabel_690"
+		_ctlLabel_690.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_690.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_690.TabIndex = 697
+		_ctlLabel_691.AutoSize = True
+		_ctlLabel_691.BackColor = System.Drawing.Color.White
+		_ctlLabel_691.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_691.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_691.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_691, CType(691, Short))
+		_ctlLabel_691.Location = New System.Drawing.Point(69, 876)
+		_ctlLabel_691.Name = "_ctlLabel_691"
+		_ctlLabel_691.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_691.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_691.TabIndex = 698
+		_ctlLabel_692.AutoSize = True
+		_ctlLabel_692.BackColor = System.Drawing.Color.White
+		_ctlLabel_692.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_692.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_692.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_692, CType(692, Short))
+		_ctlLabel_692.Location = New System.Drawing.Point(80, 876)
+		_ctlLabel_692.Name = "_ctlLabel_692"
+		_ctlLabel_692.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_692.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_692.TabIndex = 699
+		_ctlLabel_693.AutoSize = True
+		_ctlLabel_693.BackColor = System.Drawing.Color.White
+		_ctlLabel_693.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_693.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_693.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_693, CType(693, Short))
+		_ctlLabel_693.Location = New System.Drawing.Point(135, 876)
+		_ctlLabel_693.Name = "_ctlLabel_693"
+		_ctlLabel_693.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_693.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_693.TabIndex = 700
+		_ctlLabel_694.AutoSize = True
+		_ctlLabel_694.BackColor = System.Drawing.Color.White
+		_ctlLabel_694.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_694.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_694.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_694, CType(694, Short))
+		_ctlLabel_694.Location = New System.Drawing.Point(164, 876)
+		_ctlLabel_694.Name = "_ctlLabel_694"
+		_ctlLabel_694.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_694.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_694.TabIndex = 701
+		_ctlLabel_695.AutoSize = True
+		_ctlLabel_695.BackColor = System.Drawing.Color.White
+		_ctlLabel_695.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_695.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_695.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_695, CType(695, Short))
+		_ctlLabel_695.Location = New System.Drawing.Point(181, 876)
+		_ctlLabel_695.Name = "_ctlLabel_695"
+		_ctlLabel_695.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_695.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_695.TabIndex = 702
+		_ctlLabel_696.AutoSize = True
+		_ctlLabel_696.BackColor = System.Drawing.Color.White
+		_ctlLabel_696.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_696.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_696.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_696, CType(696, Short))
+		_ctlLabel_696.Location = New System.Drawing.Point(203, 876)
+		_ctlLabel_696.Name = "_ctlLabel_696"
+		_ctlLabel_696.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_696.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_696.TabIndex = 703
+		_ctlLabel_697.AutoSize = True
+		_ctlLabel_697.BackColor = System.Drawing.Color.White
+		_ctlLabel_697.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_697.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_697.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_697, CType(697, Short))
+		_ctlLabel_697.Location = New System.Drawing.Point(249, 876)
+		_ctlLabel_697.Name = "_ctlLabel_697"
+		_ctlLabel_697.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_697.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_697.TabIndex = 704
+		_ctlLabel_698.AutoSize = True
+		_ctlLabel_698.BackColor = System.Drawing.Color.White
+		_ctlLabel_698.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_698.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_698.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_698, CType(698, Short))
+		_ctlLabel_698.Location = New System.Drawing.Point(411, 876)
+		_ctlLabel_698.Name = "_ctlLabel_698"
+		_ctlLabel_698.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_698.Size = New System.Drawing.Size(280, 12)
+		_ctlLabel_698.TabIndex = 705
+		_ctlLabel_698.Text = "ANY REPRESENTATIONS ABOUT THE SAFETY OR SECURITY"
+		_ctlLabel_699.AutoSize = True
+		_ctlLabel_699.BackColor = System.Drawing.Color.White
+		_ctlLabel_699.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_699.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_699.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_699, CType(699, Short))
+		_ctlLabel_699.Location = New System.Drawing.Point(435, 876)
+		_ctlLabel_699.Name = "_ctlLabel_699"
+		_ctlLabel_699.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_699.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_699.TabIndex = 706
+		_ctlLabel_700.AutoSize = True
+		_ctlLabel_700.BackColor = System.Drawing.Color.White
+		_ctlLabel_700.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_700.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_700.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_700, CType(700, Short))
+		_ctlLabel_700.Location = New System.Drawing.Point(527, 876)
+		_ctlLabel_700.Name = "_ctlLabel_700"
+		_ctlLabel_700.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_700.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_700.TabIndex = 707
+		_ctlLabel_701.AutoSize = True
+		_ctlLabel_701.BackColor = System.Drawing.Color.White
+		_ctlLabel_701.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_701.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_701.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_701, CType(701, Short))
+		_ctlLabel_701.Location = New System.Drawing.Point(564, 876)
+		_ctlLabel_701.Name = "_ctlLabel_701"
+		_ctlLabel_701.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_701.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_701.TabIndex = 708
+		_ctlLabel_702.AutoSize = True
+		_ctlLabel_702.BackColor = System.Drawing.Color.White
+		_ctlLabel_702.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_702.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_702.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_702, CType(702, Short))
+		_ctlLabel_702.Location = New System.Drawing.Point(586, 876)
+		_ctlLabel_702.Name = "_ctlLabel_702"
+		_ctlLabel_702.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_702.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_702.TabIndex = 709
+		_ctlLabel_703.AutoSize = True
+		_ctlLabel_703.BackColor = System.Drawing.Color.White
+		_ctlLabel_703.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_703.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_703.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_703, CType(703, Short))
+		_ctlLabel_703.Location = New System.Drawing.Point(626, 876)
+		_ctlLabel_703.Name = "_ctlLabel_703"
+		_ctlLabel_703.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_703.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_703.TabIndex = 710
+		_ctlLabel_704.AutoSize = True
+		_ctlLabel_704.BackColor = System.Drawing.Color.White
+		_ctlLabel_704.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_704.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_704.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_704, CType(704, Short))
+		_ctlLabel_704.Location = New System.Drawing.Point(643, 876)
+		_ctlLabel_704.Name = "_ctlLabel_704"
+		_ctlLabel_704.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_704.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_704.TabIndex = 711
+		_ctlLabel_705.AutoSize = True
+		_ctlLabel_705.BackColor = System.Drawing.Color.White
+		_ctlLabel_705.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_705.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_705.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_705, CType(705, Short))
+		_ctlLabel_705.Location = New System.Drawing.Point(411, 886)
+		_ctlLabel_705.Name = "_ctlLabel_705"
+		_ctlLabel_705.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_705.Size = New System.Drawing.Size(97, 12)
+		_ctlLabel_705.TabIndex = 712
+		_ctlLabel_705.Text = "OF THE PREMISES ?"
+		_ctlLabel_706.AutoSize = True
+		_ctlLabel_706.BackColor = System.Drawing.Color.White
+		_ctlLabel_706.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_706.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_706.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_706, CType(706, Short))
+		_ctlLabel_706.Location = New System.Drawing.Point(427, 886)
+		_ctlLabel_706.Name = "_ctlLabel_706"
+		_ctlLabel_706.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_706.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_706.TabIndex = 713
+		_ctlLabel_707.AutoSize = True
+		_ctlLabel_707.BackColor = System.Drawing.Color.White
+		_ctlLabel_707.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_707.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_707.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_707, CType(707, Short))
+		_ctlLabel_707.Location = New System.Drawing.Point(448, 886)
+		_ctlLabel_707.Name = "_ctlLabel_707"
+		_ctlLabel_707.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_707.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_707.TabIndex = 714
+		_ctlLabel_708.AutoSize = True
+		_ctlLabel_708.BackColor = System.Drawing.Color.White
+		_ctlLabel_708.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_708.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_708.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_708, CType(708, Short))
+		_ctlLabel_708.Location = New System.Drawing.Point(494, 886)
+		_ctlLabel_708.Name = "_ctlLabel_708"
+		_ctlLabel_708.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_708.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_708.TabIndex = 715
+		_ctlLabel_709.AutoSize = True
+		_ctlLabel_709.BackColor = System.Drawing.Color.White
+		_ctlLabel_709.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_709.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_709.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_709, CType(709, Short))
+		_ctlLabel_709.Location = New System.Drawing.Point(6, 892)
+		_ctlLabel_709.Name = "_ctlLabel_709"
+		_ctlLabel_709.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_709.Size = New System.Drawing.Size(235, 12)
+		_ctlLabel_709.TabIndex = 716
+		_ctlLabel_709.Text = "11 . SPORTING OR SOCIAL EVENTS SPONSORED ?"
+		_ctlLabel_710.AutoSize = True
+		_ctlLabel_710.BackColor = System.Drawing.Color.White
+		_ctlLabel_710.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_710.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_710.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_710, CType(710, Short))
+		_ctlLabel_710.Location = New System.Drawing.Point(18, 892)
+		_ctlLabel_710.Name = "_ctlLabel_710"
+		_ctlLabel_710.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_710.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_710.TabIndex = 717
+		_ctlLabel_711.AutoSize = True
+		_ctlLabel_711.BackColor = System.Drawing.Color.White
+		_ctlLabel_711.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_711.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_711.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_711, CType(711, Short))
+		_ctlLabel_711.Location = New System.Drawing.Point(24, 892)
+		_ctlLabel_711.Name = "_ctlLabel_711"
+		_ctlLabel_711.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_711.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_711.TabIndex = 718
+		_ctlLabel_712.AutoSize = True
+		_ctlLabel_712.BackColor = System.Drawing.Color.White
+		_ctlLabel_712.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_712.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_712.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_712, CType(712, Short))
+		_ctlLabel_712.Location = New System.Drawing.Point(76, 892)
+		_ctlLabel_712.Name = "_ctlLabel_712"
+		_ctlLabel_712.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_712.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_712.TabIndex = 719
+		_ctlLabel_713.AutoSize = True
+		_ctlLabel_713.BackColor = System.Drawing.Color.White
+		_ctlLabel_713.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_713.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_713.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_713, CType(713, Short))
+		_ctlLabel_713.Location = New System.Drawing.Point(92, 892)
+		_ctlLabel_713.Name = "_ctlLabel_713"
+		_ctlLabel_713.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_713.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_713.TabIndex = 720
+		_ctlLabel_714.AutoSize = True
+		_ctlLabel_714.BackColor = System.Drawing.Color.White
+		_ctlLabel_714.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_714.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_714.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_714, CType(714, Short))
+		_ctlLabel_714.Location = New System.Drawing.Point(130, 892)
+		_ctlLabel_714.Name = "_ctlLabel_714"
+		_ctlLabel_714.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_714.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_714.TabIndex = 721
+		_ctlLabel_715.AutoSize = True
+		_ctlLabel_715.BackColor = System.Drawing.Color.White
+		_ctlLabel_715.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_715.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_715.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_715, CType(715, Short))
+		_ctlLabel_715.Location = New System.Drawing.Point(171, 892)
+		_ctlLabel_715.Name = "_ctlLabel_715"
+		_ctlLabel_715.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_715.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_715.TabIndex = 722
+		_ctlLabel_716.AutoSize = True
+		_ctlLabel_716.BackColor = System.Drawing.Color.White
+		_ctlLabel_716.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_716.Font = New System.Drawing.Font("Arial", 6.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_716.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_716, CType(716, Short))
+		_ctlLabel_716.Location = New System.Drawing.Point(229, 892)
+		_ctlLabel_716.Name = "_ctlLabel_716"
+		_ctlLabel_716.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_716.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_716.TabIndex = 723
+		_ctlLabel_717.AutoSize = True
+		_ctlLabel_717.BackColor = System.Drawing.Color.White
+		_ctlLabel_717.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_717.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_717.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_717, CType(717, Short))
+		_ctlLabel_717.Location = New System.Drawing.Point(6, 907)
+		_ctlLabel_717.Name = "_ctlLabel_717"
+		_ctlLabel_717.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_717.Size = New System.Drawing.Size(44, 10)
+		_ctlLabel_717.TabIndex = 724
+		_ctlLabel_717.Text = "REMARKS"
+		_ctlLabel_718.AutoSize = True
+		_ctlLabel_718.BackColor = System.Drawing.Color.White
+		_ctlLabel_718.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_718.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_718.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_718, CType(718, Short))
+		_ctlLabel_718.Location = New System.Drawing.Point(4, 945)
+		_ctlLabel_718.Name = "_ctlLabel_718"
+		_ctlLabel_718.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_718.Size = New System.Drawing.Size(672, 10)
+		_ctlLabel_718.TabIndex = 725
+		_ctlLabel_718.Text = "ANY PERSON WHO KNOWINGLY AND WITH INTENT TO DEFRAUD ANY INSURANCE COMPANY OR ANO" &
+	"THER PERSON FILES AN APPLICATION FOR INSURANCE OR STATEMENT"
+		_ctlLabel_719.AutoSize = True
+		_ctlLabel_719.BackColor = System.Drawing.Color.White
+		_ctlLabel_719.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_719.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_719.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_719, CType(719, Short))
+		_ctlLabel_719.Location = New System.Drawing.Point(29, 943)
+		_ctlLabel_719.Name = "_ctlLabel_719"
+		_ctlLabel_719.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_719.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_719.TabIndex = 726
+		_ctlLabel_720.AutoSize = True
+		_ctlLabel_720.BackColor = System.Drawing.Color.White
+		_ctlLabel_720.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_720.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_720.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_720, CType(720, Short))
+		_ctlLabel_720.Location = New System.Drawing.Point(70, 943)
+		_ctlLabel_720.Name = "_ctlLabel_720"
+		_ctlLabel_720.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_720.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_720.TabIndex = 727
+		_ctlLabel_721.AutoSize = True
+		_ctlLabel_721.BackColor = System.Drawing.Color.White
+		_ctlLabel_721.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_721.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_721.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_721, CType(721, Short))
+		_ctlLabel_721.Location = New System.Drawing.Point(98, 943)
+		_ctlLabel_721.Name = "_ctlLabel_721"
+		_ctlLabel_721.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_721.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_721.TabIndex = 728
+		_ctlLabel_722.AutoSize = True
+		_ctlLabel_722.BackColor = System.Drawing.Color.White
+		_ctlLabel_722.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_722.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_722.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_722, CType(722, Short))
+		_ctlLabel_722.Location = New System.Drawing.Point(158, 943)
+		_ctlLabel_722.Name = "_ctlLabel_722"
+		_ctlLabel_722.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_722.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_722.TabIndex = 729
+		_ctlLabel_723.AutoSize = True
+		_ctlLabel_723.BackColor = System.Drawing.Color.White
+		_ctlLabel_723.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_723.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_723.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_723, CType(723, Short))
+		_ctlLabel_723.Location = New System.Drawing.Point(184, 943)
+		_ctlLabel_723.Name = "_ctlLabel_723"
+		_ctlLabel_723.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_723.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_723.TabIndex = 730
+		_ctlLabel_724.AutoSize = True
+		_ctlLabel_724.BackColor = System.Drawing.Color.White
+		_ctlLabel_724.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_724.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_724.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_724, CType(724, Short))
+		_ctlLabel_724.Location = New System.Drawing.Point(213, 943)
+		_ctlLabel_724.Name = "_ctlLabel_724"
+		_ctlLabel_724.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_724.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_724.TabIndex = 731
+		_ctlLabel_725.AutoSize = True
+		_ctlLabel_725.BackColor = System.Drawing.Color.White
+		_ctlLabel_725.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_725.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_725.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_725, CType(725, Short))
+		_ctlLabel_725.Location = New System.Drawing.Point(251, 943)
+		_ctlLabel_725.Name = "_ctlLabel_725"
+		_ctlLabel_725.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_725.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_725.TabIndex = 732
+		_ctlLabel_726.AutoSize = True
+		_ctlLabel_726.BackColor = System.Drawing.Color.White
+		_ctlLabel_726.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_726.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_726.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_726, CType(726, Short))
+		_ctlLabel_726.Location = New System.Drawing.Point(269, 943)
+		_ctlLabel_726.Name = "_ctlLabel_726"
+		_ctlLabel_726.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_726.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_726.TabIndex = 733
+		_ctlLabel_727.AutoSize = True
+		_ctlLabel_727.BackColor = System.Drawing.Color.White
+		_ctlLabel_727.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_727.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_727.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_727, CType(727, Short))
+		_ctlLabel_727.Location = New System.Drawing.Point(317, 943)
+		_ctlLabel_727.Name = "_ctlLabel_727"
+		_ctlLabel_727.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_727.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_727.TabIndex = 734
+		_ctlLabel_728.AutoSize = True
+		_ctlLabel_728.BackColor = System.Drawing.Color.White
+		_ctlLabel_728.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_728.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_728.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_728, CType(728, Short))
+		_ctlLabel_728.Location = New System.Drawing.Point(342, 943)
+		_ctlLabel_728.Name = "_ctlLabel_728"
+		_ctlLabel_728.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_728.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_728.TabIndex = 735
+		_ctlLabel_729.AutoSize = True
+		_ctlLabel_729.BackColor = System.Drawing.Color.White
+		_ctlLabel_729.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_729.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_729.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_729, CType(729, Short))
+		_ctlLabel_729.Location = New System.Drawing.Point(399, 943)
+		_ctlLabel_729.Name = "_ctlLabel_729"
+		_ctlLabel_729.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_729.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_729.TabIndex = 736
+		_ctlLabel_730.AutoSize = True
+		_ctlLabel_730.BackColor = System.Drawing.Color.White
+		_ctlLabel_730.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_730.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_730.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_730, CType(730, Short))
+		_ctlLabel_730.Location = New System.Drawing.Point(451, 943)
+		_ctlLabel_730.Name = "_ctlLabel_730"
+		_ctlLabel_730.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_730.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_730.TabIndex = 737
+		_ctlLabel_731.AutoSize = True
+		_ctlLabel_731.BackColor = System.Drawing.Color.White
+		_ctlLabel_731.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_731.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_731.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_731, CType(731, Short))
+		_ctlLabel_731.Location = New System.Drawing.Point(469, 943)
+		_ctlLabel_731.Name = "_ctlLabel_731"
+		_ctlLabel_731.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_731.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_731.TabIndex = 738
+		_ctlLabel_732.AutoSize = True
+		_ctlLabel_732.BackColor = System.Drawing.Color.White
+		_ctlLabel_732.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_732.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_732.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_732, CType(732, Short))
+		_ctlLabel_732.Location = New System.Drawing.Point(518, 943)
+		_ctlLabel_732.Name = "_ctlLabel_732"
+		_ctlLabel_732.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_732.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_732.TabIndex = 739
+		_ctlLabel_733.AutoSize = True
+		_ctlLabel_733.BackColor = System.Drawing.Color.White
+		_ctlLabel_733.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_733.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_733.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_733, CType(733, Short))
+		_ctlLabel_733.Location = New System.Drawing.Point(559, 943)
+		_ctlLabel_733.Name = "_ctlLabel_733"
+		_ctlLabel_733.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_733.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_733.TabIndex = 740
+		_ctlLabel_734.AutoSize = True
+		_ctlLabel_734.BackColor = System.Drawing.Color.White
+		_ctlLabel_734.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_734.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_734.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_734, CType(734, Short))
+		_ctlLabel_734.Location = New System.Drawing.Point(588, 943)
+		_ctlLabel_734.Name = "_ctlLabel_734"
+		_ctlLabel_734.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_734.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_734.TabIndex = 741
+		_ctlLabel_735.AutoSize = True
+		_ctlLabel_735.BackColor = System.Drawing.Color.White
+		_ctlLabel_735.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_735.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_735.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_735, CType(735, Short))
+		_ctlLabel_735.Location = New System.Drawing.Point(607, 943)
+		_ctlLabel_735.Name = "_ctlLabel_735"
+		_ctlLabel_735.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_735.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_735.TabIndex = 742
+		_ctlLabel_736.AutoSize = True
+		_ctlLabel_736.BackColor = System.Drawing.Color.White
+		_ctlLabel_736.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_736.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_736.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_736, CType(736, Short))
+		_ctlLabel_736.Location = New System.Drawing.Point(672, 943)
+		_ctlLabel_736.Name = "_ctlLabel_736"
+		_ctlLabel_736.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_736.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_736.TabIndex = 743
+		_ctlLabel_737.AutoSize = True
+		_ctlLabel_737.BackColor = System.Drawing.Color.White
+		_ctlLabel_737.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_737.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_737.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_737, CType(737, Short))
+		_ctlLabel_737.Location = New System.Drawing.Point(696, 943)
+		_ctlLabel_737.Name = "_ctlLabel_737"
+		_ctlLabel_737.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_737.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_737.TabIndex = 744
+		_ctlLabel_738.AutoSize = True
+		_ctlLabel_738.BackColor = System.Drawing.Color.White
+		_ctlLabel_738.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_738.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		_ctlLabel_738.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_738, CType(738, Short))
+		_ctlLabel_738.Location = New System.Drawing.Point(754, 943)
+		_ctlLabel_738.Name = "_ctlLabel_738"
+		_ctlLabel_738.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_ctlLabel_738.Size = New System.Drawing.Size(0, 12)
+		_ctlLabel_738.TabIndex = 745
+		_ctlLabel_739.AutoSize = True
+		_ctlLabel_739.BackColor = System.Drawing.Color.White
+		_ctlLabel_739.Cursor = System.Windows.Forms.Cursors.Default
+		_ctlLabel_739.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+	End Sub
+#End Region 
+End Class

@@ -1,0 +1,142 @@
+Option Strict Off
+Option Explicit On
+
+Imports iFormControls.iFormCheckBoxes
+Imports iFormControls.iFormControl
+Imports iFormControls.iFormDateControl
+Imports iFormControls.iFormTextBoxes
+Imports iFormControls.iFormCustomControl
+Imports iFormControls.iFormCurrencyControl
+Imports iFormControls.iFormEMailControl
+Imports iFormControls.iFormListBox
+Imports iFormControls.iFormPhoneControl
+Imports iFormControls.iFormSSNControl
+Imports iFormControls.iFormZipControl
+Imports iFormControls.iFormCustomDataControl
+Imports iFormControls.iFormPercentControl
+Partial Friend Class frmAccCApp1
+    Inherits frmLegacyACORDForm
+
+    ''' <summary>
+    ''' The debugger steps over this constructor and over Dispose, as it does for other non-user
+    ''' code.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        ' Setting MdiParent makes this form a child window. The main form must be an MDI
+        ' container, or Windows Forms throws on this assignment.
+        MdiParent = frmMain
+        ' Showing the main window gives this child a visible host, even if the main window was
+        ' hidden when this form was built.
+        frmMain.Show()
+        WriteCount = False
+        ' Control indexes count from 1, matching the field suffixes below, which begin at
+        ' _TextBox_1 and _Check_1.
+        ZeroBasedControlIndexes = False
+        LongFormName = "ACORD Commercial Application"
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        ' When Disposing is False, the call comes from finalization, so other managed objects are
+        ' left alone.
+        If Disposing Then
+            ' components stays Nothing when the designer added no components.
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        ' The base form is always disposed, whichever path is taken.
+        MyBase.Dispose(Disposing)
+    End Sub
+
+    ''' <summary>
+    ''' WithEvents lets handlers bind to these fields with Handles clauses, so renaming a field
+    ''' breaks those bindings.
+    ''' </summary>
+    Public WithEvents cmdCar As System.Windows.Forms.Button
+    ''' <summary>
+    ''' Text boxes and check boxes are numbered separately, each from 1 with no gaps: 41 text boxes
+    ''' and 36 check boxes. The two sequences are interleaved in this declaration list.
+    ''' </summary>
+    Public WithEvents _TextBox_1 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_2 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_3 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_4 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_5 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_6 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_7 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_8 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_9 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_10 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_11 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_1 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_2 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_12 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_3 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_4 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_5 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_13 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_6 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_7 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_8 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_14 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_15 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_9 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_10 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_11 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_12 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_13 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_14 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_16 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_15 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_16 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_17 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_18 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_19 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_20 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_21 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_22 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_23 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_24 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_17 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_18 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_19 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_20 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_25 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_21 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_22 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_26 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_27 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_23 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_24 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_25 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_26 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_27 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_28 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_29 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_30 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_28 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_29 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_30 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_31 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_32 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_33 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_34 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_31 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_32 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_33 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_34 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_35 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_36 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_37 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_38 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_39 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_35 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_36 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_40 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_41 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,25 @@
+Partial Friend Class frmAccGLApp1
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+    Public WithEvents _ctlLabel_400 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_401 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_402 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_403 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_404 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_405 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_406 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_407 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_408 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_409 As System.Windows.Forms.Label
+    Public WithEvents Check As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents ctlLabel As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents ctlLine As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuP1 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuP2 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+#End Region
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmAccPApp2
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+    Public WithEvents _ctlLabel_475 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_476 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_477 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_478 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_479 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_480 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_481 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_482 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_483 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_484 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_485 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_486 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_487 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_488 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_489 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_490 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_491 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_492 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_493 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_494 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_495 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_496 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_497 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_498 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_499 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_500 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_501 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_502 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_503 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_504 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_505 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_506 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_507 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_508 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_509 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_510 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_511 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_512 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_513 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_514 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_515 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_516 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_517 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_518 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_519 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_520 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_521 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_522 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_523 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_524 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_525 As System.Windows.Forms.Label
+    Public WithEvents Check As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Label As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents ctlLabel As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents ctlLine As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuP1 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuP2 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+#End Region
+End Class

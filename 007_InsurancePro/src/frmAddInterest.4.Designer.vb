@@ -1,0 +1,5 @@
+Partial Class frmAddInterest
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+#End Region 
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmAddInterest
+    Inherits Global.InsurancePro.frmLegacyACORDForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmAddInterest
+    Inherits InsurancePro.frmLegacyACORDForm
+
+End Class

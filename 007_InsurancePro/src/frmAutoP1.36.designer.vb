@@ -1,0 +1,1093 @@
+Partial Class frmAutoP1
+    Inherits InsurancePro.frmLegacyACORDForm
+
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart14()
+        Me._ctlLabel_81.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_81.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_81, CType(81, Short))
+        Me._ctlLabel_81.Location = New System.Drawing.Point(62, 201)
+        Me._ctlLabel_81.Name = "_ctlLabel_81"
+        Me._ctlLabel_81.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_81.Size = New System.Drawing.Size(149, 10)
+        Me._ctlLabel_81.TabIndex = 79
+        Me._ctlLabel_81.Text = "PREVIOUS ADDRESS(If less than3years)"
+        '
+        '_ctlLabel_82
+        '
+        Me._ctlLabel_82.AutoSize = True
+        Me._ctlLabel_82.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_82.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_82.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_82.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_82, CType(82, Short))
+        Me._ctlLabel_82.Location = New System.Drawing.Point(104, 201)
+        Me._ctlLabel_82.Name = "_ctlLabel_82"
+        Me._ctlLabel_82.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_82.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_82.TabIndex = 80
+        '
+        '_ctlLabel_83
+        '
+        Me._ctlLabel_83.AutoSize = True
+        Me._ctlLabel_83.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_83.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_83.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_83.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_83, CType(83, Short))
+        Me._ctlLabel_83.Location = New System.Drawing.Point(144, 201)
+        Me._ctlLabel_83.Name = "_ctlLabel_83"
+        Me._ctlLabel_83.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_83.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_83.TabIndex = 81
+        '
+        '_ctlLabel_84
+        '
+        Me._ctlLabel_84.AutoSize = True
+        Me._ctlLabel_84.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_84.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_84.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_84.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_84, CType(84, Short))
+        Me._ctlLabel_84.Location = New System.Drawing.Point(146, 201)
+        Me._ctlLabel_84.Name = "_ctlLabel_84"
+        Me._ctlLabel_84.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_84.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_84.TabIndex = 82
+        '
+        '_ctlLabel_85
+        '
+        Me._ctlLabel_85.AutoSize = True
+        Me._ctlLabel_85.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_85.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_85.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_85.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_85, CType(85, Short))
+        Me._ctlLabel_85.Location = New System.Drawing.Point(154, 201)
+        Me._ctlLabel_85.Name = "_ctlLabel_85"
+        Me._ctlLabel_85.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_85.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_85.TabIndex = 83
+        '
+        '_ctlLabel_86
+        '
+        Me._ctlLabel_86.AutoSize = True
+        Me._ctlLabel_86.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_86.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_86.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_86.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_86, CType(86, Short))
+        Me._ctlLabel_86.Location = New System.Drawing.Point(170, 201)
+        Me._ctlLabel_86.Name = "_ctlLabel_86"
+        Me._ctlLabel_86.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_86.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_86.TabIndex = 84
+        '
+        '_ctlLabel_87
+        '
+        Me._ctlLabel_87.AutoSize = True
+        Me._ctlLabel_87.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_87.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_87.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_87.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_87, CType(87, Short))
+        Me._ctlLabel_87.Location = New System.Drawing.Point(189, 201)
+        Me._ctlLabel_87.Name = "_ctlLabel_87"
+        Me._ctlLabel_87.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_87.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_87.TabIndex = 85
+        '
+        '_ctlLabel_88
+        '
+        Me._ctlLabel_88.AutoSize = True
+        Me._ctlLabel_88.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_88.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_88.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_88.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_88, CType(88, Short))
+        Me._ctlLabel_88.Location = New System.Drawing.Point(196, 201)
+        Me._ctlLabel_88.Name = "_ctlLabel_88"
+        Me._ctlLabel_88.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_88.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_88.TabIndex = 86
+        '
+        '_ctlLabel_89
+        '
+        Me._ctlLabel_89.AutoSize = True
+        Me._ctlLabel_89.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_89.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_89.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_89.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_89, CType(89, Short))
+        Me._ctlLabel_89.Location = New System.Drawing.Point(216, 201)
+        Me._ctlLabel_89.Name = "_ctlLabel_89"
+        Me._ctlLabel_89.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_89.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_89.TabIndex = 87
+        '
+        '_ctlLabel_90
+        '
+        Me._ctlLabel_90.AutoSize = True
+        Me._ctlLabel_90.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_90.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_90.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_90.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_90, CType(90, Short))
+        Me._ctlLabel_90.Location = New System.Drawing.Point(419, 201)
+        Me._ctlLabel_90.Name = "_ctlLabel_90"
+        Me._ctlLabel_90.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_90.Size = New System.Drawing.Size(21, 10)
+        Me._ctlLabel_90.TabIndex = 88
+        Me._ctlLabel_90.Text = "VEH"
+        '
+        '_ctlLabel_91
+        '
+        Me._ctlLabel_91.AutoSize = True
+        Me._ctlLabel_91.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_91.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_91.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_91.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_91, CType(91, Short))
+        Me._ctlLabel_91.Location = New System.Drawing.Point(3, 207)
+        Me._ctlLabel_91.Name = "_ctlLabel_91"
+        Me._ctlLabel_91.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_91.Size = New System.Drawing.Size(52, 10)
+        Me._ctlLabel_91.TabIndex = 89
+        Me._ctlLabel_91.Text = "CURR PREV"
+        '
+        '_ctlLabel_92
+        '
+        Me._ctlLabel_92.AutoSize = True
+        Me._ctlLabel_92.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_92.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_92.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_92.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_92, CType(92, Short))
+        Me._ctlLabel_92.Location = New System.Drawing.Point(33, 206)
+        Me._ctlLabel_92.Name = "_ctlLabel_92"
+        Me._ctlLabel_92.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_92.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_92.TabIndex = 90
+        '
+        '_ctlLabel_93
+        '
+        Me._ctlLabel_93.AutoSize = True
+        Me._ctlLabel_93.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_93.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_93.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_93.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_93, CType(93, Short))
+        Me._ctlLabel_93.Location = New System.Drawing.Point(425, 209)
+        Me._ctlLabel_93.Name = "_ctlLabel_93"
+        Me._ctlLabel_93.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_93.Size = New System.Drawing.Size(9, 10)
+        Me._ctlLabel_93.TabIndex = 91
+        Me._ctlLabel_93.Text = "#"
+        '
+        '_ctlLabel_94
+        '
+        Me._ctlLabel_94.AutoSize = True
+        Me._ctlLabel_94.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_94.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_94.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_94.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_94, CType(94, Short))
+        Me._ctlLabel_94.Location = New System.Drawing.Point(5, 248)
+        Me._ctlLabel_94.Name = "_ctlLabel_94"
+        Me._ctlLabel_94.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_94.Size = New System.Drawing.Size(140, 14)
+        Me._ctlLabel_94.TabIndex = 92
+        Me._ctlLabel_94.Text = "VEHICLE DESCRIPTION/USE"
+        '
+        '_ctlLabel_95
+        '
+        Me._ctlLabel_95.AutoSize = True
+        Me._ctlLabel_95.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_95.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_95.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_95.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_95, CType(95, Short))
+        Me._ctlLabel_95.Location = New System.Drawing.Point(55, 248)
+        Me._ctlLabel_95.Name = "_ctlLabel_95"
+        Me._ctlLabel_95.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_95.Size = New System.Drawing.Size(0, 14)
+        Me._ctlLabel_95.TabIndex = 93
+        '
+        '_ctlLabel_96
+        '
+        Me._ctlLabel_96.AutoSize = True
+        Me._ctlLabel_96.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_96.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_96.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_96.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_96, CType(96, Short))
+        Me._ctlLabel_96.Location = New System.Drawing.Point(128, 248)
+        Me._ctlLabel_96.Name = "_ctlLabel_96"
+        Me._ctlLabel_96.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_96.Size = New System.Drawing.Size(0, 14)
+        Me._ctlLabel_96.TabIndex = 94
+        '
+        '_ctlLabel_97
+        '
+        Me._ctlLabel_97.AutoSize = True
+        Me._ctlLabel_97.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_97.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_97.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_97.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_97, CType(97, Short))
+        Me._ctlLabel_97.Location = New System.Drawing.Point(132, 248)
+        Me._ctlLabel_97.Name = "_ctlLabel_97"
+        Me._ctlLabel_97.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_97.Size = New System.Drawing.Size(0, 14)
+        Me._ctlLabel_97.TabIndex = 95
+        '
+        '_ctlLabel_98
+        '
+        Me._ctlLabel_98.AutoSize = True
+        Me._ctlLabel_98.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_98.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_98.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_98.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_98, CType(98, Short))
+        Me._ctlLabel_98.Location = New System.Drawing.Point(418, 252)
+        Me._ctlLabel_98.Name = "_ctlLabel_98"
+        Me._ctlLabel_98.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_98.Size = New System.Drawing.Size(184, 10)
+        Me._ctlLabel_98.TabIndex = 96
+        Me._ctlLabel_98.Text = "TOTAL NUMBER OF VEHICLES IN HOUSEHOLD:"
+        '
+        '_ctlLabel_99
+        '
+        Me._ctlLabel_99.AutoSize = True
+        Me._ctlLabel_99.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_99.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_99.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_99.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_99, CType(99, Short))
+        Me._ctlLabel_99.Location = New System.Drawing.Point(446, 252)
+        Me._ctlLabel_99.Name = "_ctlLabel_99"
+        Me._ctlLabel_99.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_99.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_99.TabIndex = 97
+        '
+        '_ctlLabel_100
+        '
+        Me._ctlLabel_100.AutoSize = True
+        Me._ctlLabel_100.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_100.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_100.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_100.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_100, CType(100, Short))
+        Me._ctlLabel_100.Location = New System.Drawing.Point(481, 252)
+        Me._ctlLabel_100.Name = "_ctlLabel_100"
+        Me._ctlLabel_100.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_100.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_100.TabIndex = 98
+        '
+        '_ctlLabel_101
+        '
+        Me._ctlLabel_101.AutoSize = True
+        Me._ctlLabel_101.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_101.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_101.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_101.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_101, CType(101, Short))
+        Me._ctlLabel_101.Location = New System.Drawing.Point(494, 252)
+        Me._ctlLabel_101.Name = "_ctlLabel_101"
+        Me._ctlLabel_101.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_101.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_101.TabIndex = 99
+        '
+        '_ctlLabel_102
+        '
+        Me._ctlLabel_102.AutoSize = True
+        Me._ctlLabel_102.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_102.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_102.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_102.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_102, CType(102, Short))
+        Me._ctlLabel_102.Location = New System.Drawing.Point(534, 252)
+        Me._ctlLabel_102.Name = "_ctlLabel_102"
+        Me._ctlLabel_102.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_102.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_102.TabIndex = 100
+        '
+        '_ctlLabel_103
+        '
+        Me._ctlLabel_103.AutoSize = True
+        Me._ctlLabel_103.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_103.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_103.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_103.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_103, CType(103, Short))
+        Me._ctlLabel_103.Location = New System.Drawing.Point(545, 252)
+        Me._ctlLabel_103.Name = "_ctlLabel_103"
+        Me._ctlLabel_103.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_103.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_103.TabIndex = 101
+        '
+        '_ctlLabel_104
+        '
+        Me._ctlLabel_104.AutoSize = True
+        Me._ctlLabel_104.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_104.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_104.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_104.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_104, CType(104, Short))
+        Me._ctlLabel_104.Location = New System.Drawing.Point(594, 252)
+        Me._ctlLabel_104.Name = "_ctlLabel_104"
+        Me._ctlLabel_104.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_104.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_104.TabIndex = 102
+        '
+        '_ctlLabel_105
+        '
+        Me._ctlLabel_105.AutoSize = True
+        Me._ctlLabel_105.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_105.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_105.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_105.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_105, CType(105, Short))
+        Me._ctlLabel_105.Location = New System.Drawing.Point(674, 262)
+        Me._ctlLabel_105.Name = "_ctlLabel_105"
+        Me._ctlLabel_105.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_105.Size = New System.Drawing.Size(26, 10)
+        Me._ctlLabel_105.TabIndex = 103
+        Me._ctlLabel_105.Text = "DATE"
+        '
+        '_ctlLabel_106
+        '
+        Me._ctlLabel_106.AutoSize = True
+        Me._ctlLabel_106.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_106.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_106.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_106.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_106, CType(106, Short))
+        Me._ctlLabel_106.Location = New System.Drawing.Point(710, 263)
+        Me._ctlLabel_106.Name = "_ctlLabel_106"
+        Me._ctlLabel_106.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_106.Size = New System.Drawing.Size(26, 10)
+        Me._ctlLabel_106.TabIndex = 104
+        Me._ctlLabel_106.Text = "DATE"
+        '
+        '_ctlLabel_107
+        '
+        Me._ctlLabel_107.AutoSize = True
+        Me._ctlLabel_107.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_107.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_107.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_107.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_107, CType(107, Short))
+        Me._ctlLabel_107.Location = New System.Drawing.Point(744, 263)
+        Me._ctlLabel_107.Name = "_ctlLabel_107"
+        Me._ctlLabel_107.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_107.Size = New System.Drawing.Size(25, 10)
+        Me._ctlLabel_107.TabIndex = 105
+        Me._ctlLabel_107.Text = "NEW/"
+        '
+        '_ctlLabel_108
+        '
+        Me._ctlLabel_108.AutoSize = True
+        Me._ctlLabel_108.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_108.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_108.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_108.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_108, CType(108, Short))
+        Me._ctlLabel_108.Location = New System.Drawing.Point(764, 263)
+        Me._ctlLabel_108.Name = "_ctlLabel_108"
+        Me._ctlLabel_108.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_108.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_108.TabIndex = 106
+        '
+        '_ctlLabel_109
+        '
+        Me._ctlLabel_109.AutoSize = True
+        Me._ctlLabel_109.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_109.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_109.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_109.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_109, CType(109, Short))
+        Me._ctlLabel_109.Location = New System.Drawing.Point(1, 270)
+        Me._ctlLabel_109.Name = "_ctlLabel_109"
+        Me._ctlLabel_109.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_109.Size = New System.Drawing.Size(15, 6)
+        Me._ctlLabel_109.TabIndex = 107
+        Me._ctlLabel_109.Text = "VEH"
+        '
+        '_ctlLabel_110
+        '
+        Me._ctlLabel_110.AutoSize = True
+        Me._ctlLabel_110.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_110.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_110.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_110.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_110, CType(110, Short))
+        Me._ctlLabel_110.Location = New System.Drawing.Point(28, 268)
+        Me._ctlLabel_110.Name = "_ctlLabel_110"
+        Me._ctlLabel_110.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_110.Size = New System.Drawing.Size(26, 10)
+        Me._ctlLabel_110.TabIndex = 108
+        Me._ctlLabel_110.Text = "YEAR"
+        '
+        '_ctlLabel_111
+        '
+        Me._ctlLabel_111.AutoSize = True
+        Me._ctlLabel_111.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_111.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_111.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_111.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_111, CType(111, Short))
+        Me._ctlLabel_111.Location = New System.Drawing.Point(482, 268)
+        Me._ctlLabel_111.Name = "_ctlLabel_111"
+        Me._ctlLabel_111.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_111.Size = New System.Drawing.Size(98, 10)
+        Me._ctlLabel_111.TabIndex = 115
+        Me._ctlLabel_111.Text = "VIN/REGISTERED STATE"
+        '
+        '_ctlLabel_112
+        '
+        Me._ctlLabel_112.AutoSize = True
+        Me._ctlLabel_112.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_112.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_112.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_112.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_112, CType(112, Short))
+        Me._ctlLabel_112.Location = New System.Drawing.Point(496, 268)
+        Me._ctlLabel_112.Name = "_ctlLabel_112"
+        Me._ctlLabel_112.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_112.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_112.TabIndex = 116
+        '
+        '_ctlLabel_113
+        '
+        Me._ctlLabel_113.AutoSize = True
+        Me._ctlLabel_113.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_113.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_113.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_113.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_113, CType(113, Short))
+        Me._ctlLabel_113.Location = New System.Drawing.Point(499, 268)
+        Me._ctlLabel_113.Name = "_ctlLabel_113"
+        Me._ctlLabel_113.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_113.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_113.TabIndex = 117
+        '
+        '_ctlLabel_114
+        '
+        Me._ctlLabel_114.AutoSize = True
+        Me._ctlLabel_114.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_114.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_114.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_114.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_114, CType(114, Short))
+        Me._ctlLabel_114.Location = New System.Drawing.Point(553, 268)
+        Me._ctlLabel_114.Name = "_ctlLabel_114"
+        Me._ctlLabel_114.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_114.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_114.TabIndex = 118
+        '
+        '_ctlLabel_115
+        '
+        Me._ctlLabel_115.AutoSize = True
+        Me._ctlLabel_115.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_115.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_115.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_115.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_115, CType(115, Short))
+        Me._ctlLabel_115.Location = New System.Drawing.Point(641, 271)
+        Me._ctlLabel_115.Name = "_ctlLabel_115"
+        Me._ctlLabel_115.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_115.Size = New System.Drawing.Size(64, 10)
+        Me._ctlLabel_115.TabIndex = 119
+        Me._ctlLabel_115.Text = "HP/CC LEASED "
+        '
+        '_ctlLabel_116
+        '
+        Me._ctlLabel_116.AutoSize = True
+        Me._ctlLabel_116.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_116.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_116.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_116.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_116, CType(116, Short))
+        Me._ctlLabel_116.Location = New System.Drawing.Point(651, 270)
+        Me._ctlLabel_116.Name = "_ctlLabel_116"
+        Me._ctlLabel_116.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_116.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_116.TabIndex = 120
+        '
+        '_ctlLabel_117
+        '
+        Me._ctlLabel_117.AutoSize = True
+        Me._ctlLabel_117.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_117.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_117.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_117.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_117, CType(117, Short))
+        Me._ctlLabel_117.Location = New System.Drawing.Point(654, 270)
+        Me._ctlLabel_117.Name = "_ctlLabel_117"
+        Me._ctlLabel_117.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_117.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_117.TabIndex = 121
+        '
+        '_ctlLabel_118
+        '
+        Me._ctlLabel_118.AutoSize = True
+        Me._ctlLabel_118.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_118.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_118.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_118.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_118, CType(118, Short))
+        Me._ctlLabel_118.Location = New System.Drawing.Point(669, 270)
+        Me._ctlLabel_118.Name = "_ctlLabel_118"
+        Me._ctlLabel_118.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_118.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_118.TabIndex = 122
+        '
+        '_ctlLabel_119
+        '
+        Me._ctlLabel_119.AutoSize = True
+        Me._ctlLabel_119.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_119.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_119.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_119.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_119, CType(119, Short))
+        Me._ctlLabel_119.Location = New System.Drawing.Point(707, 271)
+        Me._ctlLabel_119.Name = "_ctlLabel_119"
+        Me._ctlLabel_119.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_119.Size = New System.Drawing.Size(34, 10)
+        Me._ctlLabel_119.TabIndex = 123
+        Me._ctlLabel_119.Text = "PURCH"
+        '
+        '_ctlLabel_120
+        '
+        Me._ctlLabel_120.AutoSize = True
+        Me._ctlLabel_120.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_120.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_120.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_120.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_120, CType(120, Short))
+        Me._ctlLabel_120.Location = New System.Drawing.Point(745, 271)
+        Me._ctlLabel_120.Name = "_ctlLabel_120"
+        Me._ctlLabel_120.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_120.Size = New System.Drawing.Size(27, 10)
+        Me._ctlLabel_120.TabIndex = 124
+        Me._ctlLabel_120.Text = "USED"
+        '
+        '_ctlLabel_121
+        '
+        Me._ctlLabel_121.AutoSize = True
+        Me._ctlLabel_121.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_121.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_121.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_121.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_121, CType(121, Short))
+        Me._ctlLabel_121.Location = New System.Drawing.Point(75, 343)
+        Me._ctlLabel_121.Name = "_ctlLabel_121"
+        Me._ctlLabel_121.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_121.Size = New System.Drawing.Size(37, 10)
+        Me._ctlLabel_121.TabIndex = 125
+        Me._ctlLabel_121.Text = "SYMBOL"
+        '
+        '_ctlLabel_122
+        '
+        Me._ctlLabel_122.AutoSize = True
+        Me._ctlLabel_122.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_122.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_122.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_122.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_122, CType(122, Short))
+        Me._ctlLabel_122.Location = New System.Drawing.Point(22, 348)
+        Me._ctlLabel_122.Name = "_ctlLabel_122"
+        Me._ctlLabel_122.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_122.Size = New System.Drawing.Size(47, 10)
+        Me._ctlLabel_122.TabIndex = 126
+        Me._ctlLabel_122.Text = "COST NEW"
+        '
+        '_ctlLabel_123
+        '
+        Me._ctlLabel_123.AutoSize = True
+        Me._ctlLabel_123.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_123.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_123.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_123.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_123, CType(123, Short))
+        Me._ctlLabel_123.Location = New System.Drawing.Point(46, 348)
+        Me._ctlLabel_123.Name = "_ctlLabel_123"
+        Me._ctlLabel_123.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_123.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_123.TabIndex = 127
+        '
+        '_ctlLabel_124
+        '
+        Me._ctlLabel_124.AutoSize = True
+        Me._ctlLabel_124.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_124.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_124.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_124.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_124, CType(124, Short))
+        Me._ctlLabel_124.Location = New System.Drawing.Point(120, 348)
+        Me._ctlLabel_124.Name = "_ctlLabel_124"
+        Me._ctlLabel_124.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_124.Size = New System.Drawing.Size(27, 10)
+        Me._ctlLabel_124.TabIndex = 128
+        Me._ctlLabel_124.Text = "TERR"
+        '
+        '_ctlLabel_125
+        '
+        Me._ctlLabel_125.AutoSize = True
+        Me._ctlLabel_125.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_125.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_125.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_125.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_125, CType(125, Short))
+        Me._ctlLabel_125.Location = New System.Drawing.Point(150, 345)
+        Me._ctlLabel_125.Name = "_ctlLabel_125"
+        Me._ctlLabel_125.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_125.Size = New System.Drawing.Size(34, 6)
+        Me._ctlLabel_125.TabIndex = 129
+        Me._ctlLabel_125.Text = "MILE1WAY"
+        '
+        '_ctlLabel_126
+        '
+        Me._ctlLabel_126.AutoSize = True
+        Me._ctlLabel_126.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_126.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_126.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_126.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_126, CType(126, Short))
+        Me._ctlLabel_126.Location = New System.Drawing.Point(166, 345)
+        Me._ctlLabel_126.Name = "_ctlLabel_126"
+        Me._ctlLabel_126.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_126.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_126.TabIndex = 130
+        '
+        '_ctlLabel_127
+        '
+        Me._ctlLabel_127.AutoSize = True
+        Me._ctlLabel_127.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_127.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_127.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_127.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_127, CType(127, Short))
+        Me._ctlLabel_127.Location = New System.Drawing.Point(171, 345)
+        Me._ctlLabel_127.Name = "_ctlLabel_127"
+        Me._ctlLabel_127.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_127.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_127.TabIndex = 131
+        '
+        '_ctlLabel_128
+        '
+        Me._ctlLabel_128.AutoSize = True
+        Me._ctlLabel_128.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_128.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_128.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_128.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_128, CType(128, Short))
+        Me._ctlLabel_128.Location = New System.Drawing.Point(190, 345)
+        Me._ctlLabel_128.Name = "_ctlLabel_128"
+        Me._ctlLabel_128.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_128.Size = New System.Drawing.Size(24, 6)
+        Me._ctlLabel_128.TabIndex = 132
+        Me._ctlLabel_128.Text = "# DAYS"
+        '
+        '_ctlLabel_129
+        '
+        Me._ctlLabel_129.AutoSize = True
+        Me._ctlLabel_129.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_129.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_129.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_129.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_129, CType(129, Short))
+        Me._ctlLabel_129.Location = New System.Drawing.Point(196, 345)
+        Me._ctlLabel_129.Name = "_ctlLabel_129"
+        Me._ctlLabel_129.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_129.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_129.TabIndex = 133
+        '
+        '_ctlLabel_130
+        '
+        Me._ctlLabel_130.AutoSize = True
+        Me._ctlLabel_130.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_130.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_130.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_130.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_130, CType(130, Short))
+        Me._ctlLabel_130.Location = New System.Drawing.Point(221, 345)
+        Me._ctlLabel_130.Name = "_ctlLabel_130"
+        Me._ctlLabel_130.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_130.Size = New System.Drawing.Size(22, 6)
+        Me._ctlLabel_130.TabIndex = 134
+        Me._ctlLabel_130.Text = "#DAYS"
+        '
+        '_ctlLabel_131
+        '
+        Me._ctlLabel_131.AutoSize = True
+        Me._ctlLabel_131.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_131.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_131.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_131.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_131, CType(131, Short))
+        Me._ctlLabel_131.Location = New System.Drawing.Point(226, 345)
+        Me._ctlLabel_131.Name = "_ctlLabel_131"
+        Me._ctlLabel_131.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_131.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_131.TabIndex = 135
+        '
+        '_ctlLabel_132
+        '
+        Me._ctlLabel_132.AutoSize = True
+        Me._ctlLabel_132.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_132.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_132.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_132.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_132, CType(132, Short))
+        Me._ctlLabel_132.Location = New System.Drawing.Point(279, 345)
+        Me._ctlLabel_132.Name = "_ctlLabel_132"
+        Me._ctlLabel_132.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_132.Size = New System.Drawing.Size(15, 6)
+        Me._ctlLabel_132.TabIndex = 136
+        Me._ctlLabel_132.Text = "PER"
+        '
+        '_ctlLabel_133
+        '
+        Me._ctlLabel_133.AutoSize = True
+        Me._ctlLabel_133.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_133.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_133.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_133.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_133, CType(133, Short))
+        Me._ctlLabel_133.Location = New System.Drawing.Point(290, 345)
+        Me._ctlLabel_133.Name = "_ctlLabel_133"
+        Me._ctlLabel_133.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_133.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_133.TabIndex = 137
+        '
+        '_ctlLabel_134
+        '
+        Me._ctlLabel_134.AutoSize = True
+        Me._ctlLabel_134.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_134.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_134.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_134.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_134, CType(134, Short))
+        Me._ctlLabel_134.Location = New System.Drawing.Point(299, 345)
+        Me._ctlLabel_134.Name = "_ctlLabel_134"
+        Me._ctlLabel_134.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_134.Size = New System.Drawing.Size(23, 6)
+        Me._ctlLabel_134.TabIndex = 138
+        Me._ctlLabel_134.Text = "MULTI-"
+        '
+        '_ctlLabel_135
+        '
+        Me._ctlLabel_135.AutoSize = True
+        Me._ctlLabel_135.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_135.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_135.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_135.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_135, CType(135, Short))
+        Me._ctlLabel_135.Location = New System.Drawing.Point(318, 345)
+        Me._ctlLabel_135.Name = "_ctlLabel_135"
+        Me._ctlLabel_135.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_135.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_135.TabIndex = 139
+        '
+        '_ctlLabel_136
+        '
+        Me._ctlLabel_136.AutoSize = True
+        Me._ctlLabel_136.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_136.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_136.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_136.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_136, CType(136, Short))
+        Me._ctlLabel_136.Location = New System.Drawing.Point(327, 345)
+        Me._ctlLabel_136.Name = "_ctlLabel_136"
+        Me._ctlLabel_136.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_136.Size = New System.Drawing.Size(15, 6)
+        Me._ctlLabel_136.TabIndex = 140
+        Me._ctlLabel_136.Text = "CAR"
+        '
+        '_ctlLabel_137
+        '
+        Me._ctlLabel_137.AutoSize = True
+        Me._ctlLabel_137.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_137.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_137.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_137.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_137, CType(137, Short))
+        Me._ctlLabel_137.Location = New System.Drawing.Point(350, 345)
+        Me._ctlLabel_137.Name = "_ctlLabel_137"
+        Me._ctlLabel_137.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_137.Size = New System.Drawing.Size(18, 6)
+        Me._ctlLabel_137.TabIndex = 141
+        Me._ctlLabel_137.Text = "GAR-"
+        '
+        '_ctlLabel_138
+        '
+        Me._ctlLabel_138.AutoSize = True
+        Me._ctlLabel_138.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_138.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_138.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_138.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_138, CType(138, Short))
+        Me._ctlLabel_138.Location = New System.Drawing.Point(363, 345)
+        Me._ctlLabel_138.Name = "_ctlLabel_138"
+        Me._ctlLabel_138.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_138.Size = New System.Drawing.Size(0, 6)
+        Me._ctlLabel_138.TabIndex = 142
+        '
+        '_ctlLabel_139
+        '
+        Me._ctlLabel_139.AutoSize = True
+        Me._ctlLabel_139.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_139.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_139.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_139.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_139, CType(139, Short))
+        Me._ctlLabel_139.Location = New System.Drawing.Point(381, 343)
+        Me._ctlLabel_139.Name = "_ctlLabel_139"
+        Me._ctlLabel_139.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_139.Size = New System.Drawing.Size(51, 10)
+        Me._ctlLabel_139.TabIndex = 143
+        Me._ctlLabel_139.Text = "ODOMETER"
+        '
+        '_ctlLabel_140
+        '
+        Me._ctlLabel_140.AutoSize = True
+        Me._ctlLabel_140.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_140.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_140.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_140.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_140, CType(140, Short))
+        Me._ctlLabel_140.Location = New System.Drawing.Point(449, 343)
+        Me._ctlLabel_140.Name = "_ctlLabel_140"
+        Me._ctlLabel_140.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_140.Size = New System.Drawing.Size(37, 10)
+        Me._ctlLabel_140.TabIndex = 144
+        Me._ctlLabel_140.Text = "ANNUAL"
+        '
+        '_ctlLabel_141
+        '
+        Me._ctlLabel_141.AutoSize = True
+        Me._ctlLabel_141.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_141.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_141.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_141.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_141, CType(141, Short))
+        Me._ctlLabel_141.Location = New System.Drawing.Point(499, 345)
+        Me._ctlLabel_141.Name = "_ctlLabel_141"
+        Me._ctlLabel_141.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_141.Size = New System.Drawing.Size(29, 6)
+        Me._ctlLabel_141.TabIndex = 145
+        Me._ctlLabel_141.Text = "GOVERN"
+        '
+        '_ctlLabel_142
+        '
+        Me._ctlLabel_142.AutoSize = True
+        Me._ctlLabel_142.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_142.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_142.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_142.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_142, CType(142, Short))
+        Me._ctlLabel_142.Location = New System.Drawing.Point(532, 343)
+        Me._ctlLabel_142.Name = "_ctlLabel_142"
+        Me._ctlLabel_142.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_142.Size = New System.Drawing.Size(53, 10)
+        Me._ctlLabel_142.TabIndex = 146
+        Me._ctlLabel_142.Text = "DRIVER USE"
+        '
+        '_ctlLabel_143
+        '
+        Me._ctlLabel_143.AutoSize = True
+        Me._ctlLabel_143.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_143.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_143.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_143.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_143, CType(143, Short))
+        Me._ctlLabel_143.Location = New System.Drawing.Point(563, 343)
+        Me._ctlLabel_143.Name = "_ctlLabel_143"
+        Me._ctlLabel_143.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_143.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_143.TabIndex = 147
+        '
+        '_ctlLabel_144
+        '
+        Me._ctlLabel_144.AutoSize = True
+        Me._ctlLabel_144.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_144.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_144.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_144.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_144, CType(144, Short))
+        Me._ctlLabel_144.Location = New System.Drawing.Point(581, 343)
+        Me._ctlLabel_144.Name = "_ctlLabel_144"
+        Me._ctlLabel_144.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_144.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_144.TabIndex = 148
+        '
+        '_ctlLabel_145
+        '
+        Me._ctlLabel_145.AutoSize = True
+        Me._ctlLabel_145.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_145.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_145.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_145.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_145, CType(145, Short))
+        Me._ctlLabel_145.Location = New System.Drawing.Point(592, 343)
+        Me._ctlLabel_145.Name = "_ctlLabel_145"
+        Me._ctlLabel_145.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_145.Size = New System.Drawing.Size(94, 10)
+        Me._ctlLabel_145.TabIndex = 149
+        Me._ctlLabel_145.Text = "(Each veh must equal 100)"
+        '
+        '_ctlLabel_146
+        '
+        Me._ctlLabel_146.AutoSize = True
+        Me._ctlLabel_146.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_146.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_146.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_146.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_146, CType(146, Short))
+        Me._ctlLabel_146.Location = New System.Drawing.Point(594, 343)
+        Me._ctlLabel_146.Name = "_ctlLabel_146"
+        Me._ctlLabel_146.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_146.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_146.TabIndex = 150
+        '
+        '_ctlLabel_147
+        '
+        Me._ctlLabel_147.AutoSize = True
+        Me._ctlLabel_147.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_147.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_147.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_147.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_147, CType(147, Short))
+        Me._ctlLabel_147.Location = New System.Drawing.Point(614, 343)
+        Me._ctlLabel_147.Name = "_ctlLabel_147"
+        Me._ctlLabel_147.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_147.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_147.TabIndex = 151
+        '
+        '_ctlLabel_148
+        '
+        Me._ctlLabel_148.AutoSize = True
+        Me._ctlLabel_148.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_148.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_148.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_148.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_148, CType(148, Short))
+        Me._ctlLabel_148.Location = New System.Drawing.Point(630, 343)
+        Me._ctlLabel_148.Name = "_ctlLabel_148"
+        Me._ctlLabel_148.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_148.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_148.TabIndex = 152
+        '
+        '_ctlLabel_149
+        '
+        Me._ctlLabel_149.AutoSize = True
+        Me._ctlLabel_149.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_149.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_149.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_149.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_149, CType(149, Short))
+        Me._ctlLabel_149.Location = New System.Drawing.Point(650, 343)
+        Me._ctlLabel_149.Name = "_ctlLabel_149"
+        Me._ctlLabel_149.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_149.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_149.TabIndex = 153
+        '
+        '_ctlLabel_150
+        '
+        Me._ctlLabel_150.AutoSize = True
+        Me._ctlLabel_150.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_150.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_150.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_150.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_150, CType(150, Short))
+        Me._ctlLabel_150.Location = New System.Drawing.Point(672, 343)
+        Me._ctlLabel_150.Name = "_ctlLabel_150"
+        Me._ctlLabel_150.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_150.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_150.TabIndex = 154
+        '
+        '_ctlLabel_151
+        '
+        Me._ctlLabel_151.AutoSize = True
+        Me._ctlLabel_151.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_151.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_151.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_151.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_151, CType(151, Short))
+        Me._ctlLabel_151.Location = New System.Drawing.Point(689, 343)
+        Me._ctlLabel_151.Name = "_ctlLabel_151"
+        Me._ctlLabel_151.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_151.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_151.TabIndex = 155
+        '
+        '_ctlLabel_152
+        '
+        Me._ctlLabel_152.AutoSize = True
+        Me._ctlLabel_152.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_152.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_152.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_152.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_152, CType(152, Short))
+        Me._ctlLabel_152.Location = New System.Drawing.Point(694, 343)
+        Me._ctlLabel_152.Name = "_ctlLabel_152"
+        Me._ctlLabel_152.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_152.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_152.TabIndex = 156
+        '
+        '_ctlLabel_153
+        '
+        Me._ctlLabel_153.AutoSize = True
+        Me._ctlLabel_153.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_153.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_153.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_153.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_153, CType(153, Short))
+        Me._ctlLabel_153.Location = New System.Drawing.Point(1, 350)
+        Me._ctlLabel_153.Name = "_ctlLabel_153"
+        Me._ctlLabel_153.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_153.Size = New System.Drawing.Size(15, 6)
+        Me._ctlLabel_153.TabIndex = 157
+        Me._ctlLabel_153.Text = "VEH"
+        '
+        '_ctlLabel_154
+        '
+        Me._ctlLabel_154.AutoSize = True
+        Me._ctlLabel_154.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_154.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_154.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_154.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_154, CType(154, Short))
+        Me._ctlLabel_154.Location = New System.Drawing.Point(74, 350)
+        Me._ctlLabel_154.Name = "_ctlLabel_154"
+        Me._ctlLabel_154.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_154.Size = New System.Drawing.Size(40, 10)
+        Me._ctlLabel_154.TabIndex = 158
+        Me._ctlLabel_154.Text = "AGE GRP"
+        '
+        '_ctlLabel_155
+        '
+        Me._ctlLabel_155.AutoSize = True
+        Me._ctlLabel_155.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_155.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_155.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_155.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_155, CType(155, Short))
+        Me._ctlLabel_155.Location = New System.Drawing.Point(93, 350)
+        Me._ctlLabel_155.Name = "_ctlLabel_155"
+        Me._ctlLabel_155.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_155.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_155.TabIndex = 159
+        '
+        '_ctlLabel_156
+        '
+        Me._ctlLabel_156.AutoSize = True
+        Me._ctlLabel_156.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_156.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_156.Font = New System.Drawing.Font("Arial", 4.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_156.ForeColor = System.Drawing.SystemColors.ControlText
+    End Sub
+#End Region
+End Class

@@ -1,0 +1,86 @@
+Partial Class frmAutoP1
+	Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	Public WithEvents _ctlLine_221 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_222 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_223 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_224 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_225 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_226 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_227 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_228 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_229 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_230 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_231 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_232 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_233 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_234 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_235 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_236 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_237 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_238 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_239 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_240 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_241 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_242 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_243 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_244 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_245 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_246 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_247 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_248 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_249 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_250 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_251 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_252 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_253 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_254 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_255 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_256 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_257 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_258 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_259 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_260 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_261 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_262 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_263 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_264 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_265 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_266 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_267 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_268 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_269 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_270 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_271 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_272 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_273 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_274 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_275 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_276 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_277 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_278 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_279 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_280 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_281 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_282 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_283 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_284 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_285 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_286 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_287 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_288 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_289 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_290 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_291 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_292 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_293 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_294 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_295 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_296 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_297 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_298 As System.Windows.Forms.Label
+	Public WithEvents _ctlLine_299 As System.Windows.Forms.Label
+
+
+#End Region 
+End Class

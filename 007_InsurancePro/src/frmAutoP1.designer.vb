@@ -1,0 +1,104 @@
+Partial Class frmAutoP1
+    Inherits InsurancePro.frmLegacyACORDForm
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+        Me.MdiParent = frmMain
+        frmMain.Show()
+        Me.LongFormName = "ACORD Personal Auto Application (TX)"
+        WriteCount = False
+        ZeroBasedControlIndexes = False
+
+    End Sub
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Public WithEvents _TextBox_346 As System.Windows.Forms.TextBox
+    Public WithEvents Picture1 As System.Windows.Forms.PictureBox
+    Public WithEvents _Check_49 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_50 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_345 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_1 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_2 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_3 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_4 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_5 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_6 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_1 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_2 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_3 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_4 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_5 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_6 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_7 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_8 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_9 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_10 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_11 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_12 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_13 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_14 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_15 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_16 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_17 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_18 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_7 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_19 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_20 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_8 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_21 As System.Windows.Forms.TextBox
+    Public WithEvents _Check_9 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check_10 As System.Windows.Forms.CheckBox
+    Public WithEvents _TextBox_22 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_23 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_24 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_25 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_26 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_27 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_28 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_29 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_30 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_31 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_32 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_33 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_34 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_35 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_36 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_37 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_38 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_39 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_40 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_41 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_42 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_43 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_44 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_45 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_46 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_47 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_48 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_49 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_50 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_51 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_52 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_53 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_54 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_55 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_56 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_57 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_58 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_59 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_60 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_61 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_62 As System.Windows.Forms.TextBox
+    Public WithEvents _TextBox_63 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,60 @@
+Partial Friend Class frmAutoP2
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+    Public WithEvents _ctlLabel_1032 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1033 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1034 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1035 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1036 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1037 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1038 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1039 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1040 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1041 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1042 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1043 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1044 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1045 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1046 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1047 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1048 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1049 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1050 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1051 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1052 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1053 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1054 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1055 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1056 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1057 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1058 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1059 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1060 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1061 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1062 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1063 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1064 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1065 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1066 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1067 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1068 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1069 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1070 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1071 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1072 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1073 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1074 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1075 As System.Windows.Forms.Label
+    Public WithEvents _ctlLabel_1076 As System.Windows.Forms.Label
+	Public WithEvents Check As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents ctlLabel As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents ctlLine As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuP1 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuP2 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+#End Region
+End Class

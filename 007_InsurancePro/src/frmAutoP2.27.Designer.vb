@@ -1,0 +1,840 @@
+Partial Class frmAutoP2
+	Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> _
+	Private Sub InitializeComponentPart9()
+		Me._ctlLabel_255.Location = New System.Drawing.Point(194, 307)
+		Me._ctlLabel_255.Name = "_ctlLabel_255"
+		Me._ctlLabel_255.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_255.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_255.TabIndex = 254
+		Me._ctlLabel_256.AutoSize = True
+		Me._ctlLabel_256.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_256.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_256.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_256.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_256, CType(256, Short))
+		Me._ctlLabel_256.Location = New System.Drawing.Point(226, 307)
+		Me._ctlLabel_256.Name = "_ctlLabel_256"
+		Me._ctlLabel_256.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_256.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_256.TabIndex = 255
+		Me._ctlLabel_257.AutoSize = True
+		Me._ctlLabel_257.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_257.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_257.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_257.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_257, CType(257, Short))
+		Me._ctlLabel_257.Location = New System.Drawing.Point(228, 307)
+		Me._ctlLabel_257.Name = "_ctlLabel_257"
+		Me._ctlLabel_257.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_257.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_257.TabIndex = 256
+		Me._ctlLabel_258.AutoSize = True
+		Me._ctlLabel_258.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_258.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_258.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_258.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_258, CType(258, Short))
+		Me._ctlLabel_258.Location = New System.Drawing.Point(270, 307)
+		Me._ctlLabel_258.Name = "_ctlLabel_258"
+		Me._ctlLabel_258.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_258.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_258.TabIndex = 257
+		Me._ctlLabel_259.AutoSize = True
+		Me._ctlLabel_259.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_259.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_259.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_259.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_259, CType(259, Short))
+		Me._ctlLabel_259.Location = New System.Drawing.Point(285, 307)
+		Me._ctlLabel_259.Name = "_ctlLabel_259"
+		Me._ctlLabel_259.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_259.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_259.TabIndex = 258
+		Me._ctlLabel_260.AutoSize = True
+		Me._ctlLabel_260.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_260.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_260.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_260.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_260, CType(260, Short))
+		Me._ctlLabel_260.Location = New System.Drawing.Point(288, 307)
+		Me._ctlLabel_260.Name = "_ctlLabel_260"
+		Me._ctlLabel_260.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_260.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_260.TabIndex = 259
+		Me._ctlLabel_261.AutoSize = True
+		Me._ctlLabel_261.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_261.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_261.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_261.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_261, CType(261, Short))
+		Me._ctlLabel_261.Location = New System.Drawing.Point(396, 307)
+		Me._ctlLabel_261.Name = "_ctlLabel_261"
+		Me._ctlLabel_261.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_261.Size = New System.Drawing.Size(234, 10)
+		Me._ctlLabel_261.TabIndex = 260
+		Me._ctlLabel_261.Text = "13.HAS INSURANCE BEEN TRANSFERRED WITHIN AGENCY?"
+		Me._ctlLabel_262.AutoSize = True
+		Me._ctlLabel_262.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_262.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_262.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_262.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_262, CType(262, Short))
+		Me._ctlLabel_262.Location = New System.Drawing.Point(406, 307)
+		Me._ctlLabel_262.Name = "_ctlLabel_262"
+		Me._ctlLabel_262.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_262.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_262.TabIndex = 261
+		Me._ctlLabel_263.AutoSize = True
+		Me._ctlLabel_263.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_263.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_263.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_263.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_263, CType(263, Short))
+		Me._ctlLabel_263.Location = New System.Drawing.Point(411, 307)
+		Me._ctlLabel_263.Name = "_ctlLabel_263"
+		Me._ctlLabel_263.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_263.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_263.TabIndex = 262
+		Me._ctlLabel_264.AutoSize = True
+		Me._ctlLabel_264.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_264.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_264.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_264.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_264, CType(264, Short))
+		Me._ctlLabel_264.Location = New System.Drawing.Point(430, 307)
+		Me._ctlLabel_264.Name = "_ctlLabel_264"
+		Me._ctlLabel_264.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_264.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_264.TabIndex = 263
+		Me._ctlLabel_265.AutoSize = True
+		Me._ctlLabel_265.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_265.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_265.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_265.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_265, CType(265, Short))
+		Me._ctlLabel_265.Location = New System.Drawing.Point(478, 307)
+		Me._ctlLabel_265.Name = "_ctlLabel_265"
+		Me._ctlLabel_265.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_265.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_265.TabIndex = 264
+		Me._ctlLabel_266.AutoSize = True
+		Me._ctlLabel_266.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_266.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_266.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_266.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_266, CType(266, Short))
+		Me._ctlLabel_266.Location = New System.Drawing.Point(501, 307)
+		Me._ctlLabel_266.Name = "_ctlLabel_266"
+		Me._ctlLabel_266.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_266.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_266.TabIndex = 265
+		Me._ctlLabel_267.AutoSize = True
+		Me._ctlLabel_267.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_267.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_267.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_267.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_267, CType(267, Short))
+		Me._ctlLabel_267.Location = New System.Drawing.Point(560, 307)
+		Me._ctlLabel_267.Name = "_ctlLabel_267"
+		Me._ctlLabel_267.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_267.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_267.TabIndex = 266
+		Me._ctlLabel_268.AutoSize = True
+		Me._ctlLabel_268.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_268.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_268.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_268.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_268, CType(268, Short))
+		Me._ctlLabel_268.Location = New System.Drawing.Point(591, 307)
+		Me._ctlLabel_268.Name = "_ctlLabel_268"
+		Me._ctlLabel_268.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_268.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_268.TabIndex = 267
+		Me._ctlLabel_269.AutoSize = True
+		Me._ctlLabel_269.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_269.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_269.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_269.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_269, CType(269, Short))
+		Me._ctlLabel_269.Location = New System.Drawing.Point(624, 307)
+		Me._ctlLabel_269.Name = "_ctlLabel_269"
+		Me._ctlLabel_269.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_269.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_269.TabIndex = 268
+		Me._ctlLabel_270.AutoSize = True
+		Me._ctlLabel_270.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_270.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_270.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_270.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_270, CType(270, Short))
+		Me._ctlLabel_270.Location = New System.Drawing.Point(7, 323)
+		Me._ctlLabel_270.Name = "_ctlLabel_270"
+		Me._ctlLabel_270.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_270.Size = New System.Drawing.Size(119, 10)
+		Me._ctlLabel_270.TabIndex = 269
+		Me._ctlLabel_270.Text = "5.ANY CAR KEPT AT SCHOOL?"
+		Me._ctlLabel_271.AutoSize = True
+		Me._ctlLabel_271.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_271.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_271.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_271.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_271, CType(271, Short))
+		Me._ctlLabel_271.Location = New System.Drawing.Point(12, 323)
+		Me._ctlLabel_271.Name = "_ctlLabel_271"
+		Me._ctlLabel_271.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_271.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_271.TabIndex = 270
+		Me._ctlLabel_272.AutoSize = True
+		Me._ctlLabel_272.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_272.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_272.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_272.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_272, CType(272, Short))
+		Me._ctlLabel_272.Location = New System.Drawing.Point(17, 323)
+		Me._ctlLabel_272.Name = "_ctlLabel_272"
+		Me._ctlLabel_272.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_272.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_272.TabIndex = 271
+		Me._ctlLabel_273.AutoSize = True
+		Me._ctlLabel_273.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_273.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_273.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_273.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_273, CType(273, Short))
+		Me._ctlLabel_273.Location = New System.Drawing.Point(37, 323)
+		Me._ctlLabel_273.Name = "_ctlLabel_273"
+		Me._ctlLabel_273.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_273.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_273.TabIndex = 272
+		Me._ctlLabel_274.AutoSize = True
+		Me._ctlLabel_274.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_274.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_274.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_274.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_274, CType(274, Short))
+		Me._ctlLabel_274.Location = New System.Drawing.Point(56, 323)
+		Me._ctlLabel_274.Name = "_ctlLabel_274"
+		Me._ctlLabel_274.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_274.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_274.TabIndex = 273
+		Me._ctlLabel_275.AutoSize = True
+		Me._ctlLabel_275.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_275.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_275.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_275.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_275, CType(275, Short))
+		Me._ctlLabel_275.Location = New System.Drawing.Point(78, 323)
+		Me._ctlLabel_275.Name = "_ctlLabel_275"
+		Me._ctlLabel_275.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_275.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_275.TabIndex = 274
+		Me._ctlLabel_276.AutoSize = True
+		Me._ctlLabel_276.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_276.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_276.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_276.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_276, CType(276, Short))
+		Me._ctlLabel_276.Location = New System.Drawing.Point(92, 323)
+		Me._ctlLabel_276.Name = "_ctlLabel_276"
+		Me._ctlLabel_276.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_276.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_276.TabIndex = 275
+		Me._ctlLabel_277.AutoSize = True
+		Me._ctlLabel_277.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_277.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_277.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_277.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_277, CType(277, Short))
+		Me._ctlLabel_277.Location = New System.Drawing.Point(125, 323)
+		Me._ctlLabel_277.Name = "_ctlLabel_277"
+		Me._ctlLabel_277.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_277.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_277.TabIndex = 276
+		Me._ctlLabel_278.AutoSize = True
+		Me._ctlLabel_278.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_278.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_278.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_278.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_278, CType(278, Short))
+		Me._ctlLabel_278.Location = New System.Drawing.Point(396, 326)
+		Me._ctlLabel_278.Name = "_ctlLabel_278"
+		Me._ctlLabel_278.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_278.Size = New System.Drawing.Size(297, 10)
+		Me._ctlLabel_278.TabIndex = 277
+		Me._ctlLabel_278.Text = "14.ANY COVERAGE DECLINED,CANCELLED,OR NON-RENEWED DURING THE"
+		Me._ctlLabel_279.AutoSize = True
+		Me._ctlLabel_279.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_279.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_279.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_279.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_279, CType(279, Short))
+		Me._ctlLabel_279.Location = New System.Drawing.Point(406, 326)
+		Me._ctlLabel_279.Name = "_ctlLabel_279"
+		Me._ctlLabel_279.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_279.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_279.TabIndex = 278
+		Me._ctlLabel_280.AutoSize = True
+		Me._ctlLabel_280.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_280.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_280.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_280.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_280, CType(280, Short))
+		Me._ctlLabel_280.Location = New System.Drawing.Point(411, 326)
+		Me._ctlLabel_280.Name = "_ctlLabel_280"
+		Me._ctlLabel_280.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_280.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_280.TabIndex = 279
+		Me._ctlLabel_281.AutoSize = True
+		Me._ctlLabel_281.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_281.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_281.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_281.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_281, CType(281, Short))
+		Me._ctlLabel_281.Location = New System.Drawing.Point(430, 326)
+		Me._ctlLabel_281.Name = "_ctlLabel_281"
+		Me._ctlLabel_281.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_281.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_281.TabIndex = 280
+		Me._ctlLabel_282.AutoSize = True
+		Me._ctlLabel_282.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_282.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_282.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_282.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_282, CType(282, Short))
+		Me._ctlLabel_282.Location = New System.Drawing.Point(476, 326)
+		Me._ctlLabel_282.Name = "_ctlLabel_282"
+		Me._ctlLabel_282.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_282.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_282.TabIndex = 281
+		Me._ctlLabel_283.AutoSize = True
+		Me._ctlLabel_283.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_283.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_283.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_283.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_283, CType(283, Short))
+		Me._ctlLabel_283.Location = New System.Drawing.Point(515, 326)
+		Me._ctlLabel_283.Name = "_ctlLabel_283"
+		Me._ctlLabel_283.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_283.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_283.TabIndex = 282
+		Me._ctlLabel_284.AutoSize = True
+		Me._ctlLabel_284.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_284.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_284.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_284.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_284, CType(284, Short))
+		Me._ctlLabel_284.Location = New System.Drawing.Point(520, 326)
+		Me._ctlLabel_284.Name = "_ctlLabel_284"
+		Me._ctlLabel_284.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_284.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_284.TabIndex = 283
+		Me._ctlLabel_285.AutoSize = True
+		Me._ctlLabel_285.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_285.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_285.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_285.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_285, CType(285, Short))
+		Me._ctlLabel_285.Location = New System.Drawing.Point(566, 326)
+		Me._ctlLabel_285.Name = "_ctlLabel_285"
+		Me._ctlLabel_285.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_285.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_285.TabIndex = 284
+		Me._ctlLabel_286.AutoSize = True
+		Me._ctlLabel_286.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_286.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_286.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_286.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_286, CType(286, Short))
+		Me._ctlLabel_286.Location = New System.Drawing.Point(571, 326)
+		Me._ctlLabel_286.Name = "_ctlLabel_286"
+		Me._ctlLabel_286.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_286.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_286.TabIndex = 285
+		Me._ctlLabel_287.AutoSize = True
+		Me._ctlLabel_287.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_287.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_287.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_287.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_287, CType(287, Short))
+		Me._ctlLabel_287.Location = New System.Drawing.Point(585, 326)
+		Me._ctlLabel_287.Name = "_ctlLabel_287"
+		Me._ctlLabel_287.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_287.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_287.TabIndex = 286
+		Me._ctlLabel_288.AutoSize = True
+		Me._ctlLabel_288.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_288.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_288.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_288.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_288, CType(288, Short))
+		Me._ctlLabel_288.Location = New System.Drawing.Point(602, 326)
+		Me._ctlLabel_288.Name = "_ctlLabel_288"
+		Me._ctlLabel_288.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_288.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_288.TabIndex = 287
+		Me._ctlLabel_289.AutoSize = True
+		Me._ctlLabel_289.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_289.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_289.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_289.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_289, CType(289, Short))
+		Me._ctlLabel_289.Location = New System.Drawing.Point(605, 326)
+		Me._ctlLabel_289.Name = "_ctlLabel_289"
+		Me._ctlLabel_289.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_289.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_289.TabIndex = 288
+		Me._ctlLabel_290.AutoSize = True
+		Me._ctlLabel_290.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_290.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_290.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_290.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_290, CType(290, Short))
+		Me._ctlLabel_290.Location = New System.Drawing.Point(645, 326)
+		Me._ctlLabel_290.Name = "_ctlLabel_290"
+		Me._ctlLabel_290.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_290.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_290.TabIndex = 289
+		Me._ctlLabel_291.AutoSize = True
+		Me._ctlLabel_291.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_291.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_291.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_291.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_291, CType(291, Short))
+		Me._ctlLabel_291.Location = New System.Drawing.Point(678, 326)
+		Me._ctlLabel_291.Name = "_ctlLabel_291"
+		Me._ctlLabel_291.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_291.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_291.TabIndex = 290
+		Me._ctlLabel_292.AutoSize = True
+		Me._ctlLabel_292.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_292.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_292.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_292.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_292, CType(292, Short))
+		Me._ctlLabel_292.Location = New System.Drawing.Point(7, 339)
+		Me._ctlLabel_292.Name = "_ctlLabel_292"
+		Me._ctlLabel_292.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_292.Size = New System.Drawing.Size(131, 10)
+		Me._ctlLabel_292.TabIndex = 291
+		Me._ctlLabel_292.Text = "6.ANY CAR PARKED ON STREET?"
+		Me._ctlLabel_293.AutoSize = True
+		Me._ctlLabel_293.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_293.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_293.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_293.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_293, CType(293, Short))
+		Me._ctlLabel_293.Location = New System.Drawing.Point(12, 339)
+		Me._ctlLabel_293.Name = "_ctlLabel_293"
+		Me._ctlLabel_293.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_293.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_293.TabIndex = 292
+		Me._ctlLabel_294.AutoSize = True
+		Me._ctlLabel_294.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_294.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_294.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_294.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_294, CType(294, Short))
+		Me._ctlLabel_294.Location = New System.Drawing.Point(17, 339)
+		Me._ctlLabel_294.Name = "_ctlLabel_294"
+		Me._ctlLabel_294.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_294.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_294.TabIndex = 293
+		Me._ctlLabel_295.AutoSize = True
+		Me._ctlLabel_295.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_295.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_295.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_295.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_295, CType(295, Short))
+		Me._ctlLabel_295.Location = New System.Drawing.Point(37, 339)
+		Me._ctlLabel_295.Name = "_ctlLabel_295"
+		Me._ctlLabel_295.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_295.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_295.TabIndex = 294
+		Me._ctlLabel_296.AutoSize = True
+		Me._ctlLabel_296.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_296.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_296.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_296.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_296, CType(296, Short))
+		Me._ctlLabel_296.Location = New System.Drawing.Point(56, 339)
+		Me._ctlLabel_296.Name = "_ctlLabel_296"
+		Me._ctlLabel_296.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_296.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_296.TabIndex = 295
+		Me._ctlLabel_297.AutoSize = True
+		Me._ctlLabel_297.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_297.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_297.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_297.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_297, CType(297, Short))
+		Me._ctlLabel_297.Location = New System.Drawing.Point(90, 339)
+		Me._ctlLabel_297.Name = "_ctlLabel_297"
+		Me._ctlLabel_297.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_297.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_297.TabIndex = 296
+		Me._ctlLabel_298.AutoSize = True
+		Me._ctlLabel_298.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_298.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_298.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_298.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_298, CType(298, Short))
+		Me._ctlLabel_298.Location = New System.Drawing.Point(104, 339)
+		Me._ctlLabel_298.Name = "_ctlLabel_298"
+		Me._ctlLabel_298.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_298.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_298.TabIndex = 297
+		Me._ctlLabel_299.AutoSize = True
+		Me._ctlLabel_299.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_299.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_299.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_299.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_299, CType(299, Short))
+		Me._ctlLabel_299.Location = New System.Drawing.Point(133, 339)
+		Me._ctlLabel_299.Name = "_ctlLabel_299"
+		Me._ctlLabel_299.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_299.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_299.TabIndex = 298
+		Me._ctlLabel_300.AutoSize = True
+		Me._ctlLabel_300.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_300.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_300.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_300.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_300, CType(300, Short))
+		Me._ctlLabel_300.Location = New System.Drawing.Point(409, 336)
+		Me._ctlLabel_300.Name = "_ctlLabel_300"
+		Me._ctlLabel_300.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_300.Size = New System.Drawing.Size(58, 10)
+		Me._ctlLabel_300.TabIndex = 299
+		Me._ctlLabel_300.Text = "LAST3YEARS?"
+		Me._ctlLabel_301.AutoSize = True
+		Me._ctlLabel_301.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_301.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_301.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_301.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_301, CType(301, Short))
+		Me._ctlLabel_301.Location = New System.Drawing.Point(431, 336)
+		Me._ctlLabel_301.Name = "_ctlLabel_301"
+		Me._ctlLabel_301.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_301.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_301.TabIndex = 300
+		Me._ctlLabel_302.AutoSize = True
+		Me._ctlLabel_302.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_302.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_302.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_302.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_302, CType(302, Short))
+		Me._ctlLabel_302.Location = New System.Drawing.Point(439, 336)
+		Me._ctlLabel_302.Name = "_ctlLabel_302"
+		Me._ctlLabel_302.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_302.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_302.TabIndex = 301
+		Me._ctlLabel_303.AutoSize = True
+		Me._ctlLabel_303.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_303.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_303.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_303.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_303, CType(303, Short))
+		Me._ctlLabel_303.Location = New System.Drawing.Point(465, 336)
+		Me._ctlLabel_303.Name = "_ctlLabel_303"
+		Me._ctlLabel_303.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_303.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_303.TabIndex = 302
+		Me._ctlLabel_304.AutoSize = True
+		Me._ctlLabel_304.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_304.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_304.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_304.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_304, CType(304, Short))
+		Me._ctlLabel_304.Location = New System.Drawing.Point(7, 355)
+		Me._ctlLabel_304.Name = "_ctlLabel_304"
+		Me._ctlLabel_304.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_304.Size = New System.Drawing.Size(310, 10)
+		Me._ctlLabel_304.TabIndex = 303
+		Me._ctlLabel_304.Text = "7.ANY OTHER AUTO INSURANCE IN HOUSEHOLD?(Include any provided by employer)"
+		Me._ctlLabel_305.AutoSize = True
+		Me._ctlLabel_305.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_305.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_305.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_305.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_305, CType(305, Short))
+		Me._ctlLabel_305.Location = New System.Drawing.Point(12, 355)
+		Me._ctlLabel_305.Name = "_ctlLabel_305"
+		Me._ctlLabel_305.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_305.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_305.TabIndex = 304
+		Me._ctlLabel_306.AutoSize = True
+		Me._ctlLabel_306.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_306.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_306.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_306.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_306, CType(306, Short))
+		Me._ctlLabel_306.Location = New System.Drawing.Point(17, 355)
+		Me._ctlLabel_306.Name = "_ctlLabel_306"
+		Me._ctlLabel_306.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_306.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_306.TabIndex = 305
+		Me._ctlLabel_307.AutoSize = True
+		Me._ctlLabel_307.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_307.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_307.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_307.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_307, CType(307, Short))
+		Me._ctlLabel_307.Location = New System.Drawing.Point(37, 355)
+		Me._ctlLabel_307.Name = "_ctlLabel_307"
+		Me._ctlLabel_307.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_307.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_307.TabIndex = 306
+		Me._ctlLabel_308.AutoSize = True
+		Me._ctlLabel_308.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_308.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_308.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_308.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_308, CType(308, Short))
+		Me._ctlLabel_308.Location = New System.Drawing.Point(66, 355)
+		Me._ctlLabel_308.Name = "_ctlLabel_308"
+		Me._ctlLabel_308.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_308.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_308.TabIndex = 307
+		Me._ctlLabel_309.AutoSize = True
+		Me._ctlLabel_309.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_309.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_309.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_309.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_309, CType(309, Short))
+		Me._ctlLabel_309.Location = New System.Drawing.Point(91, 355)
+		Me._ctlLabel_309.Name = "_ctlLabel_309"
+		Me._ctlLabel_309.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_309.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_309.TabIndex = 308
+		Me._ctlLabel_310.AutoSize = True
+		Me._ctlLabel_310.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_310.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_310.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_310.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_310, CType(310, Short))
+		Me._ctlLabel_310.Location = New System.Drawing.Point(139, 355)
+		Me._ctlLabel_310.Name = "_ctlLabel_310"
+		Me._ctlLabel_310.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_310.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_310.TabIndex = 309
+		Me._ctlLabel_311.AutoSize = True
+		Me._ctlLabel_311.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_311.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_311.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_311.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_311, CType(311, Short))
+		Me._ctlLabel_311.Location = New System.Drawing.Point(150, 355)
+		Me._ctlLabel_311.Name = "_ctlLabel_311"
+		Me._ctlLabel_311.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_311.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_311.TabIndex = 310
+		Me._ctlLabel_312.AutoSize = True
+		Me._ctlLabel_312.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_312.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_312.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_312.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_312, CType(312, Short))
+		Me._ctlLabel_312.Location = New System.Drawing.Point(199, 355)
+		Me._ctlLabel_312.Name = "_ctlLabel_312"
+		Me._ctlLabel_312.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_312.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_312.TabIndex = 311
+		Me._ctlLabel_313.AutoSize = True
+		Me._ctlLabel_313.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_313.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_313.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_313.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_313, CType(313, Short))
+		Me._ctlLabel_313.Location = New System.Drawing.Point(205, 355)
+		Me._ctlLabel_313.Name = "_ctlLabel_313"
+		Me._ctlLabel_313.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_313.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_313.TabIndex = 312
+		Me._ctlLabel_314.AutoSize = True
+		Me._ctlLabel_314.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_314.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_314.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_314.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_314, CType(314, Short))
+		Me._ctlLabel_314.Location = New System.Drawing.Point(208, 355)
+		Me._ctlLabel_314.Name = "_ctlLabel_314"
+		Me._ctlLabel_314.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_314.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_314.TabIndex = 313
+		Me._ctlLabel_315.AutoSize = True
+		Me._ctlLabel_315.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_315.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_315.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_315.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_315, CType(315, Short))
+		Me._ctlLabel_315.Location = New System.Drawing.Point(236, 355)
+		Me._ctlLabel_315.Name = "_ctlLabel_315"
+		Me._ctlLabel_315.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_315.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_315.TabIndex = 314
+		Me._ctlLabel_316.AutoSize = True
+		Me._ctlLabel_316.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_316.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_316.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_316.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_316, CType(316, Short))
+		Me._ctlLabel_316.Location = New System.Drawing.Point(252, 355)
+		Me._ctlLabel_316.Name = "_ctlLabel_316"
+		Me._ctlLabel_316.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_316.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_316.TabIndex = 315
+		Me._ctlLabel_317.AutoSize = True
+		Me._ctlLabel_317.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_317.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_317.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_317.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_317, CType(317, Short))
+		Me._ctlLabel_317.Location = New System.Drawing.Point(286, 355)
+		Me._ctlLabel_317.Name = "_ctlLabel_317"
+		Me._ctlLabel_317.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_317.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_317.TabIndex = 316
+		Me._ctlLabel_318.AutoSize = True
+		Me._ctlLabel_318.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_318.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_318.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_318.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_318, CType(318, Short))
+		Me._ctlLabel_318.Location = New System.Drawing.Point(298, 355)
+		Me._ctlLabel_318.Name = "_ctlLabel_318"
+		Me._ctlLabel_318.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_318.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_318.TabIndex = 317
+		Me._ctlLabel_319.AutoSize = True
+		Me._ctlLabel_319.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_319.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_319.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_319.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_319, CType(319, Short))
+		Me._ctlLabel_319.Location = New System.Drawing.Point(331, 355)
+		Me._ctlLabel_319.Name = "_ctlLabel_319"
+		Me._ctlLabel_319.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_319.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_319.TabIndex = 318
+		Me._ctlLabel_320.AutoSize = True
+		Me._ctlLabel_320.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_320.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_320.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_320.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_320, CType(320, Short))
+		Me._ctlLabel_320.Location = New System.Drawing.Point(396, 355)
+		Me._ctlLabel_320.Name = "_ctlLabel_320"
+		Me._ctlLabel_320.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_320.Size = New System.Drawing.Size(193, 10)
+		Me._ctlLabel_320.TabIndex = 319
+		Me._ctlLabel_320.Text = "15.IS THIS BROKERED BUSINESS TO THE AGENT?"
+		Me._ctlLabel_321.AutoSize = True
+		Me._ctlLabel_321.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_321.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_321.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_321.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_321, CType(321, Short))
+		Me._ctlLabel_321.Location = New System.Drawing.Point(406, 355)
+		Me._ctlLabel_321.Name = "_ctlLabel_321"
+		Me._ctlLabel_321.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_321.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_321.TabIndex = 320
+		Me._ctlLabel_322.AutoSize = True
+		Me._ctlLabel_322.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_322.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_322.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_322.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_322, CType(322, Short))
+		Me._ctlLabel_322.Location = New System.Drawing.Point(411, 355)
+		Me._ctlLabel_322.Name = "_ctlLabel_322"
+		Me._ctlLabel_322.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_322.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_322.TabIndex = 321
+		Me._ctlLabel_323.AutoSize = True
+		Me._ctlLabel_323.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_323.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_323.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_323.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_323, CType(323, Short))
+		Me._ctlLabel_323.Location = New System.Drawing.Point(421, 355)
+		Me._ctlLabel_323.Name = "_ctlLabel_323"
+		Me._ctlLabel_323.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_323.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_323.TabIndex = 322
+		Me._ctlLabel_324.AutoSize = True
+		Me._ctlLabel_324.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_324.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_324.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_324.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_324, CType(324, Short))
+		Me._ctlLabel_324.Location = New System.Drawing.Point(442, 355)
+		Me._ctlLabel_324.Name = "_ctlLabel_324"
+		Me._ctlLabel_324.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_324.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_324.TabIndex = 323
+		Me._ctlLabel_325.AutoSize = True
+		Me._ctlLabel_325.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_325.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_325.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_325.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_325, CType(325, Short))
+		Me._ctlLabel_325.Location = New System.Drawing.Point(486, 355)
+		Me._ctlLabel_325.Name = "_ctlLabel_325"
+		Me._ctlLabel_325.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_325.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_325.TabIndex = 324
+		Me._ctlLabel_326.AutoSize = True
+		Me._ctlLabel_326.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_326.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_326.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_326.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_326, CType(326, Short))
+		Me._ctlLabel_326.Location = New System.Drawing.Point(527, 355)
+		Me._ctlLabel_326.Name = "_ctlLabel_326"
+		Me._ctlLabel_326.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_326.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_326.TabIndex = 325
+		Me._ctlLabel_327.AutoSize = True
+		Me._ctlLabel_327.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_327.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_327.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_327.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_327, CType(327, Short))
+		Me._ctlLabel_327.Location = New System.Drawing.Point(541, 355)
+		Me._ctlLabel_327.Name = "_ctlLabel_327"
+		Me._ctlLabel_327.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_327.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_327.TabIndex = 326
+		Me._ctlLabel_328.AutoSize = True
+		Me._ctlLabel_328.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_328.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_328.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_328.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_328, CType(328, Short))
+		Me._ctlLabel_328.Location = New System.Drawing.Point(559, 355)
+		Me._ctlLabel_328.Name = "_ctlLabel_328"
+		Me._ctlLabel_328.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_328.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_328.TabIndex = 327
+		Me._ctlLabel_329.AutoSize = True
+		Me._ctlLabel_329.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_329.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_329.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_329.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_329, CType(329, Short))
+		Me._ctlLabel_329.Location = New System.Drawing.Point(586, 355)
+		Me._ctlLabel_329.Name = "_ctlLabel_329"
+		Me._ctlLabel_329.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_329.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_329.TabIndex = 328
+		Me._ctlLabel_330.AutoSize = True
+		Me._ctlLabel_330.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_330.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_330.Font = New System.Drawing.Font("Arial", 6!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_330.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(Me._ctlLabel_330, CType(330, Short))
+	End Sub
+#End Region 
+End Class

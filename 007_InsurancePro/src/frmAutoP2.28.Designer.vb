@@ -1,0 +1,844 @@
+Partial Class frmAutoP2
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart10()
+
+		_ctlLabel_330.Location = New System.Drawing.Point(7, 371)
+        _ctlLabel_330.Name = "_ctlLabel_330"
+        _ctlLabel_330.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_330.Size = New System.Drawing.Size(260, 10)
+        _ctlLabel_330.TabIndex = 329
+        _ctlLabel_330.Text = "8.ANY OTHER INSURANCE WITH THIS COMPANY?(List policy number)"
+        _ctlLabel_331.AutoSize = True
+        _ctlLabel_331.BackColor = System.Drawing.Color.White
+        _ctlLabel_331.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_331.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_331.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_331, CType(331, Short))
+        _ctlLabel_331.Location = New System.Drawing.Point(12, 371)
+        _ctlLabel_331.Name = "_ctlLabel_331"
+        _ctlLabel_331.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_331.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_331.TabIndex = 330
+        _ctlLabel_332.AutoSize = True
+        _ctlLabel_332.BackColor = System.Drawing.Color.White
+        _ctlLabel_332.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_332.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_332.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_332, CType(332, Short))
+        _ctlLabel_332.Location = New System.Drawing.Point(17, 371)
+        _ctlLabel_332.Name = "_ctlLabel_332"
+        _ctlLabel_332.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_332.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_332.TabIndex = 331
+        _ctlLabel_333.AutoSize = True
+        _ctlLabel_333.BackColor = System.Drawing.Color.White
+        _ctlLabel_333.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_333.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_333.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_333, CType(333, Short))
+        _ctlLabel_333.Location = New System.Drawing.Point(37, 371)
+        _ctlLabel_333.Name = "_ctlLabel_333"
+        _ctlLabel_333.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_333.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_333.TabIndex = 332
+        _ctlLabel_334.AutoSize = True
+        _ctlLabel_334.BackColor = System.Drawing.Color.White
+        _ctlLabel_334.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_334.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_334.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_334, CType(334, Short))
+        _ctlLabel_334.Location = New System.Drawing.Point(66, 371)
+        _ctlLabel_334.Name = "_ctlLabel_334"
+        _ctlLabel_334.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_334.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_334.TabIndex = 333
+        _ctlLabel_335.AutoSize = True
+        _ctlLabel_335.BackColor = System.Drawing.Color.White
+        _ctlLabel_335.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_335.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_335.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_335, CType(335, Short))
+        _ctlLabel_335.Location = New System.Drawing.Point(114, 371)
+        _ctlLabel_335.Name = "_ctlLabel_335"
+        _ctlLabel_335.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_335.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_335.TabIndex = 334
+        _ctlLabel_336.AutoSize = True
+        _ctlLabel_336.BackColor = System.Drawing.Color.White
+        _ctlLabel_336.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_336.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_336.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_336, CType(336, Short))
+        _ctlLabel_336.Location = New System.Drawing.Point(138, 371)
+        _ctlLabel_336.Name = "_ctlLabel_336"
+        _ctlLabel_336.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_336.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_336.TabIndex = 335
+        _ctlLabel_337.AutoSize = True
+        _ctlLabel_337.BackColor = System.Drawing.Color.White
+        _ctlLabel_337.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_337.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_337.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_337, CType(337, Short))
+        _ctlLabel_337.Location = New System.Drawing.Point(158, 371)
+        _ctlLabel_337.Name = "_ctlLabel_337"
+        _ctlLabel_337.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_337.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_337.TabIndex = 336
+        _ctlLabel_338.AutoSize = True
+        _ctlLabel_338.BackColor = System.Drawing.Color.White
+        _ctlLabel_338.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_338.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_338.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_338, CType(338, Short))
+        _ctlLabel_338.Location = New System.Drawing.Point(199, 371)
+        _ctlLabel_338.Name = "_ctlLabel_338"
+        _ctlLabel_338.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_338.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_338.TabIndex = 337
+        _ctlLabel_339.AutoSize = True
+        _ctlLabel_339.BackColor = System.Drawing.Color.White
+        _ctlLabel_339.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_339.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_339.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_339, CType(339, Short))
+        _ctlLabel_339.Location = New System.Drawing.Point(206, 371)
+        _ctlLabel_339.Name = "_ctlLabel_339"
+        _ctlLabel_339.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_339.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_339.TabIndex = 338
+        _ctlLabel_340.AutoSize = True
+        _ctlLabel_340.BackColor = System.Drawing.Color.White
+        _ctlLabel_340.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_340.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_340.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_340, CType(340, Short))
+        _ctlLabel_340.Location = New System.Drawing.Point(209, 371)
+        _ctlLabel_340.Name = "_ctlLabel_340"
+        _ctlLabel_340.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_340.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_340.TabIndex = 339
+        _ctlLabel_341.AutoSize = True
+        _ctlLabel_341.BackColor = System.Drawing.Color.White
+        _ctlLabel_341.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_341.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_341.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_341, CType(341, Short))
+        _ctlLabel_341.Location = New System.Drawing.Point(224, 371)
+        _ctlLabel_341.Name = "_ctlLabel_341"
+        _ctlLabel_341.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_341.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_341.TabIndex = 340
+        _ctlLabel_342.AutoSize = True
+        _ctlLabel_342.BackColor = System.Drawing.Color.White
+        _ctlLabel_342.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_342.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_342.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_342, CType(342, Short))
+        _ctlLabel_342.Location = New System.Drawing.Point(248, 371)
+        _ctlLabel_342.Name = "_ctlLabel_342"
+        _ctlLabel_342.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_342.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_342.TabIndex = 341
+        _ctlLabel_343.AutoSize = True
+        _ctlLabel_343.BackColor = System.Drawing.Color.White
+        _ctlLabel_343.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_343.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_343.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_343, CType(343, Short))
+        _ctlLabel_343.Location = New System.Drawing.Point(276, 371)
+        _ctlLabel_343.Name = "_ctlLabel_343"
+        _ctlLabel_343.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_343.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_343.TabIndex = 342
+        _ctlLabel_344.AutoSize = True
+        _ctlLabel_344.BackColor = System.Drawing.Color.White
+        _ctlLabel_344.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_344.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_344.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_344, CType(344, Short))
+        _ctlLabel_344.Location = New System.Drawing.Point(396, 371)
+        _ctlLabel_344.Name = "_ctlLabel_344"
+        _ctlLabel_344.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_344.Size = New System.Drawing.Size(146, 10)
+        _ctlLabel_344.TabIndex = 343
+        _ctlLabel_344.Text = "16.HAS AGENT INSPECTED VEHICLE?"
+        _ctlLabel_345.AutoSize = True
+        _ctlLabel_345.BackColor = System.Drawing.Color.White
+        _ctlLabel_345.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_345.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_345.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_345, CType(345, Short))
+        _ctlLabel_345.Location = New System.Drawing.Point(406, 371)
+        _ctlLabel_345.Name = "_ctlLabel_345"
+        _ctlLabel_345.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_345.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_345.TabIndex = 344
+        _ctlLabel_346.AutoSize = True
+        _ctlLabel_346.BackColor = System.Drawing.Color.White
+        _ctlLabel_346.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_346.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_346.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_346, CType(346, Short))
+        _ctlLabel_346.Location = New System.Drawing.Point(411, 371)
+        _ctlLabel_346.Name = "_ctlLabel_346"
+        _ctlLabel_346.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_346.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_346.TabIndex = 345
+        _ctlLabel_347.AutoSize = True
+        _ctlLabel_347.BackColor = System.Drawing.Color.White
+        _ctlLabel_347.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_347.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_347.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_347, CType(347, Short))
+        _ctlLabel_347.Location = New System.Drawing.Point(430, 371)
+        _ctlLabel_347.Name = "_ctlLabel_347"
+        _ctlLabel_347.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_347.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_347.TabIndex = 346
+        _ctlLabel_348.AutoSize = True
+        _ctlLabel_348.BackColor = System.Drawing.Color.White
+        _ctlLabel_348.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_348.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_348.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_348, CType(348, Short))
+        _ctlLabel_348.Location = New System.Drawing.Point(460, 371)
+        _ctlLabel_348.Name = "_ctlLabel_348"
+        _ctlLabel_348.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_348.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_348.TabIndex = 347
+        _ctlLabel_349.AutoSize = True
+        _ctlLabel_349.BackColor = System.Drawing.Color.White
+        _ctlLabel_349.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_349.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_349.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_349, CType(349, Short))
+        _ctlLabel_349.Location = New System.Drawing.Point(506, 371)
+        _ctlLabel_349.Name = "_ctlLabel_349"
+        _ctlLabel_349.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_349.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_349.TabIndex = 348
+        _ctlLabel_350.AutoSize = True
+        _ctlLabel_350.BackColor = System.Drawing.Color.White
+        _ctlLabel_350.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_350.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_350.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_350, CType(350, Short))
+        _ctlLabel_350.Location = New System.Drawing.Point(538, 371)
+        _ctlLabel_350.Name = "_ctlLabel_350"
+        _ctlLabel_350.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_350.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_350.TabIndex = 349
+        _ctlLabel_351.AutoSize = True
+        _ctlLabel_351.BackColor = System.Drawing.Color.White
+        _ctlLabel_351.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_351.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_351.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_351, CType(351, Short))
+        _ctlLabel_351.Location = New System.Drawing.Point(7, 383)
+        _ctlLabel_351.Name = "_ctlLabel_351"
+        _ctlLabel_351.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_351.Size = New System.Drawing.Size(57, 14)
+        _ctlLabel_351.TabIndex = 350
+        _ctlLabel_351.Text = "REMARKS"
+        _ctlLabel_352.AutoSize = True
+        _ctlLabel_352.BackColor = System.Drawing.Color.White
+        _ctlLabel_352.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_352.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_352.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_352, CType(352, Short))
+        _ctlLabel_352.Location = New System.Drawing.Point(444, 383)
+        _ctlLabel_352.Name = "_ctlLabel_352"
+        _ctlLabel_352.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_352.Size = New System.Drawing.Size(83, 14)
+        _ctlLabel_352.TabIndex = 351
+        _ctlLabel_352.Text = "ATTACHMENTS"
+        _ctlLabel_353.AutoSize = True
+        _ctlLabel_353.BackColor = System.Drawing.Color.White
+        _ctlLabel_353.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_353.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_353.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_353, CType(353, Short))
+        _ctlLabel_353.Location = New System.Drawing.Point(463, 403)
+        _ctlLabel_353.Name = "_ctlLabel_353"
+        _ctlLabel_353.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_353.Size = New System.Drawing.Size(85, 10)
+        _ctlLabel_353.TabIndex = 352
+        _ctlLabel_353.Text = "STATE SUPPLEMENT"
+        _ctlLabel_354.AutoSize = True
+        _ctlLabel_354.BackColor = System.Drawing.Color.White
+        _ctlLabel_354.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_354.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_354.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_354, CType(354, Short))
+        _ctlLabel_354.Location = New System.Drawing.Point(491, 403)
+        _ctlLabel_354.Name = "_ctlLabel_354"
+        _ctlLabel_354.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_354.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_354.TabIndex = 353
+        _ctlLabel_355.AutoSize = True
+        _ctlLabel_355.BackColor = System.Drawing.Color.White
+        _ctlLabel_355.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_355.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_355.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_355, CType(355, Short))
+        _ctlLabel_355.Location = New System.Drawing.Point(626, 403)
+        _ctlLabel_355.Name = "_ctlLabel_355"
+        _ctlLabel_355.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_355.Size = New System.Drawing.Size(105, 10)
+        _ctlLabel_355.TabIndex = 354
+        _ctlLabel_355.Text = "MOTOR VEHICLE REPORT"
+        _ctlLabel_356.AutoSize = True
+        _ctlLabel_356.BackColor = System.Drawing.Color.White
+        _ctlLabel_356.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_356.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_356.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_356, CType(356, Short))
+        _ctlLabel_356.Location = New System.Drawing.Point(658, 403)
+        _ctlLabel_356.Name = "_ctlLabel_356"
+        _ctlLabel_356.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_356.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_356.TabIndex = 355
+        _ctlLabel_357.AutoSize = True
+        _ctlLabel_357.BackColor = System.Drawing.Color.White
+        _ctlLabel_357.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_357.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_357.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_357, CType(357, Short))
+        _ctlLabel_357.Location = New System.Drawing.Point(693, 403)
+        _ctlLabel_357.Name = "_ctlLabel_357"
+        _ctlLabel_357.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_357.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_357.TabIndex = 356
+        _ctlLabel_358.AutoSize = True
+        _ctlLabel_358.BackColor = System.Drawing.Color.White
+        _ctlLabel_358.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_358.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_358.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_358, CType(358, Short))
+        _ctlLabel_358.Location = New System.Drawing.Point(463, 419)
+        _ctlLabel_358.Name = "_ctlLabel_358"
+        _ctlLabel_358.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_358.Size = New System.Drawing.Size(98, 10)
+        _ctlLabel_358.TabIndex = 357
+        _ctlLabel_358.Text = "NO-FAULT APPLICATION"
+        _ctlLabel_359.AutoSize = True
+        _ctlLabel_359.BackColor = System.Drawing.Color.White
+        _ctlLabel_359.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_359.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_359.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_359, CType(359, Short))
+        _ctlLabel_359.Location = New System.Drawing.Point(475, 419)
+        _ctlLabel_359.Name = "_ctlLabel_359"
+        _ctlLabel_359.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_359.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_359.TabIndex = 358
+        _ctlLabel_360.AutoSize = True
+        _ctlLabel_360.BackColor = System.Drawing.Color.White
+        _ctlLabel_360.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_360.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_360.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_360, CType(360, Short))
+        _ctlLabel_360.Location = New System.Drawing.Point(477, 419)
+        _ctlLabel_360.Name = "_ctlLabel_360"
+        _ctlLabel_360.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_360.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_360.TabIndex = 359
+        _ctlLabel_361.AutoSize = True
+        _ctlLabel_361.BackColor = System.Drawing.Color.White
+        _ctlLabel_361.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_361.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_361.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_361, CType(361, Short))
+        _ctlLabel_361.Location = New System.Drawing.Point(505, 419)
+        _ctlLabel_361.Name = "_ctlLabel_361"
+        _ctlLabel_361.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_361.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_361.TabIndex = 360
+        _ctlLabel_362.AutoSize = True
+        _ctlLabel_362.BackColor = System.Drawing.Color.White
+        _ctlLabel_362.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_362.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_362.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_362, CType(362, Short))
+        _ctlLabel_362.Location = New System.Drawing.Point(626, 419)
+        _ctlLabel_362.Name = "_ctlLabel_362"
+        _ctlLabel_362.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_362.Size = New System.Drawing.Size(61, 10)
+        _ctlLabel_362.TabIndex = 361
+        _ctlLabel_362.Text = "PHOTOGRAPH"
+        _ctlLabel_363.AutoSize = True
+        _ctlLabel_363.BackColor = System.Drawing.Color.White
+        _ctlLabel_363.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_363.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_363.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_363, CType(363, Short))
+        _ctlLabel_363.Location = New System.Drawing.Point(463, 435)
+        _ctlLabel_363.Name = "_ctlLabel_363"
+        _ctlLabel_363.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_363.Size = New System.Drawing.Size(133, 10)
+        _ctlLabel_363.TabIndex = 362
+        _ctlLabel_363.Text = "YOUNG DRIVER QUESTIONNAIRE"
+        _ctlLabel_364.AutoSize = True
+        _ctlLabel_364.BackColor = System.Drawing.Color.White
+        _ctlLabel_364.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_364.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_364.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_364, CType(364, Short))
+        _ctlLabel_364.Location = New System.Drawing.Point(494, 435)
+        _ctlLabel_364.Name = "_ctlLabel_364"
+        _ctlLabel_364.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_364.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_364.TabIndex = 363
+        _ctlLabel_365.AutoSize = True
+        _ctlLabel_365.BackColor = System.Drawing.Color.White
+        _ctlLabel_365.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_365.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_365.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_365, CType(365, Short))
+        _ctlLabel_365.Location = New System.Drawing.Point(525, 435)
+        _ctlLabel_365.Name = "_ctlLabel_365"
+        _ctlLabel_365.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_365.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_365.TabIndex = 364
+        _ctlLabel_366.AutoSize = True
+        _ctlLabel_366.BackColor = System.Drawing.Color.White
+        _ctlLabel_366.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_366.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_366.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_366, CType(366, Short))
+        _ctlLabel_366.Location = New System.Drawing.Point(626, 435)
+        _ctlLabel_366.Name = "_ctlLabel_366"
+        _ctlLabel_366.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_366.Size = New System.Drawing.Size(54, 10)
+        _ctlLabel_366.TabIndex = 365
+        _ctlLabel_366.Text = "BILL OF SALE"
+        _ctlLabel_367.AutoSize = True
+        _ctlLabel_367.BackColor = System.Drawing.Color.White
+        _ctlLabel_367.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_367.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_367.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_367, CType(367, Short))
+        _ctlLabel_367.Location = New System.Drawing.Point(644, 435)
+        _ctlLabel_367.Name = "_ctlLabel_367"
+        _ctlLabel_367.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_367.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_367.TabIndex = 366
+        _ctlLabel_368.AutoSize = True
+        _ctlLabel_368.BackColor = System.Drawing.Color.White
+        _ctlLabel_368.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_368.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_368.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_368, CType(368, Short))
+        _ctlLabel_368.Location = New System.Drawing.Point(657, 435)
+        _ctlLabel_368.Name = "_ctlLabel_368"
+        _ctlLabel_368.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_368.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_368.TabIndex = 367
+        _ctlLabel_369.AutoSize = True
+        _ctlLabel_369.BackColor = System.Drawing.Color.White
+        _ctlLabel_369.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_369.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_369.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_369, CType(369, Short))
+        _ctlLabel_369.Location = New System.Drawing.Point(463, 451)
+        _ctlLabel_369.Name = "_ctlLabel_369"
+        _ctlLabel_369.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_369.Size = New System.Drawing.Size(129, 10)
+        _ctlLabel_369.TabIndex = 368
+        _ctlLabel_369.Text = "DRIVER TRAINING CERTIFICATE"
+        _ctlLabel_370.AutoSize = True
+        _ctlLabel_370.BackColor = System.Drawing.Color.White
+        _ctlLabel_370.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_370.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_370.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_370, CType(370, Short))
+        _ctlLabel_370.Location = New System.Drawing.Point(494, 451)
+        _ctlLabel_370.Name = "_ctlLabel_370"
+        _ctlLabel_370.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_370.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_370.TabIndex = 369
+        _ctlLabel_371.AutoSize = True
+        _ctlLabel_371.BackColor = System.Drawing.Color.White
+        _ctlLabel_371.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_371.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_371.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_371, CType(371, Short))
+        _ctlLabel_371.Location = New System.Drawing.Point(534, 451)
+        _ctlLabel_371.Name = "_ctlLabel_371"
+        _ctlLabel_371.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_371.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_371.TabIndex = 370
+        _ctlLabel_372.AutoSize = True
+        _ctlLabel_372.BackColor = System.Drawing.Color.White
+        _ctlLabel_372.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_372.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_372.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_372, CType(372, Short))
+        _ctlLabel_372.Location = New System.Drawing.Point(463, 467)
+        _ctlLabel_372.Name = "_ctlLabel_372"
+        _ctlLabel_372.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_372.Size = New System.Drawing.Size(123, 10)
+        _ctlLabel_372.TabIndex = 371
+        _ctlLabel_372.Text = "GOOD STUDENT CERTIFICATE"
+        _ctlLabel_373.AutoSize = True
+        _ctlLabel_373.BackColor = System.Drawing.Color.White
+        _ctlLabel_373.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_373.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_373.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_373, CType(373, Short))
+        _ctlLabel_373.Location = New System.Drawing.Point(489, 467)
+        _ctlLabel_373.Name = "_ctlLabel_373"
+        _ctlLabel_373.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_373.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_373.TabIndex = 372
+        _ctlLabel_374.AutoSize = True
+        _ctlLabel_374.BackColor = System.Drawing.Color.White
+        _ctlLabel_374.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_374.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_374.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_374, CType(374, Short))
+        _ctlLabel_374.Location = New System.Drawing.Point(529, 467)
+        _ctlLabel_374.Name = "_ctlLabel_374"
+        _ctlLabel_374.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_374.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_374.TabIndex = 373
+        _ctlLabel_375.AutoSize = True
+        _ctlLabel_375.BackColor = System.Drawing.Color.White
+        _ctlLabel_375.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_375.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_375.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_375, CType(375, Short))
+        _ctlLabel_375.Location = New System.Drawing.Point(7, 480)
+        _ctlLabel_375.Name = "_ctlLabel_375"
+        _ctlLabel_375.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_375.Size = New System.Drawing.Size(105, 10)
+        _ctlLabel_375.TabIndex = 374
+        _ctlLabel_375.Text = "FOR COMPANY USE ONLY"
+        _ctlLabel_376.AutoSize = True
+        _ctlLabel_376.BackColor = System.Drawing.Color.White
+        _ctlLabel_376.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_376.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_376.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_376, CType(376, Short))
+        _ctlLabel_376.Location = New System.Drawing.Point(25, 480)
+        _ctlLabel_376.Name = "_ctlLabel_376"
+        _ctlLabel_376.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_376.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_376.TabIndex = 375
+        _ctlLabel_377.AutoSize = True
+        _ctlLabel_377.BackColor = System.Drawing.Color.White
+        _ctlLabel_377.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_377.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_377.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_377, CType(377, Short))
+        _ctlLabel_377.Location = New System.Drawing.Point(68, 480)
+        _ctlLabel_377.Name = "_ctlLabel_377"
+        _ctlLabel_377.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_377.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_377.TabIndex = 376
+        _ctlLabel_378.AutoSize = True
+        _ctlLabel_378.BackColor = System.Drawing.Color.White
+        _ctlLabel_378.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_378.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_378.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_378, CType(378, Short))
+        _ctlLabel_378.Location = New System.Drawing.Point(85, 480)
+        _ctlLabel_378.Name = "_ctlLabel_378"
+        _ctlLabel_378.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_378.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_378.TabIndex = 377
+        _ctlLabel_379.AutoSize = True
+        _ctlLabel_379.BackColor = System.Drawing.Color.White
+        _ctlLabel_379.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_379.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_379.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_379, CType(379, Short))
+        _ctlLabel_379.Location = New System.Drawing.Point(463, 483)
+        _ctlLabel_379.Name = "_ctlLabel_379"
+        _ctlLabel_379.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_379.Size = New System.Drawing.Size(137, 10)
+        _ctlLabel_379.TabIndex = 378
+        _ctlLabel_379.Text = "ANTI-THEFT DEVICE CERTIFICATE"
+        _ctlLabel_380.AutoSize = True
+        _ctlLabel_380.BackColor = System.Drawing.Color.White
+        _ctlLabel_380.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_380.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_380.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_380, CType(380, Short))
+        _ctlLabel_380.Location = New System.Drawing.Point(482, 483)
+        _ctlLabel_380.Name = "_ctlLabel_380"
+        _ctlLabel_380.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_380.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_380.TabIndex = 379
+        _ctlLabel_381.AutoSize = True
+        _ctlLabel_381.BackColor = System.Drawing.Color.White
+        _ctlLabel_381.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_381.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_381.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_381, CType(381, Short))
+        _ctlLabel_381.Location = New System.Drawing.Point(484, 483)
+        _ctlLabel_381.Name = "_ctlLabel_381"
+        _ctlLabel_381.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_381.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_381.TabIndex = 380
+        _ctlLabel_382.AutoSize = True
+        _ctlLabel_382.BackColor = System.Drawing.Color.White
+        _ctlLabel_382.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_382.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_382.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_382, CType(382, Short))
+        _ctlLabel_382.Location = New System.Drawing.Point(512, 483)
+        _ctlLabel_382.Name = "_ctlLabel_382"
+        _ctlLabel_382.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_382.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_382.TabIndex = 381
+        _ctlLabel_383.AutoSize = True
+        _ctlLabel_383.BackColor = System.Drawing.Color.White
+        _ctlLabel_383.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_383.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_383.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_383, CType(383, Short))
+        _ctlLabel_383.Location = New System.Drawing.Point(543, 483)
+        _ctlLabel_383.Name = "_ctlLabel_383"
+        _ctlLabel_383.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_383.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_383.TabIndex = 382
+        _ctlLabel_384.AutoSize = True
+        _ctlLabel_384.BackColor = System.Drawing.Color.White
+        _ctlLabel_384.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_384.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_384.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_384, CType(384, Short))
+        _ctlLabel_384.Location = New System.Drawing.Point(463, 499)
+        _ctlLabel_384.Name = "_ctlLabel_384"
+        _ctlLabel_384.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_384.Size = New System.Drawing.Size(90, 10)
+        _ctlLabel_384.TabIndex = 383
+        _ctlLabel_384.Text = "MEDICAL STATEMENT"
+        _ctlLabel_385.AutoSize = True
+        _ctlLabel_385.BackColor = System.Drawing.Color.White
+        _ctlLabel_385.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_385.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_385.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_385, CType(385, Short))
+        _ctlLabel_385.Location = New System.Drawing.Point(501, 499)
+        _ctlLabel_385.Name = "_ctlLabel_385"
+        _ctlLabel_385.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_385.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_385.TabIndex = 384
+        _ctlLabel_386.AutoSize = True
+        _ctlLabel_386.BackColor = System.Drawing.Color.White
+        _ctlLabel_386.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_386.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_386.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_386, CType(386, Short))
+        _ctlLabel_386.Location = New System.Drawing.Point(7, 511)
+        _ctlLabel_386.Name = "_ctlLabel_386"
+        _ctlLabel_386.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_386.Size = New System.Drawing.Size(104, 14)
+        _ctlLabel_386.TabIndex = 385
+        _ctlLabel_386.Text = "BINDER/SIGNATURE"
+        _ctlLabel_387.AutoSize = True
+        _ctlLabel_387.BackColor = System.Drawing.Color.White
+        _ctlLabel_387.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_387.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_387.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_387, CType(387, Short))
+        _ctlLabel_387.Location = New System.Drawing.Point(47, 511)
+        _ctlLabel_387.Name = "_ctlLabel_387"
+        _ctlLabel_387.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_387.Size = New System.Drawing.Size(0, 14)
+        _ctlLabel_387.TabIndex = 386
+        _ctlLabel_388.AutoSize = True
+        _ctlLabel_388.BackColor = System.Drawing.Color.White
+        _ctlLabel_388.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_388.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_388.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_388, CType(388, Short))
+        _ctlLabel_388.Location = New System.Drawing.Point(51, 511)
+        _ctlLabel_388.Name = "_ctlLabel_388"
+        _ctlLabel_388.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_388.Size = New System.Drawing.Size(0, 14)
+        _ctlLabel_388.TabIndex = 387
+        _ctlLabel_389.AutoSize = True
+        _ctlLabel_389.BackColor = System.Drawing.Color.White
+        _ctlLabel_389.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_389.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_389.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_389, CType(389, Short))
+        _ctlLabel_389.Location = New System.Drawing.Point(53, 531)
+        _ctlLabel_389.Name = "_ctlLabel_389"
+        _ctlLabel_389.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_389.Size = New System.Drawing.Size(84, 10)
+        _ctlLabel_389.TabIndex = 388
+        _ctlLabel_389.Text = "INSURANCE BINDER"
+        _ctlLabel_390.AutoSize = True
+        _ctlLabel_390.BackColor = System.Drawing.Color.White
+        _ctlLabel_390.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_390.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_390.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_390, CType(390, Short))
+        _ctlLabel_390.Location = New System.Drawing.Point(101, 531)
+        _ctlLabel_390.Name = "_ctlLabel_390"
+        _ctlLabel_390.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_390.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_390.TabIndex = 389
+        _ctlLabel_391.AutoSize = True
+        _ctlLabel_391.BackColor = System.Drawing.Color.White
+        _ctlLabel_391.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_391.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_391.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_391, CType(391, Short))
+        _ctlLabel_391.Location = New System.Drawing.Point(184, 527)
+        _ctlLabel_391.Name = "_ctlLabel_391"
+        _ctlLabel_391.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_391.Size = New System.Drawing.Size(40, 13)
+        _ctlLabel_391.TabIndex = 390
+        _ctlLabel_391.Text = "IF THE"
+        _ctlLabel_392.AutoSize = True
+        _ctlLabel_392.BackColor = System.Drawing.Color.White
+        _ctlLabel_392.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_392.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_392.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_392, CType(392, Short))
+        _ctlLabel_392.Location = New System.Drawing.Point(196, 527)
+        _ctlLabel_392.Name = "_ctlLabel_392"
+        _ctlLabel_392.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_392.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_392.TabIndex = 391
+        _ctlLabel_393.AutoSize = True
+        _ctlLabel_393.BackColor = System.Drawing.Color.White
+        _ctlLabel_393.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_393.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_393.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_393, CType(393, Short))
+        _ctlLabel_393.Location = New System.Drawing.Point(219, 528)
+        _ctlLabel_393.Name = "_ctlLabel_393"
+        _ctlLabel_393.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_393.Size = New System.Drawing.Size(44, 12)
+        _ctlLabel_393.TabIndex = 392
+        _ctlLabel_393.Text = " BINDER"
+        _ctlLabel_394.AutoSize = True
+        _ctlLabel_394.BackColor = System.Drawing.Color.White
+        _ctlLabel_394.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_394.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_394.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_394, CType(394, Short))
+        _ctlLabel_394.Location = New System.Drawing.Point(222, 527)
+        _ctlLabel_394.Name = "_ctlLabel_394"
+        _ctlLabel_394.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_394.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_394.TabIndex = 393
+        _ctlLabel_395.AutoSize = True
+        _ctlLabel_395.BackColor = System.Drawing.Color.White
+        _ctlLabel_395.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_395.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_395.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_395, CType(395, Short))
+        _ctlLabel_395.Location = New System.Drawing.Point(256, 527)
+        _ctlLabel_395.Name = "_ctlLabel_395"
+        _ctlLabel_395.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_395.Size = New System.Drawing.Size(379, 13)
+        _ctlLabel_395.TabIndex = 394
+        _ctlLabel_395.Text = " BOX TO THE LEFT IS COMPLETED,THE FOLLOWING CONDITIONS APPLY:"
+        _ctlLabel_396.AutoSize = True
+        _ctlLabel_396.BackColor = System.Drawing.Color.White
+        _ctlLabel_396.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_396.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_396.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_396, CType(396, Short))
+        _ctlLabel_396.Location = New System.Drawing.Point(264, 527)
+        _ctlLabel_396.Name = "_ctlLabel_396"
+        _ctlLabel_396.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_396.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_396.TabIndex = 395
+        _ctlLabel_397.AutoSize = True
+        _ctlLabel_397.BackColor = System.Drawing.Color.White
+        _ctlLabel_397.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_397.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_397.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_397, CType(397, Short))
+        _ctlLabel_397.Location = New System.Drawing.Point(288, 527)
+        _ctlLabel_397.Name = "_ctlLabel_397"
+        _ctlLabel_397.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_397.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_397.TabIndex = 396
+        _ctlLabel_398.AutoSize = True
+        _ctlLabel_398.BackColor = System.Drawing.Color.White
+        _ctlLabel_398.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_398.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_398.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_398, CType(398, Short))
+        _ctlLabel_398.Location = New System.Drawing.Point(305, 527)
+        _ctlLabel_398.Name = "_ctlLabel_398"
+        _ctlLabel_398.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_398.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_398.TabIndex = 397
+        _ctlLabel_399.AutoSize = True
+        _ctlLabel_399.BackColor = System.Drawing.Color.White
+        _ctlLabel_399.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_399.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_399.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_399, CType(399, Short))
+        _ctlLabel_399.Location = New System.Drawing.Point(326, 527)
+        _ctlLabel_399.Name = "_ctlLabel_399"
+        _ctlLabel_399.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_399.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_399.TabIndex = 398
+        _ctlLabel_400.AutoSize = True
+        _ctlLabel_400.BackColor = System.Drawing.Color.White
+        _ctlLabel_400.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_400.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_400.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_400, CType(400, Short))
+        _ctlLabel_400.Location = New System.Drawing.Point(352, 527)
+        _ctlLabel_400.Name = "_ctlLabel_400"
+        _ctlLabel_400.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_400.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_400.TabIndex = 399
+        _ctlLabel_401.AutoSize = True
+        _ctlLabel_401.BackColor = System.Drawing.Color.White
+        _ctlLabel_401.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_401.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_401.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_401, CType(401, Short))
+        _ctlLabel_401.Location = New System.Drawing.Point(364, 527)
+        _ctlLabel_401.Name = "_ctlLabel_401"
+        _ctlLabel_401.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_401.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_401.TabIndex = 400
+        _ctlLabel_402.AutoSize = True
+        _ctlLabel_402.BackColor = System.Drawing.Color.White
+        _ctlLabel_402.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_402.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_402.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_402, CType(402, Short))
+        _ctlLabel_402.Location = New System.Drawing.Point(421, 527)
+        _ctlLabel_402.Name = "_ctlLabel_402"
+        _ctlLabel_402.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_402.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_402.TabIndex = 401
+        _ctlLabel_403.AutoSize = True
+        _ctlLabel_403.BackColor = System.Drawing.Color.White
+        _ctlLabel_403.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_403.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_403.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_403, CType(403, Short))
+        _ctlLabel_403.Location = New System.Drawing.Point(428, 527)
+        _ctlLabel_403.Name = "_ctlLabel_403"
+        _ctlLabel_403.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_403.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_403.TabIndex = 402
+        _ctlLabel_404.AutoSize = True
+        _ctlLabel_404.BackColor = System.Drawing.Color.White
+        _ctlLabel_404.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_404.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_404.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_404, CType(404, Short))
+        _ctlLabel_404.Location = New System.Drawing.Point(449, 527)
+
+	End Sub 
+#End Region 
+End Class 

@@ -1,0 +1,833 @@
+Partial Class frmAutoP2
+	Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart15()
+		Me._ctlLabel_703.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_703, CType(703, Short))
+		Me._ctlLabel_703.Location = New System.Drawing.Point(5, 707)
+		Me._ctlLabel_703.Name = "_ctlLabel_703"
+		Me._ctlLabel_703.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_703.Size = New System.Drawing.Size(601, 12)
+		Me._ctlLabel_703.TabIndex = 702
+		Me._ctlLabel_703.Text = "COMMITS A FRAUDULENT INSURANCE ACT, WHICH IS A CRIME AND SUBJECTS THE PERSON TO " & "CRIMINAL AND CIVIL PENALTIES."
+		Me._ctlLabel_704.AutoSize = True
+		Me._ctlLabel_704.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_704.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_704.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_704.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_704, CType(704, Short))
+		Me._ctlLabel_704.Location = New System.Drawing.Point(49, 707)
+		Me._ctlLabel_704.Name = "_ctlLabel_704"
+		Me._ctlLabel_704.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_704.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_704.TabIndex = 703
+		Me._ctlLabel_705.AutoSize = True
+		Me._ctlLabel_705.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_705.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_705.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_705.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_705, CType(705, Short))
+		Me._ctlLabel_705.Location = New System.Drawing.Point(55, 707)
+		Me._ctlLabel_705.Name = "_ctlLabel_705"
+		Me._ctlLabel_705.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_705.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_705.TabIndex = 704
+		Me._ctlLabel_706.AutoSize = True
+		Me._ctlLabel_706.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_706.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_706.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_706.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_706, CType(706, Short))
+		Me._ctlLabel_706.Location = New System.Drawing.Point(103, 707)
+		Me._ctlLabel_706.Name = "_ctlLabel_706"
+		Me._ctlLabel_706.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_706.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_706.TabIndex = 705
+		Me._ctlLabel_707.AutoSize = True
+		Me._ctlLabel_707.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_707.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_707.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_707.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_707, CType(707, Short))
+		Me._ctlLabel_707.Location = New System.Drawing.Point(113, 707)
+		Me._ctlLabel_707.Name = "_ctlLabel_707"
+		Me._ctlLabel_707.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_707.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_707.TabIndex = 706
+		Me._ctlLabel_708.AutoSize = True
+		Me._ctlLabel_708.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_708.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_708.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_708.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_708, CType(708, Short))
+		Me._ctlLabel_708.Location = New System.Drawing.Point(177, 707)
+		Me._ctlLabel_708.Name = "_ctlLabel_708"
+		Me._ctlLabel_708.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_708.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_708.TabIndex = 707
+		Me._ctlLabel_709.AutoSize = True
+		Me._ctlLabel_709.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_709.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_709.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_709.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_709, CType(709, Short))
+		Me._ctlLabel_709.Location = New System.Drawing.Point(234, 707)
+		Me._ctlLabel_709.Name = "_ctlLabel_709"
+		Me._ctlLabel_709.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_709.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_709.TabIndex = 708
+		Me._ctlLabel_710.AutoSize = True
+		Me._ctlLabel_710.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_710.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_710.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_710.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_710, CType(710, Short))
+		Me._ctlLabel_710.Location = New System.Drawing.Point(253, 707)
+		Me._ctlLabel_710.Name = "_ctlLabel_710"
+		Me._ctlLabel_710.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_710.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_710.TabIndex = 709
+		Me._ctlLabel_711.AutoSize = True
+		Me._ctlLabel_711.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_711.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_711.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_711.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_711, CType(711, Short))
+		Me._ctlLabel_711.Location = New System.Drawing.Point(259, 707)
+		Me._ctlLabel_711.Name = "_ctlLabel_711"
+		Me._ctlLabel_711.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_711.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_711.TabIndex = 710
+		Me._ctlLabel_712.AutoSize = True
+		Me._ctlLabel_712.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_712.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_712.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_712.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_712, CType(712, Short))
+		Me._ctlLabel_712.Location = New System.Drawing.Point(294, 707)
+		Me._ctlLabel_712.Name = "_ctlLabel_712"
+		Me._ctlLabel_712.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_712.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_712.TabIndex = 711
+		Me._ctlLabel_713.AutoSize = True
+		Me._ctlLabel_713.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_713.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_713.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_713.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_713, CType(713, Short))
+		Me._ctlLabel_713.Location = New System.Drawing.Point(306, 707)
+		Me._ctlLabel_713.Name = "_ctlLabel_713"
+		Me._ctlLabel_713.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_713.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_713.TabIndex = 712
+		Me._ctlLabel_714.AutoSize = True
+		Me._ctlLabel_714.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_714.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_714.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_714.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_714, CType(714, Short))
+		Me._ctlLabel_714.Location = New System.Drawing.Point(316, 707)
+		Me._ctlLabel_714.Name = "_ctlLabel_714"
+		Me._ctlLabel_714.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_714.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_714.TabIndex = 713
+		Me._ctlLabel_715.AutoSize = True
+		Me._ctlLabel_715.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_715.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_715.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_715.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_715, CType(715, Short))
+		Me._ctlLabel_715.Location = New System.Drawing.Point(348, 707)
+		Me._ctlLabel_715.Name = "_ctlLabel_715"
+		Me._ctlLabel_715.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_715.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_715.TabIndex = 714
+		Me._ctlLabel_716.AutoSize = True
+		Me._ctlLabel_716.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_716.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_716.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_716.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_716, CType(716, Short))
+		Me._ctlLabel_716.Location = New System.Drawing.Point(371, 707)
+		Me._ctlLabel_716.Name = "_ctlLabel_716"
+		Me._ctlLabel_716.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_716.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_716.TabIndex = 715
+		Me._ctlLabel_717.AutoSize = True
+		Me._ctlLabel_717.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_717.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_717.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_717.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_717, CType(717, Short))
+		Me._ctlLabel_717.Location = New System.Drawing.Point(422, 707)
+		Me._ctlLabel_717.Name = "_ctlLabel_717"
+		Me._ctlLabel_717.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_717.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_717.TabIndex = 716
+		Me._ctlLabel_718.AutoSize = True
+		Me._ctlLabel_718.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_718.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_718.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_718.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_718, CType(718, Short))
+		Me._ctlLabel_718.Location = New System.Drawing.Point(443, 707)
+		Me._ctlLabel_718.Name = "_ctlLabel_718"
+		Me._ctlLabel_718.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_718.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_718.TabIndex = 717
+		Me._ctlLabel_719.AutoSize = True
+		Me._ctlLabel_719.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_719.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_719.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_719.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_719, CType(719, Short))
+		Me._ctlLabel_719.Location = New System.Drawing.Point(483, 707)
+		Me._ctlLabel_719.Name = "_ctlLabel_719"
+		Me._ctlLabel_719.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_719.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_719.TabIndex = 718
+		Me._ctlLabel_720.AutoSize = True
+		Me._ctlLabel_720.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_720.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_720.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_720.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_720, CType(720, Short))
+		Me._ctlLabel_720.Location = New System.Drawing.Point(499, 707)
+		Me._ctlLabel_720.Name = "_ctlLabel_720"
+		Me._ctlLabel_720.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_720.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_720.TabIndex = 719
+		Me._ctlLabel_721.AutoSize = True
+		Me._ctlLabel_721.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_721.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_721.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_721.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_721, CType(721, Short))
+		Me._ctlLabel_721.Location = New System.Drawing.Point(547, 707)
+		Me._ctlLabel_721.Name = "_ctlLabel_721"
+		Me._ctlLabel_721.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_721.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_721.TabIndex = 720
+		Me._ctlLabel_722.AutoSize = True
+		Me._ctlLabel_722.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_722.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_722.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_722.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_722, CType(722, Short))
+		Me._ctlLabel_722.Location = New System.Drawing.Point(570, 707)
+		Me._ctlLabel_722.Name = "_ctlLabel_722"
+		Me._ctlLabel_722.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_722.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_722.TabIndex = 721
+		Me._ctlLabel_723.AutoSize = True
+		Me._ctlLabel_723.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_723.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_723.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_723.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_723, CType(723, Short))
+		Me._ctlLabel_723.Location = New System.Drawing.Point(596, 707)
+		Me._ctlLabel_723.Name = "_ctlLabel_723"
+		Me._ctlLabel_723.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_723.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_723.TabIndex = 722
+		Me._ctlLabel_724.AutoSize = True
+		Me._ctlLabel_724.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_724.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_724.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_724.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_724, CType(724, Short))
+		Me._ctlLabel_724.Location = New System.Drawing.Point(646, 707)
+		Me._ctlLabel_724.Name = "_ctlLabel_724"
+		Me._ctlLabel_724.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_724.Size = New System.Drawing.Size(0, 12)
+		Me._ctlLabel_724.TabIndex = 723
+		Me._ctlLabel_725.AutoSize = True
+		Me._ctlLabel_725.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_725.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_725.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_725.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_725, CType(725, Short))
+		Me._ctlLabel_725.Location = New System.Drawing.Point(3, 720)
+		Me._ctlLabel_725.Name = "_ctlLabel_725"
+		Me._ctlLabel_725.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_725.Size = New System.Drawing.Size(749, 13)
+		Me._ctlLabel_725.TabIndex = 724
+		Me._ctlLabel_725.Text = "APPLICANT'SSTATEMENT:IHAVE READ THE ABOVE APPLICATION ANDIDECLARE THAT TO THE BES" & "T OF MY KNOWLEDGE AND BELIEF ALL OF THE"
+		Me._ctlLabel_726.AutoSize = True
+		Me._ctlLabel_726.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_726.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_726.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_726.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_726, CType(726, Short))
+		Me._ctlLabel_726.Location = New System.Drawing.Point(60, 720)
+		Me._ctlLabel_726.Name = "_ctlLabel_726"
+		Me._ctlLabel_726.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_726.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_726.TabIndex = 725
+		Me._ctlLabel_727.AutoSize = True
+		Me._ctlLabel_727.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_727.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_727.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_727.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_727, CType(727, Short))
+		Me._ctlLabel_727.Location = New System.Drawing.Point(63, 720)
+		Me._ctlLabel_727.Name = "_ctlLabel_727"
+		Me._ctlLabel_727.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_727.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_727.TabIndex = 726
+		Me._ctlLabel_728.AutoSize = True
+		Me._ctlLabel_728.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_728.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_728.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_728.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_728, CType(728, Short))
+		Me._ctlLabel_728.Location = New System.Drawing.Point(72, 720)
+		Me._ctlLabel_728.Name = "_ctlLabel_728"
+		Me._ctlLabel_728.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_728.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_728.TabIndex = 727
+		Me._ctlLabel_729.AutoSize = True
+		Me._ctlLabel_729.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_729.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_729.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_729.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_729, CType(729, Short))
+		Me._ctlLabel_729.Location = New System.Drawing.Point(130, 720)
+		Me._ctlLabel_729.Name = "_ctlLabel_729"
+		Me._ctlLabel_729.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_729.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_729.TabIndex = 728
+		Me._ctlLabel_730.AutoSize = True
+		Me._ctlLabel_730.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_730.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_730.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_730.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_730, CType(730, Short))
+		Me._ctlLabel_730.Location = New System.Drawing.Point(137, 720)
+		Me._ctlLabel_730.Name = "_ctlLabel_730"
+		Me._ctlLabel_730.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_730.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_730.TabIndex = 729
+		Me._ctlLabel_731.AutoSize = True
+		Me._ctlLabel_731.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_731.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_731.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_731.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_731, CType(731, Short))
+		Me._ctlLabel_731.Location = New System.Drawing.Point(142, 720)
+		Me._ctlLabel_731.Name = "_ctlLabel_731"
+		Me._ctlLabel_731.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_731.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_731.TabIndex = 730
+		Me._ctlLabel_732.AutoSize = True
+		Me._ctlLabel_732.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_732.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_732.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_732.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_732, CType(732, Short))
+		Me._ctlLabel_732.Location = New System.Drawing.Point(172, 720)
+		Me._ctlLabel_732.Name = "_ctlLabel_732"
+		Me._ctlLabel_732.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_732.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_732.TabIndex = 731
+		Me._ctlLabel_733.AutoSize = True
+		Me._ctlLabel_733.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_733.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_733.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_733.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_733, CType(733, Short))
+		Me._ctlLabel_733.Location = New System.Drawing.Point(201, 720)
+		Me._ctlLabel_733.Name = "_ctlLabel_733"
+		Me._ctlLabel_733.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_733.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_733.TabIndex = 732
+		Me._ctlLabel_734.AutoSize = True
+		Me._ctlLabel_734.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_734.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_734.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_734.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_734, CType(734, Short))
+		Me._ctlLabel_734.Location = New System.Drawing.Point(223, 720)
+		Me._ctlLabel_734.Name = "_ctlLabel_734"
+		Me._ctlLabel_734.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_734.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_734.TabIndex = 733
+		Me._ctlLabel_735.AutoSize = True
+		Me._ctlLabel_735.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_735.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_735.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_735.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_735, CType(735, Short))
+		Me._ctlLabel_735.Location = New System.Drawing.Point(259, 720)
+		Me._ctlLabel_735.Name = "_ctlLabel_735"
+		Me._ctlLabel_735.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_735.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_735.TabIndex = 734
+		Me._ctlLabel_736.AutoSize = True
+		Me._ctlLabel_736.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_736.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_736.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_736.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_736, CType(736, Short))
+		Me._ctlLabel_736.Location = New System.Drawing.Point(325, 720)
+		Me._ctlLabel_736.Name = "_ctlLabel_736"
+		Me._ctlLabel_736.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_736.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_736.TabIndex = 735
+		Me._ctlLabel_737.AutoSize = True
+		Me._ctlLabel_737.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_737.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_737.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_737.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_737, CType(737, Short))
+		Me._ctlLabel_737.Location = New System.Drawing.Point(349, 720)
+		Me._ctlLabel_737.Name = "_ctlLabel_737"
+		Me._ctlLabel_737.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_737.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_737.TabIndex = 736
+		Me._ctlLabel_738.AutoSize = True
+		Me._ctlLabel_738.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_738.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_738.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_738.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_738, CType(738, Short))
+		Me._ctlLabel_738.Location = New System.Drawing.Point(355, 720)
+		Me._ctlLabel_738.Name = "_ctlLabel_738"
+		Me._ctlLabel_738.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_738.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_738.TabIndex = 737
+		Me._ctlLabel_739.AutoSize = True
+		Me._ctlLabel_739.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_739.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_739.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_739.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_739, CType(739, Short))
+		Me._ctlLabel_739.Location = New System.Drawing.Point(401, 720)
+		Me._ctlLabel_739.Name = "_ctlLabel_739"
+		Me._ctlLabel_739.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_739.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_739.TabIndex = 738
+		Me._ctlLabel_740.AutoSize = True
+		Me._ctlLabel_740.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_740.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_740.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_740.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_740, CType(740, Short))
+		Me._ctlLabel_740.Location = New System.Drawing.Point(431, 720)
+		Me._ctlLabel_740.Name = "_ctlLabel_740"
+		Me._ctlLabel_740.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_740.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_740.TabIndex = 739
+		Me._ctlLabel_741.AutoSize = True
+		Me._ctlLabel_741.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_741.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_741.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_741.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_741, CType(741, Short))
+		Me._ctlLabel_741.Location = New System.Drawing.Point(447, 720)
+		Me._ctlLabel_741.Name = "_ctlLabel_741"
+		Me._ctlLabel_741.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_741.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_741.TabIndex = 740
+		Me._ctlLabel_742.AutoSize = True
+		Me._ctlLabel_742.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_742.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_742.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_742.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_742, CType(742, Short))
+		Me._ctlLabel_742.Location = New System.Drawing.Point(469, 720)
+		Me._ctlLabel_742.Name = "_ctlLabel_742"
+		Me._ctlLabel_742.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_742.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_742.TabIndex = 741
+		Me._ctlLabel_743.AutoSize = True
+		Me._ctlLabel_743.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_743.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_743.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_743.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_743, CType(743, Short))
+		Me._ctlLabel_743.Location = New System.Drawing.Point(496, 720)
+		Me._ctlLabel_743.Name = "_ctlLabel_743"
+		Me._ctlLabel_743.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_743.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_743.TabIndex = 742
+		Me._ctlLabel_744.AutoSize = True
+		Me._ctlLabel_744.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_744.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_744.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_744.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_744, CType(744, Short))
+		Me._ctlLabel_744.Location = New System.Drawing.Point(512, 720)
+		Me._ctlLabel_744.Name = "_ctlLabel_744"
+		Me._ctlLabel_744.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_744.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_744.TabIndex = 743
+		Me._ctlLabel_745.AutoSize = True
+		Me._ctlLabel_745.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_745.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_745.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_745.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_745, CType(745, Short))
+		Me._ctlLabel_745.Location = New System.Drawing.Point(531, 720)
+		Me._ctlLabel_745.Name = "_ctlLabel_745"
+		Me._ctlLabel_745.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_745.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_745.TabIndex = 744
+		Me._ctlLabel_746.AutoSize = True
+		Me._ctlLabel_746.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_746.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_746.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_746.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_746, CType(746, Short))
+		Me._ctlLabel_746.Location = New System.Drawing.Point(594, 720)
+		Me._ctlLabel_746.Name = "_ctlLabel_746"
+		Me._ctlLabel_746.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_746.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_746.TabIndex = 745
+		Me._ctlLabel_747.AutoSize = True
+		Me._ctlLabel_747.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_747.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_747.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_747.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_747, CType(747, Short))
+		Me._ctlLabel_747.Location = New System.Drawing.Point(619, 720)
+		Me._ctlLabel_747.Name = "_ctlLabel_747"
+		Me._ctlLabel_747.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_747.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_747.TabIndex = 746
+		Me._ctlLabel_748.AutoSize = True
+		Me._ctlLabel_748.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_748.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_748.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_748.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_748, CType(748, Short))
+		Me._ctlLabel_748.Location = New System.Drawing.Point(652, 720)
+		Me._ctlLabel_748.Name = "_ctlLabel_748"
+		Me._ctlLabel_748.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_748.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_748.TabIndex = 747
+		Me._ctlLabel_749.AutoSize = True
+		Me._ctlLabel_749.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_749.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_749.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_749.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_749, CType(749, Short))
+		Me._ctlLabel_749.Location = New System.Drawing.Point(672, 720)
+		Me._ctlLabel_749.Name = "_ctlLabel_749"
+		Me._ctlLabel_749.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_749.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_749.TabIndex = 748
+		Me._ctlLabel_750.AutoSize = True
+		Me._ctlLabel_750.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_750.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_750.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_750.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_750, CType(750, Short))
+		Me._ctlLabel_750.Location = New System.Drawing.Point(688, 720)
+		Me._ctlLabel_750.Name = "_ctlLabel_750"
+		Me._ctlLabel_750.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_750.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_750.TabIndex = 749
+		Me._ctlLabel_751.AutoSize = True
+		Me._ctlLabel_751.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_751.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_751.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_751.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_751, CType(751, Short))
+		Me._ctlLabel_751.Location = New System.Drawing.Point(3, 731)
+		Me._ctlLabel_751.Name = "_ctlLabel_751"
+		Me._ctlLabel_751.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_751.Size = New System.Drawing.Size(764, 13)
+		Me._ctlLabel_751.TabIndex = 750
+		Me._ctlLabel_751.Text = "FOREGOING STATEMENTS ARE TRUE.IN ADDITION,IF THE AUTO PLAN OR COMPANY DESIGNATED " & "IN THIS APPLICATION IS NON-STANDARD,ICERTIFY"
+		Me._ctlLabel_752.AutoSize = True
+		Me._ctlLabel_752.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_752.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_752.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_752.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_752, CType(752, Short))
+		Me._ctlLabel_752.Location = New System.Drawing.Point(65, 731)
+		Me._ctlLabel_752.Name = "_ctlLabel_752"
+		Me._ctlLabel_752.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_752.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_752.TabIndex = 751
+		Me._ctlLabel_753.AutoSize = True
+		Me._ctlLabel_753.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_753.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_753.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_753.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_753, CType(753, Short))
+		Me._ctlLabel_753.Location = New System.Drawing.Point(133, 731)
+		Me._ctlLabel_753.Name = "_ctlLabel_753"
+		Me._ctlLabel_753.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_753.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_753.TabIndex = 752
+		Me._ctlLabel_754.AutoSize = True
+		Me._ctlLabel_754.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_754.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_754.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_754.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_754, CType(754, Short))
+		Me._ctlLabel_754.Location = New System.Drawing.Point(154, 731)
+		Me._ctlLabel_754.Name = "_ctlLabel_754"
+		Me._ctlLabel_754.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_754.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_754.TabIndex = 753
+		Me._ctlLabel_755.AutoSize = True
+		Me._ctlLabel_755.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_755.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_755.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_755.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_755, CType(755, Short))
+		Me._ctlLabel_755.Location = New System.Drawing.Point(179, 731)
+		Me._ctlLabel_755.Name = "_ctlLabel_755"
+		Me._ctlLabel_755.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_755.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_755.TabIndex = 754
+		Me._ctlLabel_756.AutoSize = True
+		Me._ctlLabel_756.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_756.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_756.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_756.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_756, CType(756, Short))
+		Me._ctlLabel_756.Location = New System.Drawing.Point(185, 731)
+		Me._ctlLabel_756.Name = "_ctlLabel_756"
+		Me._ctlLabel_756.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_756.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_756.TabIndex = 755
+		Me._ctlLabel_757.AutoSize = True
+		Me._ctlLabel_757.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_757.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_757.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_757.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_757, CType(757, Short))
+		Me._ctlLabel_757.Location = New System.Drawing.Point(198, 731)
+		Me._ctlLabel_757.Name = "_ctlLabel_757"
+		Me._ctlLabel_757.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_757.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_757.TabIndex = 756
+		Me._ctlLabel_758.AutoSize = True
+		Me._ctlLabel_758.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_758.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_758.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_758.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_758, CType(758, Short))
+		Me._ctlLabel_758.Location = New System.Drawing.Point(245, 731)
+		Me._ctlLabel_758.Name = "_ctlLabel_758"
+		Me._ctlLabel_758.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_758.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_758.TabIndex = 757
+		Me._ctlLabel_759.AutoSize = True
+		Me._ctlLabel_759.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_759.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_759.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_759.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_759, CType(759, Short))
+		Me._ctlLabel_759.Location = New System.Drawing.Point(251, 731)
+		Me._ctlLabel_759.Name = "_ctlLabel_759"
+		Me._ctlLabel_759.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_759.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_759.TabIndex = 758
+		Me._ctlLabel_760.AutoSize = True
+		Me._ctlLabel_760.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_760.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_760.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_760.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_760, CType(760, Short))
+		Me._ctlLabel_760.Location = New System.Drawing.Point(262, 731)
+		Me._ctlLabel_760.Name = "_ctlLabel_760"
+		Me._ctlLabel_760.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_760.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_760.TabIndex = 759
+		Me._ctlLabel_761.AutoSize = True
+		Me._ctlLabel_761.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_761.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_761.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_761.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_761, CType(761, Short))
+		Me._ctlLabel_761.Location = New System.Drawing.Point(284, 731)
+		Me._ctlLabel_761.Name = "_ctlLabel_761"
+		Me._ctlLabel_761.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_761.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_761.TabIndex = 760
+		Me._ctlLabel_762.AutoSize = True
+		Me._ctlLabel_762.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_762.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_762.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_762.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_762, CType(762, Short))
+		Me._ctlLabel_762.Location = New System.Drawing.Point(315, 731)
+		Me._ctlLabel_762.Name = "_ctlLabel_762"
+		Me._ctlLabel_762.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_762.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_762.TabIndex = 761
+		Me._ctlLabel_763.AutoSize = True
+		Me._ctlLabel_763.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_763.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_763.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_763.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_763, CType(763, Short))
+		Me._ctlLabel_763.Location = New System.Drawing.Point(343, 731)
+		Me._ctlLabel_763.Name = "_ctlLabel_763"
+		Me._ctlLabel_763.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_763.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_763.TabIndex = 762
+		Me._ctlLabel_764.AutoSize = True
+		Me._ctlLabel_764.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_764.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_764.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_764.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_764, CType(764, Short))
+		Me._ctlLabel_764.Location = New System.Drawing.Point(360, 731)
+		Me._ctlLabel_764.Name = "_ctlLabel_764"
+		Me._ctlLabel_764.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_764.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_764.TabIndex = 763
+		Me._ctlLabel_765.AutoSize = True
+		Me._ctlLabel_765.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_765.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_765.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_765.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_765, CType(765, Short))
+		Me._ctlLabel_765.Location = New System.Drawing.Point(412, 731)
+		Me._ctlLabel_765.Name = "_ctlLabel_765"
+		Me._ctlLabel_765.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_765.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_765.TabIndex = 764
+		Me._ctlLabel_766.AutoSize = True
+		Me._ctlLabel_766.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_766.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_766.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_766.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_766, CType(766, Short))
+		Me._ctlLabel_766.Location = New System.Drawing.Point(476, 731)
+		Me._ctlLabel_766.Name = "_ctlLabel_766"
+		Me._ctlLabel_766.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_766.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_766.TabIndex = 765
+		Me._ctlLabel_767.AutoSize = True
+		Me._ctlLabel_767.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_767.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_767.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_767.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_767, CType(767, Short))
+		Me._ctlLabel_767.Location = New System.Drawing.Point(489, 731)
+		Me._ctlLabel_767.Name = "_ctlLabel_767"
+		Me._ctlLabel_767.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_767.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_767.TabIndex = 766
+		Me._ctlLabel_768.AutoSize = True
+		Me._ctlLabel_768.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_768.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_768.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_768.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_768, CType(768, Short))
+		Me._ctlLabel_768.Location = New System.Drawing.Point(514, 731)
+		Me._ctlLabel_768.Name = "_ctlLabel_768"
+		Me._ctlLabel_768.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_768.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_768.TabIndex = 767
+		Me._ctlLabel_769.AutoSize = True
+		Me._ctlLabel_769.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_769.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_769.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_769.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_769, CType(769, Short))
+		Me._ctlLabel_769.Location = New System.Drawing.Point(580, 731)
+		Me._ctlLabel_769.Name = "_ctlLabel_769"
+		Me._ctlLabel_769.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_769.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_769.TabIndex = 768
+		Me._ctlLabel_770.AutoSize = True
+		Me._ctlLabel_770.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_770.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_770.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_770.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_770, CType(770, Short))
+		Me._ctlLabel_770.Location = New System.Drawing.Point(592, 731)
+		Me._ctlLabel_770.Name = "_ctlLabel_770"
+		Me._ctlLabel_770.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_770.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_770.TabIndex = 769
+		Me._ctlLabel_771.AutoSize = True
+		Me._ctlLabel_771.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_771.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_771.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_771.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_771, CType(771, Short))
+		Me._ctlLabel_771.Location = New System.Drawing.Point(613, 731)
+		Me._ctlLabel_771.Name = "_ctlLabel_771"
+		Me._ctlLabel_771.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_771.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_771.TabIndex = 770
+		Me._ctlLabel_772.AutoSize = True
+		Me._ctlLabel_772.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_772.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_772.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_772.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_772, CType(772, Short))
+		Me._ctlLabel_772.Location = New System.Drawing.Point(617, 731)
+		Me._ctlLabel_772.Name = "_ctlLabel_772"
+		Me._ctlLabel_772.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_772.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_772.TabIndex = 771
+		Me._ctlLabel_773.AutoSize = True
+		Me._ctlLabel_773.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_773.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_773.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_773.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_773, CType(773, Short))
+		Me._ctlLabel_773.Location = New System.Drawing.Point(670, 731)
+		Me._ctlLabel_773.Name = "_ctlLabel_773"
+		Me._ctlLabel_773.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_773.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_773.TabIndex = 772
+		Me._ctlLabel_774.AutoSize = True
+		Me._ctlLabel_774.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_774.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_774.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_774.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_774, CType(774, Short))
+		Me._ctlLabel_774.Location = New System.Drawing.Point(677, 731)
+		Me._ctlLabel_774.Name = "_ctlLabel_774"
+		Me._ctlLabel_774.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_774.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_774.TabIndex = 773
+		Me._ctlLabel_775.AutoSize = True
+		Me._ctlLabel_775.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_775.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_775.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_775.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_775, CType(775, Short))
+		Me._ctlLabel_775.Location = New System.Drawing.Point(682, 731)
+		Me._ctlLabel_775.Name = "_ctlLabel_775"
+		Me._ctlLabel_775.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_775.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_775.TabIndex = 774
+		Me._ctlLabel_776.AutoSize = True
+		Me._ctlLabel_776.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_776.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_776.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_776.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_776, CType(776, Short))
+		Me._ctlLabel_776.Location = New System.Drawing.Point(2, 741)
+		Me._ctlLabel_776.Name = "_ctlLabel_776"
+		Me._ctlLabel_776.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_776.Size = New System.Drawing.Size(739, 13)
+		Me._ctlLabel_776.TabIndex = 775
+		Me._ctlLabel_776.Text = "THAT I UNDERSTAND THE RATES FOR THIS COVERAGE ARE HIGHER THAN NORMAL,AND THAT TH" & "EY ARE ACCEPTABLE TO ME AS I HAVE BEEN "
+		Me._ctlLabel_777.AutoSize = True
+		Me._ctlLabel_777.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_777.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_777.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_777.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_777, CType(777, Short))
+		Me._ctlLabel_777.Location = New System.Drawing.Point(36, 741)
+		Me._ctlLabel_777.Name = "_ctlLabel_777"
+		Me._ctlLabel_777.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_777.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_777.TabIndex = 776
+		Me._ctlLabel_778.AutoSize = True
+	End Sub
+#End Region 
+End Class

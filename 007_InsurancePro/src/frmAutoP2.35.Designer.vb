@@ -1,0 +1,836 @@
+Partial Class frmAutoP2
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart18()
+        Me._ctlLabel_927.Name = "_ctlLabel_927"
+        Me._ctlLabel_927.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_927.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_927.TabIndex = 926
+        Me._ctlLabel_928.AutoSize = True
+        Me._ctlLabel_928.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_928.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_928.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_928.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_928, CType(928, Short))
+        Me._ctlLabel_928.Location = New System.Drawing.Point(25, 832)
+        Me._ctlLabel_928.Name = "_ctlLabel_928"
+        Me._ctlLabel_928.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_928.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_928.TabIndex = 927
+        Me._ctlLabel_929.AutoSize = True
+        Me._ctlLabel_929.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_929.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_929.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_929.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_929, CType(929, Short))
+        Me._ctlLabel_929.Location = New System.Drawing.Point(63, 832)
+        Me._ctlLabel_929.Name = "_ctlLabel_929"
+        Me._ctlLabel_929.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_929.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_929.TabIndex = 928
+        Me._ctlLabel_930.AutoSize = True
+        Me._ctlLabel_930.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_930.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_930.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_930.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_930, CType(930, Short))
+        Me._ctlLabel_930.Location = New System.Drawing.Point(118, 832)
+        Me._ctlLabel_930.Name = "_ctlLabel_930"
+        Me._ctlLabel_930.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_930.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_930.TabIndex = 929
+        Me._ctlLabel_931.AutoSize = True
+        Me._ctlLabel_931.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_931.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_931.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_931.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_931, CType(931, Short))
+        Me._ctlLabel_931.Location = New System.Drawing.Point(122, 832)
+        Me._ctlLabel_931.Name = "_ctlLabel_931"
+        Me._ctlLabel_931.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_931.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_931.TabIndex = 930
+        Me._ctlLabel_932.AutoSize = True
+        Me._ctlLabel_932.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_932.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_932.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_932.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_932, CType(932, Short))
+        Me._ctlLabel_932.Location = New System.Drawing.Point(199, 832)
+        Me._ctlLabel_932.Name = "_ctlLabel_932"
+        Me._ctlLabel_932.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_932.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_932.TabIndex = 931
+        Me._ctlLabel_933.AutoSize = True
+        Me._ctlLabel_933.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_933.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_933.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_933.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_933, CType(933, Short))
+        Me._ctlLabel_933.Location = New System.Drawing.Point(258, 832)
+        Me._ctlLabel_933.Name = "_ctlLabel_933"
+        Me._ctlLabel_933.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_933.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_933.TabIndex = 932
+        Me._ctlLabel_934.AutoSize = True
+        Me._ctlLabel_934.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_934.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_934.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_934.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_934, CType(934, Short))
+        Me._ctlLabel_934.Location = New System.Drawing.Point(296, 832)
+        Me._ctlLabel_934.Name = "_ctlLabel_934"
+        Me._ctlLabel_934.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_934.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_934.TabIndex = 933
+        Me._ctlLabel_935.AutoSize = True
+        Me._ctlLabel_935.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_935.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_935.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_935.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_935, CType(935, Short))
+        Me._ctlLabel_935.Location = New System.Drawing.Point(334, 832)
+        Me._ctlLabel_935.Name = "_ctlLabel_935"
+        Me._ctlLabel_935.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_935.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_935.TabIndex = 934
+        Me._ctlLabel_936.AutoSize = True
+        Me._ctlLabel_936.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_936.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_936.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_936.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_936, CType(936, Short))
+        Me._ctlLabel_936.Location = New System.Drawing.Point(359, 832)
+        Me._ctlLabel_936.Name = "_ctlLabel_936"
+        Me._ctlLabel_936.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_936.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_936.TabIndex = 935
+        Me._ctlLabel_937.AutoSize = True
+        Me._ctlLabel_937.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_937.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_937.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_937.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_937, CType(937, Short))
+        Me._ctlLabel_937.Location = New System.Drawing.Point(363, 832)
+        Me._ctlLabel_937.Name = "_ctlLabel_937"
+        Me._ctlLabel_937.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_937.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_937.TabIndex = 936
+        Me._ctlLabel_938.AutoSize = True
+        Me._ctlLabel_938.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_938.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_938.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_938.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_938, CType(938, Short))
+        Me._ctlLabel_938.Location = New System.Drawing.Point(369, 832)
+        Me._ctlLabel_938.Name = "_ctlLabel_938"
+        Me._ctlLabel_938.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_938.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_938.TabIndex = 937
+        Me._ctlLabel_939.AutoSize = True
+        Me._ctlLabel_939.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_939.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_939.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_939.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_939, CType(939, Short))
+        Me._ctlLabel_939.Location = New System.Drawing.Point(375, 832)
+        Me._ctlLabel_939.Name = "_ctlLabel_939"
+        Me._ctlLabel_939.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_939.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_939.TabIndex = 938
+        Me._ctlLabel_940.AutoSize = True
+        Me._ctlLabel_940.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_940.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_940.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_940.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_940, CType(940, Short))
+        Me._ctlLabel_940.Location = New System.Drawing.Point(430, 832)
+        Me._ctlLabel_940.Name = "_ctlLabel_940"
+        Me._ctlLabel_940.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_940.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_940.TabIndex = 939
+        Me._ctlLabel_941.AutoSize = True
+        Me._ctlLabel_941.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_941.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_941.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_941.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_941, CType(941, Short))
+        Me._ctlLabel_941.Location = New System.Drawing.Point(443, 832)
+        Me._ctlLabel_941.Name = "_ctlLabel_941"
+        Me._ctlLabel_941.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_941.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_941.TabIndex = 940
+        Me._ctlLabel_942.AutoSize = True
+        Me._ctlLabel_942.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_942.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_942.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_942.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_942, CType(942, Short))
+        Me._ctlLabel_942.Location = New System.Drawing.Point(468, 832)
+        Me._ctlLabel_942.Name = "_ctlLabel_942"
+        Me._ctlLabel_942.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_942.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_942.TabIndex = 941
+        Me._ctlLabel_943.AutoSize = True
+        Me._ctlLabel_943.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_943.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_943.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_943.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_943, CType(943, Short))
+        Me._ctlLabel_943.Location = New System.Drawing.Point(531, 832)
+        Me._ctlLabel_943.Name = "_ctlLabel_943"
+        Me._ctlLabel_943.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_943.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_943.TabIndex = 942
+        Me._ctlLabel_944.AutoSize = True
+        Me._ctlLabel_944.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_944.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_944.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_944.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_944, CType(944, Short))
+        Me._ctlLabel_944.Location = New System.Drawing.Point(679, 832)
+        Me._ctlLabel_944.Name = "_ctlLabel_944"
+        Me._ctlLabel_944.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_944.Size = New System.Drawing.Size(56, 13)
+        Me._ctlLabel_944.TabIndex = 943
+        Me._ctlLabel_944.Text = "(INITIALS)"
+        Me._ctlLabel_945.AutoSize = True
+        Me._ctlLabel_945.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_945.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_945.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_945.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_945, CType(945, Short))
+        Me._ctlLabel_945.Location = New System.Drawing.Point(682, 832)
+        Me._ctlLabel_945.Name = "_ctlLabel_945"
+        Me._ctlLabel_945.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_945.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_945.TabIndex = 944
+        Me._ctlLabel_946.AutoSize = True
+        Me._ctlLabel_946.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_946.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_946.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_946.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_946, CType(946, Short))
+        Me._ctlLabel_946.Location = New System.Drawing.Point(721, 832)
+        Me._ctlLabel_946.Name = "_ctlLabel_946"
+        Me._ctlLabel_946.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_946.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_946.TabIndex = 945
+        Me._ctlLabel_947.AutoSize = True
+        Me._ctlLabel_947.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_947.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_947.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_947.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_947, CType(947, Short))
+        Me._ctlLabel_947.Location = New System.Drawing.Point(7, 848)
+        Me._ctlLabel_947.Name = "_ctlLabel_947"
+        Me._ctlLabel_947.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_947.Size = New System.Drawing.Size(587, 12)
+        Me._ctlLabel_947.TabIndex = 946
+        Me._ctlLabel_947.Text = "2. I REJECT UNINSURED/UNDERINSURED MOTORISTS BODILY INJURY AND PROPERTY DAMAGE CO" & "VERAGE IN ITS ENTIRETY."
+        Me._ctlLabel_948.AutoSize = True
+        Me._ctlLabel_948.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_948.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_948.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_948.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_948, CType(948, Short))
+        Me._ctlLabel_948.Location = New System.Drawing.Point(13, 848)
+        Me._ctlLabel_948.Name = "_ctlLabel_948"
+        Me._ctlLabel_948.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_948.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_948.TabIndex = 947
+        Me._ctlLabel_949.AutoSize = True
+        Me._ctlLabel_949.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_949.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_949.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_949.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_949, CType(949, Short))
+        Me._ctlLabel_949.Location = New System.Drawing.Point(19, 848)
+        Me._ctlLabel_949.Name = "_ctlLabel_949"
+        Me._ctlLabel_949.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_949.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_949.TabIndex = 948
+        Me._ctlLabel_950.AutoSize = True
+        Me._ctlLabel_950.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_950.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_950.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_950.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_950, CType(950, Short))
+        Me._ctlLabel_950.Location = New System.Drawing.Point(25, 848)
+        Me._ctlLabel_950.Name = "_ctlLabel_950"
+        Me._ctlLabel_950.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_950.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_950.TabIndex = 949
+        Me._ctlLabel_951.AutoSize = True
+        Me._ctlLabel_951.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_951.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_951.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_951.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_951, CType(951, Short))
+        Me._ctlLabel_951.Location = New System.Drawing.Point(63, 848)
+        Me._ctlLabel_951.Name = "_ctlLabel_951"
+        Me._ctlLabel_951.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_951.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_951.TabIndex = 950
+        Me._ctlLabel_952.AutoSize = True
+        Me._ctlLabel_952.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_952.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_952.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_952.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_952, CType(952, Short))
+        Me._ctlLabel_952.Location = New System.Drawing.Point(119, 848)
+        Me._ctlLabel_952.Name = "_ctlLabel_952"
+        Me._ctlLabel_952.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_952.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_952.TabIndex = 951
+        Me._ctlLabel_953.AutoSize = True
+        Me._ctlLabel_953.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_953.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_953.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_953.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_953, CType(953, Short))
+        Me._ctlLabel_953.Location = New System.Drawing.Point(122, 848)
+        Me._ctlLabel_953.Name = "_ctlLabel_953"
+        Me._ctlLabel_953.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_953.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_953.TabIndex = 952
+        Me._ctlLabel_954.AutoSize = True
+        Me._ctlLabel_954.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_954.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_954.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_954.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_954, CType(954, Short))
+        Me._ctlLabel_954.Location = New System.Drawing.Point(199, 848)
+        Me._ctlLabel_954.Name = "_ctlLabel_954"
+        Me._ctlLabel_954.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_954.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_954.TabIndex = 953
+        Me._ctlLabel_955.AutoSize = True
+        Me._ctlLabel_955.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_955.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_955.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_955.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_955, CType(955, Short))
+        Me._ctlLabel_955.Location = New System.Drawing.Point(259, 848)
+        Me._ctlLabel_955.Name = "_ctlLabel_955"
+        Me._ctlLabel_955.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_955.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_955.TabIndex = 954
+        Me._ctlLabel_956.AutoSize = True
+        Me._ctlLabel_956.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_956.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_956.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_956.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_956, CType(956, Short))
+        Me._ctlLabel_956.Location = New System.Drawing.Point(297, 848)
+        Me._ctlLabel_956.Name = "_ctlLabel_956"
+        Me._ctlLabel_956.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_956.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_956.TabIndex = 955
+        Me._ctlLabel_957.AutoSize = True
+        Me._ctlLabel_957.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_957.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_957.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_957.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_957, CType(957, Short))
+        Me._ctlLabel_957.Location = New System.Drawing.Point(335, 848)
+        Me._ctlLabel_957.Name = "_ctlLabel_957"
+        Me._ctlLabel_957.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_957.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_957.TabIndex = 956
+        Me._ctlLabel_958.AutoSize = True
+        Me._ctlLabel_958.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_958.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_958.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_958.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_958, CType(958, Short))
+        Me._ctlLabel_958.Location = New System.Drawing.Point(359, 848)
+        Me._ctlLabel_958.Name = "_ctlLabel_958"
+        Me._ctlLabel_958.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_958.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_958.TabIndex = 957
+        Me._ctlLabel_959.AutoSize = True
+        Me._ctlLabel_959.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_959.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_959.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_959.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_959, CType(959, Short))
+        Me._ctlLabel_959.Location = New System.Drawing.Point(412, 848)
+        Me._ctlLabel_959.Name = "_ctlLabel_959"
+        Me._ctlLabel_959.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_959.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_959.TabIndex = 958
+        Me._ctlLabel_960.AutoSize = True
+        Me._ctlLabel_960.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_960.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_960.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_960.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_960, CType(960, Short))
+        Me._ctlLabel_960.Location = New System.Drawing.Point(457, 848)
+        Me._ctlLabel_960.Name = "_ctlLabel_960"
+        Me._ctlLabel_960.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_960.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_960.TabIndex = 959
+        Me._ctlLabel_961.AutoSize = True
+        Me._ctlLabel_961.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_961.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_961.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_961.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_961, CType(961, Short))
+        Me._ctlLabel_961.Location = New System.Drawing.Point(512, 848)
+        Me._ctlLabel_961.Name = "_ctlLabel_961"
+        Me._ctlLabel_961.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_961.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_961.TabIndex = 960
+        Me._ctlLabel_962.AutoSize = True
+        Me._ctlLabel_962.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_962.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_962.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_962.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_962, CType(962, Short))
+        Me._ctlLabel_962.Location = New System.Drawing.Point(525, 848)
+        Me._ctlLabel_962.Name = "_ctlLabel_962"
+        Me._ctlLabel_962.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_962.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_962.TabIndex = 961
+        Me._ctlLabel_963.AutoSize = True
+        Me._ctlLabel_963.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_963.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_963.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_963.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_963, CType(963, Short))
+        Me._ctlLabel_963.Location = New System.Drawing.Point(543, 848)
+        Me._ctlLabel_963.Name = "_ctlLabel_963"
+        Me._ctlLabel_963.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_963.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_963.TabIndex = 962
+        Me._ctlLabel_964.AutoSize = True
+        Me._ctlLabel_964.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_964.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_964.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_964.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_964, CType(964, Short))
+        Me._ctlLabel_964.Location = New System.Drawing.Point(589, 848)
+        Me._ctlLabel_964.Name = "_ctlLabel_964"
+        Me._ctlLabel_964.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_964.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_964.TabIndex = 963
+        Me._ctlLabel_965.AutoSize = True
+        Me._ctlLabel_965.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_965.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_965.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_965.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_965, CType(965, Short))
+        Me._ctlLabel_965.Location = New System.Drawing.Point(679, 848)
+        Me._ctlLabel_965.Name = "_ctlLabel_965"
+        Me._ctlLabel_965.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_965.Size = New System.Drawing.Size(56, 13)
+        Me._ctlLabel_965.TabIndex = 964
+        Me._ctlLabel_965.Text = "(INITIALS)"
+        Me._ctlLabel_966.AutoSize = True
+        Me._ctlLabel_966.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_966.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_966.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_966.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_966, CType(966, Short))
+        Me._ctlLabel_966.Location = New System.Drawing.Point(682, 848)
+        Me._ctlLabel_966.Name = "_ctlLabel_966"
+        Me._ctlLabel_966.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_966.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_966.TabIndex = 965
+        Me._ctlLabel_967.AutoSize = True
+        Me._ctlLabel_967.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_967.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_967.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_967.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_967, CType(967, Short))
+        Me._ctlLabel_967.Location = New System.Drawing.Point(721, 848)
+        Me._ctlLabel_967.Name = "_ctlLabel_967"
+        Me._ctlLabel_967.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_967.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_967.TabIndex = 966
+        Me._ctlLabel_968.AutoSize = True
+        Me._ctlLabel_968.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_968.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_968.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_968.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_968, CType(968, Short))
+        Me._ctlLabel_968.Location = New System.Drawing.Point(7, 864)
+        Me._ctlLabel_968.Name = "_ctlLabel_968"
+        Me._ctlLabel_968.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_968.Size = New System.Drawing.Size(516, 12)
+        Me._ctlLabel_968.TabIndex = 967
+        Me._ctlLabel_968.Text = "3. I REJECT ONLY UNINSURED/UNDERINSURED MOTORISTS PROPERTY DAMAGE COVERAGE IN IT" & "S ENTIRETY."
+        Me._ctlLabel_969.AutoSize = True
+        Me._ctlLabel_969.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_969.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_969.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_969.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_969, CType(969, Short))
+        Me._ctlLabel_969.Location = New System.Drawing.Point(13, 864)
+        Me._ctlLabel_969.Name = "_ctlLabel_969"
+        Me._ctlLabel_969.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_969.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_969.TabIndex = 968
+        Me._ctlLabel_970.AutoSize = True
+        Me._ctlLabel_970.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_970.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_970.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_970.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_970, CType(970, Short))
+        Me._ctlLabel_970.Location = New System.Drawing.Point(19, 864)
+        Me._ctlLabel_970.Name = "_ctlLabel_970"
+        Me._ctlLabel_970.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_970.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_970.TabIndex = 969
+        Me._ctlLabel_971.AutoSize = True
+        Me._ctlLabel_971.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_971.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_971.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_971.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_971, CType(971, Short))
+        Me._ctlLabel_971.Location = New System.Drawing.Point(25, 864)
+        Me._ctlLabel_971.Name = "_ctlLabel_971"
+        Me._ctlLabel_971.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_971.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_971.TabIndex = 970
+        Me._ctlLabel_972.AutoSize = True
+        Me._ctlLabel_972.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_972.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_972.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_972.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_972, CType(972, Short))
+        Me._ctlLabel_972.Location = New System.Drawing.Point(63, 864)
+        Me._ctlLabel_972.Name = "_ctlLabel_972"
+        Me._ctlLabel_972.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_972.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_972.TabIndex = 971
+        Me._ctlLabel_973.AutoSize = True
+        Me._ctlLabel_973.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_973.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_973.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_973.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_973, CType(973, Short))
+        Me._ctlLabel_973.Location = New System.Drawing.Point(93, 864)
+        Me._ctlLabel_973.Name = "_ctlLabel_973"
+        Me._ctlLabel_973.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_973.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_973.TabIndex = 972
+        Me._ctlLabel_974.AutoSize = True
+        Me._ctlLabel_974.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_974.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_974.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_974.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_974, CType(974, Short))
+        Me._ctlLabel_974.Location = New System.Drawing.Point(148, 864)
+        Me._ctlLabel_974.Name = "_ctlLabel_974"
+        Me._ctlLabel_974.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_974.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_974.TabIndex = 973
+        Me._ctlLabel_975.AutoSize = True
+        Me._ctlLabel_975.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_975.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_975.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_975.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_975, CType(975, Short))
+        Me._ctlLabel_975.Location = New System.Drawing.Point(151, 864)
+        Me._ctlLabel_975.Name = "_ctlLabel_975"
+        Me._ctlLabel_975.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_975.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_975.TabIndex = 974
+        Me._ctlLabel_976.AutoSize = True
+        Me._ctlLabel_976.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_976.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_976.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_976.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_976, CType(976, Short))
+        Me._ctlLabel_976.Location = New System.Drawing.Point(229, 864)
+        Me._ctlLabel_976.Name = "_ctlLabel_976"
+        Me._ctlLabel_976.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_976.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_976.TabIndex = 975
+        Me._ctlLabel_977.AutoSize = True
+        Me._ctlLabel_977.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_977.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_977.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_977.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_977, CType(977, Short))
+        Me._ctlLabel_977.Location = New System.Drawing.Point(288, 864)
+        Me._ctlLabel_977.Name = "_ctlLabel_977"
+        Me._ctlLabel_977.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_977.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_977.TabIndex = 976
+        Me._ctlLabel_978.AutoSize = True
+        Me._ctlLabel_978.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_978.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_978.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_978.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_978, CType(978, Short))
+        Me._ctlLabel_978.Location = New System.Drawing.Point(341, 864)
+        Me._ctlLabel_978.Name = "_ctlLabel_978"
+        Me._ctlLabel_978.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_978.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_978.TabIndex = 977
+        Me._ctlLabel_979.AutoSize = True
+        Me._ctlLabel_979.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_979.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_979.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_979.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_979, CType(979, Short))
+        Me._ctlLabel_979.Location = New System.Drawing.Point(386, 864)
+        Me._ctlLabel_979.Name = "_ctlLabel_979"
+        Me._ctlLabel_979.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_979.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_979.TabIndex = 978
+        Me._ctlLabel_980.AutoSize = True
+        Me._ctlLabel_980.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_980.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_980.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_980.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_980, CType(980, Short))
+        Me._ctlLabel_980.Location = New System.Drawing.Point(441, 864)
+        Me._ctlLabel_980.Name = "_ctlLabel_980"
+        Me._ctlLabel_980.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_980.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_980.TabIndex = 979
+        Me._ctlLabel_981.AutoSize = True
+        Me._ctlLabel_981.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_981.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_981.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_981.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_981, CType(981, Short))
+        Me._ctlLabel_981.Location = New System.Drawing.Point(454, 864)
+        Me._ctlLabel_981.Name = "_ctlLabel_981"
+        Me._ctlLabel_981.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_981.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_981.TabIndex = 980
+        Me._ctlLabel_982.AutoSize = True
+        Me._ctlLabel_982.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_982.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_982.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_982.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_982, CType(982, Short))
+        Me._ctlLabel_982.Location = New System.Drawing.Point(472, 864)
+        Me._ctlLabel_982.Name = "_ctlLabel_982"
+        Me._ctlLabel_982.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_982.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_982.TabIndex = 981
+        Me._ctlLabel_983.AutoSize = True
+        Me._ctlLabel_983.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_983.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_983.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_983.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_983, CType(983, Short))
+        Me._ctlLabel_983.Location = New System.Drawing.Point(517, 864)
+        Me._ctlLabel_983.Name = "_ctlLabel_983"
+        Me._ctlLabel_983.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_983.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_983.TabIndex = 982
+        Me._ctlLabel_984.AutoSize = True
+        Me._ctlLabel_984.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_984.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_984.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_984.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_984, CType(984, Short))
+        Me._ctlLabel_984.Location = New System.Drawing.Point(679, 864)
+        Me._ctlLabel_984.Name = "_ctlLabel_984"
+        Me._ctlLabel_984.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_984.Size = New System.Drawing.Size(56, 13)
+        Me._ctlLabel_984.TabIndex = 983
+        Me._ctlLabel_984.Text = "(INITIALS)"
+        Me._ctlLabel_985.AutoSize = True
+        Me._ctlLabel_985.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_985.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_985.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_985.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_985, CType(985, Short))
+        Me._ctlLabel_985.Location = New System.Drawing.Point(682, 864)
+        Me._ctlLabel_985.Name = "_ctlLabel_985"
+        Me._ctlLabel_985.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_985.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_985.TabIndex = 984
+        Me._ctlLabel_986.AutoSize = True
+        Me._ctlLabel_986.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_986.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_986.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_986.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_986, CType(986, Short))
+        Me._ctlLabel_986.Location = New System.Drawing.Point(721, 864)
+        Me._ctlLabel_986.Name = "_ctlLabel_986"
+        Me._ctlLabel_986.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_986.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_986.TabIndex = 985
+        Me._ctlLabel_987.AutoSize = True
+        Me._ctlLabel_987.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_987.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_987.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_987.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_987, CType(987, Short))
+        Me._ctlLabel_987.Location = New System.Drawing.Point(7, 883)
+        Me._ctlLabel_987.Name = "_ctlLabel_987"
+        Me._ctlLabel_987.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_987.Size = New System.Drawing.Size(546, 12)
+        Me._ctlLabel_987.TabIndex = 986
+        Me._ctlLabel_987.Text = "I UNDERSTAND AND ACKNOWLEDGE THAT PERSONAL INJURY PROTECTION COVERAGE HAS BEEN E" & "XPLAINED TO ME"
+        Me._ctlLabel_988.AutoSize = True
+        Me._ctlLabel_988.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_988.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_988.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_988.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_988, CType(988, Short))
+        Me._ctlLabel_988.Location = New System.Drawing.Point(13, 883)
+        Me._ctlLabel_988.Name = "_ctlLabel_988"
+        Me._ctlLabel_988.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_988.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_988.TabIndex = 987
+        Me._ctlLabel_989.AutoSize = True
+        Me._ctlLabel_989.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_989.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_989.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_989.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_989, CType(989, Short))
+        Me._ctlLabel_989.Location = New System.Drawing.Point(82, 883)
+        Me._ctlLabel_989.Name = "_ctlLabel_989"
+        Me._ctlLabel_989.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_989.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_989.TabIndex = 988
+        Me._ctlLabel_990.AutoSize = True
+        Me._ctlLabel_990.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_990.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_990.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_990.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_990, CType(990, Short))
+        Me._ctlLabel_990.Location = New System.Drawing.Point(106, 883)
+        Me._ctlLabel_990.Name = "_ctlLabel_990"
+        Me._ctlLabel_990.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_990.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_990.TabIndex = 989
+        Me._ctlLabel_991.AutoSize = True
+        Me._ctlLabel_991.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_991.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_991.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_991.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_991, CType(991, Short))
+        Me._ctlLabel_991.Location = New System.Drawing.Point(183, 883)
+        Me._ctlLabel_991.Name = "_ctlLabel_991"
+        Me._ctlLabel_991.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_991.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_991.TabIndex = 990
+        Me._ctlLabel_992.AutoSize = True
+        Me._ctlLabel_992.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_992.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_992.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_992.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_992, CType(992, Short))
+        Me._ctlLabel_992.Location = New System.Drawing.Point(213, 883)
+        Me._ctlLabel_992.Name = "_ctlLabel_992"
+        Me._ctlLabel_992.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_992.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_992.TabIndex = 991
+        Me._ctlLabel_993.AutoSize = True
+        Me._ctlLabel_993.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_993.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_993.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_993.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_993, CType(993, Short))
+        Me._ctlLabel_993.Location = New System.Drawing.Point(266, 883)
+        Me._ctlLabel_993.Name = "_ctlLabel_993"
+        Me._ctlLabel_993.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_993.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_993.TabIndex = 992
+        Me._ctlLabel_994.AutoSize = True
+        Me._ctlLabel_994.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_994.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_994.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_994.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_994, CType(994, Short))
+        Me._ctlLabel_994.Location = New System.Drawing.Point(304, 883)
+        Me._ctlLabel_994.Name = "_ctlLabel_994"
+        Me._ctlLabel_994.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_994.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_994.TabIndex = 993
+        Me._ctlLabel_995.AutoSize = True
+        Me._ctlLabel_995.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_995.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_995.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_995.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_995, CType(995, Short))
+        Me._ctlLabel_995.Location = New System.Drawing.Point(368, 883)
+        Me._ctlLabel_995.Name = "_ctlLabel_995"
+        Me._ctlLabel_995.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_995.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_995.TabIndex = 994
+        Me._ctlLabel_996.AutoSize = True
+        Me._ctlLabel_996.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_996.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_996.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_996.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_996, CType(996, Short))
+        Me._ctlLabel_996.Location = New System.Drawing.Point(423, 883)
+        Me._ctlLabel_996.Name = "_ctlLabel_996"
+        Me._ctlLabel_996.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_996.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_996.TabIndex = 995
+        Me._ctlLabel_997.AutoSize = True
+        Me._ctlLabel_997.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_997.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_997.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_997.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_997, CType(997, Short))
+        Me._ctlLabel_997.Location = New System.Drawing.Point(446, 883)
+        Me._ctlLabel_997.Name = "_ctlLabel_997"
+        Me._ctlLabel_997.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_997.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_997.TabIndex = 996
+        Me._ctlLabel_998.AutoSize = True
+        Me._ctlLabel_998.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_998.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_998.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_998.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_998, CType(998, Short))
+        Me._ctlLabel_998.Location = New System.Drawing.Point(474, 883)
+        Me._ctlLabel_998.Name = "_ctlLabel_998"
+        Me._ctlLabel_998.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_998.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_998.TabIndex = 997
+        Me._ctlLabel_999.AutoSize = True
+        Me._ctlLabel_999.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_999.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_999.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_999.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_999, CType(999, Short))
+        Me._ctlLabel_999.Location = New System.Drawing.Point(529, 883)
+        Me._ctlLabel_999.Name = "_ctlLabel_999"
+        Me._ctlLabel_999.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_999.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_999.TabIndex = 998
+        Me._ctlLabel_1000.AutoSize = True
+        Me._ctlLabel_1000.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_1000.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_1000.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_1000.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_1000, CType(1000, Short))
+        Me._ctlLabel_1000.Location = New System.Drawing.Point(546, 883)
+        Me._ctlLabel_1000.Name = "_ctlLabel_1000"
+        Me._ctlLabel_1000.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_1000.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_1000.TabIndex = 999
+        Me._ctlLabel_1001.AutoSize = True
+        Me._ctlLabel_1001.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_1001.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_1001.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_1001.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(Me._ctlLabel_1001, CType(1001, Short))
+        Me._ctlLabel_1001.Location = New System.Drawing.Point(7, 893)
+        Me._ctlLabel_1001.Name = "_ctlLabel_1001"
+        Me._ctlLabel_1001.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_1001.Size = New System.Drawing.Size(543, 12)
+        Me._ctlLabel_1001.TabIndex = 1000
+        Me._ctlLabel_1001.Text = "ANDIHAVE BEEN OFFERED THIS COVERAGE.IFIHAVE REJECTED THIS COVERAGE,MY INITIALS A" & "RE INCLUDED HERE."
+        Me._ctlLabel_1002.AutoSize = True
+        Me._ctlLabel_1002.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_1002.Cursor = System.Windows.Forms.Cursors.Default
+    End Sub
+
+#End Region
+End Class

@@ -1,0 +1,86 @@
+Partial Class frmDwellingP1
+    Inherits InsurancePro.frmLegacyACORDForm
+
+#Region "Windows Form Designer generated code "
+    'Required by the Windows Form Designer
+    Public WithEvents _ctlLine_349 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_350 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_351 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_352 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_353 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_354 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_355 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_356 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_357 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_358 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_359 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_360 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_361 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_362 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_363 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_364 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_365 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_366 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_367 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_368 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_369 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_370 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_371 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_372 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_373 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_374 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_375 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_376 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_377 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_378 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_379 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_380 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_381 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_382 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_383 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_384 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_385 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_386 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_387 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_388 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_389 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_390 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_391 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_392 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_393 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_394 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_395 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_396 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_397 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_398 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_399 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_400 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_401 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_402 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_403 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_404 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_405 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_406 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_407 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_408 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_409 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_410 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_411 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_412 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_413 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_414 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_415 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_416 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_417 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_418 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_419 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_420 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_421 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_422 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_423 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_424 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_425 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_426 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_427 As System.Windows.Forms.Label
+#End Region 
+End Class

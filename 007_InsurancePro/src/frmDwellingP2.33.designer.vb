@@ -1,0 +1,845 @@
+Partial Class frmDwellingP2
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart15()
+        Me._ctlLabel_566.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_566, CType(566, Short))
+        Me._ctlLabel_566.Location = New System.Drawing.Point(79, 435)
+        Me._ctlLabel_566.Name = "_ctlLabel_566"
+        Me._ctlLabel_566.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_566.Size = New System.Drawing.Size(0, 14)
+        Me._ctlLabel_566.TabIndex = 568
+        Me._ctlLabel_567.AutoSize = True
+        Me._ctlLabel_567.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_567.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_567.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_567.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_567, CType(567, Short))
+        Me._ctlLabel_567.Location = New System.Drawing.Point(9, 451)
+        Me._ctlLabel_567.Name = "_ctlLabel_567"
+        Me._ctlLabel_567.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_567.Size = New System.Drawing.Size(24, 10)
+        Me._ctlLabel_567.TabIndex = 569
+        Me._ctlLabel_567.Text = "INT #"
+        Me._ctlLabel_568.AutoSize = True
+        Me._ctlLabel_568.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_568.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_568.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_568.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_568, CType(568, Short))
+        Me._ctlLabel_568.Location = New System.Drawing.Point(24, 451)
+        Me._ctlLabel_568.Name = "_ctlLabel_568"
+        Me._ctlLabel_568.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_568.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_568.TabIndex = 570
+        Me._ctlLabel_569.AutoSize = True
+        Me._ctlLabel_569.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_569.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_569.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_569.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_569, CType(569, Short))
+        Me._ctlLabel_569.Location = New System.Drawing.Point(58, 455)
+        Me._ctlLabel_569.Name = "_ctlLabel_569"
+        Me._ctlLabel_569.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_569.Size = New System.Drawing.Size(46, 10)
+        Me._ctlLabel_569.TabIndex = 571
+        Me._ctlLabel_569.Text = "MORTG ' E"
+        Me._ctlLabel_570.AutoSize = True
+        Me._ctlLabel_570.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_570.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_570.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_570.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_570, CType(570, Short))
+        Me._ctlLabel_570.Location = New System.Drawing.Point(88, 455)
+        Me._ctlLabel_570.Name = "_ctlLabel_570"
+        Me._ctlLabel_570.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_570.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_570.TabIndex = 572
+        Me._ctlLabel_571.AutoSize = True
+        Me._ctlLabel_571.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_571.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_571.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_571.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_571, CType(571, Short))
+        Me._ctlLabel_571.Location = New System.Drawing.Point(90, 455)
+        Me._ctlLabel_571.Name = "_ctlLabel_571"
+        Me._ctlLabel_571.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_571.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_571.TabIndex = 573
+        Me._ctlLabel_572.AutoSize = True
+        Me._ctlLabel_572.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_572.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_572.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_572.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_572, CType(572, Short))
+        Me._ctlLabel_572.Location = New System.Drawing.Point(103, 451)
+        Me._ctlLabel_572.Name = "_ctlLabel_572"
+        Me._ctlLabel_572.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_572.Size = New System.Drawing.Size(28, 10)
+        Me._ctlLabel_572.TabIndex = 574
+        Me._ctlLabel_572.Text = "NAME"
+        Me._ctlLabel_573.AutoSize = True
+        Me._ctlLabel_573.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_573.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_573.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_573.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_573, CType(573, Short))
+        Me._ctlLabel_573.Location = New System.Drawing.Point(128, 451)
+        Me._ctlLabel_573.Name = "_ctlLabel_573"
+        Me._ctlLabel_573.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_573.Size = New System.Drawing.Size(62, 10)
+        Me._ctlLabel_573.TabIndex = 575
+        Me._ctlLabel_573.Text = "AND ADDRESS"
+        Me._ctlLabel_574.AutoSize = True
+        Me._ctlLabel_574.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_574.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_574.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_574.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_574, CType(574, Short))
+        Me._ctlLabel_574.Location = New System.Drawing.Point(148, 451)
+        Me._ctlLabel_574.Name = "_ctlLabel_574"
+        Me._ctlLabel_574.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_574.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_574.TabIndex = 576
+        Me._ctlLabel_575.AutoSize = True
+        Me._ctlLabel_575.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_575.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_575.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_575.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_575, CType(575, Short))
+        Me._ctlLabel_575.Location = New System.Drawing.Point(636, 451)
+        Me._ctlLabel_575.Name = "_ctlLabel_575"
+        Me._ctlLabel_575.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_575.Size = New System.Drawing.Size(63, 10)
+        Me._ctlLabel_575.TabIndex = 577
+        Me._ctlLabel_575.Text = "LOAN NUMBER"
+        Me._ctlLabel_576.AutoSize = True
+        Me._ctlLabel_576.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_576.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_576.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_576.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_576, CType(576, Short))
+        Me._ctlLabel_576.Location = New System.Drawing.Point(660, 451)
+        Me._ctlLabel_576.Name = "_ctlLabel_576"
+        Me._ctlLabel_576.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_576.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_576.TabIndex = 578
+        Me._ctlLabel_577.AutoSize = True
+        Me._ctlLabel_577.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_577.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_577.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_577.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_577, CType(577, Short))
+        Me._ctlLabel_577.Location = New System.Drawing.Point(58, 471)
+        Me._ctlLabel_577.Name = "_ctlLabel_577"
+        Me._ctlLabel_577.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_577.Size = New System.Drawing.Size(41, 10)
+        Me._ctlLabel_577.TabIndex = 579
+        Me._ctlLabel_577.Text = "ADDL INT"
+        Me._ctlLabel_578.AutoSize = True
+        Me._ctlLabel_578.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_578.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_578.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_578.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_578, CType(578, Short))
+        Me._ctlLabel_578.Location = New System.Drawing.Point(82, 471)
+        Me._ctlLabel_578.Name = "_ctlLabel_578"
+        Me._ctlLabel_578.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_578.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_578.TabIndex = 580
+        Me._ctlLabel_579.AutoSize = True
+        Me._ctlLabel_579.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_579.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_579.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_579.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_579, CType(579, Short))
+        Me._ctlLabel_579.Location = New System.Drawing.Point(9, 499)
+        Me._ctlLabel_579.Name = "_ctlLabel_579"
+        Me._ctlLabel_579.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_579.Size = New System.Drawing.Size(24, 10)
+        Me._ctlLabel_579.TabIndex = 581
+        Me._ctlLabel_579.Text = "INT #"
+        Me._ctlLabel_580.AutoSize = True
+        Me._ctlLabel_580.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_580.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_580.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_580.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_580, CType(580, Short))
+        Me._ctlLabel_580.Location = New System.Drawing.Point(24, 499)
+        Me._ctlLabel_580.Name = "_ctlLabel_580"
+        Me._ctlLabel_580.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_580.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_580.TabIndex = 582
+        Me._ctlLabel_581.AutoSize = True
+        Me._ctlLabel_581.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_581.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_581.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_581.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_581, CType(581, Short))
+        Me._ctlLabel_581.Location = New System.Drawing.Point(58, 503)
+        Me._ctlLabel_581.Name = "_ctlLabel_581"
+        Me._ctlLabel_581.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_581.Size = New System.Drawing.Size(46, 10)
+        Me._ctlLabel_581.TabIndex = 583
+        Me._ctlLabel_581.Text = "MORTG ' E"
+        Me._ctlLabel_582.AutoSize = True
+        Me._ctlLabel_582.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_582.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_582.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_582.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_582, CType(582, Short))
+        Me._ctlLabel_582.Location = New System.Drawing.Point(88, 503)
+        Me._ctlLabel_582.Name = "_ctlLabel_582"
+        Me._ctlLabel_582.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_582.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_582.TabIndex = 584
+        Me._ctlLabel_583.AutoSize = True
+        Me._ctlLabel_583.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_583.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_583.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_583.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_583, CType(583, Short))
+        Me._ctlLabel_583.Location = New System.Drawing.Point(90, 503)
+        Me._ctlLabel_583.Name = "_ctlLabel_583"
+        Me._ctlLabel_583.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_583.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_583.TabIndex = 585
+        Me._ctlLabel_584.AutoSize = True
+        Me._ctlLabel_584.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_584.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_584.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_584.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_584, CType(584, Short))
+        Me._ctlLabel_584.Location = New System.Drawing.Point(103, 499)
+        Me._ctlLabel_584.Name = "_ctlLabel_584"
+        Me._ctlLabel_584.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_584.Size = New System.Drawing.Size(87, 10)
+        Me._ctlLabel_584.TabIndex = 586
+        Me._ctlLabel_584.Text = "NAME AND ADDRESS"
+        Me._ctlLabel_585.AutoSize = True
+        Me._ctlLabel_585.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_585.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_585.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_585.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_585, CType(585, Short))
+        Me._ctlLabel_585.Location = New System.Drawing.Point(128, 499)
+        Me._ctlLabel_585.Name = "_ctlLabel_585"
+        Me._ctlLabel_585.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_585.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_585.TabIndex = 587
+        Me._ctlLabel_586.AutoSize = True
+        Me._ctlLabel_586.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_586.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_586.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_586.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_586, CType(586, Short))
+        Me._ctlLabel_586.Location = New System.Drawing.Point(148, 499)
+        Me._ctlLabel_586.Name = "_ctlLabel_586"
+        Me._ctlLabel_586.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_586.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_586.TabIndex = 588
+        Me._ctlLabel_587.AutoSize = True
+        Me._ctlLabel_587.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_587.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_587.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_587.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_587, CType(587, Short))
+        Me._ctlLabel_587.Location = New System.Drawing.Point(636, 499)
+        Me._ctlLabel_587.Name = "_ctlLabel_587"
+        Me._ctlLabel_587.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_587.Size = New System.Drawing.Size(63, 10)
+        Me._ctlLabel_587.TabIndex = 589
+        Me._ctlLabel_587.Text = "LOAN NUMBER"
+        Me._ctlLabel_588.AutoSize = True
+        Me._ctlLabel_588.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_588.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_588.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_588.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_588, CType(588, Short))
+        Me._ctlLabel_588.Location = New System.Drawing.Point(660, 499)
+        Me._ctlLabel_588.Name = "_ctlLabel_588"
+        Me._ctlLabel_588.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_588.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_588.TabIndex = 590
+        Me._ctlLabel_589.AutoSize = True
+        Me._ctlLabel_589.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_589.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_589.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_589.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_589, CType(589, Short))
+        Me._ctlLabel_589.Location = New System.Drawing.Point(58, 519)
+        Me._ctlLabel_589.Name = "_ctlLabel_589"
+        Me._ctlLabel_589.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_589.Size = New System.Drawing.Size(41, 10)
+        Me._ctlLabel_589.TabIndex = 591
+        Me._ctlLabel_589.Text = "ADDL INT"
+        Me._ctlLabel_590.AutoSize = True
+        Me._ctlLabel_590.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_590.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_590.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_590.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_590, CType(590, Short))
+        Me._ctlLabel_590.Location = New System.Drawing.Point(82, 519)
+        Me._ctlLabel_590.Name = "_ctlLabel_590"
+        Me._ctlLabel_590.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_590.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_590.TabIndex = 592
+        Me._ctlLabel_591.AutoSize = True
+        Me._ctlLabel_591.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_591.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_591.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_591.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_591, CType(591, Short))
+        Me._ctlLabel_591.Location = New System.Drawing.Point(7, 549)
+        Me._ctlLabel_591.Name = "_ctlLabel_591"
+        Me._ctlLabel_591.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_591.Size = New System.Drawing.Size(57, 14)
+        Me._ctlLabel_591.TabIndex = 593
+        Me._ctlLabel_591.Text = "REMARKS"
+        Me._ctlLabel_592.AutoSize = True
+        Me._ctlLabel_592.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_592.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_592.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_592.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_592, CType(592, Short))
+        Me._ctlLabel_592.Location = New System.Drawing.Point(444, 549)
+        Me._ctlLabel_592.Name = "_ctlLabel_592"
+        Me._ctlLabel_592.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_592.Size = New System.Drawing.Size(83, 14)
+        Me._ctlLabel_592.TabIndex = 594
+        Me._ctlLabel_592.Text = "ATTACHMENTS"
+        Me._ctlLabel_593.AutoSize = True
+        Me._ctlLabel_593.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_593.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_593.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_593.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_593, CType(593, Short))
+        Me._ctlLabel_593.Location = New System.Drawing.Point(463, 568)
+        Me._ctlLabel_593.Name = "_ctlLabel_593"
+        Me._ctlLabel_593.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_593.Size = New System.Drawing.Size(120, 10)
+        Me._ctlLabel_593.TabIndex = 595
+        Me._ctlLabel_593.Text = "INLAND MARINE APPLICATION"
+        Me._ctlLabel_594.AutoSize = True
+        Me._ctlLabel_594.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_594.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_594.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_594.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_594, CType(594, Short))
+        Me._ctlLabel_594.Location = New System.Drawing.Point(495, 568)
+        Me._ctlLabel_594.Name = "_ctlLabel_594"
+        Me._ctlLabel_594.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_594.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_594.TabIndex = 596
+        Me._ctlLabel_595.AutoSize = True
+        Me._ctlLabel_595.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_595.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_595.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_595.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_595, CType(595, Short))
+        Me._ctlLabel_595.Location = New System.Drawing.Point(528, 568)
+        Me._ctlLabel_595.Name = "_ctlLabel_595"
+        Me._ctlLabel_595.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_595.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_595.TabIndex = 597
+        Me._ctlLabel_596.AutoSize = True
+        Me._ctlLabel_596.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_596.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_596.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_596.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_596, CType(596, Short))
+        Me._ctlLabel_596.Location = New System.Drawing.Point(626, 568)
+        Me._ctlLabel_596.Name = "_ctlLabel_596"
+        Me._ctlLabel_596.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_596.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_596.TabIndex = 598
+        Me._ctlLabel_597.AutoSize = True
+        Me._ctlLabel_597.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_597.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_597.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_597.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_597, CType(597, Short))
+        Me._ctlLabel_597.Location = New System.Drawing.Point(648, 568)
+        Me._ctlLabel_597.Name = "_ctlLabel_597"
+        Me._ctlLabel_597.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_597.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_597.TabIndex = 599
+        Me._ctlLabel_598.AutoSize = True
+        Me._ctlLabel_598.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_598.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_598.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_598.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_598, CType(598, Short))
+        Me._ctlLabel_598.Location = New System.Drawing.Point(679, 568)
+        Me._ctlLabel_598.Name = "_ctlLabel_598"
+        Me._ctlLabel_598.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_598.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_598.TabIndex = 600
+        Me._ctlLabel_599.AutoSize = True
+        Me._ctlLabel_599.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_599.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_599.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_599.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_599, CType(599, Short))
+        Me._ctlLabel_599.Location = New System.Drawing.Point(681, 568)
+        Me._ctlLabel_599.Name = "_ctlLabel_599"
+        Me._ctlLabel_599.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_599.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_599.TabIndex = 601
+        Me._ctlLabel_600.AutoSize = True
+        Me._ctlLabel_600.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_600.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_600.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_600.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_600, CType(600, Short))
+        Me._ctlLabel_600.Location = New System.Drawing.Point(726, 568)
+        Me._ctlLabel_600.Name = "_ctlLabel_600"
+        Me._ctlLabel_600.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_600.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_600.TabIndex = 602
+        Me._ctlLabel_601.AutoSize = True
+        Me._ctlLabel_601.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_601.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_601.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_601.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_601, CType(601, Short))
+        Me._ctlLabel_601.Location = New System.Drawing.Point(463, 584)
+        Me._ctlLabel_601.Name = "_ctlLabel_601"
+        Me._ctlLabel_601.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_601.Size = New System.Drawing.Size(129, 10)
+        Me._ctlLabel_601.TabIndex = 603
+        Me._ctlLabel_601.Text = "REPLACEMENT COST ESTIMATE"
+        Me._ctlLabel_602.AutoSize = True
+        Me._ctlLabel_602.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_602.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_602.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_602.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_602, CType(602, Short))
+        Me._ctlLabel_602.Location = New System.Drawing.Point(523, 584)
+        Me._ctlLabel_602.Name = "_ctlLabel_602"
+        Me._ctlLabel_602.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_602.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_602.TabIndex = 604
+        Me._ctlLabel_603.AutoSize = True
+        Me._ctlLabel_603.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_603.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_603.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_603.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_603, CType(603, Short))
+        Me._ctlLabel_603.Location = New System.Drawing.Point(547, 584)
+        Me._ctlLabel_603.Name = "_ctlLabel_603"
+        Me._ctlLabel_603.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_603.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_603.TabIndex = 605
+        Me._ctlLabel_604.AutoSize = True
+        Me._ctlLabel_604.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_604.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_604.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_604.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_604, CType(604, Short))
+        Me._ctlLabel_604.Location = New System.Drawing.Point(626, 584)
+        Me._ctlLabel_604.Name = "_ctlLabel_604"
+        Me._ctlLabel_604.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_604.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_604.TabIndex = 606
+        Me._ctlLabel_605.AutoSize = True
+        Me._ctlLabel_605.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_605.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_605.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_605.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_605, CType(605, Short))
+        Me._ctlLabel_605.Location = New System.Drawing.Point(688, 584)
+        Me._ctlLabel_605.Name = "_ctlLabel_605"
+        Me._ctlLabel_605.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_605.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_605.TabIndex = 607
+        Me._ctlLabel_606.AutoSize = True
+        Me._ctlLabel_606.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_606.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_606.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_606.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_606, CType(606, Short))
+        Me._ctlLabel_606.Location = New System.Drawing.Point(724, 584)
+        Me._ctlLabel_606.Name = "_ctlLabel_606"
+        Me._ctlLabel_606.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_606.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_606.TabIndex = 608
+        Me._ctlLabel_607.AutoSize = True
+        Me._ctlLabel_607.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_607.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_607.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_607.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_607, CType(607, Short))
+        Me._ctlLabel_607.Location = New System.Drawing.Point(463, 598)
+        Me._ctlLabel_607.Name = "_ctlLabel_607"
+        Me._ctlLabel_607.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_607.Size = New System.Drawing.Size(61, 10)
+        Me._ctlLabel_607.TabIndex = 609
+        Me._ctlLabel_607.Text = "PHOTOGRAPH"
+        Me._ctlLabel_608.AutoSize = True
+        Me._ctlLabel_608.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_608.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_608.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_608.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_608, CType(608, Short))
+        Me._ctlLabel_608.Location = New System.Drawing.Point(626, 598)
+        Me._ctlLabel_608.Name = "_ctlLabel_608"
+        Me._ctlLabel_608.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_608.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_608.TabIndex = 610
+        Me._ctlLabel_609.AutoSize = True
+        Me._ctlLabel_609.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_609.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_609.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_609.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_609, CType(609, Short))
+        Me._ctlLabel_609.Location = New System.Drawing.Point(683, 598)
+        Me._ctlLabel_609.Name = "_ctlLabel_609"
+        Me._ctlLabel_609.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_609.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_609.TabIndex = 611
+        Me._ctlLabel_610.AutoSize = True
+        Me._ctlLabel_610.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_610.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_610.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_610.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_610, CType(610, Short))
+        Me._ctlLabel_610.Location = New System.Drawing.Point(463, 616)
+        Me._ctlLabel_610.Name = "_ctlLabel_610"
+        Me._ctlLabel_610.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_610.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_610.TabIndex = 612
+        Me._ctlLabel_611.AutoSize = True
+        Me._ctlLabel_611.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_611.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_611.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_611.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_611, CType(611, Short))
+        Me._ctlLabel_611.Location = New System.Drawing.Point(489, 616)
+        Me._ctlLabel_611.Name = "_ctlLabel_611"
+        Me._ctlLabel_611.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_611.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_611.TabIndex = 613
+        Me._ctlLabel_612.AutoSize = True
+        Me._ctlLabel_612.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_612.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_612.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_612.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_612, CType(612, Short))
+        Me._ctlLabel_612.Location = New System.Drawing.Point(510, 616)
+        Me._ctlLabel_612.Name = "_ctlLabel_612"
+        Me._ctlLabel_612.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_612.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_612.TabIndex = 614
+        Me._ctlLabel_613.AutoSize = True
+        Me._ctlLabel_613.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_613.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_613.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_613.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_613, CType(613, Short))
+        Me._ctlLabel_613.Location = New System.Drawing.Point(626, 616)
+        Me._ctlLabel_613.Name = "_ctlLabel_613"
+        Me._ctlLabel_613.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_613.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_613.TabIndex = 615
+        Me._ctlLabel_614.AutoSize = True
+        Me._ctlLabel_614.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_614.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_614.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_614.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_614, CType(614, Short))
+        Me._ctlLabel_614.Location = New System.Drawing.Point(649, 616)
+        Me._ctlLabel_614.Name = "_ctlLabel_614"
+        Me._ctlLabel_614.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_614.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_614.TabIndex = 616
+        Me._ctlLabel_615.AutoSize = True
+        Me._ctlLabel_615.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_615.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_615.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_615.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_615, CType(615, Short))
+        Me._ctlLabel_615.Location = New System.Drawing.Point(670, 616)
+        Me._ctlLabel_615.Name = "_ctlLabel_615"
+        Me._ctlLabel_615.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_615.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_615.TabIndex = 617
+        Me._ctlLabel_616.AutoSize = True
+        Me._ctlLabel_616.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_616.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_616.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_616.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_616, CType(616, Short))
+        Me._ctlLabel_616.Location = New System.Drawing.Point(696, 616)
+        Me._ctlLabel_616.Name = "_ctlLabel_616"
+        Me._ctlLabel_616.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_616.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_616.TabIndex = 618
+        Me._ctlLabel_617.AutoSize = True
+        Me._ctlLabel_617.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_617.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_617.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_617.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_617, CType(617, Short))
+        Me._ctlLabel_617.Location = New System.Drawing.Point(463, 632)
+        Me._ctlLabel_617.Name = "_ctlLabel_617"
+        Me._ctlLabel_617.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_617.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_617.TabIndex = 619
+        Me._ctlLabel_618.AutoSize = True
+        Me._ctlLabel_618.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_618.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_618.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_618.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_618, CType(618, Short))
+        Me._ctlLabel_618.Location = New System.Drawing.Point(519, 632)
+        Me._ctlLabel_618.Name = "_ctlLabel_618"
+        Me._ctlLabel_618.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_618.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_618.TabIndex = 620
+        Me._ctlLabel_619.AutoSize = True
+        Me._ctlLabel_619.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_619.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_619.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_619.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_619, CType(619, Short))
+        Me._ctlLabel_619.Location = New System.Drawing.Point(626, 632)
+        Me._ctlLabel_619.Name = "_ctlLabel_619"
+        Me._ctlLabel_619.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_619.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_619.TabIndex = 621
+        Me._ctlLabel_620.AutoSize = True
+        Me._ctlLabel_620.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_620.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_620.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_620.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_620, CType(620, Short))
+        Me._ctlLabel_620.Location = New System.Drawing.Point(652, 632)
+        Me._ctlLabel_620.Name = "_ctlLabel_620"
+        Me._ctlLabel_620.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_620.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_620.TabIndex = 622
+        Me._ctlLabel_621.AutoSize = True
+        Me._ctlLabel_621.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_621.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_621.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_621.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_621, CType(621, Short))
+        Me._ctlLabel_621.Location = New System.Drawing.Point(681, 632)
+        Me._ctlLabel_621.Name = "_ctlLabel_621"
+        Me._ctlLabel_621.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_621.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_621.TabIndex = 623
+        Me._ctlLabel_622.AutoSize = True
+        Me._ctlLabel_622.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_622.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_622.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_622.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_622, CType(622, Short))
+        Me._ctlLabel_622.Location = New System.Drawing.Point(722, 632)
+        Me._ctlLabel_622.Name = "_ctlLabel_622"
+        Me._ctlLabel_622.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_622.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_622.TabIndex = 624
+        Me._ctlLabel_623.AutoSize = True
+        Me._ctlLabel_623.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_623.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_623.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_623.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_623, CType(623, Short))
+        Me._ctlLabel_623.Location = New System.Drawing.Point(7, 647)
+        Me._ctlLabel_623.Name = "_ctlLabel_623"
+        Me._ctlLabel_623.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_623.Size = New System.Drawing.Size(105, 10)
+        Me._ctlLabel_623.TabIndex = 625
+        Me._ctlLabel_623.Text = "FOR COMPANY USE ONLY"
+        Me._ctlLabel_624.AutoSize = True
+        Me._ctlLabel_624.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_624.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_624.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_624.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_624, CType(624, Short))
+        Me._ctlLabel_624.Location = New System.Drawing.Point(25, 647)
+        Me._ctlLabel_624.Name = "_ctlLabel_624"
+        Me._ctlLabel_624.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_624.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_624.TabIndex = 626
+        Me._ctlLabel_625.AutoSize = True
+        Me._ctlLabel_625.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_625.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_625.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_625.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_625, CType(625, Short))
+        Me._ctlLabel_625.Location = New System.Drawing.Point(68, 647)
+        Me._ctlLabel_625.Name = "_ctlLabel_625"
+        Me._ctlLabel_625.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_625.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_625.TabIndex = 627
+        Me._ctlLabel_626.AutoSize = True
+        Me._ctlLabel_626.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_626.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_626.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_626.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_626, CType(626, Short))
+        Me._ctlLabel_626.Location = New System.Drawing.Point(85, 647)
+        Me._ctlLabel_626.Name = "_ctlLabel_626"
+        Me._ctlLabel_626.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_626.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_626.TabIndex = 628
+        Me._ctlLabel_627.AutoSize = True
+        Me._ctlLabel_627.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_627.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_627.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_627.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_627, CType(627, Short))
+        Me._ctlLabel_627.Location = New System.Drawing.Point(463, 646)
+        Me._ctlLabel_627.Name = "_ctlLabel_627"
+        Me._ctlLabel_627.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_627.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_627.TabIndex = 629
+        Me._ctlLabel_628.AutoSize = True
+        Me._ctlLabel_628.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_628.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_628.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_628.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_628, CType(628, Short))
+        Me._ctlLabel_628.Location = New System.Drawing.Point(516, 646)
+        Me._ctlLabel_628.Name = "_ctlLabel_628"
+        Me._ctlLabel_628.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_628.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_628.TabIndex = 630
+        Me._ctlLabel_629.AutoSize = True
+        Me._ctlLabel_629.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_629.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_629.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_629.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_629, CType(629, Short))
+        Me._ctlLabel_629.Location = New System.Drawing.Point(547, 646)
+        Me._ctlLabel_629.Name = "_ctlLabel_629"
+        Me._ctlLabel_629.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_629.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_629.TabIndex = 631
+        Me._ctlLabel_630.AutoSize = True
+        Me._ctlLabel_630.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_630.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_630.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_630.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_630, CType(630, Short))
+        Me._ctlLabel_630.Location = New System.Drawing.Point(7, 662)
+        Me._ctlLabel_630.Name = "_ctlLabel_630"
+        Me._ctlLabel_630.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_630.Size = New System.Drawing.Size(110, 14)
+        Me._ctlLabel_630.TabIndex = 632
+        Me._ctlLabel_630.Text = "BINDER / SIGNATURE"
+        Me._ctlLabel_631.AutoSize = True
+        Me._ctlLabel_631.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_631.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_631.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_631.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_631, CType(631, Short))
+        Me._ctlLabel_631.Location = New System.Drawing.Point(47, 662)
+        Me._ctlLabel_631.Name = "_ctlLabel_631"
+        Me._ctlLabel_631.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_631.Size = New System.Drawing.Size(0, 14)
+        Me._ctlLabel_631.TabIndex = 633
+        Me._ctlLabel_632.AutoSize = True
+        Me._ctlLabel_632.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_632.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_632.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_632.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_632, CType(632, Short))
+        Me._ctlLabel_632.Location = New System.Drawing.Point(51, 662)
+        Me._ctlLabel_632.Name = "_ctlLabel_632"
+        Me._ctlLabel_632.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_632.Size = New System.Drawing.Size(0, 14)
+        Me._ctlLabel_632.TabIndex = 634
+        Me._ctlLabel_633.AutoSize = True
+        Me._ctlLabel_633.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_633.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_633.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_633.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_633, CType(633, Short))
+        Me._ctlLabel_633.Location = New System.Drawing.Point(53, 681)
+        Me._ctlLabel_633.Name = "_ctlLabel_633"
+        Me._ctlLabel_633.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_633.Size = New System.Drawing.Size(84, 10)
+        Me._ctlLabel_633.TabIndex = 635
+        Me._ctlLabel_633.Text = "INSURANCE BINDER"
+        Me._ctlLabel_634.AutoSize = True
+        Me._ctlLabel_634.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_634.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_634.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_634.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_634, CType(634, Short))
+        Me._ctlLabel_634.Location = New System.Drawing.Point(101, 681)
+        Me._ctlLabel_634.Name = "_ctlLabel_634"
+        Me._ctlLabel_634.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_634.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_634.TabIndex = 636
+        Me._ctlLabel_635.AutoSize = True
+        Me._ctlLabel_635.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_635.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_635.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_635.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_635, CType(635, Short))
+        Me._ctlLabel_635.Location = New System.Drawing.Point(184, 679)
+        Me._ctlLabel_635.Name = "_ctlLabel_635"
+        Me._ctlLabel_635.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_635.Size = New System.Drawing.Size(462, 13)
+        Me._ctlLabel_635.TabIndex = 637
+        Me._ctlLabel_635.Text = "IF THE BINDER BOX TO THE LEFT IS COMPLETED , THE FOLLOWING CONDITIONS APPLY :"
+        Me._ctlLabel_636.AutoSize = True
+        Me._ctlLabel_636.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_636.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_636.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_636.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_636, CType(636, Short))
+        Me._ctlLabel_636.Location = New System.Drawing.Point(196, 679)
+        Me._ctlLabel_636.Name = "_ctlLabel_636"
+        Me._ctlLabel_636.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_636.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_636.TabIndex = 638
+        Me._ctlLabel_637.AutoSize = True
+        Me._ctlLabel_637.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_637.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_637.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_637.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_637, CType(637, Short))
+        Me._ctlLabel_637.Location = New System.Drawing.Point(217, 679)
+        Me._ctlLabel_637.Name = "_ctlLabel_637"
+        Me._ctlLabel_637.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_637.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_637.TabIndex = 639
+        Me._ctlLabel_638.AutoSize = True
+        Me._ctlLabel_638.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_638.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_638.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_638.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_638, CType(638, Short))
+        Me._ctlLabel_638.Location = New System.Drawing.Point(222, 679)
+        Me._ctlLabel_638.Name = "_ctlLabel_638"
+        Me._ctlLabel_638.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_638.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_638.TabIndex = 640
+        Me._ctlLabel_639.AutoSize = True
+        Me._ctlLabel_639.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_639.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_639.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_639.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_639, CType(639, Short))
+        Me._ctlLabel_639.Location = New System.Drawing.Point(256, 679)
+        Me._ctlLabel_639.Name = "_ctlLabel_639"
+        Me._ctlLabel_639.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_639.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_639.TabIndex = 641
+        Me._ctlLabel_640.AutoSize = True
+        Me._ctlLabel_640.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_640.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_640.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_640.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_640, CType(640, Short))
+        Me._ctlLabel_640.Location = New System.Drawing.Point(264, 679)
+    End Sub
+#End Region
+End Class

@@ -1,0 +1,823 @@
+Partial Class frmDwellingP2
+	Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart20()
+		Me.ctlLabel.SetIndex(_ctlLabel_1049, CType(1049, Short))
+		Me._ctlLabel_1049.Location = New System.Drawing.Point(746, 879)
+		Me._ctlLabel_1049.Name = "_ctlLabel_1049"
+		Me._ctlLabel_1049.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1049.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_1049.TabIndex = 941
+		Me._ctlLabel_1050.AutoSize = True
+		Me._ctlLabel_1050.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1050.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1050.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1050.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1050, CType(1050, Short))
+		Me._ctlLabel_1050.Location = New System.Drawing.Point(7, 891)
+		Me._ctlLabel_1050.Name = "_ctlLabel_1050"
+		Me._ctlLabel_1050.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1050.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_1050.TabIndex = 942
+		Me._ctlLabel_1051.AutoSize = True
+		Me._ctlLabel_1051.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1051.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1051.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1051.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1051, CType(1051, Short))
+		Me._ctlLabel_1051.Location = New System.Drawing.Point(36, 891)
+		Me._ctlLabel_1051.Name = "_ctlLabel_1051"
+		Me._ctlLabel_1051.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1051.Size = New System.Drawing.Size(0, 13)
+		Me._ctlLabel_1051.TabIndex = 943
+		Me._ctlLabel_1052.AutoSize = True
+		Me._ctlLabel_1052.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1052.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1052.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1052.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1052, CType(1052, Short))
+		Me._ctlLabel_1052.Location = New System.Drawing.Point(7, 903)
+		Me._ctlLabel_1052.Name = "_ctlLabel_1052"
+		Me._ctlLabel_1052.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1052.Size = New System.Drawing.Size(695, 16)
+		Me._ctlLabel_1052.TabIndex = 944
+		Me._ctlLabel_1052.Text = "Applicant ' s Statement : I have read the above application and any attachments . " & "I declare that the information provided"
+		Me._ctlLabel_1053.AutoSize = True
+		Me._ctlLabel_1053.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1053.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1053.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1053.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1053, CType(1053, Short))
+		Me._ctlLabel_1053.Location = New System.Drawing.Point(65, 903)
+		Me._ctlLabel_1053.Name = "_ctlLabel_1053"
+		Me._ctlLabel_1053.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1053.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1053.TabIndex = 945
+		Me._ctlLabel_1054.AutoSize = True
+		Me._ctlLabel_1054.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1054.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1054.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1054.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1054, CType(1054, Short))
+		Me._ctlLabel_1054.Location = New System.Drawing.Point(69, 903)
+		Me._ctlLabel_1054.Name = "_ctlLabel_1054"
+		Me._ctlLabel_1054.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1054.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1054.TabIndex = 946
+		Me._ctlLabel_1055.AutoSize = True
+		Me._ctlLabel_1055.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1055.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1055.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1055.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1055, CType(1055, Short))
+		Me._ctlLabel_1055.Location = New System.Drawing.Point(81, 903)
+		Me._ctlLabel_1055.Name = "_ctlLabel_1055"
+		Me._ctlLabel_1055.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1055.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1055.TabIndex = 947
+		Me._ctlLabel_1056.AutoSize = True
+		Me._ctlLabel_1056.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1056.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1056.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1056.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1056, CType(1056, Short))
+		Me._ctlLabel_1056.Location = New System.Drawing.Point(144, 903)
+		Me._ctlLabel_1056.Name = "_ctlLabel_1056"
+		Me._ctlLabel_1056.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1056.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1056.TabIndex = 948
+		Me._ctlLabel_1057.AutoSize = True
+		Me._ctlLabel_1057.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1057.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1057.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1057.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1057, CType(1057, Short))
+		Me._ctlLabel_1057.Location = New System.Drawing.Point(153, 903)
+		Me._ctlLabel_1057.Name = "_ctlLabel_1057"
+		Me._ctlLabel_1057.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1057.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1057.TabIndex = 949
+		Me._ctlLabel_1058.AutoSize = True
+		Me._ctlLabel_1058.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1058.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1058.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1058.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1058, CType(1058, Short))
+		Me._ctlLabel_1058.Location = New System.Drawing.Point(161, 903)
+		Me._ctlLabel_1058.Name = "_ctlLabel_1058"
+		Me._ctlLabel_1058.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1058.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1058.TabIndex = 950
+		Me._ctlLabel_1059.AutoSize = True
+		Me._ctlLabel_1059.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1059.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1059.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1059.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1059, CType(1059, Short))
+		Me._ctlLabel_1059.Location = New System.Drawing.Point(195, 903)
+		Me._ctlLabel_1059.Name = "_ctlLabel_1059"
+		Me._ctlLabel_1059.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1059.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1059.TabIndex = 951
+		Me._ctlLabel_1060.AutoSize = True
+		Me._ctlLabel_1060.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1060.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1060.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1060.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1060, CType(1060, Short))
+		Me._ctlLabel_1060.Location = New System.Drawing.Point(226, 903)
+		Me._ctlLabel_1060.Name = "_ctlLabel_1060"
+		Me._ctlLabel_1060.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1060.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1060.TabIndex = 952
+		Me._ctlLabel_1061.AutoSize = True
+		Me._ctlLabel_1061.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1061.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1061.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1061.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1061, CType(1061, Short))
+		Me._ctlLabel_1061.Location = New System.Drawing.Point(250, 903)
+		Me._ctlLabel_1061.Name = "_ctlLabel_1061"
+		Me._ctlLabel_1061.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1061.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1061.TabIndex = 953
+		Me._ctlLabel_1062.AutoSize = True
+		Me._ctlLabel_1062.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1062.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1062.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1062.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1062, CType(1062, Short))
+		Me._ctlLabel_1062.Location = New System.Drawing.Point(291, 903)
+		Me._ctlLabel_1062.Name = "_ctlLabel_1062"
+		Me._ctlLabel_1062.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1062.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1062.TabIndex = 954
+		Me._ctlLabel_1063.AutoSize = True
+		Me._ctlLabel_1063.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1063.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1063.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1063.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1063, CType(1063, Short))
+		Me._ctlLabel_1063.Location = New System.Drawing.Point(362, 903)
+		Me._ctlLabel_1063.Name = "_ctlLabel_1063"
+		Me._ctlLabel_1063.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1063.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1063.TabIndex = 955
+		Me._ctlLabel_1064.AutoSize = True
+		Me._ctlLabel_1064.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1064.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1064.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1064.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1064, CType(1064, Short))
+		Me._ctlLabel_1064.Location = New System.Drawing.Point(389, 903)
+		Me._ctlLabel_1064.Name = "_ctlLabel_1064"
+		Me._ctlLabel_1064.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1064.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1064.TabIndex = 956
+		Me._ctlLabel_1065.AutoSize = True
+		Me._ctlLabel_1065.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1065.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1065.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1065.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1065, CType(1065, Short))
+		Me._ctlLabel_1065.Location = New System.Drawing.Point(415, 903)
+		Me._ctlLabel_1065.Name = "_ctlLabel_1065"
+		Me._ctlLabel_1065.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1065.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1065.TabIndex = 957
+		Me._ctlLabel_1066.AutoSize = True
+		Me._ctlLabel_1066.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1066.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1066.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1066.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1066, CType(1066, Short))
+		Me._ctlLabel_1066.Location = New System.Drawing.Point(492, 903)
+		Me._ctlLabel_1066.Name = "_ctlLabel_1066"
+		Me._ctlLabel_1066.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1066.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1066.TabIndex = 958
+		Me._ctlLabel_1067.AutoSize = True
+		Me._ctlLabel_1067.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1067.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1067.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1067.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1067, CType(1067, Short))
+		Me._ctlLabel_1067.Location = New System.Drawing.Point(500, 903)
+		Me._ctlLabel_1067.Name = "_ctlLabel_1067"
+		Me._ctlLabel_1067.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1067.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1067.TabIndex = 959
+		Me._ctlLabel_1068.AutoSize = True
+		Me._ctlLabel_1068.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1068.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1068.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1068.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1068, CType(1068, Short))
+		Me._ctlLabel_1068.Location = New System.Drawing.Point(509, 903)
+		Me._ctlLabel_1068.Name = "_ctlLabel_1068"
+		Me._ctlLabel_1068.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1068.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1068.TabIndex = 960
+		Me._ctlLabel_1069.AutoSize = True
+		Me._ctlLabel_1069.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1069.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1069.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1069.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1069, CType(1069, Short))
+		Me._ctlLabel_1069.Location = New System.Drawing.Point(557, 903)
+		Me._ctlLabel_1069.Name = "_ctlLabel_1069"
+		Me._ctlLabel_1069.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1069.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1069.TabIndex = 961
+		Me._ctlLabel_1070.AutoSize = True
+		Me._ctlLabel_1070.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1070.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1070.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1070.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1070, CType(1070, Short))
+		Me._ctlLabel_1070.Location = New System.Drawing.Point(586, 903)
+		Me._ctlLabel_1070.Name = "_ctlLabel_1070"
+		Me._ctlLabel_1070.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1070.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1070.TabIndex = 962
+		Me._ctlLabel_1071.AutoSize = True
+		Me._ctlLabel_1071.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1071.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1071.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1071.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1071, CType(1071, Short))
+		Me._ctlLabel_1071.Location = New System.Drawing.Point(610, 903)
+		Me._ctlLabel_1071.Name = "_ctlLabel_1071"
+		Me._ctlLabel_1071.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1071.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1071.TabIndex = 963
+		Me._ctlLabel_1072.AutoSize = True
+		Me._ctlLabel_1072.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1072.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1072.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1072.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1072, CType(1072, Short))
+		Me._ctlLabel_1072.Location = New System.Drawing.Point(685, 903)
+		Me._ctlLabel_1072.Name = "_ctlLabel_1072"
+		Me._ctlLabel_1072.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1072.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1072.TabIndex = 964
+		Me._ctlLabel_1073.AutoSize = True
+		Me._ctlLabel_1073.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1073.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1073.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1073.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1073, CType(1073, Short))
+		Me._ctlLabel_1073.Location = New System.Drawing.Point(7, 916)
+		Me._ctlLabel_1073.Name = "_ctlLabel_1073"
+		Me._ctlLabel_1073.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1073.Size = New System.Drawing.Size(682, 16)
+		Me._ctlLabel_1073.TabIndex = 965
+		Me._ctlLabel_1073.Text = "in them is true , complete and correct to the best of my knowledge and belief . T" & "his information is being offered to the"
+		Me._ctlLabel_1074.AutoSize = True
+		Me._ctlLabel_1074.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1074.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1074.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1074.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1074, CType(1074, Short))
+		Me._ctlLabel_1074.Location = New System.Drawing.Point(22, 916)
+		Me._ctlLabel_1074.Name = "_ctlLabel_1074"
+		Me._ctlLabel_1074.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1074.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1074.TabIndex = 966
+		Me._ctlLabel_1075.AutoSize = True
+		Me._ctlLabel_1075.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1075.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1075.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1075.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1075, CType(1075, Short))
+		Me._ctlLabel_1075.Location = New System.Drawing.Point(58, 916)
+		Me._ctlLabel_1075.Name = "_ctlLabel_1075"
+		Me._ctlLabel_1075.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1075.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1075.TabIndex = 967
+		Me._ctlLabel_1076.AutoSize = True
+		Me._ctlLabel_1076.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1076.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1076.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1076.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1076, CType(1076, Short))
+		Me._ctlLabel_1076.Location = New System.Drawing.Point(72, 916)
+		Me._ctlLabel_1076.Name = "_ctlLabel_1076"
+		Me._ctlLabel_1076.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1076.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1076.TabIndex = 968
+		Me._ctlLabel_1077.AutoSize = True
+		Me._ctlLabel_1077.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1077.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1077.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1077.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1077, CType(1077, Short))
+		Me._ctlLabel_1077.Location = New System.Drawing.Point(96, 916)
+		Me._ctlLabel_1077.Name = "_ctlLabel_1077"
+		Me._ctlLabel_1077.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1077.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1077.TabIndex = 969
+		Me._ctlLabel_1078.AutoSize = True
+		Me._ctlLabel_1078.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1078.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1078.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1078.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1078, CType(1078, Short))
+		Me._ctlLabel_1078.Location = New System.Drawing.Point(105, 916)
+		Me._ctlLabel_1078.Name = "_ctlLabel_1078"
+		Me._ctlLabel_1078.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1078.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1078.TabIndex = 970
+		Me._ctlLabel_1079.AutoSize = True
+		Me._ctlLabel_1079.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1079.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1079.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1079.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1079, CType(1079, Short))
+		Me._ctlLabel_1079.Location = New System.Drawing.Point(166, 916)
+		Me._ctlLabel_1079.Name = "_ctlLabel_1079"
+		Me._ctlLabel_1079.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1079.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1079.TabIndex = 971
+		Me._ctlLabel_1080.AutoSize = True
+		Me._ctlLabel_1080.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1080.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1080.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1080.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1080, CType(1080, Short))
+		Me._ctlLabel_1080.Location = New System.Drawing.Point(193, 916)
+		Me._ctlLabel_1080.Name = "_ctlLabel_1080"
+		Me._ctlLabel_1080.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1080.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1080.TabIndex = 972
+		Me._ctlLabel_1081.AutoSize = True
+		Me._ctlLabel_1081.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1081.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1081.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1081.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1081, CType(1081, Short))
+		Me._ctlLabel_1081.Location = New System.Drawing.Point(240, 916)
+		Me._ctlLabel_1081.Name = "_ctlLabel_1081"
+		Me._ctlLabel_1081.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1081.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1081.TabIndex = 973
+		Me._ctlLabel_1082.AutoSize = True
+		Me._ctlLabel_1082.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1082.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1082.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1082.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1082, CType(1082, Short))
+		Me._ctlLabel_1082.Location = New System.Drawing.Point(257, 916)
+		Me._ctlLabel_1082.Name = "_ctlLabel_1082"
+		Me._ctlLabel_1082.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1082.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1082.TabIndex = 974
+		Me._ctlLabel_1083.AutoSize = True
+		Me._ctlLabel_1083.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1083.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1083.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1083.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1083, CType(1083, Short))
+		Me._ctlLabel_1083.Location = New System.Drawing.Point(281, 916)
+		Me._ctlLabel_1083.Name = "_ctlLabel_1083"
+		Me._ctlLabel_1083.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1083.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1083.TabIndex = 975
+		Me._ctlLabel_1084.AutoSize = True
+		Me._ctlLabel_1084.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1084.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1084.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1084.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1084, CType(1084, Short))
+		Me._ctlLabel_1084.Location = New System.Drawing.Point(312, 916)
+		Me._ctlLabel_1084.Name = "_ctlLabel_1084"
+		Me._ctlLabel_1084.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1084.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1084.TabIndex = 976
+		Me._ctlLabel_1085.AutoSize = True
+		Me._ctlLabel_1085.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1085.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1085.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1085.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1085, CType(1085, Short))
+		Me._ctlLabel_1085.Location = New System.Drawing.Point(329, 916)
+		Me._ctlLabel_1085.Name = "_ctlLabel_1085"
+		Me._ctlLabel_1085.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1085.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1085.TabIndex = 977
+		Me._ctlLabel_1086.AutoSize = True
+		Me._ctlLabel_1086.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1086.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1086.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1086.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1086, CType(1086, Short))
+		Me._ctlLabel_1086.Location = New System.Drawing.Point(352, 916)
+		Me._ctlLabel_1086.Name = "_ctlLabel_1086"
+		Me._ctlLabel_1086.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1086.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1086.TabIndex = 978
+		Me._ctlLabel_1087.AutoSize = True
+		Me._ctlLabel_1087.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1087.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1087.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1087.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1087, CType(1087, Short))
+		Me._ctlLabel_1087.Location = New System.Drawing.Point(423, 916)
+		Me._ctlLabel_1087.Name = "_ctlLabel_1087"
+		Me._ctlLabel_1087.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1087.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1087.TabIndex = 979
+		Me._ctlLabel_1088.AutoSize = True
+		Me._ctlLabel_1088.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1088.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1088.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1088.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1088, CType(1088, Short))
+		Me._ctlLabel_1088.Location = New System.Drawing.Point(450, 916)
+		Me._ctlLabel_1088.Name = "_ctlLabel_1088"
+		Me._ctlLabel_1088.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1088.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1088.TabIndex = 980
+		Me._ctlLabel_1089.AutoSize = True
+		Me._ctlLabel_1089.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1089.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1089.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1089.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1089, CType(1089, Short))
+		Me._ctlLabel_1089.Location = New System.Drawing.Point(483, 916)
+		Me._ctlLabel_1089.Name = "_ctlLabel_1089"
+		Me._ctlLabel_1089.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1089.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1089.TabIndex = 981
+		Me._ctlLabel_1090.AutoSize = True
+		Me._ctlLabel_1090.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1090.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1090.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1090.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1090, CType(1090, Short))
+		Me._ctlLabel_1090.Location = New System.Drawing.Point(492, 916)
+		Me._ctlLabel_1090.Name = "_ctlLabel_1090"
+		Me._ctlLabel_1090.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1090.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1090.TabIndex = 982
+		Me._ctlLabel_1091.AutoSize = True
+		Me._ctlLabel_1091.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1091.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1091.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1091.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1091, CType(1091, Short))
+		Me._ctlLabel_1091.Location = New System.Drawing.Point(523, 916)
+		Me._ctlLabel_1091.Name = "_ctlLabel_1091"
+		Me._ctlLabel_1091.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1091.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1091.TabIndex = 983
+		Me._ctlLabel_1092.AutoSize = True
+		Me._ctlLabel_1092.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1092.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1092.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1092.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1092, CType(1092, Short))
+		Me._ctlLabel_1092.Location = New System.Drawing.Point(597, 916)
+		Me._ctlLabel_1092.Name = "_ctlLabel_1092"
+		Me._ctlLabel_1092.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1092.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1092.TabIndex = 984
+		Me._ctlLabel_1093.AutoSize = True
+		Me._ctlLabel_1093.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1093.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1093.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1093.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1093, CType(1093, Short))
+		Me._ctlLabel_1093.Location = New System.Drawing.Point(612, 916)
+		Me._ctlLabel_1093.Name = "_ctlLabel_1093"
+		Me._ctlLabel_1093.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1093.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1093.TabIndex = 985
+		Me._ctlLabel_1094.AutoSize = True
+		Me._ctlLabel_1094.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1094.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1094.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1094.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1094, CType(1094, Short))
+		Me._ctlLabel_1094.Location = New System.Drawing.Point(649, 916)
+		Me._ctlLabel_1094.Name = "_ctlLabel_1094"
+		Me._ctlLabel_1094.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1094.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1094.TabIndex = 986
+		Me._ctlLabel_1095.AutoSize = True
+		Me._ctlLabel_1095.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1095.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1095.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1095.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1095, CType(1095, Short))
+		Me._ctlLabel_1095.Location = New System.Drawing.Point(698, 916)
+		Me._ctlLabel_1095.Name = "_ctlLabel_1095"
+		Me._ctlLabel_1095.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1095.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1095.TabIndex = 987
+		Me._ctlLabel_1096.AutoSize = True
+		Me._ctlLabel_1096.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1096.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1096.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1096.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1096, CType(1096, Short))
+		Me._ctlLabel_1096.Location = New System.Drawing.Point(715, 916)
+		Me._ctlLabel_1096.Name = "_ctlLabel_1096"
+		Me._ctlLabel_1096.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1096.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1096.TabIndex = 988
+		Me._ctlLabel_1097.AutoSize = True
+		Me._ctlLabel_1097.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1097.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1097.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1097.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1097, CType(1097, Short))
+		Me._ctlLabel_1097.Location = New System.Drawing.Point(7, 929)
+		Me._ctlLabel_1097.Name = "_ctlLabel_1097"
+		Me._ctlLabel_1097.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1097.Size = New System.Drawing.Size(61, 16)
+		Me._ctlLabel_1097.TabIndex = 989
+		Me._ctlLabel_1097.Text = "company"
+		Me._ctlLabel_1098.AutoSize = True
+		Me._ctlLabel_1098.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1098.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1098.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1098.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1098, CType(1098, Short))
+		Me._ctlLabel_1098.Location = New System.Drawing.Point(67, 930)
+		Me._ctlLabel_1098.Name = "_ctlLabel_1098"
+		Me._ctlLabel_1098.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1098.Size = New System.Drawing.Size(22, 16)
+		Me._ctlLabel_1098.TabIndex = 990
+		Me._ctlLabel_1098.Text = "as"
+		Me._ctlLabel_1099.AutoSize = True
+		Me._ctlLabel_1099.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1099.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1099.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1099.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1099, CType(1099, Short))
+		Me._ctlLabel_1099.Location = New System.Drawing.Point(85, 929)
+		Me._ctlLabel_1099.Name = "_ctlLabel_1099"
+		Me._ctlLabel_1099.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1099.Size = New System.Drawing.Size(347, 16)
+		Me._ctlLabel_1099.TabIndex = 991
+		Me._ctlLabel_1099.Text = "an inducement to issue the policy for which I am applying ."
+		Me._ctlLabel_1100.AutoSize = True
+		Me._ctlLabel_1100.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1100.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1100.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1100.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1100, CType(1100, Short))
+		Me._ctlLabel_1100.Location = New System.Drawing.Point(105, 929)
+		Me._ctlLabel_1100.Name = "_ctlLabel_1100"
+		Me._ctlLabel_1100.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1100.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1100.TabIndex = 992
+		Me._ctlLabel_1101.AutoSize = True
+		Me._ctlLabel_1101.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1101.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1101.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1101.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1101, CType(1101, Short))
+		Me._ctlLabel_1101.Location = New System.Drawing.Point(181, 929)
+		Me._ctlLabel_1101.Name = "_ctlLabel_1101"
+		Me._ctlLabel_1101.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1101.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1101.TabIndex = 993
+		Me._ctlLabel_1102.AutoSize = True
+		Me._ctlLabel_1102.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1102.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1102.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1102.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1102, CType(1102, Short))
+		Me._ctlLabel_1102.Location = New System.Drawing.Point(198, 929)
+		Me._ctlLabel_1102.Name = "_ctlLabel_1102"
+		Me._ctlLabel_1102.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1102.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1102.TabIndex = 994
+		Me._ctlLabel_1103.AutoSize = True
+		Me._ctlLabel_1103.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1103.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1103.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1103.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1103, CType(1103, Short))
+		Me._ctlLabel_1103.Location = New System.Drawing.Point(233, 929)
+		Me._ctlLabel_1103.Name = "_ctlLabel_1103"
+		Me._ctlLabel_1103.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1103.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1103.TabIndex = 995
+		Me._ctlLabel_1104.AutoSize = True
+		Me._ctlLabel_1104.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1104.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1104.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1104.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1104, CType(1104, Short))
+		Me._ctlLabel_1104.Location = New System.Drawing.Point(257, 929)
+		Me._ctlLabel_1104.Name = "_ctlLabel_1104"
+		Me._ctlLabel_1104.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1104.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1104.TabIndex = 996
+		Me._ctlLabel_1105.AutoSize = True
+		Me._ctlLabel_1105.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1105.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1105.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1105.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1105, CType(1105, Short))
+		Me._ctlLabel_1105.Location = New System.Drawing.Point(298, 929)
+		Me._ctlLabel_1105.Name = "_ctlLabel_1105"
+		Me._ctlLabel_1105.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1105.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1105.TabIndex = 997
+		Me._ctlLabel_1106.AutoSize = True
+		Me._ctlLabel_1106.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1106.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1106.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1106.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1106, CType(1106, Short))
+		Me._ctlLabel_1106.Location = New System.Drawing.Point(320, 929)
+		Me._ctlLabel_1106.Name = "_ctlLabel_1106"
+		Me._ctlLabel_1106.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1106.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1106.TabIndex = 998
+		Me._ctlLabel_1107.AutoSize = True
+		Me._ctlLabel_1107.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1107.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1107.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1107.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1107, CType(1107, Short))
+		Me._ctlLabel_1107.Location = New System.Drawing.Point(361, 929)
+		Me._ctlLabel_1107.Name = "_ctlLabel_1107"
+		Me._ctlLabel_1107.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1107.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1107.TabIndex = 999
+		Me._ctlLabel_1108.AutoSize = True
+		Me._ctlLabel_1108.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1108.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1108.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1108.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1108, CType(1108, Short))
+		Me._ctlLabel_1108.Location = New System.Drawing.Point(370, 929)
+		Me._ctlLabel_1108.Name = "_ctlLabel_1108"
+		Me._ctlLabel_1108.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1108.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1108.TabIndex = 1000
+		Me._ctlLabel_1109.AutoSize = True
+		Me._ctlLabel_1109.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1109.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1109.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1109.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1109, CType(1109, Short))
+		Me._ctlLabel_1109.Location = New System.Drawing.Point(393, 929)
+		Me._ctlLabel_1109.Name = "_ctlLabel_1109"
+		Me._ctlLabel_1109.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1109.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1109.TabIndex = 1001
+		Me._ctlLabel_1110.AutoSize = True
+		Me._ctlLabel_1110.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1110.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1110.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1110.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1110, CType(1110, Short))
+		Me._ctlLabel_1110.Location = New System.Drawing.Point(444, 929)
+		Me._ctlLabel_1110.Name = "_ctlLabel_1110"
+		Me._ctlLabel_1110.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1110.Size = New System.Drawing.Size(0, 16)
+		Me._ctlLabel_1110.TabIndex = 1002
+		Me._ctlLabel_1111.AutoSize = True
+		Me._ctlLabel_1111.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1111.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1111.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1111.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1111, CType(1111, Short))
+		Me._ctlLabel_1111.Location = New System.Drawing.Point(378, 950)
+		Me._ctlLabel_1111.Name = "_ctlLabel_1111"
+		Me._ctlLabel_1111.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1111.Size = New System.Drawing.Size(26, 10)
+		Me._ctlLabel_1111.TabIndex = 1003
+		Me._ctlLabel_1111.Text = "DATE"
+		Me._ctlLabel_1112.AutoSize = True
+		Me._ctlLabel_1112.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1112.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1112.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1112.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1112, CType(1112, Short))
+		Me._ctlLabel_1112.Location = New System.Drawing.Point(11, 958)
+		Me._ctlLabel_1112.Name = "_ctlLabel_1112"
+		Me._ctlLabel_1112.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1112.Size = New System.Drawing.Size(59, 10)
+		Me._ctlLabel_1112.TabIndex = 1004
+		Me._ctlLabel_1112.Text = "APPLICANT ' S"
+		Me._ctlLabel_1113.AutoSize = True
+		Me._ctlLabel_1113.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1113.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1113.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1113.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1113, CType(1113, Short))
+		Me._ctlLabel_1113.Location = New System.Drawing.Point(54, 958)
+		Me._ctlLabel_1113.Name = "_ctlLabel_1113"
+		Me._ctlLabel_1113.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1113.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_1113.TabIndex = 1005
+		Me._ctlLabel_1114.AutoSize = True
+		Me._ctlLabel_1114.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1114.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1114.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1114.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1114, CType(1114, Short))
+		Me._ctlLabel_1114.Location = New System.Drawing.Point(57, 958)
+		Me._ctlLabel_1114.Name = "_ctlLabel_1114"
+		Me._ctlLabel_1114.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1114.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_1114.TabIndex = 1006
+		Me._ctlLabel_1115.AutoSize = True
+		Me._ctlLabel_1115.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1115.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1115.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1115.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1115, CType(1115, Short))
+		Me._ctlLabel_1115.Location = New System.Drawing.Point(440, 958)
+		Me._ctlLabel_1115.Name = "_ctlLabel_1115"
+		Me._ctlLabel_1115.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1115.Size = New System.Drawing.Size(62, 10)
+		Me._ctlLabel_1115.TabIndex = 1007
+		Me._ctlLabel_1115.Text = "PRODUCER ' S"
+		Me._ctlLabel_1116.AutoSize = True
+		Me._ctlLabel_1116.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1116.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1116.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1116.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1116, CType(1116, Short))
+		Me._ctlLabel_1116.Location = New System.Drawing.Point(486, 958)
+		Me._ctlLabel_1116.Name = "_ctlLabel_1116"
+		Me._ctlLabel_1116.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1116.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_1116.TabIndex = 1008
+		Me._ctlLabel_1117.AutoSize = True
+		Me._ctlLabel_1117.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1117.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1117.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1117.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1117, CType(1117, Short))
+		Me._ctlLabel_1117.Location = New System.Drawing.Point(488, 958)
+		Me._ctlLabel_1117.Name = "_ctlLabel_1117"
+		Me._ctlLabel_1117.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1117.Size = New System.Drawing.Size(0, 10)
+		Me._ctlLabel_1117.TabIndex = 1009
+		Me._ctlLabel_1118.AutoSize = True
+		Me._ctlLabel_1118.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1118.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1118.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1118.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1118, CType(1118, Short))
+		Me._ctlLabel_1118.Location = New System.Drawing.Point(11, 966)
+		Me._ctlLabel_1118.Name = "_ctlLabel_1118"
+		Me._ctlLabel_1118.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1118.Size = New System.Drawing.Size(51, 10)
+		Me._ctlLabel_1118.TabIndex = 1010
+		Me._ctlLabel_1118.Text = "SIGNATURE"
+		Me._ctlLabel_1119.AutoSize = True
+		Me._ctlLabel_1119.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1119.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1119.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1119.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1119, CType(1119, Short))
+		Me._ctlLabel_1119.Location = New System.Drawing.Point(440, 966)
+		Me._ctlLabel_1119.Name = "_ctlLabel_1119"
+		Me._ctlLabel_1119.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1119.Size = New System.Drawing.Size(51, 10)
+		Me._ctlLabel_1119.TabIndex = 1011
+		Me._ctlLabel_1119.Text = "SIGNATURE"
+		Me._ctlLabel_1120.AutoSize = True
+		Me._ctlLabel_1120.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1120.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1120.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1120.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1120, CType(1120, Short))
+		Me._ctlLabel_1120.Location = New System.Drawing.Point(7, 983)
+		Me._ctlLabel_1120.Name = "_ctlLabel_1120"
+		Me._ctlLabel_1120.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1120.Size = New System.Drawing.Size(0, 14)
+		Me._ctlLabel_1120.TabIndex = 1012
+		Me._ctlLabel_1121.AutoSize = True
+		Me._ctlLabel_1121.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1121.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1121.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1121.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1121, CType(1121, Short))
+		Me._ctlLabel_1121.Location = New System.Drawing.Point(51, 983)
+		Me._ctlLabel_1121.Name = "_ctlLabel_1121"
+		Me._ctlLabel_1121.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._ctlLabel_1121.Size = New System.Drawing.Size(0, 14)
+		Me._ctlLabel_1121.TabIndex = 1013
+		Me._ctlLabel_1122.AutoSize = True
+		Me._ctlLabel_1122.BackColor = System.Drawing.Color.White
+		Me._ctlLabel_1122.Cursor = System.Windows.Forms.Cursors.Default
+		Me._ctlLabel_1122.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._ctlLabel_1122.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.ctlLabel.SetIndex(_ctlLabel_1122, CType(1122, Short))
+		Me._ctlLabel_1122.Location = New System.Drawing.Point(68, 983)
+		Me._ctlLabel_1122.Name = "_ctlLabel_1122"
+	End Sub
+#End Region 
+End Class

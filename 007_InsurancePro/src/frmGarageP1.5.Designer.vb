@@ -1,0 +1,86 @@
+Partial Class frmGarageP1
+    Inherits InsurancePro.frmLegacyACORDForm
+
+#Region "Windows Form Designer generated code "
+    Public WithEvents _ctlLine_75 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_76 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_77 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_78 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_79 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_80 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_81 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_82 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_83 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_84 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_85 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_86 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_87 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_88 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_89 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_90 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_91 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_92 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_93 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_94 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_95 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_96 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_97 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_98 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_99 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_100 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_101 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_102 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_103 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_104 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_105 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_106 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_107 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_108 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_109 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_110 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_111 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_112 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_113 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_114 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_115 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_116 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_117 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_118 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_119 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_120 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_121 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_122 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_123 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_124 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_125 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_126 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_127 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_128 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_129 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_130 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_131 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_132 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_133 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_134 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_135 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_136 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_137 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_138 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_139 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_140 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_141 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_142 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_143 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_144 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_145 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_146 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_147 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_148 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_149 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_150 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_151 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_152 As System.Windows.Forms.Label
+    Public WithEvents _ctlLine_153 As System.Windows.Forms.Label
+#End Region
+
+End Class

@@ -1,0 +1,851 @@
+Partial Class frmLiabCert
+	Inherits frmLegacyACORDForm
+
+	<System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart7()
+        _ctlLabel_120.TabIndex = 119
+        _ctlLabel_121.AutoSize = True
+        _ctlLabel_121.BackColor = System.Drawing.Color.White
+        _ctlLabel_121.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_121.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_121.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_121, CType(121, Short))
+        _ctlLabel_121.Location = New System.Drawing.Point(238, 239)
+        _ctlLabel_121.Name = "_ctlLabel_121"
+        _ctlLabel_121.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_121.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_121.TabIndex = 120
+        _ctlLabel_122.AutoSize = True
+        _ctlLabel_122.BackColor = System.Drawing.Color.White
+        _ctlLabel_122.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_122.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_122.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_122, CType(122, Short))
+        _ctlLabel_122.Location = New System.Drawing.Point(260, 239)
+        _ctlLabel_122.Name = "_ctlLabel_122"
+        _ctlLabel_122.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_122.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_122.TabIndex = 121
+        _ctlLabel_123.AutoSize = True
+        _ctlLabel_123.BackColor = System.Drawing.Color.White
+        _ctlLabel_123.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_123.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_123.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_123, CType(123, Short))
+        _ctlLabel_123.Location = New System.Drawing.Point(305, 239)
+        _ctlLabel_123.Name = "_ctlLabel_123"
+        _ctlLabel_123.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_123.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_123.TabIndex = 122
+        _ctlLabel_124.AutoSize = True
+        _ctlLabel_124.BackColor = System.Drawing.Color.White
+        _ctlLabel_124.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_124.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_124.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_124, CType(124, Short))
+        _ctlLabel_124.Location = New System.Drawing.Point(361, 239)
+        _ctlLabel_124.Name = "_ctlLabel_124"
+        _ctlLabel_124.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_124.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_124.TabIndex = 123
+        _ctlLabel_125.AutoSize = True
+        _ctlLabel_125.BackColor = System.Drawing.Color.White
+        _ctlLabel_125.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_125.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_125.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_125, CType(125, Short))
+        _ctlLabel_125.Location = New System.Drawing.Point(397, 239)
+        _ctlLabel_125.Name = "_ctlLabel_125"
+        _ctlLabel_125.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_125.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_125.TabIndex = 124
+        _ctlLabel_126.AutoSize = True
+        _ctlLabel_126.BackColor = System.Drawing.Color.White
+        _ctlLabel_126.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_126.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_126.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_126, CType(126, Short))
+        _ctlLabel_126.Location = New System.Drawing.Point(409, 239)
+        _ctlLabel_126.Name = "_ctlLabel_126"
+        _ctlLabel_126.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_126.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_126.TabIndex = 125
+        _ctlLabel_127.AutoSize = True
+        _ctlLabel_127.BackColor = System.Drawing.Color.White
+        _ctlLabel_127.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_127.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_127.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_127, CType(127, Short))
+        _ctlLabel_127.Location = New System.Drawing.Point(455, 239)
+        _ctlLabel_127.Name = "_ctlLabel_127"
+        _ctlLabel_127.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_127.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_127.TabIndex = 126
+        _ctlLabel_128.AutoSize = True
+        _ctlLabel_128.BackColor = System.Drawing.Color.White
+        _ctlLabel_128.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_128.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_128.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_128, CType(128, Short))
+        _ctlLabel_128.Location = New System.Drawing.Point(472, 239)
+        _ctlLabel_128.Name = "_ctlLabel_128"
+        _ctlLabel_128.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_128.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_128.TabIndex = 127
+        _ctlLabel_129.AutoSize = True
+        _ctlLabel_129.BackColor = System.Drawing.Color.White
+        _ctlLabel_129.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_129.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_129.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_129, CType(129, Short))
+        _ctlLabel_129.Location = New System.Drawing.Point(493, 239)
+        _ctlLabel_129.Name = "_ctlLabel_129"
+        _ctlLabel_129.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_129.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_129.TabIndex = 128
+        _ctlLabel_130.AutoSize = True
+        _ctlLabel_130.BackColor = System.Drawing.Color.White
+        _ctlLabel_130.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_130.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_130.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_130, CType(130, Short))
+        _ctlLabel_130.Location = New System.Drawing.Point(514, 239)
+        _ctlLabel_130.Name = "_ctlLabel_130"
+        _ctlLabel_130.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_130.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_130.TabIndex = 129
+        _ctlLabel_131.AutoSize = True
+        _ctlLabel_131.BackColor = System.Drawing.Color.White
+        _ctlLabel_131.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_131.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_131.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_131, CType(131, Short))
+        _ctlLabel_131.Location = New System.Drawing.Point(547, 239)
+        _ctlLabel_131.Name = "_ctlLabel_131"
+        _ctlLabel_131.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_131.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_131.TabIndex = 130
+        _ctlLabel_132.AutoSize = True
+        _ctlLabel_132.BackColor = System.Drawing.Color.White
+        _ctlLabel_132.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_132.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_132.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_132, CType(132, Short))
+        _ctlLabel_132.Location = New System.Drawing.Point(553, 239)
+        _ctlLabel_132.Name = "_ctlLabel_132"
+        _ctlLabel_132.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_132.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_132.TabIndex = 131
+        _ctlLabel_133.AutoSize = True
+        _ctlLabel_133.BackColor = System.Drawing.Color.White
+        _ctlLabel_133.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_133.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_133.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_133, CType(133, Short))
+        _ctlLabel_133.Location = New System.Drawing.Point(617, 239)
+        _ctlLabel_133.Name = "_ctlLabel_133"
+        _ctlLabel_133.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_133.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_133.TabIndex = 132
+        _ctlLabel_134.AutoSize = True
+        _ctlLabel_134.BackColor = System.Drawing.Color.White
+        _ctlLabel_134.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_134.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_134.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_134, CType(134, Short))
+        _ctlLabel_134.Location = New System.Drawing.Point(641, 239)
+        _ctlLabel_134.Name = "_ctlLabel_134"
+        _ctlLabel_134.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_134.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_134.TabIndex = 133
+        _ctlLabel_135.AutoSize = True
+        _ctlLabel_135.BackColor = System.Drawing.Color.White
+        _ctlLabel_135.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_135.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_135.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_135, CType(135, Short))
+        _ctlLabel_135.Location = New System.Drawing.Point(704, 239)
+        _ctlLabel_135.Name = "_ctlLabel_135"
+        _ctlLabel_135.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_135.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_135.TabIndex = 134
+        _ctlLabel_136.AutoSize = True
+        _ctlLabel_136.BackColor = System.Drawing.Color.White
+        _ctlLabel_136.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_136.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_136.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_136, CType(136, Short))
+        _ctlLabel_136.Location = New System.Drawing.Point(720, 239)
+        _ctlLabel_136.Name = "_ctlLabel_136"
+        _ctlLabel_136.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_136.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_136.TabIndex = 135
+        _ctlLabel_137.AutoSize = True
+        _ctlLabel_137.BackColor = System.Drawing.Color.White
+        _ctlLabel_137.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_137.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_137.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_137, CType(137, Short))
+        _ctlLabel_137.Location = New System.Drawing.Point(16, 249)
+        _ctlLabel_137.Name = "_ctlLabel_137"
+        _ctlLabel_137.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_137.Size = New System.Drawing.Size(394, 12)
+        _ctlLabel_137.TabIndex = 136
+        _ctlLabel_137.Text = "POLICIES . AGGREGATE LIMITS SHOWN MAY HAVE BEEN REDUCED BY PAID CLAIMS ."
+        _ctlLabel_138.AutoSize = True
+        _ctlLabel_138.BackColor = System.Drawing.Color.White
+        _ctlLabel_138.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_138.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_138.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_138, CType(138, Short))
+        _ctlLabel_138.Location = New System.Drawing.Point(58, 249)
+        _ctlLabel_138.Name = "_ctlLabel_138"
+        _ctlLabel_138.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_138.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_138.TabIndex = 137
+        _ctlLabel_139.AutoSize = True
+        _ctlLabel_139.BackColor = System.Drawing.Color.White
+        _ctlLabel_139.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_139.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_139.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_139, CType(139, Short))
+        _ctlLabel_139.Location = New System.Drawing.Point(64, 249)
+        _ctlLabel_139.Name = "_ctlLabel_139"
+        _ctlLabel_139.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_139.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_139.TabIndex = 138
+        _ctlLabel_140.AutoSize = True
+        _ctlLabel_140.BackColor = System.Drawing.Color.White
+        _ctlLabel_140.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_140.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_140.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_140, CType(140, Short))
+        _ctlLabel_140.Location = New System.Drawing.Point(126, 249)
+        _ctlLabel_140.Name = "_ctlLabel_140"
+        _ctlLabel_140.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_140.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_140.TabIndex = 139
+        _ctlLabel_141.AutoSize = True
+        _ctlLabel_141.BackColor = System.Drawing.Color.White
+        _ctlLabel_141.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_141.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_141.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_141, CType(141, Short))
+        _ctlLabel_141.Location = New System.Drawing.Point(160, 249)
+        _ctlLabel_141.Name = "_ctlLabel_141"
+        _ctlLabel_141.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_141.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_141.TabIndex = 140
+        _ctlLabel_142.AutoSize = True
+        _ctlLabel_142.BackColor = System.Drawing.Color.White
+        _ctlLabel_142.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_142.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_142.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_142, CType(142, Short))
+        _ctlLabel_142.Location = New System.Drawing.Point(200, 249)
+        _ctlLabel_142.Name = "_ctlLabel_142"
+        _ctlLabel_142.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_142.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_142.TabIndex = 141
+        _ctlLabel_143.AutoSize = True
+        _ctlLabel_143.BackColor = System.Drawing.Color.White
+        _ctlLabel_143.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_143.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_143.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_143, CType(143, Short))
+        _ctlLabel_143.Location = New System.Drawing.Point(226, 249)
+        _ctlLabel_143.Name = "_ctlLabel_143"
+        _ctlLabel_143.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_143.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_143.TabIndex = 142
+        _ctlLabel_144.AutoSize = True
+        _ctlLabel_144.BackColor = System.Drawing.Color.White
+        _ctlLabel_144.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_144.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_144.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_144, CType(144, Short))
+        _ctlLabel_144.Location = New System.Drawing.Point(256, 249)
+        _ctlLabel_144.Name = "_ctlLabel_144"
+        _ctlLabel_144.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_144.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_144.TabIndex = 143
+        _ctlLabel_145.AutoSize = True
+        _ctlLabel_145.BackColor = System.Drawing.Color.White
+        _ctlLabel_145.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_145.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_145.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_145, CType(145, Short))
+        _ctlLabel_145.Location = New System.Drawing.Point(283, 249)
+        _ctlLabel_145.Name = "_ctlLabel_145"
+        _ctlLabel_145.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_145.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_145.TabIndex = 144
+        _ctlLabel_146.AutoSize = True
+        _ctlLabel_146.BackColor = System.Drawing.Color.White
+        _ctlLabel_146.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_146.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_146.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_146, CType(146, Short))
+        _ctlLabel_146.Location = New System.Drawing.Point(331, 249)
+        _ctlLabel_146.Name = "_ctlLabel_146"
+        _ctlLabel_146.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_146.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_146.TabIndex = 145
+        _ctlLabel_147.AutoSize = True
+        _ctlLabel_147.BackColor = System.Drawing.Color.White
+        _ctlLabel_147.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_147.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_147.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_147, CType(147, Short))
+        _ctlLabel_147.Location = New System.Drawing.Point(347, 249)
+        _ctlLabel_147.Name = "_ctlLabel_147"
+        _ctlLabel_147.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_147.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_147.TabIndex = 146
+        _ctlLabel_148.AutoSize = True
+        _ctlLabel_148.BackColor = System.Drawing.Color.White
+        _ctlLabel_148.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_148.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_148.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_148, CType(148, Short))
+        _ctlLabel_148.Location = New System.Drawing.Point(373, 249)
+        _ctlLabel_148.Name = "_ctlLabel_148"
+        _ctlLabel_148.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_148.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_148.TabIndex = 147
+        _ctlLabel_149.AutoSize = True
+        _ctlLabel_149.BackColor = System.Drawing.Color.White
+        _ctlLabel_149.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_149.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_149.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_149, CType(149, Short))
+        _ctlLabel_149.Location = New System.Drawing.Point(409, 249)
+        _ctlLabel_149.Name = "_ctlLabel_149"
+        _ctlLabel_149.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_149.Size = New System.Drawing.Size(0, 13)
+        _ctlLabel_149.TabIndex = 148
+        _ctlLabel_150.AutoSize = True
+        _ctlLabel_150.BackColor = System.Drawing.Color.White
+        _ctlLabel_150.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_150.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_150.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_150, CType(150, Short))
+        _ctlLabel_150.Location = New System.Drawing.Point(5, 264)
+        _ctlLabel_150.Name = "_ctlLabel_150"
+        _ctlLabel_150.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_150.Size = New System.Drawing.Size(24, 10)
+        _ctlLabel_150.TabIndex = 149
+        _ctlLabel_150.Text = "INSR"
+        _ctlLabel_151.AutoSize = True
+        _ctlLabel_151.BackColor = System.Drawing.Color.White
+        _ctlLabel_151.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_151.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_151.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_151, CType(151, Short))
+        _ctlLabel_151.Location = New System.Drawing.Point(379, 264)
+        _ctlLabel_151.Name = "_ctlLabel_151"
+        _ctlLabel_151.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_151.Size = New System.Drawing.Size(80, 10)
+        _ctlLabel_151.TabIndex = 150
+        _ctlLabel_151.Text = "POLICY EFFECTIVE "
+        _ctlLabel_152.AutoSize = True
+        _ctlLabel_152.BackColor = System.Drawing.Color.White
+        _ctlLabel_152.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_152.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_152.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_152, CType(152, Short))
+        _ctlLabel_152.Location = New System.Drawing.Point(410, 264)
+        _ctlLabel_152.Name = "_ctlLabel_152"
+        _ctlLabel_152.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_152.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_152.TabIndex = 151
+        _ctlLabel_153.AutoSize = True
+        _ctlLabel_153.BackColor = System.Drawing.Color.White
+        _ctlLabel_153.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_153.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_153.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_153, CType(153, Short))
+        _ctlLabel_153.Location = New System.Drawing.Point(463, 264)
+        _ctlLabel_153.Name = "_ctlLabel_153"
+        _ctlLabel_153.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_153.Size = New System.Drawing.Size(81, 10)
+        _ctlLabel_153.TabIndex = 152
+        _ctlLabel_153.Text = "POLICY EXPIRATION"
+        _ctlLabel_154.AutoSize = True
+        _ctlLabel_154.BackColor = System.Drawing.Color.White
+        _ctlLabel_154.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_154.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_154.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_154, CType(154, Short))
+        _ctlLabel_154.Location = New System.Drawing.Point(493, 264)
+        _ctlLabel_154.Name = "_ctlLabel_154"
+        _ctlLabel_154.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_154.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_154.TabIndex = 153
+        _ctlLabel_155.AutoSize = True
+        _ctlLabel_155.BackColor = System.Drawing.Color.White
+        _ctlLabel_155.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_155.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_155.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_155, CType(155, Short))
+        _ctlLabel_155.Location = New System.Drawing.Point(7, 272)
+        _ctlLabel_155.Name = "_ctlLabel_155"
+        _ctlLabel_155.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_155.Size = New System.Drawing.Size(19, 10)
+        _ctlLabel_155.TabIndex = 154
+        _ctlLabel_155.Text = "LTR"
+        _ctlLabel_156.AutoSize = True
+        _ctlLabel_156.BackColor = System.Drawing.Color.White
+        _ctlLabel_156.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_156.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_156.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_156, CType(156, Short))
+        _ctlLabel_156.Location = New System.Drawing.Point(249, 269)
+        _ctlLabel_156.Name = "_ctlLabel_156"
+        _ctlLabel_156.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_156.Size = New System.Drawing.Size(70, 10)
+        _ctlLabel_156.TabIndex = 158
+        _ctlLabel_156.Text = "POLICY NUMBER"
+        _ctlLabel_157.AutoSize = True
+        _ctlLabel_157.BackColor = System.Drawing.Color.White
+        _ctlLabel_157.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_157.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_157.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_157, CType(157, Short))
+        _ctlLabel_157.Location = New System.Drawing.Point(279, 269)
+        _ctlLabel_157.Name = "_ctlLabel_157"
+        _ctlLabel_157.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_157.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_157.TabIndex = 159
+        _ctlLabel_158.AutoSize = True
+        _ctlLabel_158.BackColor = System.Drawing.Color.White
+        _ctlLabel_158.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_158.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_158.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_158, CType(158, Short))
+        _ctlLabel_158.Location = New System.Drawing.Point(377, 272)
+        _ctlLabel_158.Name = "_ctlLabel_158"
+        _ctlLabel_158.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_158.Size = New System.Drawing.Size(83, 10)
+        _ctlLabel_158.TabIndex = 160
+        _ctlLabel_158.Text = "DATE( MM / DD / YY )"
+        _ctlLabel_159.AutoSize = True
+        _ctlLabel_159.BackColor = System.Drawing.Color.White
+        _ctlLabel_159.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_159.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_159.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_159, CType(159, Short))
+        _ctlLabel_159.Location = New System.Drawing.Point(403, 271)
+        _ctlLabel_159.Name = "_ctlLabel_159"
+        _ctlLabel_159.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_159.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_159.TabIndex = 161
+        _ctlLabel_160.AutoSize = True
+        _ctlLabel_160.BackColor = System.Drawing.Color.White
+        _ctlLabel_160.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_160.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_160.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_160, CType(160, Short))
+        _ctlLabel_160.Location = New System.Drawing.Point(406, 271)
+        _ctlLabel_160.Name = "_ctlLabel_160"
+        _ctlLabel_160.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_160.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_160.TabIndex = 162
+        _ctlLabel_161.AutoSize = True
+        _ctlLabel_161.BackColor = System.Drawing.Color.White
+        _ctlLabel_161.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_161.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_161.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_161, CType(161, Short))
+        _ctlLabel_161.Location = New System.Drawing.Point(420, 271)
+        _ctlLabel_161.Name = "_ctlLabel_161"
+        _ctlLabel_161.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_161.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_161.TabIndex = 163
+        _ctlLabel_162.AutoSize = True
+        _ctlLabel_162.BackColor = System.Drawing.Color.White
+        _ctlLabel_162.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_162.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_162.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_162, CType(162, Short))
+        _ctlLabel_162.Location = New System.Drawing.Point(422, 271)
+        _ctlLabel_162.Name = "_ctlLabel_162"
+        _ctlLabel_162.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_162.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_162.TabIndex = 164
+        _ctlLabel_163.AutoSize = True
+        _ctlLabel_163.BackColor = System.Drawing.Color.White
+        _ctlLabel_163.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_163.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_163.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_163, CType(163, Short))
+        _ctlLabel_163.Location = New System.Drawing.Point(434, 271)
+        _ctlLabel_163.Name = "_ctlLabel_163"
+        _ctlLabel_163.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_163.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_163.TabIndex = 165
+        _ctlLabel_164.AutoSize = True
+        _ctlLabel_164.BackColor = System.Drawing.Color.White
+        _ctlLabel_164.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_164.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_164.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_164, CType(164, Short))
+        _ctlLabel_164.Location = New System.Drawing.Point(436, 271)
+        _ctlLabel_164.Name = "_ctlLabel_164"
+        _ctlLabel_164.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_164.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_164.TabIndex = 166
+        _ctlLabel_165.AutoSize = True
+        _ctlLabel_165.BackColor = System.Drawing.Color.White
+        _ctlLabel_165.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_165.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_165.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_165, CType(165, Short))
+        _ctlLabel_165.Location = New System.Drawing.Point(447, 271)
+        _ctlLabel_165.Name = "_ctlLabel_165"
+        _ctlLabel_165.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_165.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_165.TabIndex = 167
+        _ctlLabel_166.AutoSize = True
+        _ctlLabel_166.BackColor = System.Drawing.Color.White
+        _ctlLabel_166.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_166.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_166.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_166, CType(166, Short))
+        _ctlLabel_166.Location = New System.Drawing.Point(461, 272)
+        _ctlLabel_166.Name = "_ctlLabel_166"
+        _ctlLabel_166.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_166.Size = New System.Drawing.Size(25, 10)
+        _ctlLabel_166.TabIndex = 168
+        _ctlLabel_166.Text = "DATE"
+        _ctlLabel_167.AutoSize = True
+        _ctlLabel_167.BackColor = System.Drawing.Color.White
+        _ctlLabel_167.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_167.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_167.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_167, CType(167, Short))
+        _ctlLabel_167.Location = New System.Drawing.Point(484, 272)
+        _ctlLabel_167.Name = "_ctlLabel_167"
+        _ctlLabel_167.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_167.Size = New System.Drawing.Size(63, 10)
+        _ctlLabel_167.TabIndex = 169
+        _ctlLabel_167.Text = "( MM / DD / YY )"
+        _ctlLabel_168.AutoSize = True
+        _ctlLabel_168.BackColor = System.Drawing.Color.White
+        _ctlLabel_168.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_168.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_168.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_168, CType(168, Short))
+        _ctlLabel_168.Location = New System.Drawing.Point(492, 271)
+        _ctlLabel_168.Name = "_ctlLabel_168"
+        _ctlLabel_168.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_168.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_168.TabIndex = 170
+        _ctlLabel_169.AutoSize = True
+        _ctlLabel_169.BackColor = System.Drawing.Color.White
+        _ctlLabel_169.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_169.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_169.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_169, CType(169, Short))
+        _ctlLabel_169.Location = New System.Drawing.Point(506, 271)
+        _ctlLabel_169.Name = "_ctlLabel_169"
+        _ctlLabel_169.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_169.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_169.TabIndex = 171
+        _ctlLabel_170.AutoSize = True
+        _ctlLabel_170.BackColor = System.Drawing.Color.White
+        _ctlLabel_170.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_170.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_170.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_170, CType(170, Short))
+        _ctlLabel_170.Location = New System.Drawing.Point(509, 271)
+        _ctlLabel_170.Name = "_ctlLabel_170"
+        _ctlLabel_170.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_170.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_170.TabIndex = 172
+        _ctlLabel_171.AutoSize = True
+        _ctlLabel_171.BackColor = System.Drawing.Color.White
+        _ctlLabel_171.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_171.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_171.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_171, CType(171, Short))
+        _ctlLabel_171.Location = New System.Drawing.Point(520, 271)
+        _ctlLabel_171.Name = "_ctlLabel_171"
+        _ctlLabel_171.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_171.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_171.TabIndex = 173
+        _ctlLabel_172.AutoSize = True
+        _ctlLabel_172.BackColor = System.Drawing.Color.White
+        _ctlLabel_172.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_172.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_172.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_172, CType(172, Short))
+        _ctlLabel_172.Location = New System.Drawing.Point(523, 271)
+        _ctlLabel_172.Name = "_ctlLabel_172"
+        _ctlLabel_172.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_172.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_172.TabIndex = 174
+        _ctlLabel_173.AutoSize = True
+        _ctlLabel_173.BackColor = System.Drawing.Color.White
+        _ctlLabel_173.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_173.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_173.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_173, CType(173, Short))
+        _ctlLabel_173.Location = New System.Drawing.Point(534, 271)
+        _ctlLabel_173.Name = "_ctlLabel_173"
+        _ctlLabel_173.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_173.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_173.TabIndex = 175
+        _ctlLabel_174.AutoSize = True
+        _ctlLabel_174.BackColor = System.Drawing.Color.White
+        _ctlLabel_174.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_174.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_174.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_174, CType(174, Short))
+        _ctlLabel_174.Location = New System.Drawing.Point(644, 269)
+        _ctlLabel_174.Name = "_ctlLabel_174"
+        _ctlLabel_174.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_174.Size = New System.Drawing.Size(30, 10)
+        _ctlLabel_174.TabIndex = 176
+        _ctlLabel_174.Text = "LIMITS"
+        _ctlLabel_175.AutoSize = True
+        _ctlLabel_175.BackColor = System.Drawing.Color.White
+        _ctlLabel_175.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_175.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_175.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_175, CType(175, Short))
+        _ctlLabel_175.Location = New System.Drawing.Point(54, 285)
+        _ctlLabel_175.Name = "_ctlLabel_175"
+        _ctlLabel_175.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_175.Size = New System.Drawing.Size(78, 10)
+        _ctlLabel_175.TabIndex = 177
+        _ctlLabel_175.Text = "GENERAL LIABILITY"
+        _ctlLabel_176.AutoSize = True
+        _ctlLabel_176.BackColor = System.Drawing.Color.White
+        _ctlLabel_176.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_176.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_176.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_176, CType(176, Short))
+        _ctlLabel_176.Location = New System.Drawing.Point(92, 285)
+        _ctlLabel_176.Name = "_ctlLabel_176"
+        _ctlLabel_176.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_176.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_176.TabIndex = 178
+        _ctlLabel_177.AutoSize = True
+        _ctlLabel_177.BackColor = System.Drawing.Color.White
+        _ctlLabel_177.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_177.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_177.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_177, CType(177, Short))
+        _ctlLabel_177.Location = New System.Drawing.Point(549, 285)
+        _ctlLabel_177.Name = "_ctlLabel_177"
+        _ctlLabel_177.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_177.Size = New System.Drawing.Size(87, 10)
+        _ctlLabel_177.TabIndex = 179
+        _ctlLabel_177.Text = "EACH OCCURRENCE"
+        _ctlLabel_178.AutoSize = True
+        _ctlLabel_178.BackColor = System.Drawing.Color.White
+        _ctlLabel_178.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_178.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_178.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_178, CType(178, Short))
+        _ctlLabel_178.Location = New System.Drawing.Point(573, 285)
+        _ctlLabel_178.Name = "_ctlLabel_178"
+        _ctlLabel_178.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_178.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_178.TabIndex = 180
+        _ctlLabel_179.AutoSize = True
+        _ctlLabel_179.BackColor = System.Drawing.Color.White
+        _ctlLabel_179.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_179.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_179.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_179, CType(179, Short))
+        _ctlLabel_179.Location = New System.Drawing.Point(666, 285)
+        _ctlLabel_179.Name = "_ctlLabel_179"
+        _ctlLabel_179.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_179.Size = New System.Drawing.Size(9, 10)
+        _ctlLabel_179.TabIndex = 181
+        _ctlLabel_179.Text = "$"
+        _ctlLabel_180.AutoSize = True
+        _ctlLabel_180.BackColor = System.Drawing.Color.White
+        _ctlLabel_180.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_180.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_180.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_180, CType(180, Short))
+        _ctlLabel_180.Location = New System.Drawing.Point(73, 301)
+        _ctlLabel_180.Name = "_ctlLabel_180"
+        _ctlLabel_180.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_180.Size = New System.Drawing.Size(134, 10)
+        _ctlLabel_180.TabIndex = 182
+        _ctlLabel_180.Text = "COMMERCIAL GENERAL LIABILITY"
+        _ctlLabel_181.AutoSize = True
+        _ctlLabel_181.BackColor = System.Drawing.Color.White
+        _ctlLabel_181.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_181.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_181.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_181, CType(181, Short))
+        _ctlLabel_181.Location = New System.Drawing.Point(130, 301)
+        _ctlLabel_181.Name = "_ctlLabel_181"
+        _ctlLabel_181.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_181.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_181.TabIndex = 183
+        _ctlLabel_182.AutoSize = True
+        _ctlLabel_182.BackColor = System.Drawing.Color.White
+        _ctlLabel_182.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_182.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_182.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_182, CType(182, Short))
+        _ctlLabel_182.Location = New System.Drawing.Point(168, 301)
+        _ctlLabel_182.Name = "_ctlLabel_182"
+        _ctlLabel_182.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_182.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_182.TabIndex = 184
+        _ctlLabel_183.AutoSize = True
+        _ctlLabel_183.BackColor = System.Drawing.Color.White
+        _ctlLabel_183.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_183.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_183.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_183, CType(183, Short))
+        _ctlLabel_183.Location = New System.Drawing.Point(549, 301)
+        _ctlLabel_183.Name = "_ctlLabel_183"
+        _ctlLabel_183.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_183.Size = New System.Drawing.Size(110, 10)
+        _ctlLabel_183.TabIndex = 185
+        _ctlLabel_183.Text = "FIRE DAMAGE( Any one fire ) "
+        _ctlLabel_184.AutoSize = True
+        _ctlLabel_184.BackColor = System.Drawing.Color.White
+        _ctlLabel_184.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_184.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_184.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_184, CType(184, Short))
+        _ctlLabel_184.Location = New System.Drawing.Point(568, 301)
+        _ctlLabel_184.Name = "_ctlLabel_184"
+        _ctlLabel_184.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_184.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_184.TabIndex = 186
+        _ctlLabel_185.AutoSize = True
+        _ctlLabel_185.BackColor = System.Drawing.Color.White
+        _ctlLabel_185.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_185.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_185.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_185, CType(185, Short))
+        _ctlLabel_185.Location = New System.Drawing.Point(606, 301)
+        _ctlLabel_185.Name = "_ctlLabel_185"
+        _ctlLabel_185.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_185.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_185.TabIndex = 187
+        _ctlLabel_186.AutoSize = True
+        _ctlLabel_186.BackColor = System.Drawing.Color.White
+        _ctlLabel_186.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_186.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_186.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_186, CType(186, Short))
+        _ctlLabel_186.Location = New System.Drawing.Point(608, 301)
+        _ctlLabel_186.Name = "_ctlLabel_186"
+        _ctlLabel_186.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_186.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_186.TabIndex = 188
+        _ctlLabel_187.AutoSize = True
+        _ctlLabel_187.BackColor = System.Drawing.Color.White
+        _ctlLabel_187.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_187.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_187.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_187, CType(187, Short))
+        _ctlLabel_187.Location = New System.Drawing.Point(625, 301)
+        _ctlLabel_187.Name = "_ctlLabel_187"
+        _ctlLabel_187.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_187.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_187.TabIndex = 189
+        _ctlLabel_188.AutoSize = True
+        _ctlLabel_188.BackColor = System.Drawing.Color.White
+        _ctlLabel_188.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_188.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_188.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_188, CType(188, Short))
+        _ctlLabel_188.Location = New System.Drawing.Point(641, 301)
+        _ctlLabel_188.Name = "_ctlLabel_188"
+        _ctlLabel_188.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_188.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_188.TabIndex = 190
+        _ctlLabel_189.AutoSize = True
+        _ctlLabel_189.BackColor = System.Drawing.Color.White
+        _ctlLabel_189.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_189.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_189.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_189, CType(189, Short))
+        _ctlLabel_189.Location = New System.Drawing.Point(653, 301)
+        _ctlLabel_189.Name = "_ctlLabel_189"
+        _ctlLabel_189.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_189.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_189.TabIndex = 191
+        _ctlLabel_190.AutoSize = True
+        _ctlLabel_190.BackColor = System.Drawing.Color.White
+        _ctlLabel_190.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_190.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_190.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_190, CType(190, Short))
+        _ctlLabel_190.Location = New System.Drawing.Point(666, 301)
+        _ctlLabel_190.Name = "_ctlLabel_190"
+        _ctlLabel_190.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_190.Size = New System.Drawing.Size(9, 10)
+        _ctlLabel_190.TabIndex = 192
+        _ctlLabel_190.Text = "$"
+        _ctlLabel_191.AutoSize = True
+        _ctlLabel_191.BackColor = System.Drawing.Color.White
+        _ctlLabel_191.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_191.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_191.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_191, CType(191, Short))
+        _ctlLabel_191.Location = New System.Drawing.Point(92, 317)
+        _ctlLabel_191.Name = "_ctlLabel_191"
+        _ctlLabel_191.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_191.Size = New System.Drawing.Size(59, 10)
+        _ctlLabel_191.TabIndex = 193
+        _ctlLabel_191.Text = "CLAIMS MADE"
+        _ctlLabel_192.AutoSize = True
+        _ctlLabel_192.BackColor = System.Drawing.Color.White
+        _ctlLabel_192.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_192.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_192.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_192, CType(192, Short))
+        _ctlLabel_192.Location = New System.Drawing.Point(125, 317)
+        _ctlLabel_192.Name = "_ctlLabel_192"
+        _ctlLabel_192.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_192.Size = New System.Drawing.Size(0, 10)
+        _ctlLabel_192.TabIndex = 194
+        _ctlLabel_193.AutoSize = True
+        _ctlLabel_193.BackColor = System.Drawing.Color.White
+        _ctlLabel_193.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_193.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_193.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_193, CType(193, Short))
+        _ctlLabel_193.Location = New System.Drawing.Point(179, 317)
+        _ctlLabel_193.Name = "_ctlLabel_193"
+        _ctlLabel_193.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_193.Size = New System.Drawing.Size(35, 10)
+        _ctlLabel_193.TabIndex = 195
+        _ctlLabel_193.Text = "OCCUR"
+        _ctlLabel_194.AutoSize = True
+        _ctlLabel_194.BackColor = System.Drawing.Color.White
+        _ctlLabel_194.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_194.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_194.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_194, CType(194, Short))
+        _ctlLabel_194.Location = New System.Drawing.Point(549, 317)
+        _ctlLabel_194.Name = "_ctlLabel_194"
+        _ctlLabel_194.RightToLeft = System.Windows.Forms.RightToLeft.No
+        _ctlLabel_194.Size = New System.Drawing.Size(103, 10)
+        _ctlLabel_194.TabIndex = 196
+        _ctlLabel_194.Text = "MED EXP( Any one person ) "
+        _ctlLabel_195.AutoSize = True
+        _ctlLabel_195.BackColor = System.Drawing.Color.White
+        _ctlLabel_195.Cursor = System.Windows.Forms.Cursors.Default
+        _ctlLabel_195.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        _ctlLabel_195.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_195, CType(195, Short))
+        _ctlLabel_195.Location = New System.Drawing.Point(569, 317)
+        _ctlLabel_195.Name = "_ctlLabel_195"
+    End Sub
+
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblStatusBar As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ilsIconList As System.Windows.Forms.ImageList
+    Friend WithEvents ilsTitleList As System.Windows.Forms.ImageList
+    Friend WithEvents btnDemo As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents RunningDemoDatabaseClickHereToSwitchToLiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnOnline As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnuOnlineInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnLocal As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnuLocalInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownloadStatus As System.Windows.Forms.ToolStripStatusLabel
+    Public WithEvents vbalExplorerBarCtl As vbAccelerator.Components.Controls.acclExplorerBar
+    Friend WithEvents CheckDatabaseDefinitionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsuranceProSetupOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IWBBridgeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuRunSession As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompressReindexDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCheckForUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmailResearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckFTPFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuViewReminders As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuViewCompanyLog As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TutorialVideosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents mnuColorBlindModeEnabled As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents statusDownload As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PayOnlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AgentCommissionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindowsCascade As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindowsTileVertical As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindowsTileHorizontal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindowsCloseAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RebuildDataCacheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TipProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents WarningProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents mnuPRISATROSupport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSendDebug As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSendConnectivityBundle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSimulateError As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResetSettings As ToolStripMenuItem
+    Friend WithEvents mnuFileTransferQueue As ToolStripMenuItem
+    Friend WithEvents ConfigurationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents mnuOpenPolicyByRecordID As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents LoadSandBoxToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents mnuMigrateSupplementalData As ToolStripMenuItem
+End Class

@@ -1,0 +1,74 @@
+Partial Class frmPropCert
+	Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	Public WithEvents _ctlLabel_265 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_266 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_267 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_268 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_269 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_270 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_271 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_272 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_273 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_274 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_275 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_276 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_277 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_278 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_279 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_280 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_281 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_282 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_283 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_284 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_285 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_286 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_287 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_288 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_289 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_290 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_291 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_292 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_293 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_294 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_295 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_296 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_297 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_298 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_299 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_300 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_301 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_302 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_303 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_304 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_305 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_306 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_307 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_308 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_309 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_310 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_311 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_312 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_314 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_315 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_316 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_317 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_318 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_319 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_320 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_321 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_322 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_323 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_324 As System.Windows.Forms.Label
+	Public WithEvents _ctlLabel_325 As System.Windows.Forms.Label
+	Public WithEvents Check As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents ctlLabel As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents ctlLine As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+
+#End Region 
+End Class

@@ -1,0 +1,850 @@
+Partial Class frmUmbrellaP1
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart12()
+        CtlLabel.SetIndex(_ctlLabel_435, CType(435, Short))
+        Me._ctlLabel_435.Location = New System.Drawing.Point(644, 712)
+        Me._ctlLabel_435.Name = "_ctlLabel_435"
+        Me._ctlLabel_435.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_435.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_435.TabIndex = 434
+        Me._ctlLabel_436.AutoSize = True
+        Me._ctlLabel_436.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_436.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_436.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_436.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_436, CType(436, Short))
+        Me._ctlLabel_436.Location = New System.Drawing.Point(650, 712)
+        Me._ctlLabel_436.Name = "_ctlLabel_436"
+        Me._ctlLabel_436.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_436.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_436.TabIndex = 435
+        Me._ctlLabel_437.AutoSize = True
+        Me._ctlLabel_437.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_437.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_437.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_437.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_437, CType(437, Short))
+        Me._ctlLabel_437.Location = New System.Drawing.Point(685, 712)
+        Me._ctlLabel_437.Name = "_ctlLabel_437"
+        Me._ctlLabel_437.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_437.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_437.TabIndex = 436
+        Me._ctlLabel_438.AutoSize = True
+        Me._ctlLabel_438.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_438.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_438.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_438.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_438, CType(438, Short))
+        Me._ctlLabel_438.Location = New System.Drawing.Point(60, 721)
+        Me._ctlLabel_438.Name = "_ctlLabel_438"
+        Me._ctlLabel_438.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_438.Size = New System.Drawing.Size(559, 10)
+        Me._ctlLabel_438.TabIndex = 437
+        Me._ctlLabel_438.Text = "DIFFERENT LIMITS , EXTENSIONS , OR EXCLUSIONS . EXPLAIN ANY SPECIAL COVERAGES BE" &
+    "YOND STANDARD FORMS . EXPLAIN ALL EXPOSURES"
+        Me._ctlLabel_439.AutoSize = True
+        Me._ctlLabel_439.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_439.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_439.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_439.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_439, CType(439, Short))
+        Me._ctlLabel_439.Location = New System.Drawing.Point(104, 720)
+        Me._ctlLabel_439.Name = "_ctlLabel_439"
+        Me._ctlLabel_439.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_439.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_439.TabIndex = 438
+        Me._ctlLabel_440.AutoSize = True
+        Me._ctlLabel_440.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_440.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_440.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_440.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_440, CType(440, Short))
+        Me._ctlLabel_440.Location = New System.Drawing.Point(130, 720)
+        Me._ctlLabel_440.Name = "_ctlLabel_440"
+        Me._ctlLabel_440.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_440.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_440.TabIndex = 439
+        Me._ctlLabel_441.AutoSize = True
+        Me._ctlLabel_441.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_441.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_441.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_441.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_441, CType(441, Short))
+        Me._ctlLabel_441.Location = New System.Drawing.Point(135, 720)
+        Me._ctlLabel_441.Name = "_ctlLabel_441"
+        Me._ctlLabel_441.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_441.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_441.TabIndex = 440
+        Me._ctlLabel_442.AutoSize = True
+        Me._ctlLabel_442.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_442.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_442.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_442.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_442, CType(442, Short))
+        Me._ctlLabel_442.Location = New System.Drawing.Point(185, 720)
+        Me._ctlLabel_442.Name = "_ctlLabel_442"
+        Me._ctlLabel_442.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_442.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_442.TabIndex = 441
+        Me._ctlLabel_443.AutoSize = True
+        Me._ctlLabel_443.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_443.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_443.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_443.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_443, CType(443, Short))
+        Me._ctlLabel_443.Location = New System.Drawing.Point(190, 720)
+        Me._ctlLabel_443.Name = "_ctlLabel_443"
+        Me._ctlLabel_443.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_443.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_443.TabIndex = 442
+        Me._ctlLabel_444.AutoSize = True
+        Me._ctlLabel_444.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_444.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_444.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_444.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_444, CType(444, Short))
+        Me._ctlLabel_444.Location = New System.Drawing.Point(204, 720)
+        Me._ctlLabel_444.Name = "_ctlLabel_444"
+        Me._ctlLabel_444.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_444.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_444.TabIndex = 443
+        Me._ctlLabel_445.AutoSize = True
+        Me._ctlLabel_445.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_445.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_445.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_445.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_445, CType(445, Short))
+        Me._ctlLabel_445.Location = New System.Drawing.Point(254, 720)
+        Me._ctlLabel_445.Name = "_ctlLabel_445"
+        Me._ctlLabel_445.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_445.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_445.TabIndex = 444
+        Me._ctlLabel_446.AutoSize = True
+        Me._ctlLabel_446.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_446.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_446.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_446.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_446, CType(446, Short))
+        Me._ctlLabel_446.Location = New System.Drawing.Point(260, 720)
+        Me._ctlLabel_446.Name = "_ctlLabel_446"
+        Me._ctlLabel_446.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_446.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_446.TabIndex = 445
+        Me._ctlLabel_447.AutoSize = True
+        Me._ctlLabel_447.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_447.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_447.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_447.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_447, CType(447, Short))
+        Me._ctlLabel_447.Location = New System.Drawing.Point(295, 720)
+        Me._ctlLabel_447.Name = "_ctlLabel_447"
+        Me._ctlLabel_447.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_447.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_447.TabIndex = 446
+        Me._ctlLabel_448.AutoSize = True
+        Me._ctlLabel_448.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_448.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_448.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_448.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_448, CType(448, Short))
+        Me._ctlLabel_448.Location = New System.Drawing.Point(315, 720)
+        Me._ctlLabel_448.Name = "_ctlLabel_448"
+        Me._ctlLabel_448.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_448.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_448.TabIndex = 447
+        Me._ctlLabel_449.AutoSize = True
+        Me._ctlLabel_449.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_449.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_449.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_449.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_449, CType(449, Short))
+        Me._ctlLabel_449.Location = New System.Drawing.Point(349, 720)
+        Me._ctlLabel_449.Name = "_ctlLabel_449"
+        Me._ctlLabel_449.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_449.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_449.TabIndex = 448
+        Me._ctlLabel_450.AutoSize = True
+        Me._ctlLabel_450.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_450.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_450.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_450.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_450, CType(450, Short))
+        Me._ctlLabel_450.Location = New System.Drawing.Point(400, 720)
+        Me._ctlLabel_450.Name = "_ctlLabel_450"
+        Me._ctlLabel_450.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_450.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_450.TabIndex = 449
+        Me._ctlLabel_451.AutoSize = True
+        Me._ctlLabel_451.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_451.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_451.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_451.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_451, CType(451, Short))
+        Me._ctlLabel_451.Location = New System.Drawing.Point(436, 720)
+        Me._ctlLabel_451.Name = "_ctlLabel_451"
+        Me._ctlLabel_451.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_451.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_451.TabIndex = 450
+        Me._ctlLabel_452.AutoSize = True
+        Me._ctlLabel_452.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_452.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_452.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_452.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_452, CType(452, Short))
+        Me._ctlLabel_452.Location = New System.Drawing.Point(482, 720)
+        Me._ctlLabel_452.Name = "_ctlLabel_452"
+        Me._ctlLabel_452.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_452.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_452.TabIndex = 451
+        Me._ctlLabel_453.AutoSize = True
+        Me._ctlLabel_453.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_453.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_453.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_453.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_453, CType(453, Short))
+        Me._ctlLabel_453.Location = New System.Drawing.Point(510, 720)
+        Me._ctlLabel_453.Name = "_ctlLabel_453"
+        Me._ctlLabel_453.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_453.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_453.TabIndex = 452
+        Me._ctlLabel_454.AutoSize = True
+        Me._ctlLabel_454.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_454.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_454.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_454.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_454, CType(454, Short))
+        Me._ctlLabel_454.Location = New System.Drawing.Point(514, 720)
+        Me._ctlLabel_454.Name = "_ctlLabel_454"
+        Me._ctlLabel_454.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_454.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_454.TabIndex = 453
+        Me._ctlLabel_455.AutoSize = True
+        Me._ctlLabel_455.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_455.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_455.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_455.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_455, CType(455, Short))
+        Me._ctlLabel_455.Location = New System.Drawing.Point(549, 720)
+        Me._ctlLabel_455.Name = "_ctlLabel_455"
+        Me._ctlLabel_455.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_455.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_455.TabIndex = 454
+        Me._ctlLabel_456.AutoSize = True
+        Me._ctlLabel_456.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_456.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_456.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_456.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_456, CType(456, Short))
+        Me._ctlLabel_456.Location = New System.Drawing.Point(566, 720)
+        Me._ctlLabel_456.Name = "_ctlLabel_456"
+        Me._ctlLabel_456.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_456.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_456.TabIndex = 455
+        Me._ctlLabel_457.AutoSize = True
+        Me._ctlLabel_457.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_457.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_457.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_457.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_457, CType(457, Short))
+        Me._ctlLabel_457.Location = New System.Drawing.Point(81, 731)
+        Me._ctlLabel_457.Name = "_ctlLabel_457"
+        Me._ctlLabel_457.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_457.Size = New System.Drawing.Size(99, 10)
+        Me._ctlLabel_457.TabIndex = 456
+        Me._ctlLabel_457.Text = "CHECK IF APPROPRIATE"
+        Me._ctlLabel_458.AutoSize = True
+        Me._ctlLabel_458.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_458.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_458.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_458.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_458, CType(458, Short))
+        Me._ctlLabel_458.Location = New System.Drawing.Point(110, 731)
+        Me._ctlLabel_458.Name = "_ctlLabel_458"
+        Me._ctlLabel_458.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_458.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_458.TabIndex = 457
+        Me._ctlLabel_459.AutoSize = True
+        Me._ctlLabel_459.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_459.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_459.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_459.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_459, CType(459, Short))
+        Me._ctlLabel_459.Location = New System.Drawing.Point(119, 731)
+        Me._ctlLabel_459.Name = "_ctlLabel_459"
+        Me._ctlLabel_459.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_459.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_459.TabIndex = 458
+        Me._ctlLabel_460.AutoSize = True
+        Me._ctlLabel_460.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_460.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_460.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_460.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_460, CType(460, Short))
+        Me._ctlLabel_460.Location = New System.Drawing.Point(256, 731)
+        Me._ctlLabel_460.Name = "_ctlLabel_460"
+        Me._ctlLabel_460.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_460.Size = New System.Drawing.Size(49, 10)
+        Me._ctlLabel_460.TabIndex = 459
+        Me._ctlLabel_460.Text = "COVERAGE"
+        Me._ctlLabel_461.AutoSize = True
+        Me._ctlLabel_461.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_461.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_461.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_461.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_461, CType(461, Short))
+        Me._ctlLabel_461.Location = New System.Drawing.Point(491, 734)
+        Me._ctlLabel_461.Name = "_ctlLabel_461"
+        Me._ctlLabel_461.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_461.Size = New System.Drawing.Size(94, 10)
+        Me._ctlLabel_461.TabIndex = 460
+        Me._ctlLabel_461.Text = "EXPOSURE COVERAGE"
+        Me._ctlLabel_462.AutoSize = True
+        Me._ctlLabel_462.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_462.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_462.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_462.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_462, CType(462, Short))
+        Me._ctlLabel_462.Location = New System.Drawing.Point(544, 734)
+        Me._ctlLabel_462.Name = "_ctlLabel_462"
+        Me._ctlLabel_462.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_462.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_462.TabIndex = 461
+        Me._ctlLabel_463.AutoSize = True
+        Me._ctlLabel_463.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_463.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_463.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_463.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_463, CType(463, Short))
+        Me._ctlLabel_463.Location = New System.Drawing.Point(721, 731)
+        Me._ctlLabel_463.Name = "_ctlLabel_463"
+        Me._ctlLabel_463.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_463.Size = New System.Drawing.Size(48, 10)
+        Me._ctlLabel_463.TabIndex = 462
+        Me._ctlLabel_463.Text = "EXPOSURE"
+        Me._ctlLabel_464.AutoSize = True
+        Me._ctlLabel_464.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_464.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_464.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_464.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_464, CType(464, Short))
+        Me._ctlLabel_464.Location = New System.Drawing.Point(31, 747)
+        Me._ctlLabel_464.Name = "_ctlLabel_464"
+        Me._ctlLabel_464.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_464.Size = New System.Drawing.Size(93, 10)
+        Me._ctlLabel_464.TabIndex = 463
+        Me._ctlLabel_464.Text = "ANY AUTO( SYMBOL 1 )"
+        Me._ctlLabel_465.AutoSize = True
+        Me._ctlLabel_465.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_465.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_465.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_465.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_465, CType(465, Short))
+        Me._ctlLabel_465.Location = New System.Drawing.Point(50, 747)
+        Me._ctlLabel_465.Name = "_ctlLabel_465"
+        Me._ctlLabel_465.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_465.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_465.TabIndex = 464
+        Me._ctlLabel_466.AutoSize = True
+        Me._ctlLabel_466.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_466.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_466.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_466.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_466, CType(466, Short))
+        Me._ctlLabel_466.Location = New System.Drawing.Point(76, 747)
+        Me._ctlLabel_466.Name = "_ctlLabel_466"
+        Me._ctlLabel_466.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_466.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_466.TabIndex = 465
+        Me._ctlLabel_467.AutoSize = True
+        Me._ctlLabel_467.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_467.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_467.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_467.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_467, CType(467, Short))
+        Me._ctlLabel_467.Location = New System.Drawing.Point(78, 747)
+        Me._ctlLabel_467.Name = "_ctlLabel_467"
+        Me._ctlLabel_467.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_467.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_467.TabIndex = 466
+        Me._ctlLabel_468.AutoSize = True
+        Me._ctlLabel_468.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_468.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_468.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_468.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_468, CType(468, Short))
+        Me._ctlLabel_468.Location = New System.Drawing.Point(114, 747)
+        Me._ctlLabel_468.Name = "_ctlLabel_468"
+        Me._ctlLabel_468.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_468.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_468.TabIndex = 467
+        Me._ctlLabel_469.AutoSize = True
+        Me._ctlLabel_469.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_469.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_469.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_469.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_469, CType(469, Short))
+        Me._ctlLabel_469.Location = New System.Drawing.Point(119, 747)
+        Me._ctlLabel_469.Name = "_ctlLabel_469"
+        Me._ctlLabel_469.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_469.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_469.TabIndex = 468
+        Me._ctlLabel_470.AutoSize = True
+        Me._ctlLabel_470.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_470.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_470.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_470.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_470, CType(470, Short))
+        Me._ctlLabel_470.Location = New System.Drawing.Point(280, 747)
+        Me._ctlLabel_470.Name = "_ctlLabel_470"
+        Me._ctlLabel_470.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_470.Size = New System.Drawing.Size(117, 10)
+        Me._ctlLabel_470.TabIndex = 469
+        Me._ctlLabel_470.Text = "CARE , CUSTODY , CONTROL"
+        Me._ctlLabel_471.AutoSize = True
+        Me._ctlLabel_471.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_471.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_471.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_471.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_471, CType(471, Short))
+        Me._ctlLabel_471.Location = New System.Drawing.Point(301, 747)
+        Me._ctlLabel_471.Name = "_ctlLabel_471"
+        Me._ctlLabel_471.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_471.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_471.TabIndex = 470
+        Me._ctlLabel_472.AutoSize = True
+        Me._ctlLabel_472.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_472.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_472.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_472.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_472, CType(472, Short))
+        Me._ctlLabel_472.Location = New System.Drawing.Point(307, 747)
+        Me._ctlLabel_472.Name = "_ctlLabel_472"
+        Me._ctlLabel_472.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_472.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_472.TabIndex = 471
+        Me._ctlLabel_473.AutoSize = True
+        Me._ctlLabel_473.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_473.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_473.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_473.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_473, CType(473, Short))
+        Me._ctlLabel_473.Location = New System.Drawing.Point(346, 747)
+        Me._ctlLabel_473.Name = "_ctlLabel_473"
+        Me._ctlLabel_473.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_473.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_473.TabIndex = 472
+        Me._ctlLabel_474.AutoSize = True
+        Me._ctlLabel_474.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_474.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_474.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_474.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_474, CType(474, Short))
+        Me._ctlLabel_474.Location = New System.Drawing.Point(351, 747)
+        Me._ctlLabel_474.Name = "_ctlLabel_474"
+        Me._ctlLabel_474.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_474.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_474.TabIndex = 473
+        Me._ctlLabel_475.AutoSize = True
+        Me._ctlLabel_475.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_475.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_475.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_475.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_475, CType(475, Short))
+        Me._ctlLabel_475.Location = New System.Drawing.Point(568, 749)
+        Me._ctlLabel_475.Name = "_ctlLabel_475"
+        Me._ctlLabel_475.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_475.Size = New System.Drawing.Size(131, 10)
+        Me._ctlLabel_475.TabIndex = 474
+        Me._ctlLabel_475.Text = "PROFESSIONAL LIABILITY( E && O )"
+        Me._ctlLabel_476.AutoSize = True
+        Me._ctlLabel_476.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_476.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_476.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_476.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_476, CType(476, Short))
+        Me._ctlLabel_476.Location = New System.Drawing.Point(630, 749)
+        Me._ctlLabel_476.Name = "_ctlLabel_476"
+        Me._ctlLabel_476.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_476.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_476.TabIndex = 475
+        Me._ctlLabel_477.AutoSize = True
+        Me._ctlLabel_477.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_477.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_477.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_477.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_477, CType(477, Short))
+        Me._ctlLabel_477.Location = New System.Drawing.Point(669, 749)
+        Me._ctlLabel_477.Name = "_ctlLabel_477"
+        Me._ctlLabel_477.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_477.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_477.TabIndex = 476
+        Me._ctlLabel_478.AutoSize = True
+        Me._ctlLabel_478.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_478.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_478.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_478.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_478, CType(478, Short))
+        Me._ctlLabel_478.Location = New System.Drawing.Point(672, 749)
+        Me._ctlLabel_478.Name = "_ctlLabel_478"
+        Me._ctlLabel_478.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_478.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_478.TabIndex = 477
+        Me._ctlLabel_479.AutoSize = True
+        Me._ctlLabel_479.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_479.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_479.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_479.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_479, CType(479, Short))
+        Me._ctlLabel_479.Location = New System.Drawing.Point(676, 749)
+        Me._ctlLabel_479.Name = "_ctlLabel_479"
+        Me._ctlLabel_479.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_479.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_479.TabIndex = 478
+        Me._ctlLabel_480.AutoSize = True
+        Me._ctlLabel_480.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_480.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_480.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_480.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_480, CType(480, Short))
+        Me._ctlLabel_480.Location = New System.Drawing.Point(682, 749)
+        Me._ctlLabel_480.Name = "_ctlLabel_480"
+        Me._ctlLabel_480.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_480.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_480.TabIndex = 479
+        Me._ctlLabel_481.AutoSize = True
+        Me._ctlLabel_481.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_481.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_481.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_481.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_481, CType(481, Short))
+        Me._ctlLabel_481.Location = New System.Drawing.Point(688, 749)
+        Me._ctlLabel_481.Name = "_ctlLabel_481"
+        Me._ctlLabel_481.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_481.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_481.TabIndex = 480
+        Me._ctlLabel_482.AutoSize = True
+        Me._ctlLabel_482.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_482.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_482.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_482.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_482, CType(482, Short))
+        Me._ctlLabel_482.Location = New System.Drawing.Point(31, 763)
+        Me._ctlLabel_482.Name = "_ctlLabel_482"
+        Me._ctlLabel_482.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_482.Size = New System.Drawing.Size(82, 10)
+        Me._ctlLabel_482.TabIndex = 481
+        Me._ctlLabel_482.Text = "CGL - CLAIMS MADE"
+        Me._ctlLabel_483.AutoSize = True
+        Me._ctlLabel_483.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_483.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_483.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_483.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_483, CType(483, Short))
+        Me._ctlLabel_483.Location = New System.Drawing.Point(49, 763)
+        Me._ctlLabel_483.Name = "_ctlLabel_483"
+        Me._ctlLabel_483.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_483.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_483.TabIndex = 482
+        Me._ctlLabel_484.AutoSize = True
+        Me._ctlLabel_484.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_484.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_484.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_484.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_484, CType(484, Short))
+        Me._ctlLabel_484.Location = New System.Drawing.Point(54, 763)
+        Me._ctlLabel_484.Name = "_ctlLabel_484"
+        Me._ctlLabel_484.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_484.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_484.TabIndex = 483
+        Me._ctlLabel_485.AutoSize = True
+        Me._ctlLabel_485.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_485.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_485.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_485.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_485, CType(485, Short))
+        Me._ctlLabel_485.Location = New System.Drawing.Point(87, 763)
+        Me._ctlLabel_485.Name = "_ctlLabel_485"
+        Me._ctlLabel_485.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_485.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_485.TabIndex = 484
+        Me._ctlLabel_486.AutoSize = True
+        Me._ctlLabel_486.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_486.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_486.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_486.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_486, CType(486, Short))
+        Me._ctlLabel_486.Location = New System.Drawing.Point(280, 763)
+        Me._ctlLabel_486.Name = "_ctlLabel_486"
+        Me._ctlLabel_486.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_486.Size = New System.Drawing.Size(118, 10)
+        Me._ctlLabel_486.TabIndex = 485
+        Me._ctlLabel_486.Text = "EMPLOYEE BENEFIT LIABILITY"
+        Me._ctlLabel_487.AutoSize = True
+        Me._ctlLabel_487.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_487.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_487.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_487.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_487, CType(487, Short))
+        Me._ctlLabel_487.Location = New System.Drawing.Point(324, 763)
+        Me._ctlLabel_487.Name = "_ctlLabel_487"
+        Me._ctlLabel_487.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_487.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_487.TabIndex = 486
+        Me._ctlLabel_488.AutoSize = True
+        Me._ctlLabel_488.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_488.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_488.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_488.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_488, CType(488, Short))
+        Me._ctlLabel_488.Location = New System.Drawing.Point(358, 763)
+        Me._ctlLabel_488.Name = "_ctlLabel_488"
+        Me._ctlLabel_488.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_488.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_488.TabIndex = 487
+        Me._ctlLabel_489.AutoSize = True
+        Me._ctlLabel_489.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_489.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_489.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_489.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_489, CType(489, Short))
+        Me._ctlLabel_489.Location = New System.Drawing.Point(568, 766)
+        Me._ctlLabel_489.Name = "_ctlLabel_489"
+        Me._ctlLabel_489.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_489.Size = New System.Drawing.Size(80, 10)
+        Me._ctlLabel_489.TabIndex = 488
+        Me._ctlLabel_489.Text = "VENDORS LIABILITY"
+        Me._ctlLabel_490.AutoSize = True
+        Me._ctlLabel_490.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_490.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_490.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_490.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_490, CType(490, Short))
+        Me._ctlLabel_490.Location = New System.Drawing.Point(609, 766)
+        Me._ctlLabel_490.Name = "_ctlLabel_490"
+        Me._ctlLabel_490.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_490.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_490.TabIndex = 489
+        Me._ctlLabel_491.AutoSize = True
+        Me._ctlLabel_491.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_491.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_491.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_491.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_491, CType(491, Short))
+        Me._ctlLabel_491.Location = New System.Drawing.Point(31, 779)
+        Me._ctlLabel_491.Name = "_ctlLabel_491"
+        Me._ctlLabel_491.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_491.Size = New System.Drawing.Size(86, 10)
+        Me._ctlLabel_491.TabIndex = 490
+        Me._ctlLabel_491.Text = "CGL - OCCURRENCE"
+        Me._ctlLabel_492.AutoSize = True
+        Me._ctlLabel_492.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_492.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_492.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_492.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_492, CType(492, Short))
+        Me._ctlLabel_492.Location = New System.Drawing.Point(49, 779)
+        Me._ctlLabel_492.Name = "_ctlLabel_492"
+        Me._ctlLabel_492.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_492.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_492.TabIndex = 491
+        Me._ctlLabel_493.AutoSize = True
+        Me._ctlLabel_493.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_493.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_493.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_493.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_493, CType(493, Short))
+        Me._ctlLabel_493.Location = New System.Drawing.Point(54, 779)
+        Me._ctlLabel_493.Name = "_ctlLabel_493"
+        Me._ctlLabel_493.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_493.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_493.TabIndex = 492
+        Me._ctlLabel_494.AutoSize = True
+        Me._ctlLabel_494.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_494.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_494.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_494.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_494, CType(494, Short))
+        Me._ctlLabel_494.Location = New System.Drawing.Point(280, 779)
+        Me._ctlLabel_494.Name = "_ctlLabel_494"
+        Me._ctlLabel_494.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_494.Size = New System.Drawing.Size(113, 10)
+        Me._ctlLabel_494.TabIndex = 493
+        Me._ctlLabel_494.Text = "FOREIGN LIABILITY / TRAVEL"
+        Me._ctlLabel_495.AutoSize = True
+        Me._ctlLabel_495.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_495.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_495.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_495.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_495, CType(495, Short))
+        Me._ctlLabel_495.Location = New System.Drawing.Point(317, 779)
+        Me._ctlLabel_495.Name = "_ctlLabel_495"
+        Me._ctlLabel_495.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_495.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_495.TabIndex = 494
+        Me._ctlLabel_496.AutoSize = True
+        Me._ctlLabel_496.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_496.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_496.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_496.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_496, CType(496, Short))
+        Me._ctlLabel_496.Location = New System.Drawing.Point(353, 779)
+        Me._ctlLabel_496.Name = "_ctlLabel_496"
+        Me._ctlLabel_496.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_496.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_496.TabIndex = 495
+        Me._ctlLabel_497.AutoSize = True
+        Me._ctlLabel_497.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_497.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_497.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_497.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_497, CType(497, Short))
+        Me._ctlLabel_497.Location = New System.Drawing.Point(356, 779)
+        Me._ctlLabel_497.Name = "_ctlLabel_497"
+        Me._ctlLabel_497.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_497.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_497.TabIndex = 496
+        Me._ctlLabel_498.AutoSize = True
+        Me._ctlLabel_498.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_498.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_498.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_498.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_498, CType(498, Short))
+        Me._ctlLabel_498.Location = New System.Drawing.Point(568, 782)
+        Me._ctlLabel_498.Name = "_ctlLabel_498"
+        Me._ctlLabel_498.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_498.Size = New System.Drawing.Size(96, 10)
+        Me._ctlLabel_498.TabIndex = 497
+        Me._ctlLabel_498.Text = "WATERCRAFT LIABILITY"
+        Me._ctlLabel_499.AutoSize = True
+        Me._ctlLabel_499.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_499.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_499.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_499.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_499, CType(499, Short))
+        Me._ctlLabel_499.Location = New System.Drawing.Point(626, 782)
+        Me._ctlLabel_499.Name = "_ctlLabel_499"
+        Me._ctlLabel_499.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_499.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_499.TabIndex = 498
+        Me._ctlLabel_500.AutoSize = True
+        Me._ctlLabel_500.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_500.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_500.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_500.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_500, CType(500, Short))
+        Me._ctlLabel_500.Location = New System.Drawing.Point(7, 795)
+        Me._ctlLabel_500.Name = "_ctlLabel_500"
+        Me._ctlLabel_500.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_500.Size = New System.Drawing.Size(49, 10)
+        Me._ctlLabel_500.TabIndex = 499
+        Me._ctlLabel_500.Text = "COVERAGE"
+        Me._ctlLabel_501.AutoSize = True
+        Me._ctlLabel_501.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_501.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_501.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_501.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_501, CType(501, Short))
+        Me._ctlLabel_501.Location = New System.Drawing.Point(203, 795)
+        Me._ctlLabel_501.Name = "_ctlLabel_501"
+        Me._ctlLabel_501.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_501.Size = New System.Drawing.Size(48, 10)
+        Me._ctlLabel_501.TabIndex = 500
+        Me._ctlLabel_501.Text = "EXPOSURE"
+        Me._ctlLabel_502.AutoSize = True
+        Me._ctlLabel_502.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_502.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_502.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_502.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_502, CType(502, Short))
+        Me._ctlLabel_502.Location = New System.Drawing.Point(280, 795)
+        Me._ctlLabel_502.Name = "_ctlLabel_502"
+        Me._ctlLabel_502.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_502.Size = New System.Drawing.Size(110, 10)
+        Me._ctlLabel_502.TabIndex = 501
+        Me._ctlLabel_502.Text = "GARAGEKEEPERS LIABILITY"
+        Me._ctlLabel_503.AutoSize = True
+        Me._ctlLabel_503.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_503.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_503.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_503.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_503, CType(503, Short))
+        Me._ctlLabel_503.Location = New System.Drawing.Point(349, 795)
+        Me._ctlLabel_503.Name = "_ctlLabel_503"
+        Me._ctlLabel_503.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_503.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_503.TabIndex = 502
+        Me._ctlLabel_504.AutoSize = True
+        Me._ctlLabel_504.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_504.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_504.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_504.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_504, CType(504, Short))
+        Me._ctlLabel_504.Location = New System.Drawing.Point(31, 811)
+        Me._ctlLabel_504.Name = "_ctlLabel_504"
+        Me._ctlLabel_504.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_504.Size = New System.Drawing.Size(81, 10)
+        Me._ctlLabel_504.TabIndex = 503
+        Me._ctlLabel_504.Text = "AIRCRAFT LIABILITY"
+        Me._ctlLabel_505.AutoSize = True
+        Me._ctlLabel_505.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_505.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_505.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_505.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_505, CType(505, Short))
+        Me._ctlLabel_505.Location = New System.Drawing.Point(73, 811)
+        Me._ctlLabel_505.Name = "_ctlLabel_505"
+        Me._ctlLabel_505.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_505.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_505.TabIndex = 504
+        Me._ctlLabel_506.AutoSize = True
+        Me._ctlLabel_506.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_506.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_506.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_506.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_506, CType(506, Short))
+        Me._ctlLabel_506.Location = New System.Drawing.Point(280, 811)
+        Me._ctlLabel_506.Name = "_ctlLabel_506"
+        Me._ctlLabel_506.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_506.Size = New System.Drawing.Size(147, 10)
+        Me._ctlLabel_506.TabIndex = 505
+        Me._ctlLabel_506.Text = "INCIDENTAL MEDICAL MALPRACTICE"
+        Me._ctlLabel_507.AutoSize = True
+        Me._ctlLabel_507.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_507.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_507.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_507.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_507, CType(507, Short))
+        Me._ctlLabel_507.Location = New System.Drawing.Point(330, 811)
+        Me._ctlLabel_507.Name = "_ctlLabel_507"
+        Me._ctlLabel_507.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_507.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_507.TabIndex = 506
+        Me._ctlLabel_508.AutoSize = True
+        Me._ctlLabel_508.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_508.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_508.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_508.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_508, CType(508, Short))
+        Me._ctlLabel_508.Location = New System.Drawing.Point(368, 811)
+        Me._ctlLabel_508.Name = "_ctlLabel_508"
+        Me._ctlLabel_508.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_508.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_508.TabIndex = 507
+        Me._ctlLabel_509.AutoSize = True
+        Me._ctlLabel_509.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_509.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_509.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_509.ForeColor = System.Drawing.SystemColors.ControlText
+        CtlLabel.SetIndex(_ctlLabel_509, CType(509, Short))
+        Me._ctlLabel_509.Location = New System.Drawing.Point(31, 827)
+        Me._ctlLabel_509.Name = "_ctlLabel_509"
+        Me._ctlLabel_509.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_509.Size = New System.Drawing.Size(131, 10)
+        Me._ctlLabel_509.TabIndex = 508
+        Me._ctlLabel_509.Text = "AIRCRAFT PASSENGER LIABILITY"
+        Me._ctlLabel_510.AutoSize = True
+	End Sub
+#End Region 
+End Class

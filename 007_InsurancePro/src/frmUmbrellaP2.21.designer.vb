@@ -1,0 +1,1500 @@
+Partial Class frmUmbrellaP2
+    Inherits InsurancePro.frmLegacyACORDForm
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart6()
+        '
+        '_ctlLine_90
+        '
+        Me._ctlLine_90.Location = New System.Drawing.Point(392, 259)
+        Me._ctlLine_90.Name = "_ctlLine_90"
+        Me._ctlLine_90.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_90.TabIndex = 927
+        '
+        '_ctlLine_91
+        '
+        Me._ctlLine_91.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_91, CType(91, Short))
+        Me._ctlLine_91.Location = New System.Drawing.Point(3, 227)
+        Me._ctlLine_91.Name = "_ctlLine_91"
+        Me._ctlLine_91.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_91.TabIndex = 928
+        '
+        '_ctlLine_92
+        '
+        Me._ctlLine_92.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_92, CType(92, Short))
+        Me._ctlLine_92.Location = New System.Drawing.Point(3, 227)
+        Me._ctlLine_92.Name = "_ctlLine_92"
+        Me._ctlLine_92.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_92.TabIndex = 929
+        '
+        '_ctlLine_93
+        '
+        Me._ctlLine_93.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_93, CType(93, Short))
+        Me._ctlLine_93.Location = New System.Drawing.Point(353, 227)
+        Me._ctlLine_93.Name = "_ctlLine_93"
+        Me._ctlLine_93.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_93.TabIndex = 930
+        '
+        '_ctlLine_94
+        '
+        Me._ctlLine_94.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_94, CType(94, Short))
+        Me._ctlLine_94.Location = New System.Drawing.Point(373, 227)
+        Me._ctlLine_94.Name = "_ctlLine_94"
+        Me._ctlLine_94.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_94.TabIndex = 931
+        '
+        '_ctlLine_95
+        '
+        Me._ctlLine_95.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_95, CType(95, Short))
+        Me._ctlLine_95.Location = New System.Drawing.Point(459, 227)
+        Me._ctlLine_95.Name = "_ctlLine_95"
+        Me._ctlLine_95.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_95.TabIndex = 932
+        '
+        '_ctlLine_96
+        '
+        Me._ctlLine_96.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_96, CType(96, Short))
+        Me._ctlLine_96.Location = New System.Drawing.Point(459, 275)
+        Me._ctlLine_96.Name = "_ctlLine_96"
+        Me._ctlLine_96.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_96.TabIndex = 933
+        '
+        '_ctlLine_97
+        '
+        Me._ctlLine_97.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_97, CType(97, Short))
+        Me._ctlLine_97.Location = New System.Drawing.Point(459, 227)
+        Me._ctlLine_97.Name = "_ctlLine_97"
+        Me._ctlLine_97.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_97.TabIndex = 934
+        '
+        '_ctlLine_98
+        '
+        Me._ctlLine_98.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_98, CType(98, Short))
+        Me._ctlLine_98.Location = New System.Drawing.Point(478, 227)
+        Me._ctlLine_98.Name = "_ctlLine_98"
+        Me._ctlLine_98.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_98.TabIndex = 935
+        '
+        '_ctlLine_99
+        '
+        Me._ctlLine_99.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_99, CType(99, Short))
+        Me._ctlLine_99.Location = New System.Drawing.Point(478, 275)
+        Me._ctlLine_99.Name = "_ctlLine_99"
+        Me._ctlLine_99.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_99.TabIndex = 936
+        '
+        '_ctlLine_100
+        '
+        Me._ctlLine_100.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_100, CType(100, Short))
+        Me._ctlLine_100.Location = New System.Drawing.Point(3, 243)
+        Me._ctlLine_100.Name = "_ctlLine_100"
+        Me._ctlLine_100.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_100.TabIndex = 937
+        '
+        '_ctlLine_101
+        '
+        Me._ctlLine_101.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_101, CType(101, Short))
+        Me._ctlLine_101.Location = New System.Drawing.Point(3, 243)
+        Me._ctlLine_101.Name = "_ctlLine_101"
+        Me._ctlLine_101.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_101.TabIndex = 938
+        '
+        '_ctlLine_102
+        '
+        Me._ctlLine_102.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_102, CType(102, Short))
+        Me._ctlLine_102.Location = New System.Drawing.Point(3, 243)
+        Me._ctlLine_102.Name = "_ctlLine_102"
+        Me._ctlLine_102.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_102.TabIndex = 939
+        '
+        '_ctlLine_103
+        '
+        Me._ctlLine_103.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_103, CType(103, Short))
+        Me._ctlLine_103.Location = New System.Drawing.Point(459, 243)
+        Me._ctlLine_103.Name = "_ctlLine_103"
+        Me._ctlLine_103.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_103.TabIndex = 940
+        '
+        '_ctlLine_104
+        '
+        Me._ctlLine_104.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_104, CType(104, Short))
+        Me._ctlLine_104.Location = New System.Drawing.Point(3, 259)
+        Me._ctlLine_104.Name = "_ctlLine_104"
+        Me._ctlLine_104.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_104.TabIndex = 941
+        '
+        '_ctlLine_105
+        '
+        Me._ctlLine_105.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_105, CType(105, Short))
+        Me._ctlLine_105.Location = New System.Drawing.Point(3, 259)
+        Me._ctlLine_105.Name = "_ctlLine_105"
+        Me._ctlLine_105.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_105.TabIndex = 942
+        '
+        '_ctlLine_106
+        '
+        Me._ctlLine_106.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_106, CType(106, Short))
+        Me._ctlLine_106.Location = New System.Drawing.Point(353, 259)
+        Me._ctlLine_106.Name = "_ctlLine_106"
+        Me._ctlLine_106.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_106.TabIndex = 943
+        '
+        '_ctlLine_107
+        '
+        Me._ctlLine_107.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_107, CType(107, Short))
+        Me._ctlLine_107.Location = New System.Drawing.Point(373, 259)
+        Me._ctlLine_107.Name = "_ctlLine_107"
+        Me._ctlLine_107.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_107.TabIndex = 944
+        '
+        '_ctlLine_108
+        '
+        Me._ctlLine_108.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_108, CType(108, Short))
+        Me._ctlLine_108.Location = New System.Drawing.Point(459, 259)
+        Me._ctlLine_108.Name = "_ctlLine_108"
+        Me._ctlLine_108.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_108.TabIndex = 945
+        '
+        '_ctlLine_109
+        '
+        Me._ctlLine_109.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_109, CType(109, Short))
+        Me._ctlLine_109.Location = New System.Drawing.Point(459, 275)
+        Me._ctlLine_109.Name = "_ctlLine_109"
+        Me._ctlLine_109.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_109.TabIndex = 946
+        '
+        '_ctlLine_110
+        '
+        Me._ctlLine_110.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_110, CType(110, Short))
+        Me._ctlLine_110.Location = New System.Drawing.Point(3, 291)
+        Me._ctlLine_110.Name = "_ctlLine_110"
+        Me._ctlLine_110.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_110.TabIndex = 947
+        '
+        '_ctlLine_111
+        '
+        Me._ctlLine_111.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_111, CType(111, Short))
+        Me._ctlLine_111.Location = New System.Drawing.Point(3, 291)
+        Me._ctlLine_111.Name = "_ctlLine_111"
+        Me._ctlLine_111.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_111.TabIndex = 948
+        '
+        '_ctlLine_112
+        '
+        Me._ctlLine_112.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_112, CType(112, Short))
+        Me._ctlLine_112.Location = New System.Drawing.Point(353, 291)
+        Me._ctlLine_112.Name = "_ctlLine_112"
+        Me._ctlLine_112.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_112.TabIndex = 949
+        '
+        '_ctlLine_113
+        '
+        Me._ctlLine_113.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_113, CType(113, Short))
+        Me._ctlLine_113.Location = New System.Drawing.Point(373, 291)
+        Me._ctlLine_113.Name = "_ctlLine_113"
+        Me._ctlLine_113.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_113.TabIndex = 950
+        '
+        '_ctlLine_114
+        '
+        Me._ctlLine_114.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_114, CType(114, Short))
+        Me._ctlLine_114.Location = New System.Drawing.Point(392, 291)
+        Me._ctlLine_114.Name = "_ctlLine_114"
+        Me._ctlLine_114.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_114.TabIndex = 951
+        '
+        '_ctlLine_115
+        '
+        Me._ctlLine_115.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_115, CType(115, Short))
+        Me._ctlLine_115.Location = New System.Drawing.Point(392, 291)
+        Me._ctlLine_115.Name = "_ctlLine_115"
+        Me._ctlLine_115.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_115.TabIndex = 952
+        '
+        '_ctlLine_116
+        '
+        Me._ctlLine_116.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_116, CType(116, Short))
+        Me._ctlLine_116.Location = New System.Drawing.Point(392, 291)
+        Me._ctlLine_116.Name = "_ctlLine_116"
+        Me._ctlLine_116.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_116.TabIndex = 953
+        '
+        '_ctlLine_117
+        '
+        Me._ctlLine_117.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_117, CType(117, Short))
+        Me._ctlLine_117.Location = New System.Drawing.Point(3, 307)
+        Me._ctlLine_117.Name = "_ctlLine_117"
+        Me._ctlLine_117.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_117.TabIndex = 954
+        '
+        '_ctlLine_118
+        '
+        Me._ctlLine_118.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_118, CType(118, Short))
+        Me._ctlLine_118.Location = New System.Drawing.Point(3, 307)
+        Me._ctlLine_118.Name = "_ctlLine_118"
+        Me._ctlLine_118.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_118.TabIndex = 955
+        '
+        '_ctlLine_119
+        '
+        Me._ctlLine_119.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_119, CType(119, Short))
+        Me._ctlLine_119.Location = New System.Drawing.Point(353, 307)
+        Me._ctlLine_119.Name = "_ctlLine_119"
+        Me._ctlLine_119.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_119.TabIndex = 956
+        '
+        '_ctlLine_120
+        '
+        Me._ctlLine_120.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_120, CType(120, Short))
+        Me._ctlLine_120.Location = New System.Drawing.Point(373, 307)
+        Me._ctlLine_120.Name = "_ctlLine_120"
+        Me._ctlLine_120.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_120.TabIndex = 957
+        '
+        '_ctlLine_121
+        '
+        Me._ctlLine_121.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_121, CType(121, Short))
+        Me._ctlLine_121.Location = New System.Drawing.Point(392, 307)
+        Me._ctlLine_121.Name = "_ctlLine_121"
+        Me._ctlLine_121.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_121.TabIndex = 958
+        '
+        '_ctlLine_122
+        '
+        Me._ctlLine_122.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_122, CType(122, Short))
+        Me._ctlLine_122.Location = New System.Drawing.Point(392, 307)
+        Me._ctlLine_122.Name = "_ctlLine_122"
+        Me._ctlLine_122.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_122.TabIndex = 959
+        '
+        '_ctlLine_123
+        '
+        Me._ctlLine_123.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_123, CType(123, Short))
+        Me._ctlLine_123.Location = New System.Drawing.Point(728, 307)
+        Me._ctlLine_123.Name = "_ctlLine_123"
+        Me._ctlLine_123.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_123.TabIndex = 960
+        '
+        '_ctlLine_124
+        '
+        Me._ctlLine_124.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_124, CType(124, Short))
+        Me._ctlLine_124.Location = New System.Drawing.Point(747, 307)
+        Me._ctlLine_124.Name = "_ctlLine_124"
+        Me._ctlLine_124.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_124.TabIndex = 961
+        '
+        '_ctlLine_125
+        '
+        Me._ctlLine_125.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_125, CType(125, Short))
+        Me._ctlLine_125.Location = New System.Drawing.Point(3, 323)
+        Me._ctlLine_125.Name = "_ctlLine_125"
+        Me._ctlLine_125.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_125.TabIndex = 962
+        '
+        '_ctlLine_126
+        '
+        Me._ctlLine_126.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_126, CType(126, Short))
+        Me._ctlLine_126.Location = New System.Drawing.Point(3, 323)
+        Me._ctlLine_126.Name = "_ctlLine_126"
+        Me._ctlLine_126.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_126.TabIndex = 963
+        '
+        '_ctlLine_127
+        '
+        Me._ctlLine_127.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_127, CType(127, Short))
+        Me._ctlLine_127.Location = New System.Drawing.Point(353, 323)
+        Me._ctlLine_127.Name = "_ctlLine_127"
+        Me._ctlLine_127.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_127.TabIndex = 964
+        '
+        '_ctlLine_128
+        '
+        Me._ctlLine_128.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_128, CType(128, Short))
+        Me._ctlLine_128.Location = New System.Drawing.Point(373, 323)
+        Me._ctlLine_128.Name = "_ctlLine_128"
+        Me._ctlLine_128.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_128.TabIndex = 965
+        '
+        '_ctlLine_129
+        '
+        Me._ctlLine_129.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_129, CType(129, Short))
+        Me._ctlLine_129.Location = New System.Drawing.Point(3, 339)
+        Me._ctlLine_129.Name = "_ctlLine_129"
+        Me._ctlLine_129.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_129.TabIndex = 966
+        '
+        '_ctlLine_130
+        '
+        Me._ctlLine_130.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_130, CType(130, Short))
+        Me._ctlLine_130.Location = New System.Drawing.Point(3, 339)
+        Me._ctlLine_130.Name = "_ctlLine_130"
+        Me._ctlLine_130.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_130.TabIndex = 967
+        '
+        '_ctlLine_131
+        '
+        Me._ctlLine_131.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_131, CType(131, Short))
+        Me._ctlLine_131.Location = New System.Drawing.Point(353, 339)
+        Me._ctlLine_131.Name = "_ctlLine_131"
+        Me._ctlLine_131.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_131.TabIndex = 968
+        '
+        '_ctlLine_132
+        '
+        Me._ctlLine_132.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_132, CType(132, Short))
+        Me._ctlLine_132.Location = New System.Drawing.Point(373, 339)
+        Me._ctlLine_132.Name = "_ctlLine_132"
+        Me._ctlLine_132.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_132.TabIndex = 969
+        '
+        '_ctlLine_133
+        '
+        Me._ctlLine_133.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_133, CType(133, Short))
+        Me._ctlLine_133.Location = New System.Drawing.Point(392, 339)
+        Me._ctlLine_133.Name = "_ctlLine_133"
+        Me._ctlLine_133.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_133.TabIndex = 970
+        '
+        '_ctlLine_134
+        '
+        Me._ctlLine_134.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_134, CType(134, Short))
+        Me._ctlLine_134.Location = New System.Drawing.Point(392, 339)
+        Me._ctlLine_134.Name = "_ctlLine_134"
+        Me._ctlLine_134.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_134.TabIndex = 971
+        '
+        '_ctlLine_135
+        '
+        Me._ctlLine_135.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_135, CType(135, Short))
+        Me._ctlLine_135.Location = New System.Drawing.Point(728, 339)
+        Me._ctlLine_135.Name = "_ctlLine_135"
+        Me._ctlLine_135.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_135.TabIndex = 972
+        '
+        '_ctlLine_136
+        '
+        Me._ctlLine_136.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_136, CType(136, Short))
+        Me._ctlLine_136.Location = New System.Drawing.Point(747, 339)
+        Me._ctlLine_136.Name = "_ctlLine_136"
+        Me._ctlLine_136.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_136.TabIndex = 973
+        '
+        '_ctlLine_137
+        '
+        Me._ctlLine_137.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_137, CType(137, Short))
+        Me._ctlLine_137.Location = New System.Drawing.Point(3, 355)
+        Me._ctlLine_137.Name = "_ctlLine_137"
+        Me._ctlLine_137.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_137.TabIndex = 974
+        '
+        '_ctlLine_138
+        '
+        Me._ctlLine_138.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_138, CType(138, Short))
+        Me._ctlLine_138.Location = New System.Drawing.Point(3, 355)
+        Me._ctlLine_138.Name = "_ctlLine_138"
+        Me._ctlLine_138.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_138.TabIndex = 975
+        '
+        '_ctlLine_139
+        '
+        Me._ctlLine_139.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_139, CType(139, Short))
+        Me._ctlLine_139.Location = New System.Drawing.Point(3, 355)
+        Me._ctlLine_139.Name = "_ctlLine_139"
+        Me._ctlLine_139.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_139.TabIndex = 976
+        '
+        '_ctlLine_140
+        '
+        Me._ctlLine_140.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_140, CType(140, Short))
+        Me._ctlLine_140.Location = New System.Drawing.Point(392, 355)
+        Me._ctlLine_140.Name = "_ctlLine_140"
+        Me._ctlLine_140.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_140.TabIndex = 977
+        '
+        '_ctlLine_141
+        '
+        Me._ctlLine_141.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_141, CType(141, Short))
+        Me._ctlLine_141.Location = New System.Drawing.Point(392, 355)
+        Me._ctlLine_141.Name = "_ctlLine_141"
+        Me._ctlLine_141.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_141.TabIndex = 978
+        '
+        '_ctlLine_142
+        '
+        Me._ctlLine_142.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_142, CType(142, Short))
+        Me._ctlLine_142.Location = New System.Drawing.Point(728, 355)
+        Me._ctlLine_142.Name = "_ctlLine_142"
+        Me._ctlLine_142.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_142.TabIndex = 979
+        '
+        '_ctlLine_143
+        '
+        Me._ctlLine_143.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_143, CType(143, Short))
+        Me._ctlLine_143.Location = New System.Drawing.Point(747, 355)
+        Me._ctlLine_143.Name = "_ctlLine_143"
+        Me._ctlLine_143.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_143.TabIndex = 980
+        '
+        '_ctlLine_144
+        '
+        Me._ctlLine_144.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_144, CType(144, Short))
+        Me._ctlLine_144.Location = New System.Drawing.Point(3, 371)
+        Me._ctlLine_144.Name = "_ctlLine_144"
+        Me._ctlLine_144.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_144.TabIndex = 981
+        '
+        '_ctlLine_145
+        '
+        Me._ctlLine_145.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_145, CType(145, Short))
+        Me._ctlLine_145.Location = New System.Drawing.Point(3, 371)
+        Me._ctlLine_145.Name = "_ctlLine_145"
+        Me._ctlLine_145.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_145.TabIndex = 982
+        '
+        '_ctlLine_146
+        '
+        Me._ctlLine_146.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_146, CType(146, Short))
+        Me._ctlLine_146.Location = New System.Drawing.Point(353, 371)
+        Me._ctlLine_146.Name = "_ctlLine_146"
+        Me._ctlLine_146.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_146.TabIndex = 983
+        '
+        '_ctlLine_147
+        '
+        Me._ctlLine_147.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_147, CType(147, Short))
+        Me._ctlLine_147.Location = New System.Drawing.Point(373, 371)
+        Me._ctlLine_147.Name = "_ctlLine_147"
+        Me._ctlLine_147.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_147.TabIndex = 984
+        '
+        '_ctlLine_148
+        '
+        Me._ctlLine_148.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_148, CType(148, Short))
+        Me._ctlLine_148.Location = New System.Drawing.Point(392, 371)
+        Me._ctlLine_148.Name = "_ctlLine_148"
+        Me._ctlLine_148.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_148.TabIndex = 985
+        '
+        '_ctlLine_149
+        '
+        Me._ctlLine_149.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_149, CType(149, Short))
+        Me._ctlLine_149.Location = New System.Drawing.Point(392, 371)
+        Me._ctlLine_149.Name = "_ctlLine_149"
+        Me._ctlLine_149.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_149.TabIndex = 986
+        '
+        '_ctlLine_150
+        '
+        Me._ctlLine_150.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_150, CType(150, Short))
+        Me._ctlLine_150.Location = New System.Drawing.Point(728, 371)
+        Me._ctlLine_150.Name = "_ctlLine_150"
+        Me._ctlLine_150.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_150.TabIndex = 987
+        '
+        '_ctlLine_151
+        '
+        Me._ctlLine_151.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_151, CType(151, Short))
+        Me._ctlLine_151.Location = New System.Drawing.Point(747, 371)
+        Me._ctlLine_151.Name = "_ctlLine_151"
+        Me._ctlLine_151.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_151.TabIndex = 988
+        '
+        '_ctlLine_152
+        '
+        Me._ctlLine_152.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_152, CType(152, Short))
+        Me._ctlLine_152.Location = New System.Drawing.Point(3, 387)
+        Me._ctlLine_152.Name = "_ctlLine_152"
+        Me._ctlLine_152.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_152.TabIndex = 989
+        '
+        '_ctlLine_153
+        '
+        Me._ctlLine_153.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_153, CType(153, Short))
+        Me._ctlLine_153.Location = New System.Drawing.Point(3, 387)
+        Me._ctlLine_153.Name = "_ctlLine_153"
+        Me._ctlLine_153.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_153.TabIndex = 990
+        '
+        '_ctlLine_154
+        '
+        Me._ctlLine_154.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_154, CType(154, Short))
+        Me._ctlLine_154.Location = New System.Drawing.Point(392, 387)
+        Me._ctlLine_154.Name = "_ctlLine_154"
+        Me._ctlLine_154.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_154.TabIndex = 991
+        '
+        '_ctlLine_155
+        '
+        Me._ctlLine_155.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_155, CType(155, Short))
+        Me._ctlLine_155.Location = New System.Drawing.Point(392, 387)
+        Me._ctlLine_155.Name = "_ctlLine_155"
+        Me._ctlLine_155.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_155.TabIndex = 992
+        '
+        '_ctlLine_156
+        '
+        Me._ctlLine_156.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_156, CType(156, Short))
+        Me._ctlLine_156.Location = New System.Drawing.Point(392, 419)
+        Me._ctlLine_156.Name = "_ctlLine_156"
+        Me._ctlLine_156.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_156.TabIndex = 993
+        '
+        '_ctlLine_157
+        '
+        Me._ctlLine_157.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_157, CType(157, Short))
+        Me._ctlLine_157.Location = New System.Drawing.Point(392, 419)
+        Me._ctlLine_157.Name = "_ctlLine_157"
+        Me._ctlLine_157.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_157.TabIndex = 994
+        '
+        '_ctlLine_158
+        '
+        Me._ctlLine_158.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_158, CType(158, Short))
+        Me._ctlLine_158.Location = New System.Drawing.Point(392, 419)
+        Me._ctlLine_158.Name = "_ctlLine_158"
+        Me._ctlLine_158.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_158.TabIndex = 995
+        '
+        '_ctlLine_159
+        '
+        Me._ctlLine_159.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_159, CType(159, Short))
+        Me._ctlLine_159.Location = New System.Drawing.Point(3, 435)
+        Me._ctlLine_159.Name = "_ctlLine_159"
+        Me._ctlLine_159.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_159.TabIndex = 996
+        '
+        '_ctlLine_160
+        '
+        Me._ctlLine_160.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_160, CType(160, Short))
+        Me._ctlLine_160.Location = New System.Drawing.Point(3, 435)
+        Me._ctlLine_160.Name = "_ctlLine_160"
+        Me._ctlLine_160.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_160.TabIndex = 997
+        '
+        '_ctlLine_161
+        '
+        Me._ctlLine_161.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_161, CType(161, Short))
+        Me._ctlLine_161.Location = New System.Drawing.Point(392, 435)
+        Me._ctlLine_161.Name = "_ctlLine_161"
+        Me._ctlLine_161.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_161.TabIndex = 998
+        '
+        '_ctlLine_162
+        '
+        Me._ctlLine_162.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_162, CType(162, Short))
+        Me._ctlLine_162.Location = New System.Drawing.Point(392, 435)
+        Me._ctlLine_162.Name = "_ctlLine_162"
+        Me._ctlLine_162.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_162.TabIndex = 999
+        '
+        '_ctlLine_163
+        '
+        Me._ctlLine_163.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_163, CType(163, Short))
+        Me._ctlLine_163.Location = New System.Drawing.Point(392, 483)
+        Me._ctlLine_163.Name = "_ctlLine_163"
+        Me._ctlLine_163.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_163.TabIndex = 1000
+        '
+        '_ctlLine_164
+        '
+        Me._ctlLine_164.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_164, CType(164, Short))
+        Me._ctlLine_164.Location = New System.Drawing.Point(3, 483)
+        Me._ctlLine_164.Name = "_ctlLine_164"
+        Me._ctlLine_164.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_164.TabIndex = 1001
+        '
+        '_ctlLine_165
+        '
+        Me._ctlLine_165.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_165, CType(165, Short))
+        Me._ctlLine_165.Location = New System.Drawing.Point(3, 483)
+        Me._ctlLine_165.Name = "_ctlLine_165"
+        Me._ctlLine_165.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_165.TabIndex = 1002
+        '
+        '_ctlLine_166
+        '
+        Me._ctlLine_166.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_166, CType(166, Short))
+        Me._ctlLine_166.Location = New System.Drawing.Point(353, 483)
+        Me._ctlLine_166.Name = "_ctlLine_166"
+        Me._ctlLine_166.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_166.TabIndex = 1003
+        '
+        '_ctlLine_167
+        '
+        Me._ctlLine_167.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_167, CType(167, Short))
+        Me._ctlLine_167.Location = New System.Drawing.Point(373, 483)
+        Me._ctlLine_167.Name = "_ctlLine_167"
+        Me._ctlLine_167.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_167.TabIndex = 1004
+        '
+        '_ctlLine_168
+        '
+        Me._ctlLine_168.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_168, CType(168, Short))
+        Me._ctlLine_168.Location = New System.Drawing.Point(3, 499)
+        Me._ctlLine_168.Name = "_ctlLine_168"
+        Me._ctlLine_168.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_168.TabIndex = 1005
+        '
+        '_ctlLine_169
+        '
+        Me._ctlLine_169.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_169, CType(169, Short))
+        Me._ctlLine_169.Location = New System.Drawing.Point(3, 499)
+        Me._ctlLine_169.Name = "_ctlLine_169"
+        Me._ctlLine_169.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_169.TabIndex = 1006
+        '
+        '_ctlLine_170
+        '
+        Me._ctlLine_170.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_170, CType(170, Short))
+        Me._ctlLine_170.Location = New System.Drawing.Point(353, 499)
+        Me._ctlLine_170.Name = "_ctlLine_170"
+        Me._ctlLine_170.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_170.TabIndex = 1007
+        '
+        '_ctlLine_171
+        '
+        Me._ctlLine_171.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_171, CType(171, Short))
+        Me._ctlLine_171.Location = New System.Drawing.Point(373, 499)
+        Me._ctlLine_171.Name = "_ctlLine_171"
+        Me._ctlLine_171.Size = New System.Drawing.Size(1, 32)
+        Me._ctlLine_171.TabIndex = 1008
+        '
+        '_ctlLine_172
+        '
+        Me._ctlLine_172.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_172, CType(172, Short))
+        Me._ctlLine_172.Location = New System.Drawing.Point(392, 515)
+        Me._ctlLine_172.Name = "_ctlLine_172"
+        Me._ctlLine_172.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_172.TabIndex = 1009
+        '
+        '_ctlLine_173
+        '
+        Me._ctlLine_173.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_173, CType(173, Short))
+        Me._ctlLine_173.Location = New System.Drawing.Point(392, 515)
+        Me._ctlLine_173.Name = "_ctlLine_173"
+        Me._ctlLine_173.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_173.TabIndex = 1010
+        '
+        '_ctlLine_174
+        '
+        Me._ctlLine_174.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_174, CType(174, Short))
+        Me._ctlLine_174.Location = New System.Drawing.Point(392, 515)
+        Me._ctlLine_174.Name = "_ctlLine_174"
+        Me._ctlLine_174.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_174.TabIndex = 1011
+        '
+        '_ctlLine_175
+        '
+        Me._ctlLine_175.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_175, CType(175, Short))
+        Me._ctlLine_175.Location = New System.Drawing.Point(3, 531)
+        Me._ctlLine_175.Name = "_ctlLine_175"
+        Me._ctlLine_175.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_175.TabIndex = 1012
+        '
+        '_ctlLine_176
+        '
+        Me._ctlLine_176.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_176, CType(176, Short))
+        Me._ctlLine_176.Location = New System.Drawing.Point(3, 531)
+        Me._ctlLine_176.Name = "_ctlLine_176"
+        Me._ctlLine_176.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_176.TabIndex = 1013
+        '
+        '_ctlLine_177
+        '
+        Me._ctlLine_177.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_177, CType(177, Short))
+        Me._ctlLine_177.Location = New System.Drawing.Point(3, 531)
+        Me._ctlLine_177.Name = "_ctlLine_177"
+        Me._ctlLine_177.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_177.TabIndex = 1014
+        '
+        '_ctlLine_178
+        '
+        Me._ctlLine_178.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_178, CType(178, Short))
+        Me._ctlLine_178.Location = New System.Drawing.Point(392, 531)
+        Me._ctlLine_178.Name = "_ctlLine_178"
+        Me._ctlLine_178.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_178.TabIndex = 1015
+        '
+        '_ctlLine_179
+        '
+        Me._ctlLine_179.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_179, CType(179, Short))
+        Me._ctlLine_179.Location = New System.Drawing.Point(392, 579)
+        Me._ctlLine_179.Name = "_ctlLine_179"
+        Me._ctlLine_179.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_179.TabIndex = 1016
+        '
+        '_ctlLine_180
+        '
+        Me._ctlLine_180.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_180, CType(180, Short))
+        Me._ctlLine_180.Location = New System.Drawing.Point(392, 531)
+        Me._ctlLine_180.Name = "_ctlLine_180"
+        Me._ctlLine_180.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_180.TabIndex = 1017
+        '
+        '_ctlLine_181
+        '
+        Me._ctlLine_181.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_181, CType(181, Short))
+        Me._ctlLine_181.Location = New System.Drawing.Point(728, 531)
+        Me._ctlLine_181.Name = "_ctlLine_181"
+        Me._ctlLine_181.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_181.TabIndex = 1018
+        '
+        '_ctlLine_182
+        '
+        Me._ctlLine_182.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_182, CType(182, Short))
+        Me._ctlLine_182.Location = New System.Drawing.Point(747, 531)
+        Me._ctlLine_182.Name = "_ctlLine_182"
+        Me._ctlLine_182.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_182.TabIndex = 1019
+        '
+        '_ctlLine_183
+        '
+        Me._ctlLine_183.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_183, CType(183, Short))
+        Me._ctlLine_183.Location = New System.Drawing.Point(3, 547)
+        Me._ctlLine_183.Name = "_ctlLine_183"
+        Me._ctlLine_183.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_183.TabIndex = 1020
+        '
+        '_ctlLine_184
+        '
+        Me._ctlLine_184.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_184, CType(184, Short))
+        Me._ctlLine_184.Location = New System.Drawing.Point(3, 547)
+        Me._ctlLine_184.Name = "_ctlLine_184"
+        Me._ctlLine_184.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_184.TabIndex = 1021
+        '
+        '_ctlLine_185
+        '
+        Me._ctlLine_185.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_185, CType(185, Short))
+        Me._ctlLine_185.Location = New System.Drawing.Point(353, 547)
+        Me._ctlLine_185.Name = "_ctlLine_185"
+        Me._ctlLine_185.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_185.TabIndex = 1022
+        '
+        '_ctlLine_186
+        '
+        Me._ctlLine_186.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_186, CType(186, Short))
+        Me._ctlLine_186.Location = New System.Drawing.Point(373, 547)
+        Me._ctlLine_186.Name = "_ctlLine_186"
+        Me._ctlLine_186.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_186.TabIndex = 1023
+        '
+        '_ctlLine_187
+        '
+        Me._ctlLine_187.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_187, CType(187, Short))
+        Me._ctlLine_187.Location = New System.Drawing.Point(392, 547)
+        Me._ctlLine_187.Name = "_ctlLine_187"
+        Me._ctlLine_187.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_187.TabIndex = 1024
+        '
+        '_ctlLine_188
+        '
+        Me._ctlLine_188.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_188, CType(188, Short))
+        Me._ctlLine_188.Location = New System.Drawing.Point(3, 563)
+        Me._ctlLine_188.Name = "_ctlLine_188"
+        Me._ctlLine_188.Size = New System.Drawing.Size(1, 33)
+        Me._ctlLine_188.TabIndex = 1025
+        '
+        '_ctlLine_189
+        '
+        Me._ctlLine_189.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_189, CType(189, Short))
+        Me._ctlLine_189.Location = New System.Drawing.Point(3, 563)
+        Me._ctlLine_189.Name = "_ctlLine_189"
+        Me._ctlLine_189.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_189.TabIndex = 1026
+        '
+        '_ctlLine_190
+        '
+        Me._ctlLine_190.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_190, CType(190, Short))
+        Me._ctlLine_190.Location = New System.Drawing.Point(104, 563)
+        Me._ctlLine_190.Name = "_ctlLine_190"
+        Me._ctlLine_190.Size = New System.Drawing.Size(1, 33)
+        Me._ctlLine_190.TabIndex = 1027
+        '
+        '_ctlLine_191
+        '
+        Me._ctlLine_191.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_191, CType(191, Short))
+        Me._ctlLine_191.Location = New System.Drawing.Point(123, 563)
+        Me._ctlLine_191.Name = "_ctlLine_191"
+        Me._ctlLine_191.Size = New System.Drawing.Size(1, 33)
+        Me._ctlLine_191.TabIndex = 1028
+        '
+        '_ctlLine_192
+        '
+        Me._ctlLine_192.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_192, CType(192, Short))
+        Me._ctlLine_192.Location = New System.Drawing.Point(190, 563)
+        Me._ctlLine_192.Name = "_ctlLine_192"
+        Me._ctlLine_192.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_192.TabIndex = 1029
+        '
+        '_ctlLine_193
+        '
+        Me._ctlLine_193.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_193, CType(193, Short))
+        Me._ctlLine_193.Location = New System.Drawing.Point(209, 563)
+        Me._ctlLine_193.Name = "_ctlLine_193"
+        Me._ctlLine_193.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_193.TabIndex = 1030
+        '
+        '_ctlLine_194
+        '
+        Me._ctlLine_194.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_194, CType(194, Short))
+        Me._ctlLine_194.Location = New System.Drawing.Point(257, 563)
+        Me._ctlLine_194.Name = "_ctlLine_194"
+        Me._ctlLine_194.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_194.TabIndex = 1031
+        '
+        '_ctlLine_195
+        '
+        Me._ctlLine_195.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_195, CType(195, Short))
+        Me._ctlLine_195.Location = New System.Drawing.Point(257, 563)
+        Me._ctlLine_195.Name = "_ctlLine_195"
+        Me._ctlLine_195.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_195.TabIndex = 1032
+        '
+        '_ctlLine_196
+        '
+        Me._ctlLine_196.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_196, CType(196, Short))
+        Me._ctlLine_196.Location = New System.Drawing.Point(277, 563)
+        Me._ctlLine_196.Name = "_ctlLine_196"
+        Me._ctlLine_196.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_196.TabIndex = 1033
+        '
+        '_ctlLine_197
+        '
+        Me._ctlLine_197.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_197, CType(197, Short))
+        Me._ctlLine_197.Location = New System.Drawing.Point(257, 579)
+        Me._ctlLine_197.Name = "_ctlLine_197"
+        Me._ctlLine_197.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_197.TabIndex = 1034
+        '
+        '_ctlLine_198
+        '
+        Me._ctlLine_198.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_198, CType(198, Short))
+        Me._ctlLine_198.Location = New System.Drawing.Point(257, 563)
+        Me._ctlLine_198.Name = "_ctlLine_198"
+        Me._ctlLine_198.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_198.TabIndex = 1035
+        '
+        '_ctlLine_199
+        '
+        Me._ctlLine_199.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_199, CType(199, Short))
+        Me._ctlLine_199.Location = New System.Drawing.Point(104, 579)
+        Me._ctlLine_199.Name = "_ctlLine_199"
+        Me._ctlLine_199.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_199.TabIndex = 1036
+        '
+        '_ctlLine_200
+        '
+        Me._ctlLine_200.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_200, CType(200, Short))
+        Me._ctlLine_200.Location = New System.Drawing.Point(190, 579)
+        Me._ctlLine_200.Name = "_ctlLine_200"
+        Me._ctlLine_200.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_200.TabIndex = 1037
+        '
+        '_ctlLine_201
+        '
+        Me._ctlLine_201.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_201, CType(201, Short))
+        Me._ctlLine_201.Location = New System.Drawing.Point(257, 579)
+        Me._ctlLine_201.Name = "_ctlLine_201"
+        Me._ctlLine_201.Size = New System.Drawing.Size(20, 1)
+        Me._ctlLine_201.TabIndex = 1038
+        '
+        '_ctlLine_202
+        '
+        Me._ctlLine_202.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_202, CType(202, Short))
+        Me._ctlLine_202.Location = New System.Drawing.Point(3, 595)
+        Me._ctlLine_202.Name = "_ctlLine_202"
+        Me._ctlLine_202.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_202.TabIndex = 1039
+        '
+        '_ctlLine_203
+        '
+        Me._ctlLine_203.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_203, CType(203, Short))
+        Me._ctlLine_203.Location = New System.Drawing.Point(3, 595)
+        Me._ctlLine_203.Name = "_ctlLine_203"
+        Me._ctlLine_203.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_203.TabIndex = 1040
+        '
+        '_ctlLine_204
+        '
+        Me._ctlLine_204.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_204, CType(204, Short))
+        Me._ctlLine_204.Location = New System.Drawing.Point(3, 595)
+        Me._ctlLine_204.Name = "_ctlLine_204"
+        Me._ctlLine_204.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_204.TabIndex = 1041
+        '
+        '_ctlLine_205
+        '
+        Me._ctlLine_205.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_205, CType(205, Short))
+        Me._ctlLine_205.Location = New System.Drawing.Point(392, 595)
+        Me._ctlLine_205.Name = "_ctlLine_205"
+        Me._ctlLine_205.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_205.TabIndex = 1042
+        '
+        '_ctlLine_206
+        '
+        Me._ctlLine_206.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_206, CType(206, Short))
+        Me._ctlLine_206.Location = New System.Drawing.Point(392, 595)
+        Me._ctlLine_206.Name = "_ctlLine_206"
+        Me._ctlLine_206.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_206.TabIndex = 1043
+        '
+        '_ctlLine_207
+        '
+        Me._ctlLine_207.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_207, CType(207, Short))
+        Me._ctlLine_207.Location = New System.Drawing.Point(392, 595)
+        Me._ctlLine_207.Name = "_ctlLine_207"
+        Me._ctlLine_207.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_207.TabIndex = 1044
+        '
+        '_ctlLine_208
+        '
+        Me._ctlLine_208.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_208, CType(208, Short))
+        Me._ctlLine_208.Location = New System.Drawing.Point(3, 611)
+        Me._ctlLine_208.Name = "_ctlLine_208"
+        Me._ctlLine_208.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_208.TabIndex = 1045
+        '
+        '_ctlLine_209
+        '
+        Me._ctlLine_209.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_209, CType(209, Short))
+        Me._ctlLine_209.Location = New System.Drawing.Point(3, 611)
+        Me._ctlLine_209.Name = "_ctlLine_209"
+        Me._ctlLine_209.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_209.TabIndex = 1046
+        '
+        '_ctlLine_210
+        '
+        Me._ctlLine_210.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_210, CType(210, Short))
+        Me._ctlLine_210.Location = New System.Drawing.Point(353, 611)
+        Me._ctlLine_210.Name = "_ctlLine_210"
+        Me._ctlLine_210.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_210.TabIndex = 1047
+        '
+        '_ctlLine_211
+        '
+        Me._ctlLine_211.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_211, CType(211, Short))
+        Me._ctlLine_211.Location = New System.Drawing.Point(373, 611)
+        Me._ctlLine_211.Name = "_ctlLine_211"
+        Me._ctlLine_211.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_211.TabIndex = 1048
+        '
+        '_ctlLine_212
+        '
+        Me._ctlLine_212.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_212, CType(212, Short))
+        Me._ctlLine_212.Location = New System.Drawing.Point(392, 611)
+        Me._ctlLine_212.Name = "_ctlLine_212"
+        Me._ctlLine_212.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_212.TabIndex = 1049
+        '
+        '_ctlLine_213
+        '
+        Me._ctlLine_213.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_213, CType(213, Short))
+        Me._ctlLine_213.Location = New System.Drawing.Point(392, 611)
+        Me._ctlLine_213.Name = "_ctlLine_213"
+        Me._ctlLine_213.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_213.TabIndex = 1050
+        '
+        '_ctlLine_214
+        '
+        Me._ctlLine_214.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_214, CType(214, Short))
+        Me._ctlLine_214.Location = New System.Drawing.Point(459, 611)
+        Me._ctlLine_214.Name = "_ctlLine_214"
+        Me._ctlLine_214.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_214.TabIndex = 1051
+        '
+        '_ctlLine_215
+        '
+        Me._ctlLine_215.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_215, CType(215, Short))
+        Me._ctlLine_215.Location = New System.Drawing.Point(517, 611)
+        Me._ctlLine_215.Name = "_ctlLine_215"
+        Me._ctlLine_215.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_215.TabIndex = 1052
+        '
+        '_ctlLine_216
+        '
+        Me._ctlLine_216.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_216, CType(216, Short))
+        Me._ctlLine_216.Location = New System.Drawing.Point(632, 611)
+        Me._ctlLine_216.Name = "_ctlLine_216"
+        Me._ctlLine_216.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_216.TabIndex = 1053
+        '
+        '_ctlLine_217
+        '
+        Me._ctlLine_217.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_217, CType(217, Short))
+        Me._ctlLine_217.Location = New System.Drawing.Point(723, 611)
+        Me._ctlLine_217.Name = "_ctlLine_217"
+        Me._ctlLine_217.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_217.TabIndex = 1054
+        '
+        '_ctlLine_218
+        '
+        Me._ctlLine_218.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_218, CType(218, Short))
+        Me._ctlLine_218.Location = New System.Drawing.Point(3, 627)
+        Me._ctlLine_218.Name = "_ctlLine_218"
+        Me._ctlLine_218.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_218.TabIndex = 1055
+        '
+        '_ctlLine_219
+        '
+        Me._ctlLine_219.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_219, CType(219, Short))
+        Me._ctlLine_219.Location = New System.Drawing.Point(3, 627)
+        Me._ctlLine_219.Name = "_ctlLine_219"
+        Me._ctlLine_219.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_219.TabIndex = 1056
+        '
+        '_ctlLine_220
+        '
+        Me._ctlLine_220.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_220, CType(220, Short))
+        Me._ctlLine_220.Location = New System.Drawing.Point(353, 627)
+        Me._ctlLine_220.Name = "_ctlLine_220"
+        Me._ctlLine_220.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_220.TabIndex = 1057
+        '
+        '_ctlLine_221
+        '
+        Me._ctlLine_221.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_221, CType(221, Short))
+        Me._ctlLine_221.Location = New System.Drawing.Point(373, 627)
+        Me._ctlLine_221.Name = "_ctlLine_221"
+        Me._ctlLine_221.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_221.TabIndex = 1058
+        '
+        '_ctlLine_222
+        '
+        Me._ctlLine_222.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_222, CType(222, Short))
+        Me._ctlLine_222.Location = New System.Drawing.Point(392, 627)
+        Me._ctlLine_222.Name = "_ctlLine_222"
+        Me._ctlLine_222.Size = New System.Drawing.Size(332, 1)
+        Me._ctlLine_222.TabIndex = 1059
+        '
+        '_ctlLine_223
+        '
+        Me._ctlLine_223.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_223, CType(223, Short))
+        Me._ctlLine_223.Location = New System.Drawing.Point(3, 643)
+        Me._ctlLine_223.Name = "_ctlLine_223"
+        Me._ctlLine_223.Size = New System.Drawing.Size(1, 16)
+        Me._ctlLine_223.TabIndex = 1060
+        '
+        '_ctlLine_224
+        '
+        Me._ctlLine_224.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_224, CType(224, Short))
+        Me._ctlLine_224.Location = New System.Drawing.Point(3, 643)
+        Me._ctlLine_224.Name = "_ctlLine_224"
+        Me._ctlLine_224.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_224.TabIndex = 1061
+        '
+        '_ctlLine_225
+        '
+        Me._ctlLine_225.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_225, CType(225, Short))
+        Me._ctlLine_225.Location = New System.Drawing.Point(3, 659)
+        Me._ctlLine_225.Name = "_ctlLine_225"
+        Me._ctlLine_225.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_225.TabIndex = 1062
+        '
+        '_ctlLine_226
+        '
+        Me._ctlLine_226.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_226, CType(226, Short))
+        Me._ctlLine_226.Location = New System.Drawing.Point(3, 659)
+        Me._ctlLine_226.Name = "_ctlLine_226"
+        Me._ctlLine_226.Size = New System.Drawing.Size(389, 1)
+        Me._ctlLine_226.TabIndex = 1063
+        '
+        '_ctlLine_227
+        '
+        Me._ctlLine_227.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_227, CType(227, Short))
+        Me._ctlLine_227.Location = New System.Drawing.Point(392, 659)
+        Me._ctlLine_227.Name = "_ctlLine_227"
+        Me._ctlLine_227.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_227.TabIndex = 1064
+        '
+        '_ctlLine_228
+        '
+        Me._ctlLine_228.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_228, CType(228, Short))
+        Me._ctlLine_228.Location = New System.Drawing.Point(392, 659)
+        Me._ctlLine_228.Name = "_ctlLine_228"
+        Me._ctlLine_228.Size = New System.Drawing.Size(380, 1)
+        Me._ctlLine_228.TabIndex = 1065
+        '
+        '_ctlLine_229
+        '
+        Me._ctlLine_229.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_229, CType(229, Short))
+        Me._ctlLine_229.Location = New System.Drawing.Point(3, 675)
+        Me._ctlLine_229.Name = "_ctlLine_229"
+        Me._ctlLine_229.Size = New System.Drawing.Size(768, 1)
+        Me._ctlLine_229.TabIndex = 1066
+        '
+        '_ctlLine_230
+        '
+        Me._ctlLine_230.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_230, CType(230, Short))
+        Me._ctlLine_230.Location = New System.Drawing.Point(3, 675)
+        Me._ctlLine_230.Name = "_ctlLine_230"
+        Me._ctlLine_230.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_230.TabIndex = 1067
+        '
+        '_ctlLine_231
+        '
+        Me._ctlLine_231.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_231, CType(231, Short))
+        Me._ctlLine_231.Location = New System.Drawing.Point(3, 723)
+        Me._ctlLine_231.Name = "_ctlLine_231"
+        Me._ctlLine_231.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_231.TabIndex = 1068
+        '
+        '_ctlLine_232
+        '
+        Me._ctlLine_232.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_232, CType(232, Short))
+        Me._ctlLine_232.Location = New System.Drawing.Point(3, 771)
+        Me._ctlLine_232.Name = "_ctlLine_232"
+        Me._ctlLine_232.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_232.TabIndex = 1069
+        '
+        '_ctlLine_233
+        '
+        Me._ctlLine_233.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_233, CType(233, Short))
+        Me._ctlLine_233.Location = New System.Drawing.Point(3, 819)
+        Me._ctlLine_233.Name = "_ctlLine_233"
+        Me._ctlLine_233.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_233.TabIndex = 1070
+        '
+        '_ctlLine_234
+        '
+        Me._ctlLine_234.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_234, CType(234, Short))
+        Me._ctlLine_234.Location = New System.Drawing.Point(3, 867)
+        Me._ctlLine_234.Name = "_ctlLine_234"
+        Me._ctlLine_234.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_234.TabIndex = 1071
+        '
+        '_ctlLine_235
+        '
+        Me._ctlLine_235.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_235, CType(235, Short))
+        Me._ctlLine_235.Location = New System.Drawing.Point(3, 915)
+        Me._ctlLine_235.Name = "_ctlLine_235"
+        Me._ctlLine_235.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_235.TabIndex = 1072
+        '
+        '_ctlLine_236
+        '
+        Me._ctlLine_236.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_236, CType(236, Short))
+        Me._ctlLine_236.Location = New System.Drawing.Point(3, 963)
+        Me._ctlLine_236.Name = "_ctlLine_236"
+        Me._ctlLine_236.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_236.TabIndex = 1073
+        '
+        '_ctlLine_237
+        '
+        Me._ctlLine_237.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_237, CType(237, Short))
+        Me._ctlLine_237.Location = New System.Drawing.Point(771, 675)
+        Me._ctlLine_237.Name = "_ctlLine_237"
+        Me._ctlLine_237.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_237.TabIndex = 1074
+        '
+        '_ctlLine_238
+        '
+        Me._ctlLine_238.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_238, CType(238, Short))
+        Me._ctlLine_238.Location = New System.Drawing.Point(771, 723)
+        Me._ctlLine_238.Name = "_ctlLine_238"
+        Me._ctlLine_238.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_238.TabIndex = 1075
+        '
+        '_ctlLine_239
+        '
+        Me._ctlLine_239.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_239, CType(239, Short))
+        Me._ctlLine_239.Location = New System.Drawing.Point(771, 771)
+        Me._ctlLine_239.Name = "_ctlLine_239"
+        Me._ctlLine_239.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_239.TabIndex = 1076
+        '
+        '_ctlLine_240
+        '
+        Me._ctlLine_240.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_240, CType(240, Short))
+        Me._ctlLine_240.Location = New System.Drawing.Point(771, 819)
+        Me._ctlLine_240.Name = "_ctlLine_240"
+        Me._ctlLine_240.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_240.TabIndex = 1077
+        '
+        '_ctlLine_241
+        '
+        Me._ctlLine_241.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_241, CType(241, Short))
+        Me._ctlLine_241.Location = New System.Drawing.Point(771, 867)
+        Me._ctlLine_241.Name = "_ctlLine_241"
+        Me._ctlLine_241.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_241.TabIndex = 1078
+        '
+        '_ctlLine_242
+        '
+        Me._ctlLine_242.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_242, CType(242, Short))
+        Me._ctlLine_242.Location = New System.Drawing.Point(771, 915)
+        Me._ctlLine_242.Name = "_ctlLine_242"
+        Me._ctlLine_242.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_242.TabIndex = 1079
+        '
+        '_ctlLine_243
+        '
+        Me._ctlLine_243.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_243, CType(243, Short))
+        Me._ctlLine_243.Location = New System.Drawing.Point(771, 963)
+        Me._ctlLine_243.Name = "_ctlLine_243"
+        Me._ctlLine_243.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_243.TabIndex = 1080
+        '
+        '_ctlLine_244
+        '
+        Me._ctlLine_244.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_244, CType(244, Short))
+        Me._ctlLine_244.Location = New System.Drawing.Point(3, 979)
+        Me._ctlLine_244.Name = "_ctlLine_244"
+        Me._ctlLine_244.Size = New System.Drawing.Size(768, 1)
+        Me._ctlLine_244.TabIndex = 1081
+        '
+        '_ctlLine_245
+        '
+        Me._ctlLine_245.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_245, CType(245, Short))
+        Me._ctlLine_245.Location = New System.Drawing.Point(3, 675)
+        Me._ctlLine_245.Name = "_ctlLine_245"
+        Me._ctlLine_245.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_245.TabIndex = 1082
+        '
+        '_ctlLine_246
+        '
+        Me._ctlLine_246.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_246, CType(246, Short))
+        Me._ctlLine_246.Location = New System.Drawing.Point(3, 723)
+        Me._ctlLine_246.Name = "_ctlLine_246"
+        Me._ctlLine_246.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_246.TabIndex = 1083
+        '
+        '_ctlLine_247
+        '
+        Me._ctlLine_247.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_247, CType(247, Short))
+        Me._ctlLine_247.Location = New System.Drawing.Point(3, 771)
+        Me._ctlLine_247.Name = "_ctlLine_247"
+        Me._ctlLine_247.Size = New System.Drawing.Size(1, 48)
+        Me._ctlLine_247.TabIndex = 1084
+        '
+        '_ctlLine_248
+        '
+        Me._ctlLine_248.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_248, CType(248, Short))
+        Me._ctlLine_248.Location = New System.Drawing.Point(3, 819)
+        Me._ctlLine_248.Name = "_ctlLine_248"
+        Me._ctlLine_248.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_248.TabIndex = 1085
+        '
+        '_ctlLine_249
+        '
+        Me._ctlLine_249.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_249, CType(249, Short))
+        Me._ctlLine_249.Location = New System.Drawing.Point(214, 675)
+        Me._ctlLine_249.Name = "_ctlLine_249"
+        Me._ctlLine_249.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_249.TabIndex = 1086
+        '
+        '_ctlLine_250
+        '
+        Me._ctlLine_250.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_250, CType(250, Short))
+        Me._ctlLine_250.Location = New System.Drawing.Point(339, 675)
+        Me._ctlLine_250.Name = "_ctlLine_250"
+        Me._ctlLine_250.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_250.TabIndex = 1087
+        '
+        '_ctlLine_251
+        '
+        Me._ctlLine_251.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_251, CType(251, Short))
+        Me._ctlLine_251.Location = New System.Drawing.Point(387, 675)
+        Me._ctlLine_251.Name = "_ctlLine_251"
+        Me._ctlLine_251.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_251.TabIndex = 1088
+        '
+        '_ctlLine_252
+        '
+        Me._ctlLine_252.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_252, CType(252, Short))
+        Me._ctlLine_252.Location = New System.Drawing.Point(435, 675)
+        Me._ctlLine_252.Name = "_ctlLine_252"
+        Me._ctlLine_252.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_252.TabIndex = 1089
+        '
+        '_ctlLine_253
+        '
+        Me._ctlLine_253.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_253, CType(253, Short))
+        Me._ctlLine_253.Location = New System.Drawing.Point(483, 675)
+        Me._ctlLine_253.Name = "_ctlLine_253"
+        Me._ctlLine_253.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_253.TabIndex = 1090
+        '
+        '_ctlLine_254
+        '
+        Me._ctlLine_254.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_254, CType(254, Short))
+        Me._ctlLine_254.Location = New System.Drawing.Point(637, 675)
+        Me._ctlLine_254.Name = "_ctlLine_254"
+        Me._ctlLine_254.Size = New System.Drawing.Size(1, 17)
+        Me._ctlLine_254.TabIndex = 1091
+        '
+        '_ctlLine_255
+        '
+        Me._ctlLine_255.BackColor = System.Drawing.SystemColors.WindowText
+        Me.ctlLine.SetIndex(Me._ctlLine_255, CType(255, Short))
+
+    End Sub
+
+End Class

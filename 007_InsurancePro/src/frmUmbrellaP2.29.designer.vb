@@ -1,0 +1,852 @@
+Partial Friend Class frmUmbrellaP2
+    Inherits frmLegacyACORDForm
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart14()
+        Me._ctlLabel_536.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_536.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_536, CType(536, Short))
+        Me._ctlLabel_536.Location = New System.Drawing.Point(26, 629)
+        Me._ctlLabel_536.Name = "_ctlLabel_536"
+        Me._ctlLabel_536.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_536.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_536.TabIndex = 535
+        Me._ctlLabel_537.AutoSize = True
+        Me._ctlLabel_537.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_537.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_537.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_537.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_537, CType(537, Short))
+        Me._ctlLabel_537.Location = New System.Drawing.Point(48, 629)
+        Me._ctlLabel_537.Name = "_ctlLabel_537"
+        Me._ctlLabel_537.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_537.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_537.TabIndex = 536
+        Me._ctlLabel_538.AutoSize = True
+        Me._ctlLabel_538.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_538.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_538.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_538.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_538, CType(538, Short))
+        Me._ctlLabel_538.Location = New System.Drawing.Point(110, 629)
+        Me._ctlLabel_538.Name = "_ctlLabel_538"
+        Me._ctlLabel_538.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_538.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_538.TabIndex = 537
+        Me._ctlLabel_539.AutoSize = True
+        Me._ctlLabel_539.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_539.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_539.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_539.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_539, CType(539, Short))
+        Me._ctlLabel_539.Location = New System.Drawing.Point(161, 629)
+        Me._ctlLabel_539.Name = "_ctlLabel_539"
+        Me._ctlLabel_539.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_539.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_539.TabIndex = 538
+        Me._ctlLabel_540.AutoSize = True
+        Me._ctlLabel_540.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_540.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_540.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_540.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_540, CType(540, Short))
+        Me._ctlLabel_540.Location = New System.Drawing.Point(183, 629)
+        Me._ctlLabel_540.Name = "_ctlLabel_540"
+        Me._ctlLabel_540.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_540.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_540.TabIndex = 539
+        Me._ctlLabel_541.AutoSize = True
+        Me._ctlLabel_541.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_541.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_541.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_541.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_541, CType(541, Short))
+        Me._ctlLabel_541.Location = New System.Drawing.Point(233, 629)
+        Me._ctlLabel_541.Name = "_ctlLabel_541"
+        Me._ctlLabel_541.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_541.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_541.TabIndex = 540
+        Me._ctlLabel_542.AutoSize = True
+        Me._ctlLabel_542.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_542.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_542.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_542.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_542, CType(542, Short))
+        Me._ctlLabel_542.Location = New System.Drawing.Point(239, 629)
+        Me._ctlLabel_542.Name = "_ctlLabel_542"
+        Me._ctlLabel_542.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_542.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_542.TabIndex = 541
+        Me._ctlLabel_543.AutoSize = True
+        Me._ctlLabel_543.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_543.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_543.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_543.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_543, CType(543, Short))
+        Me._ctlLabel_543.Location = New System.Drawing.Point(277, 629)
+        Me._ctlLabel_543.Name = "_ctlLabel_543"
+        Me._ctlLabel_543.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_543.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_543.TabIndex = 542
+        Me._ctlLabel_544.AutoSize = True
+        Me._ctlLabel_544.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_544.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_544.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_544.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_544, CType(544, Short))
+        Me._ctlLabel_544.Location = New System.Drawing.Point(8, 645)
+        Me._ctlLabel_544.Name = "_ctlLabel_544"
+        Me._ctlLabel_544.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_544.Size = New System.Drawing.Size(156, 13)
+        Me._ctlLabel_544.TabIndex = 543
+        Me._ctlLabel_544.Text = "19 . INDICATE# OF DOCTORS:"
+        Me._ctlLabel_545.AutoSize = True
+        Me._ctlLabel_545.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_545.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_545.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_545.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_545, CType(545, Short))
+        Me._ctlLabel_545.Location = New System.Drawing.Point(20, 645)
+        Me._ctlLabel_545.Name = "_ctlLabel_545"
+        Me._ctlLabel_545.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_545.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_545.TabIndex = 544
+        Me._ctlLabel_546.AutoSize = True
+        Me._ctlLabel_546.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_546.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_546.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_546.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_546, CType(546, Short))
+        Me._ctlLabel_546.Location = New System.Drawing.Point(26, 645)
+        Me._ctlLabel_546.Name = "_ctlLabel_546"
+        Me._ctlLabel_546.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_546.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_546.TabIndex = 545
+        Me._ctlLabel_547.AutoSize = True
+        Me._ctlLabel_547.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_547.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_547.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_547.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_547, CType(547, Short))
+        Me._ctlLabel_547.Location = New System.Drawing.Point(74, 645)
+        Me._ctlLabel_547.Name = "_ctlLabel_547"
+        Me._ctlLabel_547.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_547.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_547.TabIndex = 546
+        Me._ctlLabel_548.AutoSize = True
+        Me._ctlLabel_548.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_548.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_548.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_548.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_548, CType(548, Short))
+        Me._ctlLabel_548.Location = New System.Drawing.Point(83, 645)
+        Me._ctlLabel_548.Name = "_ctlLabel_548"
+        Me._ctlLabel_548.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_548.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_548.TabIndex = 547
+        Me._ctlLabel_549.AutoSize = True
+        Me._ctlLabel_549.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_549.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_549.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_549.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_549, CType(549, Short))
+        Me._ctlLabel_549.Location = New System.Drawing.Point(99, 645)
+        Me._ctlLabel_549.Name = "_ctlLabel_549"
+        Me._ctlLabel_549.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_549.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_549.TabIndex = 548
+        Me._ctlLabel_550.AutoSize = True
+        Me._ctlLabel_550.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_550.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_550.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_550.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_550, CType(550, Short))
+        Me._ctlLabel_550.Location = New System.Drawing.Point(146, 645)
+        Me._ctlLabel_550.Name = "_ctlLabel_550"
+        Me._ctlLabel_550.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_550.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_550.TabIndex = 549
+        Me._ctlLabel_551.AutoSize = True
+        Me._ctlLabel_551.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_551.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_551.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_551.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_551, CType(551, Short))
+        Me._ctlLabel_551.Location = New System.Drawing.Point(199, 645)
+        Me._ctlLabel_551.Name = "_ctlLabel_551"
+        Me._ctlLabel_551.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_551.Size = New System.Drawing.Size(55, 13)
+        Me._ctlLabel_551.TabIndex = 550
+        Me._ctlLabel_551.Text = "NURSES :"
+        Me._ctlLabel_552.AutoSize = True
+        Me._ctlLabel_552.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_552.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_552.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_552.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_552, CType(552, Short))
+        Me._ctlLabel_552.Location = New System.Drawing.Point(236, 645)
+        Me._ctlLabel_552.Name = "_ctlLabel_552"
+        Me._ctlLabel_552.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_552.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_552.TabIndex = 551
+        Me._ctlLabel_553.AutoSize = True
+        Me._ctlLabel_553.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_553.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_553.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_553.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_553, CType(553, Short))
+        Me._ctlLabel_553.Location = New System.Drawing.Point(296, 645)
+        Me._ctlLabel_553.Name = "_ctlLabel_553"
+        Me._ctlLabel_553.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_553.Size = New System.Drawing.Size(41, 13)
+        Me._ctlLabel_553.TabIndex = 552
+        Me._ctlLabel_553.Text = "BEDS :"
+        Me._ctlLabel_554.AutoSize = True
+        Me._ctlLabel_554.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_554.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_554.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_554.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_554, CType(554, Short))
+        Me._ctlLabel_554.Location = New System.Drawing.Point(320, 645)
+        Me._ctlLabel_554.Name = "_ctlLabel_554"
+        Me._ctlLabel_554.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_554.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_554.TabIndex = 553
+        Me._ctlLabel_555.AutoSize = True
+        Me._ctlLabel_555.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_555.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_555.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_555.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_555, CType(555, Short))
+        Me._ctlLabel_555.Location = New System.Drawing.Point(8, 659)
+        Me._ctlLabel_555.Name = "_ctlLabel_555"
+        Me._ctlLabel_555.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_555.Size = New System.Drawing.Size(57, 14)
+        Me._ctlLabel_555.TabIndex = 554
+        Me._ctlLabel_555.Text = "REMARKS"
+        Me._ctlLabel_556.AutoSize = True
+        Me._ctlLabel_556.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_556.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_556.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_556.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_556, CType(556, Short))
+        Me._ctlLabel_556.Location = New System.Drawing.Point(219, 659)
+        Me._ctlLabel_556.Name = "_ctlLabel_556"
+        Me._ctlLabel_556.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_556.Size = New System.Drawing.Size(56, 14)
+        Me._ctlLabel_556.TabIndex = 555
+        Me._ctlLabel_556.Text = "VEHICLES"
+        Me._ctlLabel_557.AutoSize = True
+        Me._ctlLabel_557.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_557.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_557.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_557.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_557, CType(557, Short))
+        Me._ctlLabel_557.Location = New System.Drawing.Point(397, 673)
+        Me._ctlLabel_557.Name = "_ctlLabel_557"
+        Me._ctlLabel_557.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_557.Size = New System.Drawing.Size(34, 10)
+        Me._ctlLabel_557.TabIndex = 556
+        Me._ctlLabel_557.Text = "# NON -"
+        Me._ctlLabel_558.AutoSize = True
+        Me._ctlLabel_558.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_558.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_558.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_558.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_558, CType(558, Short))
+        Me._ctlLabel_558.Location = New System.Drawing.Point(405, 673)
+        Me._ctlLabel_558.Name = "_ctlLabel_558"
+        Me._ctlLabel_558.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_558.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_558.TabIndex = 557
+        Me._ctlLabel_559.AutoSize = True
+        Me._ctlLabel_559.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_559.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_559.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_559.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_559, CType(559, Short))
+        Me._ctlLabel_559.Location = New System.Drawing.Point(422, 673)
+        Me._ctlLabel_559.Name = "_ctlLabel_559"
+        Me._ctlLabel_559.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_559.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_559.TabIndex = 558
+        Me._ctlLabel_560.AutoSize = True
+        Me._ctlLabel_560.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_560.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_560.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_560.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_560, CType(560, Short))
+        Me._ctlLabel_560.Location = New System.Drawing.Point(741, 673)
+        Me._ctlLabel_560.Name = "_ctlLabel_560"
+        Me._ctlLabel_560.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_560.Size = New System.Drawing.Size(27, 10)
+        Me._ctlLabel_560.TabIndex = 559
+        Me._ctlLabel_560.Text = "OVER"
+        Me._ctlLabel_561.AutoSize = True
+        Me._ctlLabel_561.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_561.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_561.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_561.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_561, CType(561, Short))
+        Me._ctlLabel_561.Location = New System.Drawing.Point(266, 679)
+        Me._ctlLabel_561.Name = "_ctlLabel_561"
+        Me._ctlLabel_561.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_561.Size = New System.Drawing.Size(25, 10)
+        Me._ctlLabel_561.TabIndex = 560
+        Me._ctlLabel_561.Text = "TYPE"
+        Me._ctlLabel_562.AutoSize = True
+        Me._ctlLabel_562.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_562.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_562.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_562.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_562, CType(562, Short))
+        Me._ctlLabel_562.Location = New System.Drawing.Point(344, 679)
+        Me._ctlLabel_562.Name = "_ctlLabel_562"
+        Me._ctlLabel_562.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_562.Size = New System.Drawing.Size(41, 10)
+        Me._ctlLabel_562.TabIndex = 561
+        Me._ctlLabel_562.Text = "# OWNED"
+        Me._ctlLabel_563.AutoSize = True
+        Me._ctlLabel_563.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_563.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_563.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_563.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_563, CType(563, Short))
+        Me._ctlLabel_563.Location = New System.Drawing.Point(352, 679)
+        Me._ctlLabel_563.Name = "_ctlLabel_563"
+        Me._ctlLabel_563.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_563.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_563.TabIndex = 562
+        Me._ctlLabel_564.AutoSize = True
+        Me._ctlLabel_564.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_564.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_564.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_564.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_564, CType(564, Short))
+        Me._ctlLabel_564.Location = New System.Drawing.Point(396, 681)
+        Me._ctlLabel_564.Name = "_ctlLabel_564"
+        Me._ctlLabel_564.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_564.Size = New System.Drawing.Size(35, 10)
+        Me._ctlLabel_564.TabIndex = 563
+        Me._ctlLabel_564.Text = "OWNED"
+        Me._ctlLabel_565.AutoSize = True
+        Me._ctlLabel_565.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_565.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_565.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_565.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_565, CType(565, Short))
+        Me._ctlLabel_565.Location = New System.Drawing.Point(440, 679)
+        Me._ctlLabel_565.Name = "_ctlLabel_565"
+        Me._ctlLabel_565.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_565.Size = New System.Drawing.Size(41, 10)
+        Me._ctlLabel_565.TabIndex = 564
+        Me._ctlLabel_565.Text = "# LEASED"
+        Me._ctlLabel_566.AutoSize = True
+        Me._ctlLabel_566.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_566.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_566.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_566.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_566, CType(566, Short))
+        Me._ctlLabel_566.Location = New System.Drawing.Point(448, 679)
+        Me._ctlLabel_566.Name = "_ctlLabel_566"
+        Me._ctlLabel_566.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_566.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_566.TabIndex = 565
+        Me._ctlLabel_567.AutoSize = True
+        Me._ctlLabel_567.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_567.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_567.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_567.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_567, CType(567, Short))
+        Me._ctlLabel_567.Location = New System.Drawing.Point(523, 679)
+        Me._ctlLabel_567.Name = "_ctlLabel_567"
+        Me._ctlLabel_567.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_567.Size = New System.Drawing.Size(82, 10)
+        Me._ctlLabel_567.TabIndex = 566
+        Me._ctlLabel_567.Text = "PROPERTY HAULED"
+        Me._ctlLabel_568.AutoSize = True
+        Me._ctlLabel_568.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_568.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_568.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_568.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_568, CType(568, Short))
+        Me._ctlLabel_568.Location = New System.Drawing.Point(565, 679)
+        Me._ctlLabel_568.Name = "_ctlLabel_568"
+        Me._ctlLabel_568.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_568.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_568.TabIndex = 567
+        Me._ctlLabel_569.AutoSize = True
+        Me._ctlLabel_569.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_569.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_569.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_569.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_569, CType(569, Short))
+        Me._ctlLabel_569.Location = New System.Drawing.Point(646, 679)
+        Me._ctlLabel_569.Name = "_ctlLabel_569"
+        Me._ctlLabel_569.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_569.Size = New System.Drawing.Size(75, 10)
+        Me._ctlLabel_569.TabIndex = 568
+        Me._ctlLabel_569.Text = "0 - 50 MI 50 - 200 MI"
+        Me._ctlLabel_570.AutoSize = True
+        Me._ctlLabel_570.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_570.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_570.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_570.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_570, CType(570, Short))
+        Me._ctlLabel_570.Location = New System.Drawing.Point(651, 679)
+        Me._ctlLabel_570.Name = "_ctlLabel_570"
+        Me._ctlLabel_570.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_570.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_570.TabIndex = 569
+        Me._ctlLabel_571.AutoSize = True
+        Me._ctlLabel_571.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_571.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_571.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_571.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_571, CType(571, Short))
+        Me._ctlLabel_571.Location = New System.Drawing.Point(654, 679)
+        Me._ctlLabel_571.Name = "_ctlLabel_571"
+        Me._ctlLabel_571.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_571.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_571.TabIndex = 570
+        Me._ctlLabel_572.AutoSize = True
+        Me._ctlLabel_572.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_572.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_572.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_572.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_572, CType(572, Short))
+        Me._ctlLabel_572.Location = New System.Drawing.Point(666, 679)
+        Me._ctlLabel_572.Name = "_ctlLabel_572"
+        Me._ctlLabel_572.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_572.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_572.TabIndex = 571
+        Me._ctlLabel_573.AutoSize = True
+        Me._ctlLabel_573.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_573.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_573.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_573.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_573, CType(573, Short))
+        Me._ctlLabel_573.Location = New System.Drawing.Point(689, 679)
+        Me._ctlLabel_573.Name = "_ctlLabel_573"
+        Me._ctlLabel_573.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_573.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_573.TabIndex = 572
+        Me._ctlLabel_574.AutoSize = True
+        Me._ctlLabel_574.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_574.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_574.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_574.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_574, CType(574, Short))
+        Me._ctlLabel_574.Location = New System.Drawing.Point(699, 679)
+        Me._ctlLabel_574.Name = "_ctlLabel_574"
+        Me._ctlLabel_574.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_574.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_574.TabIndex = 573
+        Me._ctlLabel_575.AutoSize = True
+        Me._ctlLabel_575.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_575.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_575.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_575.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_575, CType(575, Short))
+        Me._ctlLabel_575.Location = New System.Drawing.Point(702, 679)
+        Me._ctlLabel_575.Name = "_ctlLabel_575"
+        Me._ctlLabel_575.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_575.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_575.TabIndex = 574
+        Me._ctlLabel_576.AutoSize = True
+        Me._ctlLabel_576.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_576.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_576.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_576.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_576, CType(576, Short))
+        Me._ctlLabel_576.Location = New System.Drawing.Point(718, 679)
+        Me._ctlLabel_576.Name = "_ctlLabel_576"
+        Me._ctlLabel_576.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_576.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_576.TabIndex = 575
+        Me._ctlLabel_577.AutoSize = True
+        Me._ctlLabel_577.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_577.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_577.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_577.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_577, CType(577, Short))
+        Me._ctlLabel_577.Location = New System.Drawing.Point(739, 681)
+        Me._ctlLabel_577.Name = "_ctlLabel_577"
+        Me._ctlLabel_577.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_577.Size = New System.Drawing.Size(28, 10)
+        Me._ctlLabel_577.TabIndex = 576
+        Me._ctlLabel_577.Text = "200 MI"
+        Me._ctlLabel_578.AutoSize = True
+        Me._ctlLabel_578.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_578.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_578.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_578.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_578, CType(578, Short))
+        Me._ctlLabel_578.Location = New System.Drawing.Point(756, 681)
+        Me._ctlLabel_578.Name = "_ctlLabel_578"
+        Me._ctlLabel_578.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_578.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_578.TabIndex = 577
+        Me._ctlLabel_579.AutoSize = True
+        Me._ctlLabel_579.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_579.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_579.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_579.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_579, CType(579, Short))
+        Me._ctlLabel_579.Location = New System.Drawing.Point(235, 695)
+        Me._ctlLabel_579.Name = "_ctlLabel_579"
+        Me._ctlLabel_579.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_579.Size = New System.Drawing.Size(88, 10)
+        Me._ctlLabel_579.TabIndex = 578
+        Me._ctlLabel_579.Text = "PRIVATE PASSENGER"
+        Me._ctlLabel_580.AutoSize = True
+        Me._ctlLabel_580.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_580.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_580.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_580.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_580, CType(580, Short))
+        Me._ctlLabel_580.Location = New System.Drawing.Point(271, 695)
+        Me._ctlLabel_580.Name = "_ctlLabel_580"
+        Me._ctlLabel_580.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_580.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_580.TabIndex = 579
+        Me._ctlLabel_581.AutoSize = True
+        Me._ctlLabel_581.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_581.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_581.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_581.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_581, CType(581, Short))
+        Me._ctlLabel_581.Location = New System.Drawing.Point(277, 711)
+        Me._ctlLabel_581.Name = "_ctlLabel_581"
+        Me._ctlLabel_581.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_581.Size = New System.Drawing.Size(28, 10)
+        Me._ctlLabel_581.TabIndex = 580
+        Me._ctlLabel_581.Text = "LIGHT"
+        Me._ctlLabel_582.AutoSize = True
+        Me._ctlLabel_582.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_582.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_582.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_582.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_582, CType(582, Short))
+        Me._ctlLabel_582.Location = New System.Drawing.Point(277, 727)
+        Me._ctlLabel_582.Name = "_ctlLabel_582"
+        Me._ctlLabel_582.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_582.Size = New System.Drawing.Size(38, 10)
+        Me._ctlLabel_582.TabIndex = 581
+        Me._ctlLabel_582.Text = "MEDIUM"
+        Me._ctlLabel_583.AutoSize = True
+        Me._ctlLabel_583.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_583.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_583.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_583.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_583, CType(583, Short))
+        Me._ctlLabel_583.Location = New System.Drawing.Point(227, 735)
+        Me._ctlLabel_583.Name = "_ctlLabel_583"
+        Me._ctlLabel_583.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_583.Size = New System.Drawing.Size(38, 10)
+        Me._ctlLabel_583.TabIndex = 582
+        Me._ctlLabel_583.Text = "TRUCKS"
+        Me._ctlLabel_584.AutoSize = True
+        Me._ctlLabel_584.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_584.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_584.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_584.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_584, CType(584, Short))
+        Me._ctlLabel_584.Location = New System.Drawing.Point(277, 743)
+        Me._ctlLabel_584.Name = "_ctlLabel_584"
+        Me._ctlLabel_584.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_584.Size = New System.Drawing.Size(31, 10)
+        Me._ctlLabel_584.TabIndex = 583
+        Me._ctlLabel_584.Text = "HEAVY"
+        Me._ctlLabel_585.AutoSize = True
+        Me._ctlLabel_585.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_585.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_585.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_585.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_585, CType(585, Short))
+        Me._ctlLabel_585.Location = New System.Drawing.Point(277, 759)
+        Me._ctlLabel_585.Name = "_ctlLabel_585"
+        Me._ctlLabel_585.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_585.Size = New System.Drawing.Size(47, 10)
+        Me._ctlLabel_585.TabIndex = 584
+        Me._ctlLabel_585.Text = "EX . HEAVY"
+        Me._ctlLabel_586.AutoSize = True
+        Me._ctlLabel_586.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_586.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_586.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_586.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_586, CType(586, Short))
+        Me._ctlLabel_586.Location = New System.Drawing.Point(287, 759)
+        Me._ctlLabel_586.Name = "_ctlLabel_586"
+        Me._ctlLabel_586.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_586.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_586.TabIndex = 585
+        Me._ctlLabel_587.AutoSize = True
+        Me._ctlLabel_587.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_587.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_587.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_587.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_587, CType(587, Short))
+        Me._ctlLabel_587.Location = New System.Drawing.Point(292, 759)
+        Me._ctlLabel_587.Name = "_ctlLabel_587"
+        Me._ctlLabel_587.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_587.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_587.TabIndex = 586
+        Me._ctlLabel_588.AutoSize = True
+        Me._ctlLabel_588.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_588.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_588.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_588.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_588, CType(588, Short))
+        Me._ctlLabel_588.Location = New System.Drawing.Point(225, 778)
+        Me._ctlLabel_588.Name = "_ctlLabel_588"
+        Me._ctlLabel_588.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_588.Size = New System.Drawing.Size(42, 10)
+        Me._ctlLabel_588.TabIndex = 587
+        Me._ctlLabel_588.Text = "TRUCKS /"
+        Me._ctlLabel_589.AutoSize = True
+        Me._ctlLabel_589.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_589.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_589.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_589.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_589, CType(589, Short))
+        Me._ctlLabel_589.Location = New System.Drawing.Point(258, 778)
+        Me._ctlLabel_589.Name = "_ctlLabel_589"
+        Me._ctlLabel_589.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_589.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_589.TabIndex = 588
+        Me._ctlLabel_590.AutoSize = True
+        Me._ctlLabel_590.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_590.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_590.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_590.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_590, CType(590, Short))
+        Me._ctlLabel_590.Location = New System.Drawing.Point(277, 775)
+        Me._ctlLabel_590.Name = "_ctlLabel_590"
+        Me._ctlLabel_590.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_590.Size = New System.Drawing.Size(31, 10)
+        Me._ctlLabel_590.TabIndex = 589
+        Me._ctlLabel_590.Text = "HEAVY"
+        Me._ctlLabel_591.AutoSize = True
+        Me._ctlLabel_591.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_591.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_591.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_591.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_591, CType(591, Short))
+        Me._ctlLabel_591.Location = New System.Drawing.Point(221, 788)
+        Me._ctlLabel_591.Name = "_ctlLabel_591"
+        Me._ctlLabel_591.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_591.Size = New System.Drawing.Size(49, 10)
+        Me._ctlLabel_591.TabIndex = 590
+        Me._ctlLabel_591.Text = "TRACTORS"
+        Me._ctlLabel_592.AutoSize = True
+        Me._ctlLabel_592.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_592.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_592.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_592.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_592, CType(592, Short))
+        Me._ctlLabel_592.Location = New System.Drawing.Point(277, 791)
+        Me._ctlLabel_592.Name = "_ctlLabel_592"
+        Me._ctlLabel_592.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_592.Size = New System.Drawing.Size(47, 10)
+        Me._ctlLabel_592.TabIndex = 591
+        Me._ctlLabel_592.Text = "EX . HEAVY"
+        Me._ctlLabel_593.AutoSize = True
+        Me._ctlLabel_593.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_593.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_593.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_593.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_593, CType(593, Short))
+        Me._ctlLabel_593.Location = New System.Drawing.Point(287, 791)
+        Me._ctlLabel_593.Name = "_ctlLabel_593"
+        Me._ctlLabel_593.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_593.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_593.TabIndex = 592
+        Me._ctlLabel_594.AutoSize = True
+        Me._ctlLabel_594.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_594.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_594.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_594.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_594, CType(594, Short))
+        Me._ctlLabel_594.Location = New System.Drawing.Point(292, 791)
+        Me._ctlLabel_594.Name = "_ctlLabel_594"
+        Me._ctlLabel_594.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_594.Size = New System.Drawing.Size(0, 10)
+        Me._ctlLabel_594.TabIndex = 593
+        Me._ctlLabel_595.AutoSize = True
+        Me._ctlLabel_595.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_595.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_595.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_595.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_595, CType(595, Short))
+        Me._ctlLabel_595.Location = New System.Drawing.Point(230, 807)
+        Me._ctlLabel_595.Name = "_ctlLabel_595"
+        Me._ctlLabel_595.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_595.Size = New System.Drawing.Size(31, 10)
+        Me._ctlLabel_595.TabIndex = 594
+        Me._ctlLabel_595.Text = "BUSES"
+        Me._ctlLabel_596.AutoSize = True
+        Me._ctlLabel_596.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_596.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_596.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_596.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_596, CType(596, Short))
+        Me._ctlLabel_596.Location = New System.Drawing.Point(8, 822)
+        Me._ctlLabel_596.Name = "_ctlLabel_596"
+        Me._ctlLabel_596.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_596.Size = New System.Drawing.Size(0, 12)
+        Me._ctlLabel_596.TabIndex = 595
+        Me._ctlLabel_616.AutoSize = True
+        Me._ctlLabel_616.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_616.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_616.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_616.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_616, CType(616, Short))
+        Me._ctlLabel_616.Location = New System.Drawing.Point(8, 832)
+        Me._ctlLabel_616.Name = "_ctlLabel_616"
+        Me._ctlLabel_616.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_616.Size = New System.Drawing.Size(0, 12)
+        Me._ctlLabel_616.TabIndex = 596
+        Me._ctlLabel_636.AutoSize = True
+        Me._ctlLabel_636.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_636.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_636.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_636.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_636, CType(636, Short))
+        Me._ctlLabel_636.Location = New System.Drawing.Point(8, 843)
+        Me._ctlLabel_636.Name = "_ctlLabel_636"
+        Me._ctlLabel_636.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_636.Size = New System.Drawing.Size(0, 12)
+        Me._ctlLabel_636.TabIndex = 597
+        Me._ctlLabel_662.AutoSize = True
+        Me._ctlLabel_662.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_662.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_662.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_662.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_662, CType(662, Short))
+        Me._ctlLabel_662.Location = New System.Drawing.Point(8, 853)
+        Me._ctlLabel_662.Name = "_ctlLabel_662"
+        Me._ctlLabel_662.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_662.Size = New System.Drawing.Size(0, 12)
+        Me._ctlLabel_662.TabIndex = 598
+        Me._ctlLabel_699.AutoSize = True
+        Me._ctlLabel_699.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_699.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_699.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_699.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_699, CType(699, Short))
+        Me._ctlLabel_699.Location = New System.Drawing.Point(3, 866)
+        Me._ctlLabel_699.Name = "_ctlLabel_699"
+        Me._ctlLabel_699.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_699.Size = New System.Drawing.Size(430, 13)
+        Me._ctlLabel_699.TabIndex = 599
+        Me._ctlLabel_699.Text = "APPLICABLE ONLY IN INDIANA , LOUISIANA , OHIO , VERMONT AND WEST VIRGINIA :"
+        Me._ctlLabel_700.AutoSize = True
+        Me._ctlLabel_700.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_700.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_700.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_700.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_700, CType(700, Short))
+        Me._ctlLabel_700.Location = New System.Drawing.Point(2, 879)
+        Me._ctlLabel_700.Name = "_ctlLabel_700"
+        Me._ctlLabel_700.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_700.Size = New System.Drawing.Size(729, 13)
+        Me._ctlLabel_700.TabIndex = 600
+        Me._ctlLabel_700.Text = "IF THE COMPANY TO WHICH I AM APPLYING OFFERS UNINSURED MOTORISTS (UM) COVERAGE IN " & _
+        "MY STATE, I ACKNOWLEDGE THAT (UM) HAS"
+        Me._ctlLabel_701.AutoSize = True
+        Me._ctlLabel_701.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_701.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_701.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_701.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_701, CType(701, Short))
+        Me._ctlLabel_701.Location = New System.Drawing.Point(2, 891)
+        Me._ctlLabel_701.Name = "_ctlLabel_701"
+        Me._ctlLabel_701.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_701.Size = New System.Drawing.Size(750, 13)
+        Me._ctlLabel_701.TabIndex = 601
+        Me._ctlLabel_701.Text = "BEEN EXPLAINED TO ME, AND I HAVE BEEN OFFERED THE OPTION OF SELECTING UM LIMITS E" & _
+        "QUAL TO MY LIABILITY LIMITS, UM LIMITS LOWER "
+        Me._ctlLabel_702.AutoSize = True
+        Me._ctlLabel_702.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_702.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_702.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_702.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_702, CType(702, Short))
+        Me._ctlLabel_702.Location = New System.Drawing.Point(110, 866)
+        Me._ctlLabel_702.Name = "_ctlLabel_702"
+        Me._ctlLabel_702.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_702.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_702.TabIndex = 602
+        Me._ctlLabel_703.AutoSize = True
+        Me._ctlLabel_703.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_703.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_703.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_703.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_703, CType(703, Short))
+        Me._ctlLabel_703.Location = New System.Drawing.Point(150, 866)
+        Me._ctlLabel_703.Name = "_ctlLabel_703"
+        Me._ctlLabel_703.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_703.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_703.TabIndex = 603
+        Me._ctlLabel_704.AutoSize = True
+        Me._ctlLabel_704.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_704.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_704.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_704.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_704, CType(704, Short))
+        Me._ctlLabel_704.Location = New System.Drawing.Point(157, 866)
+        Me._ctlLabel_704.Name = "_ctlLabel_704"
+        Me._ctlLabel_704.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_704.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_704.TabIndex = 604
+        Me._ctlLabel_705.AutoSize = True
+        Me._ctlLabel_705.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_705.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_705.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_705.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_705, CType(705, Short))
+        Me._ctlLabel_705.Location = New System.Drawing.Point(208, 866)
+        Me._ctlLabel_705.Name = "_ctlLabel_705"
+        Me._ctlLabel_705.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_705.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_705.TabIndex = 605
+        Me._ctlLabel_706.AutoSize = True
+        Me._ctlLabel_706.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_706.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_706.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_706.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_706, CType(706, Short))
+        Me._ctlLabel_706.Location = New System.Drawing.Point(215, 866)
+        Me._ctlLabel_706.Name = "_ctlLabel_706"
+        Me._ctlLabel_706.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_706.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_706.TabIndex = 606
+        Me._ctlLabel_707.AutoSize = True
+        Me._ctlLabel_707.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_707.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_707.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_707.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_707, CType(707, Short))
+        Me._ctlLabel_707.Location = New System.Drawing.Point(239, 866)
+        Me._ctlLabel_707.Name = "_ctlLabel_707"
+        Me._ctlLabel_707.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_707.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_707.TabIndex = 607
+        Me._ctlLabel_708.AutoSize = True
+        Me._ctlLabel_708.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_708.Cursor = System.Windows.Forms.Cursors.Default
+        Me._ctlLabel_708.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._ctlLabel_708.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ctlLabel.SetIndex(_ctlLabel_708, CType(708, Short))
+        Me._ctlLabel_708.Location = New System.Drawing.Point(246, 866)
+        Me._ctlLabel_708.Name = "_ctlLabel_708"
+        Me._ctlLabel_708.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._ctlLabel_708.Size = New System.Drawing.Size(0, 13)
+        Me._ctlLabel_708.TabIndex = 608
+        Me._ctlLabel_709.AutoSize = True
+        Me._ctlLabel_709.BackColor = System.Drawing.Color.White
+        Me._ctlLabel_709.Cursor = System.Windows.Forms.Cursors.Default
+    End Sub
+#End Region 
+End Class
