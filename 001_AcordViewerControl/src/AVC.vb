@@ -9,6 +9,7 @@ Imports gfx = PdfSharp.Drawing
 Imports pg = PdfSharp.Pdf.PdfPage
 Imports fmt = PdfSharp.Drawing.XStringFormat
 Imports PdfSharp.Pdf.Printing
+Imports XFontStyle = PdfSharp.Drawing.XFontStyleEx ' PDFsharp 6 names the style enum XFontStyleEx
 
 Public Class AVC
 
@@ -1474,10 +1475,10 @@ Public Class AVC
 
         Dim byteArr As Byte() = Convert.FromBase64String(Base64ZipString)
         Dim zip As New System.IO.Compression.GZipStream(New MemoryStream(byteArr),
-        IO.Compression.CompressionMode.Decompress)
+        System.IO.Compression.CompressionMode.Decompress)
         Dim count As Integer
         Dim buffer() As Byte
-        Dim memStream As New IO.MemoryStream
+        Dim memStream As New System.IO.MemoryStream
         buffer = New Byte(4096) {}
         count = zip.Read(buffer, 0, buffer.Length)
         Do While count <> 0
@@ -1903,7 +1904,7 @@ Public Class AVC
 
                 End Select
                 Dim pdfFont As New gfx.XFont(fld.Font.FontFamily.Name, fld.Font.Size, pdfFontStyle)
-                Dim lineDrawPen As XPen = New XPen(Color.FromKnownColor(KnownColor.Black))
+                Dim lineDrawPen As XPen = New XPen(XColor.FromKnownColor(XKnownColor.Black))
                 lineDrawPen.Width = 0.5
                 Dim lineDrawBrush As Brush = Brushes.Black
                 Dim sf As New StringFormat
@@ -2140,6 +2141,7 @@ Public Class AVC
         cms.Items.Add(itemmenu2)
 
         cms.Items.Add(New System.Windows.Forms.ToolStripSeparator)
+        txtBox.ContextMenuStrip = cms
     End Sub
 
 End Class

@@ -1,6 +1,7 @@
 Imports PdfSharp
 Imports PdfSharp.Drawing
 Imports PdfSharp.Pdf
+Imports XFontStyle = PdfSharp.Drawing.XFontStyleEx ' PDFsharp 6 names the style enum XFontStyleEx
 Imports System.IO
 
 Partial Public Class PdfViewer
@@ -89,7 +90,7 @@ Partial Public Class PdfViewer
                         l_end = New Point(l_Start.X, CInt(l_Start.Y + sizeinpointY - 0.7))
                     End If
 
-                    gfxas.DrawLine(l_pen, New XPoint(l_Start), New XPoint(l_end))
+                    gfxas.DrawLine(l_pen, New XPoint(l_Start.X, l_Start.Y), New XPoint(l_end.X, l_end.Y))
                 End If
 
             Next eachline '' End "Write Each line on PDF.
@@ -119,7 +120,7 @@ Partial Public Class PdfViewer
                     ' Label text uses the label font one size smaller, in world units, with
                     ' WinAnsi encoding and the font always embedded.
                     Dim Newfont = New System.Drawing.Font(label.Font.FontFamily.Name, CType(label.Font.Size - 1, Single), label.Font.Style, GraphicsUnit.World)
-                    Dim labelFont = New XFont(Newfont, option1)
+                    Dim labelFont = New XFont(Newfont.FontFamily.Name, Newfont.Size, Newfont.Style, option1)
 
                     ' Create an XPen to draw the line
                     Dim pdfpen As New XPen(XColor.FromKnownColor(Color.Transparent.ToKnownColor()))
@@ -162,11 +163,13 @@ Partial Public Class PdfViewer
                         newGraph.DrawImage(imagetodisplay, New Rectangle(0, 0, CInt(imagetodisplay.Width / ratio), CInt(imagetodisplay.Height / ratio)), 0, 0, imagetodisplay.Width, imagetodisplay.Height, GraphicsUnit.Pixel)
                         newGraph.Dispose()
 
-                        newXImage = XImage.FromGdiPlusImage(newBitm)
+                        Dim pngStream As New MemoryStream() : newBitm.Save(pngStream, Imaging.ImageFormat.Png)
+                        newXImage = XImage.FromStream(pngStream)
 
 
-                        gfxas.Graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
-                        gfxas.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                        ' A PDF page has no GDI+ Graphics under PDFsharp 6, so these two hints are left out:
+                        'gfxas.Graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+                        'gfxas.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
                         ' The image goes to the fixed point (10, 0), not to the label's location,
                         ' and its pixel size is used as points.
                         gfxas.DrawImage(newXImage, 10, 0, newBitm.Width, newBitm.Height)
@@ -193,7 +196,7 @@ Partial Public Class PdfViewer
                     Dim Newfont = chk.Font
                     Dim option1 As XPdfFontOptions = New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always)
                     Dim checkFont = New System.Drawing.Font(Newfont.FontFamily.Name, Newfont.Size, Newfont.Style, GraphicsUnit.World)
-                    Dim chkXFont = New XFont(checkFont, option1)
+                    Dim chkXFont = New XFont(checkFont.FontFamily.Name, checkFont.Size, checkFont.Style, option1)
 
 
                     Dim pen1 As XPen = New XPen(XColor.FromKnownColor(XKnownColor.Black))
@@ -223,7 +226,7 @@ Partial Public Class PdfViewer
 
                     Dim _rectangle As New RectangleF(CType(x + 0.7, Single), CType(y + 1.3, Single), CType(_checkWidth - 3, Single), CType(_checkHeight - 3.5, Single))
 
-                    Dim _xrect As New XRect(_rectangle)
+                    Dim _xrect As New XRect(_rectangle.X, _rectangle.Y, _rectangle.Width, _rectangle.Height)
 
                     gfxas.DrawRectangle(pen1, _xrect)
 
@@ -285,7 +288,7 @@ Partial Public Class PdfViewer
             ' There are two fonts. textFont (size - 0.5) measures every string and draws unwrapped
             ' text. FontPdf (size - 1) draws wrapped text and each part of multi-line text.
             Dim Newfont = New System.Drawing.Font(ctrlIn.Font.FontFamily.Name, CType(ctrlIn.Font.Size - 0.5, Single), ctrlIn.Font.Style, GraphicsUnit.World)
-            Dim textFont = New XFont(Newfont, option1)
+            Dim textFont = New XFont(Newfont.FontFamily.Name, Newfont.Size, Newfont.Style, option1)
 
             Dim FontPdf = New XFont(ctrlIn.Font.FontFamily.Name, ctrlIn.Font.Size - 1, _FontStyle)
 

@@ -293,7 +293,9 @@ Public Class Utility
           End If
 
           xPdfPage = PdfSharp.Drawing.XGraphics.FromPdfPage(pdfPage)
-          xPdfImage = PdfSharp.Drawing.XImage.FromGdiPlusImage(bmp)
+          ' PDFsharp 6 takes the page image as PNG bytes rather than as a GDI+ image.
+          Dim pngStream As New IO.MemoryStream() : bmp.Save(pngStream, Imaging.ImageFormat.Png)
+          xPdfImage = PdfSharp.Drawing.XImage.FromStream(pngStream)
           xPdfPage.DrawImage(xPdfImage, 0, 0)
           ' Dispose of objects used
           xPdfImage.Dispose()
