@@ -4,6 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+stubs/Printer/start.sh
 log=$(mktemp)
 status=0
 xvfb-run -a dotnet test InsurancePro.sln 2>&1 | tee "$log" || status=$?
