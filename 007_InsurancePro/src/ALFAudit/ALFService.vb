@@ -18,7 +18,7 @@ Namespace ALFAudit
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="ALFServiceSoap", [Namespace]:="http://www.webservices.example/IPServices")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="ALFServiceSoap", [Namespace]:="http://ws.example/IPServices")>  _
     Public Class ALFService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -117,7 +117,7 @@ Namespace ALFAudit
         
         Public Event GetFilterListFromALFCompleted As GetFilterListFromALFCompletedEventHandler
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/AttachmentDirectory", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/AttachmentDirectory", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function AttachmentDirectory() As String
             ' New Object(-1) {} is a zero-length array, because this operation takes no arguments.
             ' results(0) holds the single return value.
@@ -157,7 +157,7 @@ Namespace ALFAudit
         ''' Like the other blocking calls, this waits on the calling thread and throws a
         ''' SoapException when the service answers with a fault.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/MAX_ATTACHMENT_SIZE", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/MAX_ATTACHMENT_SIZE", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function MAX_ATTACHMENT_SIZE() As Integer
             Dim results() As Object = Me.Invoke("MAX_ATTACHMENT_SIZE", New Object(-1) {})
             Return CType(results(0),Integer)
@@ -189,7 +189,7 @@ Namespace ALFAudit
         ''' file size. The call blocks until the reply arrives and returns the Integer from the
         ''' response.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/LogErrorToALF", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/LogErrorToALF", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LogErrorToALF(ByVal AuthKey As System.Guid, ByVal PRISATROAccount As String, ByVal AppID As System.Guid, ByVal AppVersion As String, ByVal AppLocation As String, ByVal UserName As String, ByVal MachineName As String, ByVal MachineIPAddress As String, ByVal OperatingSystem As String, ByVal ErrType As String, ByVal ErrSeverity As Integer, ByVal ErrMessage As String, ByVal ErrDesc As String, ByVal StackTrace As String, ByVal FileExt As String, <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> ByVal FileData() As Byte) As Integer
             ' The array is matched to the parameters by position, so its order must stay the same
             ' as the parameter list. Because the call is document/literal wrapped, the parameter
@@ -224,7 +224,7 @@ Namespace ALFAudit
         ''' LogErrorToALF. FinishTime, Duration and RequestSizeBytes are strings, so the caller
         ''' decides how they are formatted.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/LogErrorToALFExtended", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/LogErrorToALFExtended", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LogErrorToALFExtended(ByVal AuthKey As System.Guid, ByVal PRISATROAccount As String, ByVal AppID As System.Guid, ByVal AppVersion As String, ByVal AppLocation As String, ByVal UserName As String, ByVal MachineName As String, ByVal MachineIPAddress As String, ByVal OperatingSystem As String, ByVal ErrType As String, ByVal ErrSeverity As Integer, ByVal ErrMessage As String, ByVal ErrDesc As String, ByVal StackTrace As String, ByVal FileExt As String, ByVal ServerName As String, ByVal TransactionCategory As String, ByVal TransactionType As String, ByVal FinishTime As String, ByVal Duration As String, ByVal RequestUrl As String, ByVal MethodName As String, ByVal RequestSizeBytes As String) As Integer
             Dim results() As Object = Me.Invoke("LogErrorToALFExtended", New Object() {AuthKey, PRISATROAccount, AppID, AppVersion, AppLocation, UserName, MachineName, MachineIPAddress, OperatingSystem, ErrType, ErrSeverity, ErrMessage, ErrDesc, StackTrace, FileExt, ServerName, TransactionCategory, TransactionType, FinishTime, Duration, RequestUrl, MethodName, RequestSizeBytes})
             Return CType(results(0),Integer)
@@ -248,7 +248,7 @@ Namespace ALFAudit
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/LogAuditToALF", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/LogAuditToALF", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LogAuditToALF(ByVal AuthKey As System.Guid, ByVal PRISATROAccount As String, ByVal AppID As System.Guid, ByVal AppVersion As String, ByVal AppLocation As String, ByVal UserName As String, ByVal MachineName As String, ByVal MachineIPAddress As String, ByVal OperatingSystem As String, ByVal ChangeType As String, ByVal OrigValues As String, ByVal NewValues As String) As Integer
             Dim results() As Object = Me.Invoke("LogAuditToALF", New Object() {AuthKey, PRISATROAccount, AppID, AppVersion, AppLocation, UserName, MachineName, MachineIPAddress, OperatingSystem, ChangeType, OrigValues, NewValues})
             Return CType(results(0),Integer)
@@ -272,7 +272,7 @@ Namespace ALFAudit
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/LogAuditToALFExtended", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/LogAuditToALFExtended", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LogAuditToALFExtended(ByVal AuthKey As System.Guid, ByVal PRISATROAccount As String, ByVal AppID As System.Guid, ByVal AppVersion As String, ByVal AppLocation As String, ByVal UserName As String, ByVal MachineName As String, ByVal MachineIPAddress As String, ByVal OperatingSystem As String, ByVal ChangeType As String, ByVal OrigValues As String, ByVal ServerName As String, ByVal TransactionCategory As String, ByVal TransactionType As String, ByVal FinishTime As String, ByVal Duration As String, ByVal RequestUrl As String, ByVal MethodName As String, ByVal RequestSizeBytes As String, ByVal NewValues As String) As Integer
             ' NewValues is last here, after RequestSizeBytes, while in LogAuditToALF it directly
             ' follows OrigValues. Code switching between the two calls has to move that argument,
@@ -305,7 +305,7 @@ Namespace ALFAudit
         ''' AppID is a String here, while the logging calls take a Guid, so the caller converts it.
         ''' The reply is deserialized into a DataTable whose columns come from the response schema.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/GetLogEntriesFromALF", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/GetLogEntriesFromALF", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetLogEntriesFromALF(ByVal AuthKey As System.Guid, ByVal LogType As LogEntryType, ByVal FromDate As Date, ByVal ToDate As Date, ByVal PRISATROAccount As String, ByVal AppID As String, ByVal AppVersion As String, ByVal AppLocation As String, ByVal UserName As String, ByVal MachineName As String, ByVal OperatingSystem As String, ByVal EntryType As String, ByVal Contains As String) As System.Data.DataTable
             Dim results() As Object = Me.Invoke("GetLogEntriesFromALF", New Object() {AuthKey, LogType, FromDate, ToDate, PRISATROAccount, AppID, AppVersion, AppLocation, UserName, MachineName, OperatingSystem, EntryType, Contains})
             Return CType(results(0),System.Data.DataTable)
@@ -335,7 +335,7 @@ Namespace ALFAudit
         ''' LogType and FilterType are enums serialized by name, so the names used on both sides
         ''' have to match. The list covers the FromDate to ToDate range for one AppID.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.webservices.example/IPServices/GetFilterListFromALF", RequestNamespace:="http://www.webservices.example/IPServices", ResponseNamespace:="http://www.webservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ws.example/IPServices/GetFilterListFromALF", RequestNamespace:="http://ws.example/IPServices", ResponseNamespace:="http://ws.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetFilterListFromALF(ByVal AuthKey As System.Guid, ByVal LogType As LogEntryType, ByVal FilterType As EntryFilterType, ByVal FromDate As Date, ByVal ToDate As Date, ByVal AppID As String) As String()
             Dim results() As Object = Me.Invoke("GetFilterListFromALF", New Object() {AuthKey, LogType, FilterType, FromDate, ToDate, AppID})
             Return CType(results(0),String())

@@ -14,7 +14,7 @@ Namespace IPLicensing
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="LicenseCheckSoap", [Namespace]:="http://service.example/")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="LicenseCheckSoap", [Namespace]:="http://services.example/")>  _
     Public Class LicenseCheck
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -73,7 +73,7 @@ Namespace IPLicensing
         Public Event PostTIPSCompleted As PostTIPSCompletedEventHandler
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://service.example/PostTIPS", RequestNamespace:="http://service.example/", ResponseNamespace:="http://service.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/PostTIPS", RequestNamespace:="http://services.example/", ResponseNamespace:="http://services.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub PostTIPS(ByVal auth As String, ByVal accountID As String, ByVal ConfigXML As String, ByVal InsuranceProVersion As String, ByVal OS As String, ByVal ServicePack As String, ByVal DotNetVersion As String, ByVal MachineName As String, ByVal IPAddress As String)
             ' A failed call throws here, unlike the Async form, which reports the error through
             ' PostTIPSCompleted.

@@ -18,7 +18,7 @@ Namespace IPServicesData
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="DataSoap", [Namespace]:="http://www.agencydata.example/data")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="DataSoap", [Namespace]:="http://services.example/data")>  _
     Public Class Data
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -204,7 +204,7 @@ Namespace IPServicesData
         Public Event GetPrefillobjectsCompleted As GetPrefillobjectsCompletedEventHandler
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetSupplementals", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetSupplementals", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetSupplementals(ByVal auth As String, ByVal ipconfig As IPSystem, ByVal filter As SupplementalDbFilter) As Supplemental()
             ' The string must equal this method's name, because Invoke finds the operation's SOAP
             ' metadata by that name. The array must follow the parameter order. Server faults and
@@ -249,7 +249,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/SaveSupplemental", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/SaveSupplemental", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SaveSupplemental(ByVal auth As String, ByVal ipconfig As IPSystem, ByVal supplemental As Supplemental) As Supplemental
             ' Sends the whole supplemental and returns the object the service sends back. Use the
             ' returned instance, not the argument, to see what was stored.
@@ -281,7 +281,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/SaveSupplementalOnly", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/SaveSupplementalOnly", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SaveSupplementalOnly(ByVal auth As String, ByVal ipconfig As IPSystem, ByVal supplemental As Supplemental) As Supplemental
             ' A separate operation from SaveSupplemental with the same signature. Which one the
             ' service runs depends only on this name and the action URI above, so the two must not
@@ -312,7 +312,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetPaymentMethods", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetPaymentMethods", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetPaymentMethods(ByVal authKey As System.Guid, ByVal configXML As String) As String()
             ' This operation takes authKey as a Guid and configXML as a string, while the
             ' supplemental operations take a string auth and an IPSystem. Each signature follows
@@ -346,7 +346,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetClientNamesByPolicyActiveDate", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetClientNamesByPolicyActiveDate", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetClientNamesByPolicyActiveDate(ByVal authKey As System.Guid, ByVal configXML As String, ByVal startDate As Date, ByVal endDate As Date) As String()
             ' Both dates are value types and are always sent. A Date left unset goes out as
             ' Date.MinValue, not as an omitted bound.
@@ -378,7 +378,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetCompanyNames", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetCompanyNames", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetCompanyNames(ByVal authKey As System.Guid, ByVal configXML As String) As String()
             ' Same shape as GetPaymentMethods: a key and configuration in, a string list out.
             Dim results() As Object = Me.Invoke("GetCompanyNames", New Object() {authKey, configXML})
@@ -407,7 +407,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetEndorsementHistory", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetEndorsementHistory", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetEndorsementHistory(ByVal authKey As System.Guid, ByVal configXML As String, ByVal criteria() As IPCriteria) As System.Data.DataTable
             ' Criteria go as an array of IPCriteria, and the service returns a DataTable. The
             ' table arrives with its schema, so column types match what the service sent.
@@ -439,7 +439,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/SaveEndorsement", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/SaveEndorsement", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SaveEndorsement(ByVal authKey As System.Guid, ByVal configXML As String, ByVal policyID As Integer, ByVal policyType As Integer, ByVal table As System.Data.DataTable) As Integer
             ' A DataTable argument must have a non-empty TableName, or XML serialization throws
             ' before anything is sent. The Integer result defaults to 0 if element 0 is Nothing.
@@ -472,7 +472,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetCommissions", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetCommissions", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetCommissions(ByVal authKey As System.Guid, ByVal configXML As String, ByVal criteria() As IPCriteria) As System.Data.DataTable
             ' Same request shape as GetEndorsementHistory, against the commissions operation.
             Dim results() As Object = Me.Invoke("GetCommissions", New Object() {authKey, configXML, criteria})
@@ -501,7 +501,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetAgent", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetAgent", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAgent(ByVal authKey As String, ByVal configXML As String, ByVal ID As Integer) As Agent
             ' Here the key is a string, not a Guid, and the Agent comes back as a typed object
             ' rather than a table. Nothing comes back when the result is absent.
@@ -533,7 +533,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/InsertOrUpdateCommission", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/InsertOrUpdateCommission", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function InsertOrUpdateCommission(ByVal authKey As String, ByVal configXML As String, ByVal commission As Commission) As Integer
             ' Takes a typed Commission, unlike SaveCommission, which takes a DataTable. The
             ' Integer comes back from the service; if element 0 is Nothing, the cast yields 0.
@@ -565,7 +565,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/SaveCommission", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/SaveCommission", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SaveCommission(ByVal authKey As System.Guid, ByVal configXML As String, ByVal table As System.Data.DataTable) As Integer
             ' The table needs a TableName for XML serialization, as with SaveEndorsement.
             Dim results() As Object = Me.Invoke("SaveCommission", New Object() {authKey, configXML, table})
@@ -595,7 +595,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetPayments", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetPayments", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetPayments(ByVal authKey As System.Guid, ByVal configXML As String, ByVal bankID As Integer, ByVal startDate As Date, ByVal endDate As Date) As System.Data.DataSet
             ' Returns a DataSet, which may hold several related tables, rather than a single
             ' DataTable. Both dates are always sent.
@@ -626,7 +626,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/SetPaymentsExportedStatus", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/SetPaymentsExportedStatus", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub SetPaymentsExportedStatus(ByVal authKey As System.Guid, ByVal configXML As String, ByVal paymentIDs() As Integer, ByVal exported As Boolean)
             ' No return value. The only sign of failure is an exception thrown from Invoke.
             Me.Invoke("SetPaymentsExportedStatus", New Object() {authKey, configXML, paymentIDs, exported})
@@ -662,7 +662,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetPayToNames", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetPayToNames", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetPayToNames(ByVal authKey As System.Guid, ByVal configXML As String) As String()
             ' Another name list operation, with the same shape as GetCompanyNames.
             Dim results() As Object = Me.Invoke("GetPayToNames", New Object() {authKey, configXML})
@@ -691,7 +691,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/SetChecksExportedStatus", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/SetChecksExportedStatus", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub SetChecksExportedStatus(ByVal authKey As System.Guid, ByVal configXML As String, ByVal checkIDs() As Integer, ByVal exported As Boolean)
             ' Mirrors SetPaymentsExportedStatus for checks. It returns nothing and reports failure
             ' only by exception.
@@ -721,7 +721,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetChecks", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetChecks", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetChecks(ByVal authKey As System.Guid, ByVal configXML As String, ByVal bankID As Integer, ByVal startDate As Date, ByVal endDate As Date, ByVal printedOnly As Boolean, ByVal qbExported As Integer) As System.Data.DataSet
             ' Seven positional arguments. printedOnly and qbExported are sent as given, and their
             ' meaning is defined by the service.
@@ -752,7 +752,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetBankAccounts", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetBankAccounts", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetBankAccounts(ByVal authKey As System.Guid, ByVal configXML As String) As System.Data.DataTable
             ' Returns a single DataTable rather than a DataSet.
             Dim results() As Object = Me.Invoke("GetBankAccounts", New Object() {authKey, configXML})
@@ -781,7 +781,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/AddNote", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/AddNote", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function AddNote(ByVal authKey As String, ByVal configXML As String, ByVal Note As Note) As Integer
             ' The key is a string here. The parameter name Note is also the element name on the
             ' wire, so keep its spelling.
@@ -813,7 +813,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/CheckAndResetDefaultLetterTemplates", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/CheckAndResetDefaultLetterTemplates", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub CheckAndResetDefaultLetterTemplates(ByVal authKey As String, ByVal ipsys As IPSystem)
             ' No result is returned. Calling this blocks until the service finishes or throws.
             Me.Invoke("CheckAndResetDefaultLetterTemplates", New Object() {authKey, ipsys})
@@ -844,7 +844,7 @@ Namespace IPServicesData
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencydata.example/data/GetPrefillobjects", RequestNamespace:="http://www.agencydata.example/data", ResponseNamespace:="http://www.agencydata.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/data/GetPrefillobjects", RequestNamespace:="http://services.example/data", ResponseNamespace:="http://services.example/data", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetPrefillobjects(ByVal authKey As System.Guid, ByVal configXML As String, ByVal Clientid As Integer) As wsPrefillObject()
             ' Element 0 holds an array of wsPrefillObject. It is Nothing when the result is
             ' absent.

@@ -14,7 +14,7 @@ Namespace IPServicesDatabase
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="DatabaseSoap", [Namespace]:="http://ipdatabase.org/")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="DatabaseSoap", [Namespace]:="http://servicehost.example/")>  _
     Public Class Database
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -129,7 +129,7 @@ Namespace IPServicesDatabase
         ''' must all match the service exactly. A mismatch is rejected by the server or fails during
         ''' deserialisation. The same rule applies to every operation attribute below.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/GetSystems", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/GetSystems", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetSystems(ByVal strAuthenticate As String) As IPSystem()
             ' The method name passed to Invoke must equal this function's own name, because the
             ' base class finds the attributed method by that string. The array order must follow
@@ -175,7 +175,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/GetAvailableDatabaseServers", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/GetAvailableDatabaseServers", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAvailableDatabaseServers(ByVal strAuthenticate As String) As System.Data.DataSet
             Dim results() As Object = Me.Invoke("GetAvailableDatabaseServers", New Object() {strAuthenticate})
             Return CType(results(0),System.Data.DataSet)
@@ -199,7 +199,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/GetEligibleDatabaseServersForNewSystem", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/GetEligibleDatabaseServersForNewSystem", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetEligibleDatabaseServersForNewSystem(ByVal strAuthenticate As String, ByVal IsAdmin As Boolean) As System.Data.DataSet
             Dim results() As Object = Me.Invoke("GetEligibleDatabaseServersForNewSystem", New Object() {strAuthenticate, IsAdmin})
             Return CType(results(0),System.Data.DataSet)
@@ -227,7 +227,7 @@ Namespace IPServicesDatabase
         ''' CreateNewDatabase has no return value, so the only sign of success is that no exception
         ''' was thrown. Its async event carries only Error, Cancelled and UserState.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/CreateNewDatabase", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/CreateNewDatabase", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub CreateNewDatabase(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String, ByVal strDBUser As String, ByVal strDBPass As String)
             ' The five values go in this order: authentication string, server, database name,
             ' user, password. The server matches them by position within the wrapped element.
@@ -258,7 +258,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/EmptyAndPrefillDatabase", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/EmptyAndPrefillDatabase", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub EmptyAndPrefillDatabase(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String)
             Me.Invoke("EmptyAndPrefillDatabase", New Object() {strAuthenticate, strServer, strDBName})
         End Sub
@@ -281,7 +281,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/UpdateDBAgencyInfoAccount", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/UpdateDBAgencyInfoAccount", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub UpdateDBAgencyInfoAccount(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String, ByVal strAgencyName As String, ByVal strAgencyID As String)
             Me.Invoke("UpdateDBAgencyInfoAccount", New Object() {strAuthenticate, strServer, strDBName, strAgencyName, strAgencyID})
         End Sub
@@ -304,7 +304,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/CreateAndPrefillNewDatabase", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/CreateAndPrefillNewDatabase", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub CreateAndPrefillNewDatabase(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String, ByVal strDBUser As String, ByVal strDBPass As String)
             Me.Invoke("CreateAndPrefillNewDatabase", New Object() {strAuthenticate, strServer, strDBName, strDBUser, strDBPass})
         End Sub
@@ -327,7 +327,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/DeleteDatabase", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/DeleteDatabase", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub DeleteDatabase(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String, ByVal strDBUser As String, ByVal iIDCentralDB As Integer, ByVal strGUID As String)
             Me.Invoke("DeleteDatabase", New Object() {strAuthenticate, strServer, strDBName, strDBUser, iIDCentralDB, strGUID})
         End Sub
@@ -355,7 +355,7 @@ Namespace IPServicesDatabase
         ''' arguments must stay in this order, and they are identical in order to the first fourteen
         ''' of UpdateSupportingDatabases.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/InsertSupportingDatabases", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/InsertSupportingDatabases", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function InsertSupportingDatabases(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String, ByVal strDBUser As String, ByVal strDBPass As String, ByVal strFTPServer As String, ByVal strFTPUser As String, ByVal strFTPPass As String, ByVal strFTPDirectory As String, ByVal strPRISATROAccount As String, ByVal strAgencyName As String, ByVal iUsers As Integer, ByVal strStatus As String, ByVal strGUID As String) As Integer
             Dim results() As Object = Me.Invoke("InsertSupportingDatabases", New Object() {strAuthenticate, strServer, strDBName, strDBUser, strDBPass, strFTPServer, strFTPUser, strFTPPass, strFTPDirectory, strPRISATROAccount, strAgencyName, iUsers, strStatus, strGUID})
             ' CType unboxes the first result. A missing return value would fail here, so the
@@ -381,7 +381,7 @@ Namespace IPServicesDatabase
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/UpdateSupportingDatabases", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/UpdateSupportingDatabases", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub UpdateSupportingDatabases(ByVal strAuthenticate As String, ByVal strServer As String, ByVal strDBName As String, ByVal strDBUser As String, ByVal strDBPass As String, ByVal strFTPServer As String, ByVal strFTPUser As String, ByVal strFTPPass As String, ByVal strFTPDirectory As String, ByVal strPRISATROAccount As String, ByVal strAgencyName As String, ByVal iUsers As Integer, ByVal strStatus As String, ByVal strGUID As String, ByVal iIDLocalDB As Integer, ByVal iIDCentralDB As Integer)
             Me.Invoke("UpdateSupportingDatabases", New Object() {strAuthenticate, strServer, strDBName, strDBUser, strDBPass, strFTPServer, strFTPUser, strFTPPass, strFTPDirectory, strPRISATROAccount, strAgencyName, iUsers, strStatus, strGUID, iIDLocalDB, iIDCentralDB})
         End Sub
@@ -409,7 +409,7 @@ Namespace IPServicesDatabase
         ''' configXML is sent as an ordinary string element, so it is escaped as text rather than
         ''' embedded as markup.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipdatabase.org/MigrateSupplementalFiles", RequestNamespace:="http://ipdatabase.org/", ResponseNamespace:="http://ipdatabase.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://servicehost.example/MigrateSupplementalFiles", RequestNamespace:="http://servicehost.example/", ResponseNamespace:="http://servicehost.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub MigrateSupplementalFiles(ByVal authKey As System.Guid, ByVal configXML As String)
             Me.Invoke("MigrateSupplementalFiles", New Object() {authKey, configXML})
         End Sub

@@ -17,7 +17,7 @@ Namespace IPServicesInstallConfig
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="IPConfigurationSoap", [Namespace]:="http://www.agencyhub.example/IPServices")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="IPConfigurationSoap", [Namespace]:="http://services.example/IPServices")>  _
     Public Class IPConfiguration
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -136,7 +136,7 @@ Namespace IPServicesInstallConfig
         ''' the request is routed and its wrapped parameters are read by them. Changing any of them
         ''' breaks every call to this operation.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetConfigReverseLookup", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetConfigReverseLookup", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetConfigReverseLookup(ByVal authKey As System.Guid, ByVal configXML As String) As AccountInfo
             ' Invoke finds this method by the name given, reads its SOAP attribute and serializes
             ' the array by position against its parameters. The string must therefore match the
@@ -179,7 +179,7 @@ Namespace IPServicesInstallConfig
         ''' authKey is a String here, as in GetConfigReverseLookupWithServerConfigFields and
         ''' GetAWSConfig, while the other operations take a Guid. Callers pass its text form.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetIPSystemInfo", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetIPSystemInfo", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetIPSystemInfo(ByVal auth As String, ByVal agencyId As String, ByVal agencyUniqueId As String) As IPSystem
             Dim results() As Object = Me.Invoke("GetIPSystemInfo", New Object() {auth, agencyId, agencyUniqueId})
             Return CType(results(0),IPSystem)
@@ -207,8 +207,8 @@ Namespace IPServicesInstallConfig
         ''' The action string is split over two lines and joined with &amp;, and the joined text
         ''' must still end in the exact operation name.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetConfigReverseLookupWithServerConfigF"& _ 
-            "ields", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetConfigReverseLookupWithServerConfigF"& _ 
+            "ields", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetConfigReverseLookupWithServerConfigFields(ByVal authKey As String, ByVal dbID As String, ByVal dbUser As String, ByVal dbPassword As String) As AccountInfo
             Dim results() As Object = Me.Invoke("GetConfigReverseLookupWithServerConfigFields", New Object() {authKey, dbID, dbUser, dbPassword})
             Return CType(results(0),AccountInfo)
@@ -232,7 +232,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetConfigurationIntegration", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetConfigurationIntegration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetConfigurationIntegration(ByVal authKey As System.Guid, ByVal UniqueID As String, ByVal Username As String, ByVal Password As String) As ServerConfig
             Dim results() As Object = Me.Invoke("GetConfigurationIntegration", New Object() {authKey, UniqueID, Username, Password})
             Return CType(results(0),ServerConfig)
@@ -256,7 +256,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetConfiguration", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetConfiguration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetConfiguration(ByVal authKey As System.Guid, ByVal account As AccountInfo) As ServerConfig
             Dim results() As Object = Me.Invoke("GetConfiguration", New Object() {authKey, account})
             Return CType(results(0),ServerConfig)
@@ -280,7 +280,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetConfigurationLegacy", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetConfigurationLegacy", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetConfigurationLegacy(ByVal authKey As System.Guid, ByVal accountID As String, ByVal uniqueID As String) As String
             Dim results() As Object = Me.Invoke("GetConfigurationLegacy", New Object() {authKey, accountID, uniqueID})
             Return CType(results(0),String)
@@ -304,7 +304,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetDBConfiguration", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetDBConfiguration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetDBConfiguration(ByVal authKey As System.Guid, ByVal strUniqueID As String) As String
             Dim results() As Object = Me.Invoke("GetDBConfiguration", New Object() {authKey, strUniqueID})
             Return CType(results(0),String)
@@ -328,7 +328,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetRackspaceConfig", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetRackspaceConfig", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetRackspaceConfig(ByVal authKey As System.Guid) As RackspaceInfo
             Dim results() As Object = Me.Invoke("GetRackspaceConfig", New Object() {authKey})
             Return CType(results(0),RackspaceInfo)
@@ -352,7 +352,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetAWSConfig", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetAWSConfig", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAWSConfig(ByVal authKey As String) As AwsInfo
             Dim results() As Object = Me.Invoke("GetAWSConfig", New Object() {authKey})
             Return CType(results(0),AwsInfo)
@@ -376,7 +376,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetConfigurationsByAccountNumber", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetConfigurationsByAccountNumber", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetConfigurationsByAccountNumber(ByVal authKey As System.Guid, ByVal AccountNumber As String) As ServerConfig()
             Dim results() As Object = Me.Invoke("GetConfigurationsByAccountNumber", New Object() {authKey, AccountNumber})
             ' The result can be Nothing or a zero-length array, so callers should test for both
@@ -402,7 +402,7 @@ Namespace IPServicesInstallConfig
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyhub.example/IPServices/GetAccountInformationByAccountNumber", RequestNamespace:="http://www.agencyhub.example/IPServices", ResponseNamespace:="http://www.agencyhub.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetAccountInformationByAccountNumber", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAccountInformationByAccountNumber(ByVal authKey As System.Guid, ByVal AccountNumber As String) As AccountInfo()
             Dim results() As Object = Me.Invoke("GetAccountInformationByAccountNumber", New Object() {authKey, AccountNumber})
             ' The result can be Nothing or a zero-length array, so callers should test for both

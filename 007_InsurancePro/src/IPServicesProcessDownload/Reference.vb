@@ -9,7 +9,7 @@ Namespace IPServicesProcessDownload
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="ProcessDownloadSoap", [Namespace]:="http://ipprocdown.org/")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="ProcessDownloadSoap", [Namespace]:="http://procdown.example/")>  _
     Public Class ProcessDownload
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -71,7 +71,7 @@ Namespace IPServicesProcessDownload
         
         Public Event GetDownloadInfoCompleted As GetDownloadInfoCompletedEventHandler
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipprocdown.org/ProcessDownloadFile", RequestNamespace:="http://ipprocdown.org/", ResponseNamespace:="http://ipprocdown.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://procdown.example/ProcessDownloadFile", RequestNamespace:="http://procdown.example/", ResponseNamespace:="http://procdown.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ProcessDownloadFile(ByVal strDownloadContents As String, ByVal strAgencyID As String, ByVal strDBServer As String, ByVal strDBUser As String, ByVal strDBPass As String) As String
             ' Invoke returns the response parts in order, and element 0 is the return value.
             Dim results() As Object = Me.Invoke("ProcessDownloadFile", New Object() {strDownloadContents, strAgencyID, strDBServer, strDBUser, strDBPass})
@@ -100,7 +100,7 @@ Namespace IPServicesProcessDownload
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://ipprocdown.org/GetDownloadInfo", RequestNamespace:="http://ipprocdown.org/", ResponseNamespace:="http://ipprocdown.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://procdown.example/GetDownloadInfo", RequestNamespace:="http://procdown.example/", ResponseNamespace:="http://procdown.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetDownloadInfo(ByVal authKey As System.Guid) As String
             Dim results() As Object = Me.Invoke("GetDownloadInfo", New Object() {authKey})
             Return CType(results(0),String)

@@ -7,7 +7,7 @@ Namespace IPServicesReportError
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="ReportErrorSoap", [Namespace]:="http://www.telvezo.com/IPServices")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="ReportErrorSoap", [Namespace]:="http://www.services.example/IPServices")>  _
     Public Class ReportError
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -77,7 +77,7 @@ Namespace IPServicesReportError
         ''' method name CallReportError. Renaming the method without keeping it in step with the
         ''' Invoke string breaks the call.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.telvezo.com/IPServices/ReportError", RequestElementName:="ReportError", RequestNamespace:="http://www.telvezo.com/IPServices", ResponseElementName:="ReportErrorResponse", ResponseNamespace:="http://www.telvezo.com/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/ReportError", RequestElementName:="ReportError", RequestNamespace:="http://www.services.example/IPServices", ResponseElementName:="ReportErrorResponse", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function CallReportError(ByVal strAuthenticate As String, ByVal strSubject As String, ByVal strBody As String, ByVal byAttachment()() As Byte) As <System.Xml.Serialization.XmlElementAttribute("ReportErrorResult")> String
             ' Each inner array of byAttachment is one attachment, serialized as its own base64
             ' element.
@@ -107,7 +107,7 @@ Namespace IPServicesReportError
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.telvezo.com/IPServices/ReportErrorWithAttachments", RequestNamespace:="http://www.telvezo.com/IPServices", ResponseNamespace:="http://www.telvezo.com/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/ReportErrorWithAttachments", RequestNamespace:="http://www.services.example/IPServices", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ReportErrorWithAttachments(ByVal strSubject As String, ByVal strBody As String, ByVal filenames() As String, ByVal files()() As Byte) As String
             ' filenames and files are sent as two independent arrays, and nothing here checks that
             ' their lengths match.
@@ -133,7 +133,7 @@ Namespace IPServicesReportError
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.telvezo.com/IPServices/ReportFTPError", RequestNamespace:="http://www.telvezo.com/IPServices", ResponseNamespace:="http://www.telvezo.com/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/ReportFTPError", RequestNamespace:="http://www.services.example/IPServices", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub ReportFTPError(ByVal authKey As System.Guid, ByVal AccountID As String, ByVal UniqueID As System.Guid, ByVal xmlServerConfig As String, ByVal ErrorMessage As String)
             ' The operation has no return value, so nothing is read from Invoke's result. A server
             ' fault still surfaces as an exception.

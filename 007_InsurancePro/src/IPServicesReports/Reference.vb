@@ -17,7 +17,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class AccountInfo
         
         Private accountIDField As String
@@ -56,7 +56,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPReturnDataset
         
         Private dataField As System.Data.DataSet
@@ -109,7 +109,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IncomeExpenseReportLineItem
         
         Private typeField As String
@@ -159,7 +159,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IncomeExpenseReportResult
         
         Private statusField As String
@@ -256,7 +256,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IncomeSummaryReportResult
         
         Private statusField As String
@@ -385,7 +385,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPReportData
         
         Private reportDescriptionField As IPReport
@@ -446,7 +446,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPReport
         
         ''' <summary>
@@ -741,7 +741,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPReportParameter
         
         Private idField As Integer
@@ -807,7 +807,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPReportRequestParameter
         
         Private reportParameterIDField As Integer
@@ -847,7 +847,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPReportRequest
         
         Private reportIDField As Integer
@@ -933,7 +933,7 @@ Namespace IPServicesReports
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ipreports.org/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://reportservice.example/")>  _
     Public Class IPSystem
         
         Private accountIDField As String

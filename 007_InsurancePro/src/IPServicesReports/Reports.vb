@@ -19,7 +19,7 @@ Namespace IPServicesReports
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="ReportsSoap", [Namespace]:="http://analytics.example/"),  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="ReportsSoap", [Namespace]:="http://reportservice.example/"),  _
      System.Xml.Serialization.XmlIncludeAttribute(GetType(IPReportRequestParameter()))>  _
     Public Class Reports
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
@@ -153,7 +153,7 @@ Namespace IPServicesReports
         
         Public Event RunWelcomeScreenReport2Completed As RunWelcomeScreenReport2CompletedEventHandler
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/GetAvailableReports", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/GetAvailableReports", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAvailableReports(ByVal authKey As String, ByVal Account As AccountInfo, ByVal Flags As String) As IPReport()
             ' Invoke uses this name string to find the method in this class and read its SOAP
             ' attribute. The string has to stay in step with the method name. The order of the
@@ -198,7 +198,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/GetLastModifiedReportDate", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/GetLastModifiedReportDate", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetLastModifiedReportDate(ByVal authKey As String, ByVal Account As AccountInfo, ByVal Flags As String) As Date
             ' The result is cast straight to Date. If the server's reply does not deserialize to a
             ' Date, the cast fails here and not in the caller.
@@ -224,7 +224,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunReport(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal Report As IPReportRequest) As IPReportData
             ' Report and ipsys are serialized as they are, with no checks on the client side.
             ' Missing or invalid fields are reported by the server as a fault.
@@ -256,7 +256,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunIncomeSummaryReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunIncomeSummaryReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunIncomeSummaryReport(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal LocationID As Integer, ByVal BeginDate As Date, ByVal EndDate As Date) As IncomeSummaryReportResult
             ' Takes a single location. RunIncomeSummaryReport2 takes an array of locations and
             ' returns the same result type.
@@ -282,7 +282,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunIncomeSummaryReport2", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunIncomeSummaryReport2", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunIncomeSummaryReport2(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal LocationID() As Integer, ByVal BeginDate As Date, ByVal EndDate As Date) As IncomeSummaryReportResult
             ' LocationID is an array here. An empty array or Nothing is sent unchanged, and the
             ' server decides what that means.
@@ -308,7 +308,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunIncomeExpenseReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunIncomeExpenseReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunIncomeExpenseReport(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal LocationID As Integer, ByVal BeginDate As Date, ByVal EndDate As Date) As IncomeExpenseReportResult
             ' Takes a single location. RunIncomeExpenseReport2 takes an array of locations and
             ' returns the same result type.
@@ -334,7 +334,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunIncomeExpenseReport2", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunIncomeExpenseReport2", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunIncomeExpenseReport2(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal LocationID() As Integer, ByVal BeginDate As Date, ByVal EndDate As Date) As IncomeExpenseReportResult
             ' Array form of RunIncomeExpenseReport. The array is serialized in the order given.
             Dim results() As Object = Me.Invoke("RunIncomeExpenseReport2", New Object() {authKey, ipsys, LocationID, BeginDate, EndDate})
@@ -359,7 +359,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/InsertOrUpdateReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/InsertOrUpdateReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function InsertOrUpdateReport(ByVal authKey As String, ByVal Report As IPReport) As IPReport
             ' The server returns a report object. Callers should keep using the returned object
             ' and not the one they sent, since the server may fill in values during an insert.
@@ -390,7 +390,7 @@ Namespace IPServicesReports
         ''' is written in Guid form, so callers holding the string key need to convert it before
         ''' calling.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunCrossSellReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunCrossSellReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunCrossSellReport(ByVal authKey As System.Guid, ByVal ipsys As IPSystem, ByVal ActivePolicyTypes() As String, ByVal InactivePolicyTypes() As String, ByVal LimitingLocationID() As Integer) As System.Data.DataSet
             Dim results() As Object = Me.Invoke("RunCrossSellReport", New Object() {authKey, ipsys, ActivePolicyTypes, InactivePolicyTypes, LimitingLocationID})
             ' The DataSet is rebuilt from the XML in the response. Any schema carried in the
@@ -419,7 +419,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunFeeBusinessReports", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunFeeBusinessReports", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunFeeBusinessReports(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal ReportType As FeeReportType, ByVal BeginningDate As Date, ByVal EndingDate As Date, ByVal LocationID() As Integer) As IPReturnDataset
             ' ReportType is sent as the name of its enum member. Changing or adding values on only
             ' one side makes the serializer fail on that value.
@@ -445,7 +445,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunPolicyBasedBusinessReports", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunPolicyBasedBusinessReports", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunPolicyBasedBusinessReports(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal Statuses() As String, ByVal Grouping As ReportGrouping, ByVal DataRequested As DataReturned, ByVal BeginningDate As Date, ByVal EndingDate As Date, ByVal LocationID() As Integer) As IPReturnDataset
             ' The parameter order in this array is the order of the request elements, and it has
             ' to match the signature above: dates after Grouping and DataRequested, locations
@@ -472,7 +472,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunAgencyPerformanceReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunAgencyPerformanceReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunAgencyPerformanceReport(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal ReportType As AgencyPerformanceReportType, ByVal Grouping As ReportGrouping, ByVal PolicyTypeFilter() As String, ByVal BeginningDate As Date, ByVal EndingDate As Date, ByVal LocationID() As Integer) As IPReturnDataset
             ' PolicyTypeFilter and LocationID go out as arrays. Nothing is sent as a missing
             ' element, not as an empty list.
@@ -498,7 +498,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunWelcomeScreenReport", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunWelcomeScreenReport", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunWelcomeScreenReport(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal Account As AccountInfo, ByVal AgentID As Integer, ByVal LocationID As Integer) As String
             ' Returns the report as one string.
             Dim results() As Object = Me.Invoke("RunWelcomeScreenReport", New Object() {authKey, ipsys, Account, AgentID, LocationID})
@@ -523,7 +523,7 @@ Namespace IPServicesReports
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://analytics.example/RunWelcomeScreenReport2", RequestNamespace:="http://analytics.example/", ResponseNamespace:="http://analytics.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://reportservice.example/RunWelcomeScreenReport2", RequestNamespace:="http://reportservice.example/", ResponseNamespace:="http://reportservice.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function RunWelcomeScreenReport2(ByVal authKey As String, ByVal ipsys As IPSystem, ByVal Account As AccountInfo, ByVal AgentID As Integer, ByVal LocationID As Integer) As String
             ' Takes the same inputs as RunWelcomeScreenReport and calls the separate
             ' RunWelcomeScreenReport2 operation on the server.

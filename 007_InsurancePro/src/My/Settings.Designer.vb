@@ -133,6 +133,18 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property isMaximized() As Boolean
+            Get
+                Return CType(Me("isMaximized"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("isMaximized") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property Show_AcordFeatureDidntSave() As Boolean
             Get
@@ -313,6 +325,15 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/EZLynx/EzLynxFileUpload.asmx")> _
+        Public ReadOnly Property InsurancePro_EZLynxUpload_EzLynxFileUpload() As String
+            Get
+                Return CType(Me("InsurancePro_EZLynxUpload_EzLynxFileUpload"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/LicenseCheck.asmx")> _
         Public ReadOnly Property InsurancePro_IPLicensing_LicenseCheck() As String
             Get
@@ -353,6 +374,51 @@ Namespace My
         Public ReadOnly Property InsurancePro_IPServicesReportError_ReportError() As String
             Get
                 Return CType(Me("InsurancePro_IPServicesReportError_ReportError"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/EmailAccounts.asmx")> _
+        Public ReadOnly Property InsurancePro_IPServicesEmailAccounts_EmailAccounts() As String
+            Get
+                Return CType(Me("InsurancePro_IPServicesEmailAccounts_EmailAccounts"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/UserCheck.asmx")> _
+        Public ReadOnly Property InsurancePro_IPServicesUserCheck_UserCheck() As String
+            Get
+                Return CType(Me("InsurancePro_IPServicesUserCheck_UserCheck"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/VersionCheck.asmx")> _
+        Public ReadOnly Property InsurancePro_IPServicesVersionCheck_VersionCheck() As String
+            Get
+                Return CType(Me("InsurancePro_IPServicesVersionCheck_VersionCheck"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/Integration.asmx")> _
+        Public ReadOnly Property InsurancePro_IPIntegration_Integration() As String
+            Get
+                Return CType(Me("InsurancePro_IPIntegration_Integration"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/Persistence.asmx")> _
+        Public ReadOnly Property InsurancePro_IPServicesPersistence_Persistence() As String
+            Get
+                Return CType(Me("InsurancePro_IPServicesPersistence_Persistence"), String)
             End Get
         End Property
 

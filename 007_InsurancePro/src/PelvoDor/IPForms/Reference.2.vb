@@ -14,7 +14,7 @@ Namespace Global.PelvoDor.IPForms
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/ipforms")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.forms-service.example/ipforms")>  _
     Public Class IPForm
         
         Private idField As Integer

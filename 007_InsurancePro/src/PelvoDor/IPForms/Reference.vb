@@ -18,7 +18,7 @@ Namespace Global.PelvoDor.IPForms
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="IPFormsSoap", [Namespace]:="http://www.formsportal.example/ipforms")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="IPFormsSoap", [Namespace]:="http://www.forms-service.example/ipforms")>  _
     Public Class IPForms
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -110,7 +110,7 @@ Namespace Global.PelvoDor.IPForms
         ''' The SOAP action and namespaces must match the service exactly, or the request will not
         ''' be routed.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/GetFormsList", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/GetFormsList", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetFormsList(ByVal sec As System.Guid, ByVal criteria() As IPFormsCriteria) As IPForm()
             ' Arguments are passed by position and must follow the order of the parameters the
             ' service expects. The first element of the results holds the wrapped return value.
@@ -146,7 +146,7 @@ Namespace Global.PelvoDor.IPForms
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/GetLastDateTimeUpdated", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/GetLastDateTimeUpdated", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetLastDateTimeUpdated(ByVal sec As System.Guid, ByVal criteria() As IPFormsCriteria) As Date
             Dim results() As Object = Me.Invoke("GetLastDateTimeUpdated", New Object() {sec, criteria})
             Return CType(results(0),Date)
@@ -174,7 +174,7 @@ Namespace Global.PelvoDor.IPForms
         ''' binData is sent as a base64 text element, so the request grows by about a third. For
         ''' example, 300 bytes become 400 characters.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/SaveNewForm", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/SaveNewForm", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SaveNewForm(ByVal sec As System.Guid, ByVal frm As IPForm, <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> ByVal binData() As Byte, ByVal strTransform As String) As IPForm
             Dim results() As Object = Me.Invoke("SaveNewForm", New Object() {sec, frm, binData, strTransform})
             Return CType(results(0),IPForm)
@@ -198,7 +198,7 @@ Namespace Global.PelvoDor.IPForms
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/UpdateForm", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/UpdateForm", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub UpdateForm(ByVal sec As System.Guid, ByVal frm As IPForm, ByVal strTransform As String)
             Me.Invoke("UpdateForm", New Object() {sec, frm, strTransform})
         End Sub
@@ -224,7 +224,7 @@ Namespace Global.PelvoDor.IPForms
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/GetAppIDFromAppName", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/GetAppIDFromAppName", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAppIDFromAppName(ByVal sec As System.Guid, ByVal strApplication As String) As System.Guid
             Dim results() As Object = Me.Invoke("GetAppIDFromAppName", New Object() {sec, strApplication})
             Return CType(results(0),System.Guid)
@@ -248,7 +248,7 @@ Namespace Global.PelvoDor.IPForms
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/UpdateApplication", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/UpdateApplication", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub UpdateApplication(ByVal sec As System.Guid, ByVal guidAppID As System.Guid, ByVal Name As String, ByVal Active As Boolean)
             Me.Invoke("UpdateApplication", New Object() {sec, guidAppID, Name, Active})
         End Sub
@@ -271,7 +271,7 @@ Namespace Global.PelvoDor.IPForms
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/AddApplication", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/AddApplication", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function AddApplication(ByVal sec As System.Guid, ByVal strApplicationName As String) As System.Guid
             Dim results() As Object = Me.Invoke("AddApplication", New Object() {sec, strApplicationName})
             Return CType(results(0),System.Guid)
@@ -295,7 +295,7 @@ Namespace Global.PelvoDor.IPForms
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.formsportal.example/ipforms/DeleteForm", RequestNamespace:="http://www.formsportal.example/ipforms", ResponseNamespace:="http://www.formsportal.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.forms-service.example/ipforms/DeleteForm", RequestNamespace:="http://www.forms-service.example/ipforms", ResponseNamespace:="http://www.forms-service.example/ipforms", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Sub DeleteForm(ByVal sec As System.Guid, ByVal frm As IPForm, ByVal strTransform As String)
             Me.Invoke("DeleteForm", New Object() {sec, frm, strTransform})
         End Sub
@@ -350,7 +350,7 @@ Namespace Global.PelvoDor.IPForms
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.formsportal.example/ipforms")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.forms-service.example/ipforms")>  _
     Public Class IPFormsCriteria
         
         Private keyField As String

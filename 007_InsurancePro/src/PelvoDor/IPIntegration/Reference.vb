@@ -9,7 +9,7 @@ Namespace Global.PelvoDor.IPIntegration
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="IntegrationSoap", [Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="IntegrationSoap", [Namespace]:="http://services.example/IPServices")>  _
     Public Class Integration
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -100,7 +100,7 @@ Namespace Global.PelvoDor.IPIntegration
         ''' The action URI and both namespaces must match the service contract exactly, or the
         ''' server rejects the request.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/GetIntegrationConfiguration", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetIntegrationConfiguration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetIntegrationConfiguration(ByVal authKey As System.Guid, ByVal AccountID As String, ByVal UniqueID As String) As IPAPIConfig
             ' Blocks until the response arrives. Arguments go in the order of the SOAP parameters.
             ' A SOAP fault from the server is raised here as SoapException.
@@ -135,7 +135,7 @@ Namespace Global.PelvoDor.IPIntegration
         ''' Sends both the old and the new configuration. The returned string is whatever the
         ''' service reports; this client does not interpret it.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/SetIntegrationConfiguration", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/SetIntegrationConfiguration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SetIntegrationConfiguration(ByVal authKey As System.Guid, ByVal OldConfig As IPAPIConfig, ByVal NewConfig As IPAPIConfig) As String
             Dim results() As Object = Me.Invoke("SetIntegrationConfiguration", New Object() {authKey, OldConfig, NewConfig})
             Return CType(results(0),String)
@@ -159,7 +159,7 @@ Namespace Global.PelvoDor.IPIntegration
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/GetServerConfiguration", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetServerConfiguration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetServerConfiguration(ByVal authKey As System.Guid, ByVal apiConfig As IPAPIConfig) As ServerConfig
             Dim results() As Object = Me.Invoke("GetServerConfiguration", New Object() {authKey, apiConfig})
             Return CType(results(0),ServerConfig)
@@ -186,7 +186,7 @@ Namespace Global.PelvoDor.IPIntegration
         ''' <summary>
         ''' Returns an untyped DataTable, so callers must know the column names the service sends.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/GetEZLynxConfiguration", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetEZLynxConfiguration", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetEZLynxConfiguration(ByVal authKey As System.Guid) As System.Data.DataTable
             Dim results() As Object = Me.Invoke("GetEZLynxConfiguration", New Object() {authKey})
             Return CType(results(0),System.Data.DataTable)
@@ -213,7 +213,7 @@ Namespace Global.PelvoDor.IPIntegration
         ''' <summary>
         ''' Unlike the other operations, this takes no authKey, only the account and product code.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/GetProductValidation", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/IPServices/GetProductValidation", RequestNamespace:="http://services.example/IPServices", ResponseNamespace:="http://services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetProductValidation(ByVal AccountID As String, ByVal ProductCode As String) As Boolean
             Dim results() As Object = Me.Invoke("GetProductValidation", New Object() {AccountID, ProductCode})
             Return CType(results(0),Boolean)
@@ -269,7 +269,7 @@ Namespace Global.PelvoDor.IPIntegration
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class IPAPIConfig
         
         Private integrationUserIDField As String
@@ -317,7 +317,7 @@ Namespace Global.PelvoDor.IPIntegration
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class ServerConfig
         
         Private fTPServerField As String

@@ -21,7 +21,7 @@ Namespace Global.PelvoDor.IPServicesInstallConfig
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class AccountInfo
         
         Private accountIDField As String
@@ -59,7 +59,7 @@ Namespace Global.PelvoDor.IPServicesInstallConfig
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class AwsInfo
         
         Private usernameField As String
@@ -103,7 +103,7 @@ Namespace Global.PelvoDor.IPServicesInstallConfig
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class RackspaceInfo
         
         Private usernameField As String
@@ -137,7 +137,7 @@ Namespace Global.PelvoDor.IPServicesInstallConfig
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class ServerConfig
         
         Private fTPServerField As String
@@ -230,7 +230,7 @@ Namespace Global.PelvoDor.IPServicesInstallConfig
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://services.example/IPServices")>  _
     Public Class IPSystem
         
         Private accountIDField As String

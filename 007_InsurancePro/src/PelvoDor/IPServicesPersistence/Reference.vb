@@ -19,7 +19,7 @@ Namespace Global.PelvoDor.IPServicesPersistence
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2558.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="PersistenceSoap", [Namespace]:="http://www.agencyservices.example/IPServices")>  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="PersistenceSoap", [Namespace]:="http://www.services.example/IPServices")>  _
     Public Class Persistence
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
@@ -93,7 +93,7 @@ Namespace Global.PelvoDor.IPServicesPersistence
         
         Public Event PurgeObjectCompleted As PurgeObjectCompletedEventHandler
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/LoadObject", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/LoadObject", RequestNamespace:="http://www.services.example/IPServices", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LoadObject(ByVal authKey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal recordID As Integer) As String
             ' Argument order must match the wrapped request element. A SOAP fault from the server
             ' surfaces here as an exception instead of a return value.
@@ -125,7 +125,7 @@ Namespace Global.PelvoDor.IPServicesPersistence
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/SaveObject", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/SaveObject", RequestNamespace:="http://www.services.example/IPServices", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SaveObject(ByVal authKey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal objectXML As String) As Integer
             Dim results() As Object = Me.Invoke("SaveObject", New Object() {authKey, configXML, objectType, objectXML})
             Return CType(results(0),Integer)
@@ -149,7 +149,7 @@ Namespace Global.PelvoDor.IPServicesPersistence
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/DeleteObject", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/DeleteObject", RequestNamespace:="http://www.services.example/IPServices", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function DeleteObject(ByVal authkey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal objectXML As String) As Integer
             Dim results() As Object = Me.Invoke("DeleteObject", New Object() {authkey, configXML, objectType, objectXML})
             Return CType(results(0),Integer)
@@ -173,7 +173,7 @@ Namespace Global.PelvoDor.IPServicesPersistence
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.agencyservices.example/IPServices/PurgeObject", RequestNamespace:="http://www.agencyservices.example/IPServices", ResponseNamespace:="http://www.agencyservices.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://www.services.example/IPServices/PurgeObject", RequestNamespace:="http://www.services.example/IPServices", ResponseNamespace:="http://www.services.example/IPServices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function PurgeObject(ByVal authkey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal objectXML As String) As Integer
             Dim results() As Object = Me.Invoke("PurgeObject", New Object() {authkey, configXML, objectType, objectXML})
             Return CType(results(0),Integer)
