@@ -1,5 +1,5 @@
 Partial Friend Class frmBinder
-    Inherits iFormControls.frmLegacyACORDForm
+    Inherits frmLegacyACORDForm
 
     ''' <summary>
     ''' These fields are declared WithEvents, so any method whose Handles clause names one of them

@@ -1,6 +1,6 @@
 Partial Class frmBinder
 #Disable Warning BC40000 ' Type or member is obsolete
-	Inherits InsurancePro.Legacy.frmLegacyACORDForm
+	Inherits frmLegacyACORDForm
 #Enable Warning BC40000 ' Type or member is obsolete
 	
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart8()

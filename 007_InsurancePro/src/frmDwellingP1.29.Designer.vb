@@ -1,5 +1,5 @@
 Partial Class frmDwellingP1
-    Inherits iFormControls.frmLegacyACORDForm
+    Inherits frmLegacyACORDForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.

@@ -1,5 +1,5 @@
 Partial Class frmUmbrellaP2
-    Inherits Global.zForms.frmLegacyACORDForm
+    Inherits frmLegacyACORDForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
