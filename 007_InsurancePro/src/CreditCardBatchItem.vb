@@ -1,7 +1,7 @@
 ''' <summary>
 ''' One card batch line for reports. It carries the shared report fields from baseReportObj.
 ''' </summary>
-Public Class CreditcardBatchItem
+Partial Public Class CreditcardBatchItem
     Inherits baseReportObj
 
     Private _Batchid As Integer

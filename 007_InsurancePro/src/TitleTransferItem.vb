@@ -2,7 +2,7 @@
 ''' Report row for one title transfer. ItemType is a raw Integer with no range checked here. An
 ''' unset TransferAmount reads as 0, and unset strings read as Nothing.
 ''' </summary>
-Public Class TitleTransferItem
+Partial Public Class TitleTransferItem
 	Inherits baseReportObj
     #Region "Declarations"
     Private _Itemid As Integer

@@ -3,7 +3,7 @@
 ''' FromAgencyName. The setters store values as given, and no relation between AgencyFeeAmt,
 ''' TotalAmtPaid and DueAmount is enforced here.
 ''' </summary>
-Public Class YouOweMeitem
+Partial Public Class YouOweMeitem
 
 	Inherits baseReportObj
 #Region "Declarations"

@@ -66,7 +66,7 @@ Partial Public Class frmEODReconciliation
 
             Dim context As New CSFile(supp, CSTransferMode.Upload, Nothing)
 
-            Dim bpTask As New Task(Of CSFile)(Function() context.UploadFile())
+            Dim bpTask As New Task(Of CSFile)(Function() CSManager.ExecuteCloudFileUpload2(context))
 
             tasks.Add(bpTask)
 

@@ -444,7 +444,7 @@ Partial Public Class frmEditPolicy
                 Else
                     lblFileNumberCheckResult.ForeColor = g_clrIntermediateColor
                     lblFileNumberCheckResult.Text = g_cIntermediateSymbol
-                    Dim mFileNumber As String = GetFileNumber2(txtApplicantName.Text, False)
+                    Dim mFileNumber As String = GetFileNumber(txtApplicantName.Text, False)
                     txtFileNumber.Text = mFileNumber
                     lblFileNumberCheckResult.ForeColor = g_clrSuccessColor
                     lblFileNumberCheckResult.Text = g_cSuccessSymbol
@@ -479,7 +479,7 @@ Partial Public Class frmEditPolicy
                             txtApplicantName.Focus()
                             SetErrorText(txtApplicantName, "An Applicant Name must be entered before a File Number can be generated.", MessageType.Error)
                         Else
-                            Dim mFileNumber As String = GetFileNumber2(txtApplicantName.Text, False)
+                            Dim mFileNumber As String = GetFileNumber(txtApplicantName.Text, False)
                             txtFileNumber.Text = mFileNumber
                             lblFileNumberCheckResult.ForeColor = g_clrSuccessColor
                             lblFileNumberCheckResult.Text = g_cSuccessSymbol

@@ -10,7 +10,7 @@ Partial Friend Class frmMain
 
     Private bForcingUpdate As Boolean = False
 
-    Private m_lstRecordLockWatches As New List(Of RecordLockInfo)
+    Friend m_lstRecordLockWatches As New List(Of RecordLockInfo)
 
     Dim adoValid As New IPDataControls.IPDataSet
 

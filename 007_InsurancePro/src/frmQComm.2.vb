@@ -264,7 +264,7 @@ Partial Friend Class frmQComm
 				rs("clientNote") = TextBox(53).Text
 				rs("quoteStatus") = "Prospect"
 				rs("policyNum") = String.Empty
-				rs("fileNum") = GetFileNumber2(rs("applicantName").ToString, False)
+				rs("fileNum") = GetFileNumber(rs("applicantName").ToString, False)
 				rs("agentID") = currentLogin.RecordID
 				rs("agencyID") = currentAgencyLocation.ID
 				rs("searchName") = rs("applicantName")

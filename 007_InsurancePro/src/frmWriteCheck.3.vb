@@ -228,7 +228,7 @@ Partial Friend Class frmWriteCheck
         Try
             ' If no bank matches, SelectedItem becomes Nothing. An exception here falls back to
             ' the first bank.
-            cboBank.SelectedItem = (From c In _BankAccounts Where c.BankID = m_Check.BankId).ElementAtOrDefault(0)
+            cboBank.SelectedItem = (From c In _BankAccounts Where c.RecordID = m_Check.BankId).ElementAtOrDefault(0)
         Catch ex As Exception
             cboBank.SelectedIndex = 0
         End Try

@@ -19,7 +19,7 @@ Friend Class frmWriteDepositSlip
     Dim myPayName As String
     Dim CloseForm As Boolean = False
     Public _NewCheck As Boolean = False
-    Private _BankAccounts As PRISATRO.IP.Service.BL.Common.BankAccounts = Nothing
+    Private _BankAccounts As BankAccounts = Nothing
 
     Private _FileHash As String = String.Empty
 
@@ -39,27 +39,27 @@ Friend Class frmWriteDepositSlip
             _WritingPaymentCheck = value
         End Set
     End Property
-    Private _Client As PRISATRO.IP.Service.Common.PolicyHolder = Nothing
+    Private _Client As PolicyHolder = Nothing
     ''' <summary>
     ''' Get/Set specified client object to Check information for.
     ''' </summary>
-    Public Property Client() As PRISATRO.IP.Service.Common.PolicyHolder
+    Public Property Client() As PolicyHolder
         Get
             Return _Client
         End Get
-        Set(ByVal value As PRISATRO.IP.Service.Common.PolicyHolder)
+        Set(ByVal value As PolicyHolder)
             _Client = value
         End Set
     End Property
-    Private _Check As PRISATRO.IP.Service.BL.Common.Check = Nothing
+    Private _Check As InsurancePro.Check = Nothing
     ''' <summary>
     ''' Get/Set specified Check Object
     ''' </summary>
-    Public Property Check() As PRISATRO.IP.Service.BL.Common.Check
+    Public Property Check() As InsurancePro.Check
         Get
             Return _Check
         End Get
-        Set(ByVal value As PRISATRO.IP.Service.BL.Common.Check)
+        Set(ByVal value As InsurancePro.Check)
             _Check = value
         End Set
     End Property

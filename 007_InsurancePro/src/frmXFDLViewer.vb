@@ -648,7 +648,7 @@ Public Class frmXFDLViewer
                 pfo = New AcordViewerControl.PrefillObject
                 pfo.ID = so.ID
                 pfo.Name = so.Name
-                pfo.AcordTags = CreateTagsfromList(so.Acordtaglist)
+                pfo.AcordTags = CreateTagsfromList(so.Acordtaglist.ToArray)
                 Avc1.PreFillObjects.Add(pfo)
             Next
         End If

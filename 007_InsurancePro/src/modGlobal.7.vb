@@ -161,7 +161,7 @@ Partial Module modGlobal
             Return False
         End If
         Dim agencyLinkID As Integer = policy.AgencyLinkID
-        Dim lid As AssignedLocations = currentLogin.locationids.Where(Function(l) l.LocationID = agencyLinkID).FirstOrDefault()
+        Dim lid As AssignedLocations = currentLogin.locationids.Where(Function(l) l.agencyId = agencyLinkID).FirstOrDefault()
         ' Access is allowed when the policy's location is one of the user's assigned locations, or
         ' when the policy has no location (-1).
         If lid IsNot Nothing OrElse agencyLinkID = -1 Then

@@ -102,7 +102,7 @@ Module modPolicyModifier
                             ph.AgentCommission = agent.FlatFee
                         Else
                             If ph.Policy.Commissions.InitialAgencyCommission IsNot Nothing Then
-                                ph.AgentCommission = ph.Policy.Commissions.InitialAgencyCommission.wi * agent.CommissionPercent
+                                ph.AgentCommission = ph.Policy.Commissions.InitialAgencyCommission.Commission * agent.CommissionPercent
                             End If
                         End If
 
@@ -115,7 +115,7 @@ Module modPolicyModifier
                         Else
 
                             If ph.Policy.Commissions.InitialAgencyCommission IsNot Nothing Then
-                                ph.AgentCommission2 = ph.Policy.Commissions.InitialAgencyCommission.wi * agent2.CommissionPercent
+                                ph.AgentCommission2 = ph.Policy.Commissions.InitialAgencyCommission.Commission * agent2.CommissionPercent
                             End If
                         End If
 
