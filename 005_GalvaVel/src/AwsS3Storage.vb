@@ -140,7 +140,7 @@ Public Class AwsS3Storage
     Private Function CreateAmazonS3Client() As AmazonS3Client
         ' A new client is made for each operation from the current configuration, so a changed
         ' AwsConfiguration takes effect on the next call.
-        Return CType(AWSClientFactory.CreateAmazonS3Client(Me.AwsConfiguration.AccessKey, Me.AwsConfiguration.SecretAccessKey), AmazonS3Client)
+        Return New AmazonS3Client(Me.AwsConfiguration.AccessKey, Me.AwsConfiguration.SecretAccessKey, RegionEndpoint.USEast1)
     End Function
 
     Public Sub Initialize(ByVal configObject As Object) Implements ICloudFileStorage.Initialize
@@ -166,7 +166,7 @@ Public Class AwsS3Storage
         End If
     End Sub
 
-    Private Function PullCustomMetadataFields(ByVal rawAmazonMetadata As Specialized.NameValueCollection) As NameValueCollection
+    Private Function PullCustomMetadataFields(ByVal rawAmazonMetadata As MetadataCollection) As NameValueCollection
         Dim nameValueCollection As New NameValueCollection()
 
         ' A Nothing collection throws here, so the metadata response must be present.
@@ -341,7 +341,6 @@ Public Class AwsS3Storage
         ' error here.
         Dim deleteRequest As DeleteObjectRequest = New DeleteObjectRequest() With {
                                                      .BucketName = _Bucket,
-                                                    .InputStream = Nothing,
                                                     .Key = BuildKey(args.AccountUniqueId, args.FilenameOnRecord)
                                                 }
 
@@ -441,7 +440,9 @@ Public Class AwsS3Storage
         ' Metadata is attached only when given. It is what DownloadMetadata later returns through
         ' PullCustomMetadataFields.
         If args.MetaData Is Nothing = False Then
-            putRequest.WithMetaData(args.MetaData)
+            For Each key As String In args.MetaData.AllKeys
+                putRequest.Metadata.Add(key, args.MetaData(key))
+            Next
         End If
 
         Try

@@ -85,7 +85,7 @@ Public Class BankAccounts
 	''' account by name overall. It returns Nothing only when no accounts are loaded. An
 	''' exception in any step is swallowed and the next step is tried.
 	''' </summary>
-	Public Function GetDefaultBankAccountID(_agent As InsurancePro.Agent, _agency As InsurancePro.AgencyLocation) As BankAccount
+	Public Function GetDefaultBankAccountID(_agent As InsurancePro.Agent, _agency As AgencyLocation) As BankAccount
 
 		' Check specific user's default.
 		Try
@@ -118,7 +118,7 @@ Public Class BankAccounts
 		Try
 			If (_agency IsNot Nothing) Then
 				' This is the first match in load order, not by name.
-				Dim qry = (From i In _Items Where i.AgencyID = _agency.ID)
+				Dim qry = (From i In _Items Where i.AgencyID = _agency.RecordID)
 				If qry.Count > 0 Then
 					Return qry(0)
 				End If
@@ -278,56 +278,6 @@ Public Class BankAccount
 			End If
 		Next
 
-	End Sub
-
-End Class
-
-''' <summary>
-''' BankAccount reads only Field. Table is empty and FieldType is Object unless passed in.
-''' </summary>
-<AttributeUsage(AttributeTargets.All)> _
-Public Class DBFieldMappingAttribute
-	Inherits Attribute
-
-	Private _DBTable As String
-	Private _DBField As String
-
-	Private _FieldType As Type
-
-	Public Overridable ReadOnly Property Table() As String
-		Get
-			Return _DBTable
-		End Get
-	End Property
-
-	Public Overridable ReadOnly Property Field() As String
-		Get
-			Return _DBField
-		End Get
-	End Property
-
-	Public Overridable ReadOnly Property FieldType() As Type
-		Get
-			Return _FieldType
-		End Get
-	End Property
-
-	Public Sub New(ByVal strTable As String, ByVal strField As String)
-		_DBTable = strTable
-		_DBField = strField
-		_FieldType = GetType(Object)
-	End Sub
-
-	Public Sub New(ByVal strField As String)
-		_DBTable = String.Empty
-		_DBField = strField
-		_FieldType = GetType(Object)
-	End Sub
-
-	Public Sub New(ByVal tType As Type, ByVal strField As String)
-		_DBTable = String.Empty
-		_DBField = strField
-		_FieldType = tType
 	End Sub
 
 End Class

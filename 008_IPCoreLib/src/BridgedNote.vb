@@ -4,6 +4,18 @@
 ''' </summary>
 Public Class BridgedNote
 
+    ''' <summary>
+    ''' SetDefaults runs first because it would otherwise reset RecordID to 0. An id of -1 marks a
+    ''' note never stored, which Save inserts.
+    ''' </summary>
+    Sub New(ByVal id As Integer)
+        SetDefaults()
+        Me.RecordID = id
+    End Sub
+
+    Sub New()
+        SetDefaults()
+    End Sub
 
     ''' <summary>
     ''' Sets every public property to a typed default. Strings become empty rather than Nothing,

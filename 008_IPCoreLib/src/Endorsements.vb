@@ -208,7 +208,7 @@ Public Class Endorsement
         If AgencyCommChange <> 0 Then
             comm = New Commission
             comm.PolicyID = ph.RecordID
-            comm.bx = AgencyCommChange
+            comm.Commission = AgencyCommChange
             ' The date comes from the endorsement and the time of day from the current local
             ' time.
             comm.CommissionDate = New DateTime(Me.EndorsementDate.Year, Me.EndorsementDate.Month, Me.EndorsementDate.Day, IPTime.LocalTime.Hour, IPTime.LocalTime.Minute, IPTime.LocalTime.Second)
@@ -227,7 +227,7 @@ Public Class Endorsement
                 ' The agent's share is taken from the agency commission change. With
                 ' AgencyCommChange 200 and CommissionPercent 0.25 this row gets 50, and its
                 ' Premium records the 200 it was taken from.
-                comm.bx = Me.AgencyCommChange * PrimaryAgent.CommissionPercent
+                comm.Commission = Me.AgencyCommChange * PrimaryAgent.CommissionPercent
                 comm.CommissionDate = New DateTime(Me.EndorsementDate.Year, Me.EndorsementDate.Month, Me.EndorsementDate.Day, IPTime.LocalTime.Hour, IPTime.LocalTime.Minute, IPTime.LocalTime.Second)
                 comm.CompanyID = ph.CompanyLinkID
                 comm.EndorsementID = Me.ID
@@ -244,7 +244,7 @@ Public Class Endorsement
             If SecondaryAgent IsNot Nothing AndAlso SecondaryAgent.Name.ToUpper <> "NO AGENT SELECTED" Then
                 comm = New Commission
                 comm.PolicyID = Me.PolicyID
-                comm.bx = Me.AgencyCommChange * SecondaryAgent.CommissionPercent
+                comm.Commission = Me.AgencyCommChange * SecondaryAgent.CommissionPercent
                 comm.CommissionDate = New DateTime(Me.EndorsementDate.Year, Me.EndorsementDate.Month, Me.EndorsementDate.Day, IPTime.LocalTime.Hour, IPTime.LocalTime.Minute, IPTime.LocalTime.Second)
                 comm.CompanyID = ph.CompanyLinkID
                 comm.EndorsementID = Me.ID

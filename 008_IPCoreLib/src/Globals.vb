@@ -58,6 +58,7 @@ Public Module Globals
     ''' </summary>
     Public Function CreateDBConnectionStringIP(ByVal strServer As String, Optional ByVal strDBName As String = "") As String
 
+        If LocalSqlServer().Length > 0 Then Return LocalSqlServer() & "Initial Catalog='" & If(String.IsNullOrEmpty(strDBName), "master", strDBName) & "';"
         Dim lc As String = strServer.ToUpper()
 
         ' In the mapped branches strDBName must not be Nothing, and an empty name selects the
@@ -106,6 +107,25 @@ Public Module Globals
                   ";Integrated Security=SSPI;"
         End If
 
+    End Function
+
+    ''' <summary>
+    ''' The server and SQL login that stand in for every Windows-authenticated server named in
+    ''' CreateDBConnectionStringIP, e.g. "Data Source=127.0.0.1,14330;User ID=ip;Password=pw;": the
+    ''' appSetting "IPSqlServer", else the environment variable IP_SQLSERVER, else empty (no change).
+    ''' </summary>
+    Public Function LocalSqlServer() As String
+        Dim server As String = System.Configuration.ConfigurationManager.AppSettings("IPSqlServer")
+        If String.IsNullOrEmpty(server) Then server = Environment.GetEnvironmentVariable("IP_SQLSERVER")
+        If String.IsNullOrEmpty(server) Then Return String.Empty
+        Return If(server.TrimEnd().EndsWith(";"), server.TrimEnd(), server.TrimEnd() & ";")
+    End Function
+
+    ''' <summary>
+    ''' The master catalog of the account's storage server; the SQL switches to DatabaseName with USE.
+    ''' </summary>
+    Public Function CreateDBConnectionString(ByVal ServerConfiguration As IPSystem) As String
+        Return CreateDBConnectionStringIP(ServerConfiguration.DatabaseServer, "")
     End Function
 
     Public Const g_iMAX_DRIVERS As Integer = 6

@@ -241,7 +241,7 @@ Public Class IPObjecttoTT2
         Else
             results.Add(NewTT2Element("uninspd", CAR1, NO))
         End If
-        If pol.PIPLimit.Length > 0 AndAlso pol.PIPLimit.ToUpper(0) <> "N" Then
+        If pol.PIPLimit.Length > 0 AndAlso pol.PIPLimit.ToUpper()(0) <> "N" Then
             results.Add(NewTT2Element("pip", CAR1, YES))
             results.Add(NewTT2Element("pippremium", CAR1, ONE))
             ' The PIP limit is sent as entered, not divided by 1000 like the liability limits.
@@ -251,7 +251,7 @@ Public Class IPObjecttoTT2
             results.Add(NewTT2Element("pip", CAR1, NO))
         End If
 
-        If pol.MedPayLimit.Length > 0 AndAlso pol.MedPayLimit.ToUpper(0) <> "N" Then
+        If pol.MedPayLimit.Length > 0 AndAlso pol.MedPayLimit.ToUpper()(0) <> "N" Then
             results.Add(NewTT2Element("medpay", CAR1, YES))
             results.Add(NewTT2Element("medpaypremium", CAR1, ONE))
             results.Add(NewTT2Element("medpaylimit", CAR1, pol.MedPayLimit))

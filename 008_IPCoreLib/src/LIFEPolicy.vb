@@ -202,7 +202,7 @@ Public Class MHPolicy
    Sub New()
 
       Me.Term = 12
-      Me.TermDuration = PRISATRO.Utilities.Duration.Month
+      Me.TermDuration = PRISATRO.Utilities.Duration.Months
       Me.PolicyTerm = "12 Months"
 
    End Sub

@@ -201,6 +201,30 @@ Public Class Note
 
 #End Region
 
+#Region "Constructors"
+
+    Public Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' A new note (RecordID -1, so Save inserts it) posted now by agentID on the policy. The
+    ''' follow-up dates start at IPTime.InvalidDate, which the datetime columns can hold.
+    ''' </summary>
+    Public Sub New(ByVal policyID As Integer, ByVal agentID As Integer, ByVal text As String)
+        Me.RecordID = -1
+        Me.PolicyLinkID = policyID
+        Me.AgentLinkID = agentID
+        Me.Text = text
+        Me.CreatedDate = IPTime.LocalTime
+        Me.CompletedDate = IPTime.InvalidDate
+        Me.ReminderDate = IPTime.InvalidDate
+        Me.PaymentFollowUpDate = IPTime.InvalidDate
+        Me.QuoteFollowUpDate = IPTime.InvalidDate
+        Me.RenewalFollowUpDate = IPTime.InvalidDate
+    End Sub
+
+#End Region
+
 #Region "Public Functions"
 
     ''' <summary>

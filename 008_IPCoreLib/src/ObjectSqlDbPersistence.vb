@@ -803,7 +803,7 @@ Public Class ObjectSqlDbPersistence
                 pcy.LossOfUseAmount = DataConvert.ToDouble(dr.Item("AddLiv"), 0D)
                 pcy.MedPayLimit = DataConvert.ToDouble(dr.Item("med"), 0D)
                 pcy.RoomLayout = dr.Item("room").ToString()
-                pcy.Usage = CType(DataConvert.ToInt32(dr.Item("usage"), 0), HOPolicy.UsageTypes)
+                pcy.Usage = CType(DataConvert.ToInt32(dr.Item("usage"), 0), HOPolicy.UsageType)
                 ' A NULL build year defaults to the current year minus 8.
                 pcy.YearOfConstruction = DataConvert.ToInt32(dr.Item("yrbuilt"), IPTime.LocalTime.Date.Year - 8)
                 pcy = Nothing
@@ -1566,7 +1566,7 @@ Public Class ObjectSqlDbPersistence
                 Else
                     ' An existing agency commission takes the policy's current
                     ' AgencyCommission value.
-                    ph.Policy.Commissions.InitialAgencyCommission.Value = ph.AgencyCommission
+                    ph.Policy.Commissions.InitialAgencyCommission.Commission = ph.AgencyCommission
                 End If
 
                 ' Do the agents commissions:
@@ -1581,10 +1581,10 @@ Public Class ObjectSqlDbPersistence
                         Select Case iac.AgentID
                             Case ph.AgentLinkID
                                 mainAgentFound = True
-                                iac.Value = ph.AgentCommission
+                                iac.Commission = ph.AgentCommission
                             Case ph.AgentLinkID2
                                 secondaryAgentFound = True
-                                iac.Value = ph.AgentCommission2
+                                iac.Commission = ph.AgentCommission2
                         End Select
                     Next
                     ' If either agent has no matching entry, AddNewInitialAgentsCommission is

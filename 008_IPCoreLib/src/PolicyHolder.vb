@@ -757,4 +757,14 @@ Public Property AgentCommission() As Double
     Public Function ToJSON() As String
         Return JsonConvert.SerializeObject(Me, Formatting.Indented)
     End Function
+    ''' <summary>
+    ''' The client record's AgencyBuzz link, e-mail status, anniversary, native language and
+    ''' deleted flag, which the desktop (007) reads and sets.
+    ''' </summary>
+    Public Property AgencyBuzzID As Guid = Guid.Empty
+    Public Property EmailStatus As String = String.Empty
+    Public Property Anniversary As Date = New Date(1900, 1, 1)
+    Public Property NativeLanguage As String = String.Empty
+    Public Property Deleted As Boolean = False
+
 End Class

@@ -29,7 +29,7 @@ Public Class PolicyHolderSqlDbPersistence
         Dim lookupTable As String = If(isBridge, "bridgeInfo", "clientInfo")
 
         Dim context As Object = Nothing
-        connectionString = PRISATRO.Utilities.Globals.CreateDBConnectionStringIP(ServerConfiguration.DatabaseServer, "")
+        connectionString = Globals.CreateDBConnectionStringIP(ServerConfiguration.DatabaseServer, "")
         context = SqlHelper.CreateContext(connectionString)
 
         Try

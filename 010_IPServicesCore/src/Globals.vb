@@ -6,6 +6,7 @@ Module Globals
     ''' unchanged.
     ''' </summary>
     Public Function CreateDBConnectionStringIP(strServer As String, Optional strDBName As String = "") As String
+        If IPCoreLib.Globals.LocalSqlServer().Length > 0 Then Return IPCoreLib.Globals.LocalSqlServer() & "Initial Catalog='" & If(String.IsNullOrEmpty(strDBName), "master", strDBName) & "';"
         Dim tmpServerName As String
 
         tmpServerName = strServer.ToUpper

@@ -37,7 +37,7 @@ Public Class LoginStatusCheck
         End If
         Dim sqlContext As Object = Nothing
         Try
-            sqlContext = SQLHelper.SqlHelper.CreateContext(Globals.CreateDBConnectionStringIP("IPA1", ""))
+            sqlContext = SqlHelper.CreateContext(Globals.CreateDBConnectionStringIP("IPA1", ""))
             Dim paramList As New List(Of SqlClient.SqlParameter)
             ' A positive ID pings the known record through the stored procedure; otherwise an
             ' active matching record is looked up, and a new one is inserted only if a seat is
@@ -51,8 +51,8 @@ Public Class LoginStatusCheck
                 Dim pLoginID As New SqlClient.SqlParameter("LoginID", SqlDbType.Int) With {.Direction = ParameterDirection.Input, .Value = loginPingRecordId}
                 ' The procedure call names no database, so the context is switched to IPAdmin
                 ' first.
-                SQLHelper.SqlHelper.ExecuteNonQuery(sqlContext, CommandType.Text, "USE IPAdmin;")
-                Using dr = SQLHelper.SqlHelper.ExecuteReader(sqlContext, CommandType.StoredProcedure, "sp_LoginPing", pLoginID, pActive, pCheckinTime, pKillSwitch, pKilledBy)
+                SqlHelper.ExecuteNonQuery(sqlContext, CommandType.Text, "USE IPAdmin;")
+                Using dr = SqlHelper.ExecuteReader(sqlContext, CommandType.StoredProcedure, "sp_LoginPing", pLoginID, pActive, pCheckinTime, pKillSwitch, pKilledBy)
                     Me.LastCheckinTime = CDate(pCheckinTime.Value)
                     Me.KillSwitch = CBool(pKillSwitch.Value)
                     Me.Killer = CStr(pKilledBy.Value)
@@ -60,7 +60,7 @@ Public Class LoginStatusCheck
             Else
                 ' All six identity fields must match an active row; only the first row read is
                 ' used.
-                Using dr = SQLHelper.SqlHelper.ExecuteReader(sqlContext, CommandType.Text, "USE IPAdmin;SELECT ID, KillSwitch, Killer FROM tblLoginLog WITH (NOLOCK) WHERE Active = 1 AND  AgencyID = @aid AND UniqueID = @uid AND ComputerName = @cname AND OSLogin = @oslogin AND IPLogin = @iplogin AND IPLoginLocationID = @iplocid", New SqlClient.SqlParameter("aid", Me.AgencyID), New SqlClient.SqlParameter("uid", Me.UniqueID), New SqlClient.SqlParameter("cname", Me.ComputerName), New SqlClient.SqlParameter("oslogin", Me.OSLogin), New SqlClient.SqlParameter("iplogin", Me.IPLogin), New SqlClient.SqlParameter("iplocid", Me.IPLoginLocationID))
+                Using dr = SqlHelper.ExecuteReader(sqlContext, CommandType.Text, "USE IPAdmin;SELECT ID, KillSwitch, Killer FROM tblLoginLog WITH (NOLOCK) WHERE Active = 1 AND  AgencyID = @aid AND UniqueID = @uid AND ComputerName = @cname AND OSLogin = @oslogin AND IPLogin = @iplogin AND IPLoginLocationID = @iplocid", New SqlClient.SqlParameter("aid", Me.AgencyID), New SqlClient.SqlParameter("uid", Me.UniqueID), New SqlClient.SqlParameter("cname", Me.ComputerName), New SqlClient.SqlParameter("oslogin", Me.OSLogin), New SqlClient.SqlParameter("iplogin", Me.IPLogin), New SqlClient.SqlParameter("iplocid", Me.IPLoginLocationID))
                     If dr.Read Then
                         Me.ID = CInt(dr("ID"))
                         Me.KillSwitch = CBool(dr("KillSwitch"))
@@ -74,8 +74,8 @@ Public Class LoginStatusCheck
                 If Me.ID < 1 Then
                     ' With no matching account row the scalar is Nothing and converts to 0, so
                     ' only the support flag can admit the login.
-                    Dim maxCount As Integer = SQLHelper.SqlHelper.ExecuteScalar(sqlContext, CommandType.Text, "USE IPAdmin; SELECT usersAllowed FROM tblIPAccounts WITH (NOLOCK) WHERE prisatroAccountNum = @aid AND AccountGUID = @uid", New SqlClient.SqlParameter("aid", Me.AgencyID), New SqlClient.SqlParameter("uid", Me.UniqueID))
-                    Dim loginCount As Integer = SQLHelper.SqlHelper.ExecuteScalar(sqlContext, CommandType.Text, "USE IPAdmin; SELECT COUNT(1) FROM tblLoginLog WITH (NOLOCK) WHERE Active = 1 AND AgencyID = @aid AND UniqueID = @uid", New SqlClient.SqlParameter("aid", Me.AgencyID), New SqlClient.SqlParameter("uid", Me.UniqueID))
+                    Dim maxCount As Integer = SqlHelper.ExecuteScalar(sqlContext, CommandType.Text, "USE IPAdmin; SELECT usersAllowed FROM tblIPAccounts WITH (NOLOCK) WHERE prisatroAccountNum = @aid AND AccountGUID = @uid", New SqlClient.SqlParameter("aid", Me.AgencyID), New SqlClient.SqlParameter("uid", Me.UniqueID))
+                    Dim loginCount As Integer = SqlHelper.ExecuteScalar(sqlContext, CommandType.Text, "USE IPAdmin; SELECT COUNT(1) FROM tblLoginLog WITH (NOLOCK) WHERE Active = 1 AND AgencyID = @aid AND UniqueID = @uid", New SqlClient.SqlParameter("aid", Me.AgencyID), New SqlClient.SqlParameter("uid", Me.UniqueID))
                     ' Strictly greater: with usersAllowed 5, a fifth login is admitted at 4 active
                     ' rows and refused at 5.
                     If maxCount > loginCount OrElse supportFlagIsSet Then
@@ -88,7 +88,7 @@ Public Class LoginStatusCheck
                         Try
                             ' SCOPE_IDENTITY in the same batch returns the ID of this insert, and
                             ' GETDATE becomes the first check-in time.
-                            Using dr = SQLHelper.SqlHelper.ExecuteReader(sqlContext, CommandType.Text, "USE IPAdmin; INSERT INTO tblLoginLog (AgencyID, UniqueID, ComputerName, OSLogin, IPLogin, IPLoginLocationID) VALUES(@aid, @uid, @compname, @oslogin, @iplogin, @locationid);SELECT SCOPE_IDENTITY() as ID, GETDATE() as CurrentTime;", paramList.ToArray)
+                            Using dr = SqlHelper.ExecuteReader(sqlContext, CommandType.Text, "USE IPAdmin; INSERT INTO tblLoginLog (AgencyID, UniqueID, ComputerName, OSLogin, IPLogin, IPLoginLocationID) VALUES(@aid, @uid, @compname, @oslogin, @iplogin, @locationid);SELECT SCOPE_IDENTITY() as ID, GETDATE() as CurrentTime;", paramList.ToArray)
                                 If dr.Read Then
                                     Me.ID = CInt(dr("ID"))
                                     Me.LastCheckinTime = CDate(dr("CurrentTime"))
@@ -131,7 +131,7 @@ Public Class LoginStatusCheck
         Finally
             ' The context is released on success and on failure alike.
             If sqlContext IsNot Nothing Then
-                SQLHelper.SqlHelper.DestroyContext(sqlContext)
+                SqlHelper.DestroyContext(sqlContext)
             End If
         End Try
     End Function
@@ -144,7 +144,7 @@ Public Class LoginStatusCheck
 	End Function
 
 	Private Function UpdateLastCheckin() As DateTime
-        Dim dtNow As DateTime = CDate(SQLHelper.SqlHelper.ExecuteScalar(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE IPAdmin; UPDATE tblLoginLog SET LastCheckinTime = GETDATE(), Active = @active WHERE ID = @id; SELECT GETDATE() as CurrentTime;", New SqlClient.SqlParameter("id", Me.ID), New SqlClient.SqlParameter("active", Me.Active)))
+        Dim dtNow As DateTime = CDate(SqlHelper.ExecuteScalar(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE IPAdmin; UPDATE tblLoginLog SET LastCheckinTime = GETDATE(), Active = @active WHERE ID = @id; SELECT GETDATE() as CurrentTime;", New SqlClient.SqlParameter("id", Me.ID), New SqlClient.SqlParameter("active", Me.Active)))
 		Return dtNow
 	End Function
 
@@ -153,20 +153,20 @@ Public Class LoginStatusCheck
 	''' False.
 	''' </summary>
 	Public Shared Function SupportFlagIsSet(ByVal server As String, ByVal login As String) As Boolean
-        Return CBool(SQLHelper.SqlHelper.ExecuteScalar(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE [IPAdmin]; SELECT supportFlag FROM tblIPAccounts WITH (nolock) WHERE sqlUserID = @sqlUserID and accountActive <> 0", New SqlClient.SqlParameter("@sqlUserID", login)))
+        Return CBool(SqlHelper.ExecuteScalar(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE [IPAdmin]; SELECT supportFlag FROM tblIPAccounts WITH (nolock) WHERE sqlUserID = @sqlUserID and accountActive <> 0", New SqlClient.SqlParameter("@sqlUserID", login)))
 	End Function
 
 	''' <summary>
 	''' Unlike SupportFlagIsSet, inactive accounts are matched too.
 	''' </summary>
 	Public Shared Function SupportFlagIsSetAccountUID(ByVal AccountID As String, UniqueID As Guid) As Boolean
-		Return CBool(SQLHelper.SqlHelper.ExecuteScalar(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE IPAdmin; SELECT supportFlag FROM tblIPAccounts WITH (NOLOCK) WHERE prisatroAccountNum = @aid AND AccountGUID = @uid", New SqlClient.SqlParameter("aid", AccountID), New SqlClient.SqlParameter("uid", UniqueID)))
+		Return CBool(SqlHelper.ExecuteScalar(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE IPAdmin; SELECT supportFlag FROM tblIPAccounts WITH (NOLOCK) WHERE prisatroAccountNum = @aid AND AccountGUID = @uid", New SqlClient.SqlParameter("aid", AccountID), New SqlClient.SqlParameter("uid", UniqueID)))
 	End Function
 
 	''' <summary>
 	''' With no matching account nothing is updated and no error is raised.
 	''' </summary>
 	Public Shared Sub SetSupportFlag(ByVal AccountID As String, ByVal UniqueID As Guid, ByVal TurnOnSupport As Boolean)
-		SQLHelper.SqlHelper.ExecuteNonQuery(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE IPAdmin; UPDATE tblIPAccounts SET supportFlag = @supportval WHERE prisatroAccountNum = @aid AND AccountGUID = @uid", New SqlClient.SqlParameter("supportval", TurnOnSupport), New SqlClient.SqlParameter("aid", AccountID), New SqlClient.SqlParameter("uid", UniqueID))
+		SqlHelper.ExecuteNonQuery(Globals.CreateDBConnectionStringIP("IPA1", ""), CommandType.Text, "USE IPAdmin; UPDATE tblIPAccounts SET supportFlag = @supportval WHERE prisatroAccountNum = @aid AND AccountGUID = @uid", New SqlClient.SqlParameter("supportval", TurnOnSupport), New SqlClient.SqlParameter("aid", AccountID), New SqlClient.SqlParameter("uid", UniqueID))
 	End Sub
 End Class

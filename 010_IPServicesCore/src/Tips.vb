@@ -97,7 +97,7 @@ Public Class Tips
         entry.Id = SqlHelper.ExecuteScalar(CreateTIPSDBConnectionString("master"), CommandType.Text, cmdTxt, cmdParams.ToArray)
     End Sub
 
-    Public Shared Function PostTips(Config As InsurancePro.BusinessObjects.ServerConfig, InsuranceProVersion As String, DotNetVersion As String, OS As String, OSServicePack As String, MachineName As String, MachineIP As String, SourceIP As String) As TipsEntry
+    Public Shared Function PostTips(Config As PelvoDor.BusinessObjects.ServerConfig, InsuranceProVersion As String, DotNetVersion As String, OS As String, OSServicePack As String, MachineName As String, MachineIP As String, SourceIP As String) As TipsEntry
         Dim connStr As String
         connStr = CreateDBConnectionStringIP(Config.SQLServer, "")
         ' The name is wrapped in brackets with any "]" doubled, so a name such as a]b becomes

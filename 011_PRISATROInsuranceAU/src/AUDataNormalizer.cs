@@ -106,7 +106,7 @@ namespace PRISATRO.Insurance.AU
                             string regions = "";
                             // Illinois regions also depend on the city, so City must be non-null
                             // here or Trim throws.
-                            if (policy.Drivers[0].State == USState.IL)
+                            if (policy.Drivers[0].State == USState.Illinois)
                                 regions = terrClient.GetILRegions(TerrVinAccountNumber, PRISATROConstants.StateAbbreviations[(int)policy.Drivers[0].State],
                           car.ZipCode.ToString(), car.County.Trim(), car.City.Trim()).Replace("\"", "");
                             else
