@@ -5,6 +5,9 @@ set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 stubs/Printer/start.sh
+# the SQL Server stand-in (127.0.0.1, port IP_SQL_PORT, default 14330) that the database tests use
+stubs/SqlServer/start.sh
+trap 'stubs/SqlServer/stop.sh >/dev/null 2>&1 || true' EXIT
 log=$(mktemp)
 status=0
 xvfb-run -a dotnet test InsurancePro.sln 2>&1 | tee "$log" || status=$?
