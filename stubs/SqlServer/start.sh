@@ -1,13 +1,13 @@
 #!/bin/bash
 # SQL Server stand-in: builds it if needed, starts it in the background and waits until it listens.
 # Port: env IP_SQL_PORT (default 14330). Data folder: env IP_SQL_DATA (default stubs/SqlServer/bin/data, ignored by git).
-# Makes Mono trust the server's self-signed TLS certificate (bin/cert/server.crt), so Encrypt=True works.
+# Makes Mono trust the server's self-signed TLS certificate (env IP_SQL_CERT, default ~/.config/ip-sqlserver-standin/server.crt), so Encrypt=True works.
 set -e
 here="$(cd "$(dirname "$0")" && pwd)"
 port="${IP_SQL_PORT:-14330}"
 data="${IP_SQL_DATA:-$here/bin/data}"
 dll="$here/bin/Release/net10.0/SqlServerStandIn.dll"
-cert="$here/bin/cert"                      # one certificate for every instance, so one trusted certificate serves all
+cert="${IP_SQL_CERT:-${XDG_CONFIG_HOME:-$HOME/.config}/ip-sqlserver-standin}"   # one certificate for every instance and clone on this machine
 pidfile="$here/bin/sqlserver-$port.pid"
 log="$here/bin/sqlserver-$port.log"
 mkdir -p "$data" "$here/bin"
@@ -16,8 +16,8 @@ if command -v flock >/dev/null; then exec 9>"$here/bin/start.lock"; flock 9; fi
 
 listening() { (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null; }
 # Mono checks the certificate when the connection string says Encrypt=True: the certificate goes into Mono's user trust
-# store (~/.config/.mono/new-certs/Trust/<subject hash>.<n>) beside what is there already (cert-sync --user would drop
-# the certificates of other stand-ins).
+# store (~/.config/.mono/new-certs/Trust/<subject hash>.0), in place of an older one of the stand-in.
+
 trust() {
   local crt="$cert/server.crt"
   [ -f "$crt" ] || return 0
@@ -27,14 +27,15 @@ trust() {
   fi
   local dir="${XDG_CONFIG_HOME:-$HOME/.config}/.mono/new-certs/Trust"
   mkdir -p "$dir"
-  local h fp i=0
+  local h fp f found=
   h="$(openssl x509 -in "$crt" -noout -hash)"
   fp="$(openssl x509 -in "$crt" -noout -fingerprint -sha256)"
-  while [ -f "$dir/$h.$i" ]; do
-    [ "$(openssl x509 -in "$dir/$h.$i" -noout -fingerprint -sha256 2>/dev/null)" = "$fp" ] && return 0
-    i=$((i + 1))
+  # the subject is the stand-in's own, so another certificate under its hash is a stale one of the stand-in
+  for f in "$dir/$h".*; do
+    [ -f "$f" ] || continue
+    if [ "$(openssl x509 -in "$f" -noout -fingerprint -sha256 2>/dev/null)" = "$fp" ]; then found=1; else rm -f "$f"; fi
   done
-  cp "$crt" "$dir/$h.$i"
+  [ -n "$found" ] || cp "$crt" "$dir/$h.0"
 }
 
 if [ -f "$pidfile" ] && kill -0 "$(cat "$pidfile")" 2>/dev/null && listening; then
