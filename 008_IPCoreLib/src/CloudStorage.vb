@@ -15,6 +15,7 @@ Public Class CloudStorage
         ''' </summary>
         RackspaceCloudFiles = 0
         AmazonS3 = 1
+        Local = 2
     End Enum
     Dim _StorageSystems As New List(Of ICloudFileStorage)
 

@@ -30,6 +30,7 @@ Public Class Company
     Public MGA As Int32 = 0
     Public Memo As String = String.Empty
     Public CollectCommOnFees As Int32 = 0
+    Public CompFeeOptions As Int32 = 0
     Public ABCompanyID As Int32 = -1
 
     Public Function IsNoCompanySelected() As Boolean

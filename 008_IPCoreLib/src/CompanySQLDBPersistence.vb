@@ -152,6 +152,7 @@ Public Class CompanySqlDbPersistence
         newItem.MGA = DataConvert.ToInt32(rdr("MGA"), 0)
         newItem.Memo = DataConvert.ToString(rdr("Memo"), String.Empty)
         newItem.CollectCommOnFees = CInt(rdr("CollectCommOnFees"))
+        newItem.CompFeeOptions = DataConvert.ToInt32(rdr("CompFeeOptions"), 0)
         ' NULL creation and modification dates fall back to IPTime.LocalTime, not to a fixed date.
         newItem.DateCreated = DataConvert.ToDateTime(rdr("DateCreated"), IPTime.LocalTime)
         newItem.DateModified = DataConvert.ToDateTime(rdr("DateModified"), IPTime.LocalTime)

@@ -21,6 +21,10 @@ Public Class IncomeSummaryReportResult
     ''' _LocationName must not be Nothing: it replaces the field initializer, and .Length below
     ''' would then throw.
     ''' </summary>
+    ''' <summary>The XML serializer of the Reports service needs a constructor without arguments.</summary>
+    Public Sub New()
+    End Sub
+
     Public Sub New(ByVal _Status As String, ByVal _LocationName As String, ByVal _SoldPolicyCount As Integer, ByVal _NetCommission As Double, ByVal _TotalFees As Double, ByVal _TotalPremium As Double, ByVal _TotalUnearnedCommission As Double, ByVal _StartDate As Date, ByVal _EndDate As Date)
         Me.Status = _Status
         Me.LocationName = _LocationName

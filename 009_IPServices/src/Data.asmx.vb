@@ -38,7 +38,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetPaymentMethods(authKey As Guid, configXML As String) As List(Of String)
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetPaymentMethods(authKey, sConfig.SQLServerAndPort, sConfig.DatabaseName)
     End Function
     Public Function GetPaymentMethods(authKey As Guid, strServer As String, strDBName As String) As List(Of String)
@@ -68,7 +68,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetClientNamesByPolicyActiveDate(authKey As Guid, configXML As String, startDate As Date, endDate As Date) As List(Of String)
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetClientNamesByPolicyActiveDate(authKey, sConfig.SQLServerAndPort, sConfig.DatabaseName, startDate, endDate)
     End Function
     Public Function GetClientNamesByPolicyActiveDate(authKey As Guid, strServer As String, strDBName As String, dStartDate As Date, dEndDate As Date) As List(Of String)
@@ -106,7 +106,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetCompanyNames(authKey As Guid, configXML As String) As List(Of String)
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetCompanyNames(authKey, sConfig.SQLServerAndPort, sConfig.DatabaseName)
     End Function
     Public Function GetCompanyNames(authKey As Guid, strServer As String, strDBName As String) As List(Of String)
@@ -142,7 +142,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetEndorsementHistory(authKey As Guid, configXML As String, ByVal criteria() As IPCriteria) As DataTable
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetEndorsementHistory(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, criteria)
     End Function
     Public Function GetEndorsementHistory(authKey As Guid, strServer As String, strDBName As String, ByVal criteria() As IPCriteria) As DataTable
@@ -158,7 +158,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function SaveEndorsement(authKey As Guid, configXML As String, policyID As Integer, policyType As Integer, table As DataTable) As Integer
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return SaveEndorsement(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, policyID, policyType, table)
     End Function
     Public Function SaveEndorsement(authKey As Guid, strServer As String, strDBName As String, iPolicyID As Integer, iPolicyType As Integer, dt As DataTable) As Integer
@@ -205,7 +205,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetCommissions(authKey As Guid, configXML As String, ByVal criteria() As IPCriteria) As DataTable
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetCommissions(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, criteria)
     End Function
     Public Function GetCommissions(authKey As Guid, strServer As String, strDBName As String, ByVal criteria() As IPCriteria) As DataTable
@@ -224,7 +224,7 @@ Public Class Data
         Globals.AuthenticateWebCaller(authKey)
 
         Dim loadedAgent As Agent
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Dim IPCfg As IPSystem = Globals.CreateIIPSystemFromServerConfig(theConfig)
         loadedAgent = AgentSqlDbPersistence.Load(IPCfg, ID)
         Return loadedAgent
@@ -275,7 +275,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function SaveCommission(authKey As Guid, configXML As String, table As DataTable) As Integer
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return SaveCommission(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, table)
     End Function
     Public Function SaveCommission(authKey As Guid, strServer As String, strDBName As String, dt As DataTable) As Integer
@@ -338,7 +338,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetPayments(authKey As Guid, configXML As String, bankID As Integer, startDate As Date, endDate As Date) As DataSet
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetPayments(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, bankID, startDate, endDate)
     End Function
     Public Function GetPayments(authKey As Guid, strServer As String, strDBName As String, iBankID As Integer, dateStartDate As Date, dateEndDate As Date) As DataSet
@@ -369,7 +369,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Sub SetPaymentsExportedStatus(authKey As Guid, configXML As String, paymentIDs As List(Of Integer), exported As Boolean)
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         SetPaymentsExportedStatus(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, paymentIDs, exported)
     End Sub
     Public Sub SetPaymentsExportedStatus(authKey As Guid, strServer As String, strDBName As String, iaPaymentIDs As List(Of Integer), bExported As Boolean)
@@ -410,7 +410,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetPayToNames(authKey As Guid, configXML As String) As List(Of String)
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetPayToNames(authKey, sConfig.SQLServerAndPort, sConfig.DatabaseName)
     End Function
     Public Function GetPayToNames(authKey As Guid, strServer As String, strDBName As String) As List(Of String)
@@ -446,7 +446,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Sub SetChecksExportedStatus(authKey As Guid, configXML As String, checkIDs As List(Of Integer), exported As Boolean)
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         SetChecksExportedStatus(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, checkIDs, exported)
     End Sub
     Public Sub SetChecksExportedStatus(authKey As Guid, strServer As String, strDBName As String, lstCheckIDs As List(Of Integer), bExported As Boolean)
@@ -485,7 +485,7 @@ Public Class Data
 
     <WebMethod()> _
     Public Function GetChecks(authKey As Guid, configXML As String, bankID As Integer, startDate As Date, endDate As Date, printedOnly As Boolean, qbExported As Integer) As DataSet
-        Dim theConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim theConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Return GetChecks(authKey, theConfig.SQLServerAndPort, theConfig.DatabaseName, bankID, startDate, endDate, printedOnly, qbExported)
     End Function
     Public Function GetChecks(authKey As Guid, strServer As String, strDBName As String, iBankID As Integer, dStartDate As Date, dEndDate As Date, bPrintedOnly As Boolean, iQBExported As Integer) As DataSet
@@ -617,7 +617,7 @@ Public Class Data
         Globals.AuthenticateWebCaller(authKey)
 
         Dim bankAccounts As DataTable = Nothing
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Using sqlReader As SqlDataReader = SqlHelper.ExecuteReader(Globals.CreateDBConnectionStringIP(sConfig.SQLServer, ""), CommandType.Text, "USE " & QuoteIdentifier(sConfig.DatabaseName) & "; SELECT * FROM dbo.BankAccounts WITH (NOLOCK)")
             bankAccounts = New DataTable("BankAccounts")
             bankAccounts.Load(sqlReader)
@@ -632,7 +632,7 @@ Public Class Data
         Globals.AuthenticateWebCaller(authKey)
 
         Dim Result As Integer
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Dim IPCfg As IPSystem = Globals.CreateIIPSystemFromServerConfig(sConfig)
 
         NoteSqlDbPersistence.Save(IPCfg, Note)
@@ -667,7 +667,7 @@ Public Class Data
 
         Globals.AuthenticateWebCaller(authKey)
 
-        Dim sConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim sConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Dim IPCfg As IPSystem = Globals.CreateIIPSystemFromServerConfig(sConfig)
         Dim wsPfOs As New List(Of wsPrefillObject)
 

@@ -1,5 +1,5 @@
 Imports System.Security.Cryptography
-Imports InsurancePro.BusinessObjects
+Imports PelvoDor.BusinessObjects
 Imports IPCoreLib
 
 Friend Module Globals
@@ -33,7 +33,7 @@ Friend Module Globals
 
         Select Case strServer.ToLower()
             Case "ipa1"
-                strConvert = "ipstorage.example,1855"
+                strConvert = If(System.Configuration.ConfigurationManager.AppSettings("IPA1ServerName"), "ipstorage.example,1855")
             Case "ipa3"
                 strConvert = "ipstorage3.example,1855"
             Case "ipa4"
@@ -71,7 +71,7 @@ Friend Module Globals
     Public Function CreateDBConnectionStringIP(ByVal strServer As String, Optional ByVal strDBName As String = "") As String
         Dim str As String = strServer.ToUpper()
 
-        If (str.Contains("IPA1") OrElse str.Contains("IPSTORAGE.")) Then
+        If (str.Contains("IPA1") OrElse str.Contains("IPSTORAGE.") OrElse str.StartsWith(ConvertServerName("IPA1").Split(","c)(0).ToUpper())) Then
             Return My.Settings.IPA1ConnectionString
         ElseIf (str.Contains("IPA3") OrElse str.Contains("IPSTORAGE3.")) Then
             Return My.Settings.IPA3ConnectionString

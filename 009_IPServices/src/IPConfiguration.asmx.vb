@@ -4,7 +4,7 @@ Imports System.Web.Services.Protocols
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Data.SqlClient
-Imports InsurancePro.BusinessObjects
+Imports PelvoDor.BusinessObjects
 Imports IPCoreLib
 
 <WebServiceBinding(ConformsTo:=WsiProfiles.BasicProfile1_1)> _
@@ -14,10 +14,10 @@ Public Class IPConfiguration
     Inherits System.Web.Services.WebService
 
     <WebMethod()> _
-    Public Function GetConfigReverseLookup(authKey As Guid, configXML As String) As AccountInfo.AccountInfo
+    Public Function GetConfigReverseLookup(authKey As Guid, configXML As String) As AccountInfo.c
         Globals.AuthenticateWebCaller(authKey)
         Dim sc As ServerConfig = ServerConfig.FromXML(configXML)
-        Return AccountInfo.AccountInfo.FromString(GetConfigReverseLookup(sc.SQLUsername, sc.SQLPassword))
+        Return AccountInfo.c.FromString(GetConfigReverseLookup(sc.SQLUsername, sc.SQLPassword))
     End Function
 
     ' <summary>
@@ -31,7 +31,7 @@ Public Class IPConfiguration
     End Function
     
     <WebMethod()> _
-    Public Function GetConfigReverseLookupWithServerConfigFields(authKey As String, dbID As String, dbUser As String, dbPassword As String) As AccountInfo.AccountInfo
+    Public Function GetConfigReverseLookupWithServerConfigFields(authKey As String, dbID As String, dbUser As String, dbPassword As String) As AccountInfo.c
         Dim authGuid As Guid = New Guid(authKey)
             Globals.AuthenticateWebCaller(authGuid)
 
@@ -39,7 +39,7 @@ Public Class IPConfiguration
         'Create database connection
         Dim sqlCon As SqlConnection = Nothing
         Dim sqlCommand As SqlCommand = Nothing
-        Dim ai As New AccountInfo.AccountInfo
+        Dim ai As New AccountInfo.c
         Try
             sqlCon = New SqlClient.SqlConnection(Globals.CreateDBConnectionStringIP("IPA1"))
             sqlCon.Open()
@@ -201,7 +201,7 @@ Public Class IPConfiguration
     End Function
 
     <WebMethod()> _
-    Public Function GetConfiguration(authKey As Guid, account As AccountInfo.AccountInfo) As ServerConfig
+    Public Function GetConfiguration(authKey As Guid, account As AccountInfo.c) As ServerConfig
         Globals.AuthenticateWebCaller(authKey)
         Return ServerConfig.FromString(GetConfigurationLegacy(authKey, account.AccountID, account.UniqueID.ToString()))
     End Function
@@ -402,10 +402,10 @@ Public Class IPConfiguration
     End Function
 
     <WebMethod()> _
-    Public Function GetAccountInformationByAccountNumber(authKey As Guid, AccountNumber As String) As AccountInfo.AccountInfo()
+    Public Function GetAccountInformationByAccountNumber(authKey As Guid, AccountNumber As String) As AccountInfo.c()
         Globals.AuthenticateWebCaller(authKey)
 
-        Dim aList As New List(Of AccountInfo.AccountInfo)
+        Dim aList As New List(Of AccountInfo.c)
         Using sqlCon As New SqlConnection(Globals.CreateDBConnectionStringIP("IPA1"))
             sqlCon.Open()
             Try
@@ -415,7 +415,7 @@ Public Class IPConfiguration
                     sqlCommand.Parameters.AddWithValue("accnum", AccountNumber)
                     Using dr As SqlDataReader = sqlCommand.ExecuteReader()
                         Do While dr.Read()
-                            Dim ai As New AccountInfo.AccountInfo
+                            Dim ai As New AccountInfo.c
                             ai.AccountID = CType(dr("prisatroAccountNum"), String)
                             ai.UniqueID = CType(dr("AccountGUID"), Guid)
                             aList.Add(ai)

@@ -2,7 +2,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.ComponentModel
 Imports System.Data.SqlClient
-Imports InsurancePro.BusinessObjects
+Imports PelvoDor.BusinessObjects
 
 <System.Web.Services.WebService(Namespace:="http://services.example/IPServices")> _
 <System.Web.Services.WebServiceBinding(ConformsTo:=WsiProfiles.BasicProfile1_1)> _

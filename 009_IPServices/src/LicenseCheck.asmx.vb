@@ -1,7 +1,7 @@
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.ComponentModel
-Imports InsurancePro.BusinessObjects
+Imports PelvoDor.BusinessObjects
 Imports System.Data.SqlClient
 Imports InsurancePro.Security
 

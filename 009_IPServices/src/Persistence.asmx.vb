@@ -27,11 +27,11 @@ Public Class Persistence
     <WebMethod()> _
     Public Function LoadObject(ByVal authKey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal recordID As Integer) As String
         Globals.AuthenticateWebCaller(authKey)
-        Dim serverConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim serverConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Dim config As IPCoreLib.IPSystem = Globals.CreateIIPSystemFromServerConfig(serverConfig)
 
         Select Case objectType
-            Case GetType(InsurancePro.BusinessObjects.Supplemental).Name
+            Case GetType(PelvoDor.BusinessObjects.Supplemental).Name
                 Return Me.LoadSupplemental(config, recordID)
             Case Else
                 Throw New System.NotImplementedException(String.Format("The loading of object type '{0}' has not yet been implemented on the server.", objectType))
@@ -41,13 +41,13 @@ Public Class Persistence
     <WebMethod()> _
     Public Function SaveObject(ByVal authKey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal objectXML As String) As Integer
         Globals.AuthenticateWebCaller(authKey)
-        Dim serverConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim serverConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Dim config As IPCoreLib.IPSystem = Globals.CreateIIPSystemFromServerConfig(serverConfig)
         Dim obj As IPCoreLib.Supplemental
 
         Select Case objectType
-            Case GetType(InsurancePro.BusinessObjects.Supplemental).Name
-                obj = SupplementalAdapter.CreateIPCoreLibVersionFromBusinessObject(DirectCast(New InsurancePro.BusinessObjects.Supplemental().FromXML(objectXML), InsurancePro.BusinessObjects.Supplemental))
+            Case GetType(PelvoDor.BusinessObjects.Supplemental).Name
+                obj = SupplementalAdapter.CreateIPCoreLibVersionFromBusinessObject(DirectCast(New PelvoDor.BusinessObjects.Supplemental().FromXML(objectXML), PelvoDor.BusinessObjects.Supplemental))
                 Return CInt(SaveSupplemental(config, obj))
             Case Else
                 Throw New System.NotImplementedException(String.Format("The saving of object type '{0}' has not yet been implemented on the server.", objectType))
@@ -65,13 +65,13 @@ Public Class Persistence
     <WebMethod()> _
     Public Function DeleteObject(ByVal authkey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal objectXML As String) As Integer
         Globals.AuthenticateWebCaller(authkey)
-        Dim serverConfig As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim serverConfig As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
         Dim config As IPCoreLib.IPSystem = Globals.CreateIIPSystemFromServerConfig(serverConfig)
         Dim obj As IPCoreLib.Supplemental
 
         Select Case objectType
-            Case GetType(InsurancePro.BusinessObjects.Supplemental).Name
-                obj = SupplementalAdapter.CreateIPCoreLibVersionFromBusinessObject(DirectCast(New InsurancePro.BusinessObjects.Supplemental().FromXML(objectXML), InsurancePro.BusinessObjects.Supplemental))
+            Case GetType(PelvoDor.BusinessObjects.Supplemental).Name
+                obj = SupplementalAdapter.CreateIPCoreLibVersionFromBusinessObject(DirectCast(New PelvoDor.BusinessObjects.Supplemental().FromXML(objectXML), PelvoDor.BusinessObjects.Supplemental))
                 Return Me.DeleteSupplemental(config, obj)
             Case Else
                 Throw New System.NotImplementedException(String.Format("The deleting of object type '{0}' has not yet been implemented on the server.", objectType))
@@ -88,10 +88,10 @@ Public Class Persistence
     <WebMethod()> _
     Public Function PurgeObject(ByVal authkey As System.Guid, ByVal configXML As String, ByVal objectType As String, ByVal objectXML As String) As Integer
         Globals.AuthenticateWebCaller(authkey)
-        Dim config As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(configXML)
+        Dim config As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(configXML)
 
         Select Case objectType
-            Case GetType(InsurancePro.BusinessObjects.Supplemental).Name
+            Case GetType(PelvoDor.BusinessObjects.Supplemental).Name
                 Return Me.PurgeSupplemental(config, Nothing)
             Case Else
                 Throw New System.NotImplementedException(String.Format("The purging of object type '{0}' has not yet been implemented on the server.", objectType))
@@ -100,7 +100,7 @@ Public Class Persistence
 
     Private Function LoadSupplemental(ByVal config As IPCoreLib.IPSystem, ByVal recordID As Integer) As String
         Dim iSupp As IPCoreLib.Supplemental = IPCoreLib.SupplementalSqlDbPersistence.Load(config, recordID)
-        Dim bSupp As InsurancePro.BusinessObjects.Supplemental = SupplementalAdapter.CreateBusinessObjectVersionFromIPCoreLib(iSupp)
+        Dim bSupp As PelvoDor.BusinessObjects.Supplemental = SupplementalAdapter.CreateBusinessObjectVersionFromIPCoreLib(iSupp)
         Return bSupp.ToXML()
     End Function
 
@@ -119,7 +119,7 @@ Public Class Persistence
         Return -1
     End Function
 
-    Private Function PurgeSupplemental(ByVal config As InsurancePro.BusinessObjects.ServerConfig, ByVal obj As InsurancePro.BusinessObjects.Supplemental) As Integer
+    Private Function PurgeSupplemental(ByVal config As PelvoDor.BusinessObjects.ServerConfig, ByVal obj As PelvoDor.BusinessObjects.Supplemental) As Integer
         Throw New System.NotImplementedException("Purging supplemental files is not implemented.")
     End Function
 

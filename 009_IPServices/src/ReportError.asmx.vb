@@ -71,6 +71,13 @@ Public Class ReportError
     End Function
 
     ''' <summary>
+    ''' Sends the error mail of ReportError for a caller on this server (ALFService).
+    ''' </summary>
+    Public Function Send(ByVal strAuthenticate As String, ByVal strSubject As String, ByVal strBody As String, ByVal byAttachment As Byte()()) As String
+        Return ReportError(strAuthenticate, strSubject, strBody, byAttachment)
+    End Function
+
+    ''' <summary>
     ''' Reports an email with attachments.
     ''' </summary>
     ''' <returns>SUCCESS</returns>
@@ -145,7 +152,7 @@ Public Class ReportError
     <WebMethod()> _
     Public Sub ReportFTPError(ByVal authKey As System.Guid, ByVal AccountID As String, ByVal UniqueID As System.Guid, ByVal xmlServerConfig As String, ByVal ErrorMessage As String)
         Globals.AuthenticateWebCaller(authKey)
-        Dim sc As InsurancePro.BusinessObjects.ServerConfig = InsurancePro.BusinessObjects.ServerConfig.FromXML(xmlServerConfig)
+        Dim sc As PelvoDor.BusinessObjects.ServerConfig = PelvoDor.BusinessObjects.ServerConfig.FromXML(xmlServerConfig)
 
         ' trim error message to 250 characters as in database table
         ErrorMessage = ErrorMessage.Substring(0, Math.Min(ErrorMessage.Length, 250))

@@ -52,13 +52,13 @@ Public Class Reports
     End Enum
 
     <WebMethod()> _
-    Public Function GetAvailableReports(ByVal authKey As String, ByVal Account As IPCoreLib.AccountInfo.AccountInfo, ByVal Flags As String) As IPCoreLib.IPReport()
+    Public Function GetAvailableReports(ByVal authKey As String, ByVal Account As IPCoreLib.AccountInfo.c, ByVal Flags As String) As IPCoreLib.IPReport()
         Globals.AuthenticateWebCaller(authKey)
         Return IPCoreLib.ReportPersistence.GetAllAvailableReports(Account, Flags)
     End Function
 
     <WebMethod()> _
-    Public Function GetLastModifiedReportDate(ByVal authKey As String, ByVal Account As IPCoreLib.AccountInfo.AccountInfo, ByVal Flags As String) As Date
+    Public Function GetLastModifiedReportDate(ByVal authKey As String, ByVal Account As IPCoreLib.AccountInfo.c, ByVal Flags As String) As Date
         Globals.AuthenticateWebCaller(authKey)
         Return IPCoreLib.ReportPersistence.GetLastModifiedReportDate(Account, Flags)
     End Function
@@ -489,7 +489,7 @@ Public Class Reports
 #Region "Welcome page reports"
 
     <WebMethod()>
-    Public Function RunWelcomeScreenReport(ByVal authKey As String, ByVal ipsys As IPCoreLib.IPSystem, ByVal Account As IPCoreLib.AccountInfo.AccountInfo, ByVal AgentID As Integer, ByVal LocationID As Integer) As String
+    Public Function RunWelcomeScreenReport(ByVal authKey As String, ByVal ipsys As IPCoreLib.IPSystem, ByVal Account As IPCoreLib.AccountInfo.c, ByVal AgentID As Integer, ByVal LocationID As Integer) As String
         Globals.AuthenticateWebCaller(authKey)
         Dim WSRM As New IPCoreLib.WelcomeScreenReportMaker()
         WSRM.Account = Account

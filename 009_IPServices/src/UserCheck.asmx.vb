@@ -24,7 +24,7 @@ Imports System.Data.SqlClient
         Globals.AuthenticateWebCaller(authKey)
         Dim dbConnection As String = Globals.CreateDBConnectionStringIP("IPA1", "")
 
-        Dim commandType As Integer = System.Data.CommandType.Text
+        Dim commandType As System.Data.CommandType = System.Data.CommandType.Text
         Dim commandText As String = "USE [IPAdmin]; SELECT COUNT(1) FROM tblIPAccounts WITH (nolock) WHERE sqlUserID = @sqlUserID and accountActive <> 0"
         Dim commandParams(0) As SqlParameter
         commandParams(0) = New SqlParameter("@sqlUserID", login)
@@ -48,7 +48,7 @@ Imports System.Data.SqlClient
         Globals.AuthenticateWebCaller(authKey)
         Dim dbConnection As String = Globals.CreateDBConnectionStringIP("IPA1", "")
 
-        Dim commandType As Integer = System.Data.CommandType.Text
+        Dim commandType As System.Data.CommandType = System.Data.CommandType.Text
         Dim commandText As String = "USE [IPAdmin]; SELECT usersAllowed FROM tblIPAccounts WITH (nolock) WHERE sqlUserID = @sqlUserID and accountActive <> 0"
         Dim commandParams(0) As SqlParameter
         commandParams(0) = New SqlParameter("@sqlUserID", login)
@@ -107,7 +107,7 @@ Imports System.Data.SqlClient
         Dim hDBConnection = Nothing
         Try
             hDBConnection = SqlHelper.CreateContext(server)
-            Dim commandType As Integer = System.Data.CommandType.Text
+            Dim commandType As System.Data.CommandType = System.Data.CommandType.Text
             Dim commandText As String = "USE master;SELECT DISTINCT hostname FROM sysprocesses WITH (nolock) WHERE loginame = @loginame AND hostname <> 'IPF1'"
             Dim commandParams(0) As SqlParameter
             commandParams(0) = New SqlParameter("@loginame", login)
@@ -145,7 +145,7 @@ Imports System.Data.SqlClient
     <WebMethod()> _
     Public Function GetCurrentLogins(ByVal authKey As Guid, ByVal AccountID As String, ByVal UniqueID As Guid) As DataSet
         Globals.AuthenticateWebCaller(authKey)
-        Dim AccountInfo As New IPCoreLib.AccountInfo.AccountInfo
+        Dim AccountInfo As New IPCoreLib.AccountInfo.c
         AccountInfo.AccountID = AccountID
         AccountInfo.UniqueID = UniqueID
 
@@ -176,7 +176,7 @@ Imports System.Data.SqlClient
     <WebMethod()> _
     Public Function GetCurrentLoginsAndLocations(ByVal authKey As Guid, ByVal AccountID As String, ByVal UniqueID As Guid) As DataSet
         Globals.AuthenticateWebCaller(authKey)
-        Dim AccountInfo As New IPCoreLib.AccountInfo.AccountInfo
+        Dim AccountInfo As New IPCoreLib.AccountInfo.c
         AccountInfo.AccountID = AccountID
         AccountInfo.UniqueID = UniqueID
 

@@ -15,7 +15,7 @@ Public Class VersionCheck
     Inherits System.Web.Services.WebService
 
     <WebMethod()> _
-    Public Function CheckForUpdates(authKey As Guid, Account As AccountInfo.AccountInfo, Config As String, RunningVersion As String, TestingMode As Boolean, UserName As String, ComputerName As String) As DataSet
+    Public Function CheckForUpdates(authKey As Guid, Account As AccountInfo.c, Config As String, RunningVersion As String, TestingMode As Boolean, UserName As String, ComputerName As String) As DataSet
 
         Dim versCHK As System.Guid
 

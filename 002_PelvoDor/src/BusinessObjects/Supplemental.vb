@@ -30,6 +30,21 @@ Public Class Supplemental
         Miscellaneous = 3
         Signature = 6
         LetterTemplate = 7
+        ''' <summary>
+        ''' The names the desktop (007) uses: scans are images, signature files signatures, rich
+        ''' text letters letters, XFDL pages forms, PDFs documents; policy documents, receipts, letters of authorization and
+        ''' letter/fax attachments have their own values.
+        ''' </summary>
+        ScannedDocuments = 3
+        Image_Scan = 3
+        SigFile = 6
+        RichTextDoc = 4
+        Policy = 8
+        Document = 9
+        LOA = 10
+        E_LETTERFAXATTACHMENTS = 11
+        XFDLImage = 2
+        PDF = 9
     End Enum
 
     Public Enum OwnerTypes As Integer
@@ -42,6 +57,20 @@ Public Class Supplemental
         Company = 2
         Location = 3
         Customer = 4
+        ''' <summary>
+        ''' The services' names: an agency's items (its logo) belong to a location, a user's (the signature) to an agent.
+        ''' </summary>
+        Agency = 3
+        GeneralUser = 0
+        ''' <summary>
+        ''' The desktop's names for a client's own items (all Customer), and Any for items of no
+        ''' one owner such as letter templates.
+        ''' </summary>
+        Client = 4
+        ClientInfo = 4
+        SCLetter = 4
+        Any = 5
+        PolicyHolder = 4
     End Enum
 
     ''' <summary>

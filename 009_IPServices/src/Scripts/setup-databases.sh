@@ -7,11 +7,11 @@
 # tblIPAccounts row) and UpdateDBAgencyInfoAccount. The demo uses server "IPA1", which the
 # services' IPA1ConnectionString setting points at this machine.
 # Env: IP_SQL_SERVER (default 127.0.0.1,$IP_SQL_PORT or 127.0.0.1,14330), IPSERVICES_URL (default
-# http://127.0.0.1:8080), IPSERVICES_DB_AUTH (the Database service's authentication GUID).
+# http://127.0.0.1:${IPSERVICES_PORT:-8089}), IPSERVICES_DB_AUTH (the Database service's authentication GUID).
 set -e
 here="$(cd "$(dirname "$0")" && pwd)"
 server="${IP_SQL_SERVER:-127.0.0.1,${IP_SQL_PORT:-14330}}"
-url="${IPSERVICES_URL:-http://127.0.0.1:8080}"
+url="${IPSERVICES_URL:-http://127.0.0.1:${IPSERVICES_PORT:-8089}}"
 auth="${IPSERVICES_DB_AUTH:-00000000-0000-0000-0000-000000000000}"
 export IP_SETUP_CONN="Data Source=$server;Initial Catalog=master;User Id=ipsetup;Password=ipsetup;"
 

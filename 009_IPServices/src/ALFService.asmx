@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="ALFService.vb" Class="IPServices.ALFService" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="CloudSyncServices.asmx.vb" Class="IPServices.CloudSyncServices" %>

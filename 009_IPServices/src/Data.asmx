@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Data.asmx.vb" Class="IPServices.Data" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Database.asmx.vb" Class="IPServices.Database" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="EmailAccounts.asmx.vb" Class="IPServices.EmailAccounts" %>

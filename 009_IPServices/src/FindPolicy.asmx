@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="FindPolicy.asmx.vb" Class="IPServices.FindPolicy" %>

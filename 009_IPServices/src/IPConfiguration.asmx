@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="IPConfiguration.asmx.vb" Class="IPServices.IPConfiguration" %>

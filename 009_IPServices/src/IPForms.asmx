@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="IPForms.asmx.vb" Class="IPServices.IPForms" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Integration.asmx.vb" Class="IPServices.Integration" %>

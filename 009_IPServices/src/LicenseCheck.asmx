@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="LicenseCheck.asmx.vb" Class="IPServices.LicenseCheck" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Persistence.asmx.vb" Class="IPServices.Persistence" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="ProcessDownload.asmx.vb" Class="IPServices.ProcessDownload" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="ReportError.asmx.vb" Class="IPServices.ReportError" %>

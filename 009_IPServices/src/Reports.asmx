@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Reports.vb" Class="IPServices.Reports" %>

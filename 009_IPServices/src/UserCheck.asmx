@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="UserCheck.asmx.vb" Class="IPServices.UserCheck" %>

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="VersionCheck.asmx.vb" Class="IPServices.VersionCheck" %>
