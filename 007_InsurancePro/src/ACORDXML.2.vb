@@ -279,8 +279,8 @@ Public Class ACORDXML
             DurationPeriod.AppendChild(XMLHelper.CreateSimpleElement(xmldoc, "NumUnits", CStr(_PolicyHolder.Policy.Term)))
             ' A TermDuration other than Month or Year writes NumUnits without a UnitMeasurementCd.
             Select Case _PolicyHolder.Policy.TermDuration
-                Case PRISATRO.Utilities.Duration.Month : DurationPeriod.AppendChild(XMLHelper.CreateSimpleElement(xmldoc, "UnitMeasurementCd", "Months"))
-                Case PRISATRO.Utilities.Duration.Year : DurationPeriod.AppendChild(XMLHelper.CreateSimpleElement(xmldoc, "UnitMeasurementCd", "Years"))
+                Case PRISATRO.Utilities.Duration.Months : DurationPeriod.AppendChild(XMLHelper.CreateSimpleElement(xmldoc, "UnitMeasurementCd", "Months"))
+                Case PRISATRO.Utilities.Duration.Years : DurationPeriod.AppendChild(XMLHelper.CreateSimpleElement(xmldoc, "UnitMeasurementCd", "Years"))
             End Select
             PersPol.AppendChild(ContractTerm)
         End If

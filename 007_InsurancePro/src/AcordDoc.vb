@@ -123,12 +123,12 @@ Public Class AcordDoc
             _Company = value
         End Set
     End Property
-    Private _DataObject As New InsurancePro.BusinessObjects.Supplemental
-    Public Property DataObject() As InsurancePro.BusinessObjects.Supplemental
+    Private _DataObject As New BusinessObjects.Supplemental
+    Public Property DataObject() As BusinessObjects.Supplemental
         Get
             Return _DataObject
         End Get
-        Set(ByVal value As InsurancePro.BusinessObjects.Supplemental)
+        Set(ByVal value As BusinessObjects.Supplemental)
             _DataObject = value
         End Set
     End Property
@@ -155,7 +155,7 @@ Public Class AcordDoc
     ''' Reopens a saved form. The template URL stays empty, so AcquireFileFromServer throws
     ''' InvalidOperationException on this instance.
     ''' </summary>
-    Public Sub New(ByVal savedForm As InsurancePro.BusinessObjects.Supplemental)
+    Public Sub New(ByVal savedForm As BusinessObjects.Supplemental)
         SetDefaults()
         _DataObject = savedForm
         _URL = String.Empty
@@ -170,7 +170,7 @@ Public Class AcordDoc
     ''' </summary>
     Public Sub New(ByVal savedRecordID As Integer)
         SetDefaults()
-        _DataObject = New InsurancePro.BusinessObjects.Supplemental(savedRecordID)
+        _DataObject = New BusinessObjects.Supplemental(savedRecordID)
         DataManager.LoadObject(_DataObject)
         _URL = String.Empty
         _CachedFilename = String.Empty
@@ -811,18 +811,18 @@ Public Class AcordDoc
             AddAllTagsAndValues("EvidenceOfProperty_LimitAmount_" & Letter, FormatCurrency(hopol.CoverageD, , , TriState.True, TriState.True))
         End If
 
-        If hopol.CoverageE > 0 Then
+        If hopol.LiabLimit > 0 Then
             Letter = Letters(startCharNumber)
             startCharNumber += 1
             AddAllTagsAndValues("EvidenceOfProperty_CoverageDescription_" & Letter, "Personal Liability")
-            AddAllTagsAndValues("EvidenceOfProperty_LimitAmount_" & Letter, FormatCurrency(hopol.CoverageE, , , TriState.True, TriState.True))
+            AddAllTagsAndValues("EvidenceOfProperty_LimitAmount_" & Letter, FormatCurrency(hopol.LiabLimit, , , TriState.True, TriState.True))
         End If
 
-        If hopol.CoverageF > 0 Then
+        If hopol.MedPayLimit > 0 Then
             Letter = Letters(startCharNumber)
             startCharNumber += 1
             AddAllTagsAndValues("EvidenceOfProperty_CoverageDescription_" & Letter, "Medical Payments")
-            AddAllTagsAndValues("EvidenceOfProperty_LimitAmount_" & Letter, FormatCurrency(hopol.CoverageF, , , TriState.True, TriState.True))
+            AddAllTagsAndValues("EvidenceOfProperty_LimitAmount_" & Letter, FormatCurrency(hopol.MedPayLimit, , , TriState.True, TriState.True))
         End If
 
         If hopol.Deductible > 0 Then
@@ -857,10 +857,10 @@ Public Class AcordDoc
             AddAllTagsAndValues("ResidentialCoverage_LossofUse_LimitAmount_A", FormatCurrency(hopol.CoverageD, , , TriState.True, TriState.True))
         End If
         If hopol.LiabLimit > 0 Then
-            AddAllTagsAndValues("ResidentialCoverage_PersonalLiability_EachOccurrenceLimitAmount_A", FormatCurrency(hopol.CoverageE, , , TriState.True, TriState.True))
+            AddAllTagsAndValues("ResidentialCoverage_PersonalLiability_EachOccurrenceLimitAmount_A", FormatCurrency(hopol.LiabLimit, , , TriState.True, TriState.True))
         End If
-        If hopol.CoverageF > 0 Then
-            AddAllTagsAndValues("ResidentialCoverage_MedicalPayments_EachPersonLimitAmount_A", FormatCurrency(hopol.CoverageF, , , TriState.True, TriState.True))
+        If hopol.MedPayLimit > 0 Then
+            AddAllTagsAndValues("ResidentialCoverage_MedicalPayments_EachPersonLimitAmount_A", FormatCurrency(hopol.MedPayLimit, , , TriState.True, TriState.True))
         End If
         If hopol.Deductible > 0 Then
             AddAllTagsAndValues("ResidentialCoverage_Deductible_BaseAmount_A", FormatCurrency(hopol.Deductible, , , TriState.True, TriState.True))
@@ -971,7 +971,7 @@ Public Class AcordDoc
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal Sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Backgroundworker1.DoWork
         Dim worker As System.ComponentModel.BackgroundWorker = Sender
-        Dim uploadFile = New CSFile(CType(e.Argument, InsurancePro.BusinessObjects.Supplemental), CSTransferMode.Upload, Nothing)
+        Dim uploadFile = New CSFile(CType(e.Argument, BusinessObjects.Supplemental), CSTransferMode.Upload, Nothing)
         e.Result = CSManager.ExecuteCloudFileUpload2(uploadFile)
     End Sub
     Private Sub Backgroundworker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Backgroundworker1.RunWorkerCompleted

@@ -527,9 +527,9 @@ Public Class ACORDXMLSignonRq
         _CustomerPasswordEncoding = "NONE"
         _Organization = "ExampleOrg"
         _ClientAppName = "InsurancePro"
-        ' My.Application.Deployment is available only in a ClickOnce-deployed application.
-        ' Elsewhere it throws InvalidDeploymentException.
-        _ClientAppVersion = My.Application.Deployment.CurrentVersion.ToString
+        ' The program's own version (ClickOnce deployment, which gave the deployed version, is
+        ' not to be had under Mono).
+        _ClientAppVersion = My.Application.Info.Version.ToString
         _ClientDate = LocalTime.Date
 
     End Sub

@@ -61,7 +61,7 @@ Public Class Agent
         EZLynxID = DataConvert.ToString(v("EZLynxID"), String.Empty)
         VelsaRioID = DataConvert.ToString(v("VelsaRioID"), String.Empty)
         DefaultBankAccountID = DataConvert.ToInt32(v("DefaultBankAccountID"), 0)
-        If cols.Contains("Title") Then Title = DataConvert.ToString(v("Title"), Nothing)
+        If cols.Contains("Title") Then Title = DataConvert.ToString(v("Title"), String.Empty)
         If cols.Contains("passwordUpdatedDate") Then passwordUpdatedDate = DataConvert.ToDateTime(v("passwordUpdatedDate"), passwordUpdatedDate)
         If locations IsNot Nothing Then locationids = locations
     End Sub
@@ -108,9 +108,9 @@ Public Class Agent
     Public Property DefaultBankAccountID As Integer
 
     ''' <summary>
-    ''' The role the screens check ("Accounting", "IT"); Nothing until set.
+    ''' The role the screens check ("Accounting", "IT"); empty for an agent without one.
     ''' </summary>
-    Public Property Title As String
+    Public Property Title As String = String.Empty
     ''' <summary>
     ''' Set for the vendor's support login.
     ''' </summary>

@@ -91,7 +91,7 @@ Public Class Check
         SqlHelper.ExecuteNonQuery(Setup.ServerConfig.ConnectionString, CommandType.Text,
                                   "DELETE FROM writeCheck WHERE checkID = @checkID", New SqlParameter("checkID", Id))
         If ClientId > 0 Then
-            Dim n As New Note(ClientId, agentID, String.Format("Check #{0} to {1} for {2:c} deleted.", CheckNumber, PayTo, Amount), True)
+            Dim n As New Note(ClientId, agentID, String.Format("Check #{0} to {1} for {2:c} deleted.", CheckNumber, PayTo, Amount)) : n.Save()
         End If
         Id = -1
     End Sub
@@ -125,7 +125,7 @@ Public Class Check
             If original.BankId <> BankId Then text.AppendFormat(" Bank: {0} to {1}.", bankName(original.BankId), bankName(BankId))
             If original.Memo <> Memo Then text.AppendFormat(" Memo: {0} to {1}.", original.Memo, Memo)
         End If
-        Dim n As New Note(ClientId, If(currentLogin IsNot Nothing, currentLogin.RecordID, -1), text.ToString, True)
+        Dim n As New Note(ClientId, If(currentLogin IsNot Nothing, currentLogin.RecordID, -1), text.ToString) : n.Save()
     End Sub
 
     ''' <summary>

@@ -1833,7 +1833,7 @@ Public Class Coverage
         End If
         ' Details are written in list order, after CoverageCd. Each entry's ToACORDXML must build
         ' its node from this same xmldoc, or AppendChild throws an ArgumentException.
-        For Each d In Details
+        For Each d As iACORDXMLEntity In Details
             x.AppendChild(d.ToACORDXML(xmldoc))
         Next
 

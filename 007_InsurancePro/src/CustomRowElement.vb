@@ -4,6 +4,8 @@ Imports Telerik.WinControls.Data
 Imports Telerik.WinControls.Primitives
 Imports Telerik.WinControls.UI
 
+Public Delegate Sub BuildViewDelegate(ByVal view As HtmlViewDefinition)
+
 Public Class CustomRowElement
     Inherits GridDataRowElement
     Private view As HtmlViewDefinition

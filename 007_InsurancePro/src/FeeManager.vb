@@ -34,7 +34,7 @@ Public Class FeeManager
         Dim reader As System.Data.SqlClient.SqlDataReader = db.ExecSqlStatement(strSQL)
         Do While reader.Read
             ' Each fee loads itself with its own query, one round trip per row.
-            m_lstFees.Add(New Fee(False, CInt(reader(0)), eFeeType))
+            m_lstFees.Add(AgencyFeeSqlDbPersistence.Load(CurrentIPSystem(), CInt(reader(0)), eFeeType))
         Loop
         reader.Close()
         db.CloseConnection()

@@ -26,7 +26,7 @@ Public Class IPVersionInfo
 		Try
 			If UpdateInProgress Then Return True
 
-			m_dLastChecked = Now
+			m_dLastChecked = DateAndTime.Now
 			m_bUserOrTimerInitiatedCheck = bUserOrTimerInitiatedCheck
 			Dim dsCheck As DataSet = Nothing
 			Dim drResult As DataRow

@@ -42,7 +42,7 @@ Public Module ISignaturedFormExtensions
 				If theForm.SignatureID = 0 Then
 					aProducer = AllProducers(0)
 				Else
-					Dim CurrentIndex = AllProducers.Count(Function(x) x.Signature.RecordID = theForm.SignatureID)
+					Dim CurrentIndex = Enumerable.Count(AllProducers, Function(x) x.Signature.RecordID = theForm.SignatureID)
 					If CurrentIndex > 0 Then
 						Dim NextIndex As Integer = AllProducers.IndexOf(AllProducers.First(Function(x) x.Signature.RecordID = theForm.SignatureID)) + 1
 						If NextIndex > AllProducers.Count - 1 Then

@@ -15,7 +15,7 @@ Public Module MassLetterPrint
 		End If
 
 
-		Dim rPrint As New InsurancePro.RichTextBoxPrintControl.RichTextBoxPrintCtrl
+		Dim rPrint As New InsurancePro.RichTextBoxPrintCtrl
 		Dim rtf As RichTextBox
 
 		For Each nextClientID As Integer In ClientID
@@ -43,7 +43,7 @@ Public Module MassLetterPrint
 			frmLetter.Close()
 			frmLetter.Dispose()
 
-			Dim n As New Note(nextClientID, currentLogin.RecordID, LetterDescription & " printed.", True)
+			Dim n As New Note(nextClientID, currentLogin.RecordID, LetterDescription & " printed.") : n.Save()
 
 			If modGlobal.UserOptions.LettersAndPaymentsToMailLog Then
 				' And "printed" LoggedInUserName in memo.

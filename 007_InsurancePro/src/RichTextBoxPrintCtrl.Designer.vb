@@ -1,8 +1,8 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RichTextBoxPrintCtrl
-    Inherits System.Windows.Forms.UserControl
+    Inherits System.Windows.Forms.RichTextBox
 
-    'UserControl overrides dispose to clean up the component list.
+    'Control overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -23,7 +23,6 @@ Partial Class RichTextBoxPrintCtrl
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         components = New System.ComponentModel.Container()
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 
     End Sub
 

@@ -1,5 +1,5 @@
 Partial Friend Class RichTextBoxPrintCtrl
-    Inherits System.Windows.Forms.UserControl
+    Inherits System.Windows.Forms.RichTextBox
     ''' <summary>
     ''' Adds no child controls; InitializeComponent only creates the component container.
     ''' </summary>

@@ -22,7 +22,7 @@ Module WindowControlExtensions
     ''' Returns Nothing, not an empty list, for a control without children. The recursion only calls
     ''' this once HasChildren is true, so AddRange never receives Nothing.
     ''' </summary>
-    Function FindAllChildren(ByRef StartingContainer As Control) As List(Of Control)
+    <System.Runtime.CompilerServices.Extension()> Function FindAllChildren(ByRef StartingContainer As Control) As List(Of Control)
         Dim FoundControls As New List(Of Control)
         Dim ThisWindow As Control = Nothing
         'Make sure that our StartingContainer has children.

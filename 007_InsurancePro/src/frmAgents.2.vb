@@ -78,7 +78,6 @@ Partial Class frmAgents
     ''' starting it again throws ThreadStateException.
     ''' </summary>
     Private Cachethrd As New System.Threading.Thread(AddressOf LoadCacheThread)
-    Private Property Backgroundworker1 As New System.ComponentModel.BackgroundWorker
     Private tasks As New System.Collections.ObjectModel.ObservableCollection(Of Task(Of CloudStorage.CSFile))
     Private checkPassFlag As Boolean = False
 

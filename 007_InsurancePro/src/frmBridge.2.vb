@@ -130,7 +130,7 @@ Partial Friend Class frmBridge
                                     currentLogin.RecordID, False, Me.cboLoc)
         ' A location is preselected only when a current agency location is set. If it cannot be
         ' resolved, the first entry is used.
-        If currentAgencyLocation.ID > 0 Then
+        If currentAgencyLocation.RecordID > 0 Then
             Dim agyLoc = gCache.GetCurrentLocation()
             If agyLoc IsNot Nothing Then
                 cboLoc.SelectedValue = agyLoc

@@ -85,8 +85,8 @@ Partial Class frmBridge
                                     hasError = True
                                     errorMessage = ex.Message
 
-                                    Log(ex.ToString)
-                                    Log("FSC bridge failed after processing line with contents:" & vbCrLf & "[" & inputLine & "]")
+                                    Logging.Log(ex.ToString)
+                                    Logging.Log("FSC bridge failed after processing line with contents:" & vbCrLf & "[" & inputLine & "]")
 
                                     MessageBox.Show(String.Format("The was an error processing file [{0}]." & vbCrLf & vbCrLf & "Reason: {1}" & vbCrLf & "PRISATRO has been notified", FSCFile, ex.Message), String.Format("Invalid File Format [{0}]", FSCFile), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                                     Dim validationError = ex
@@ -311,8 +311,8 @@ Partial Class frmBridge
             ' for the next run.
             FileClose(inputFileNum)
 
-            Log(ex.ToString)
-            Log("FSC bridge failed after processing line with contents:" & vbCrLf & "[" & inputLine & "]")
+            Logging.Log(ex.ToString)
+            Logging.Log("FSC bridge failed after processing line with contents:" & vbCrLf & "[" & inputLine & "]")
 
             SendErrorReportEmail("<br/><br/>FSC bridge failed after processing line : " & inputLine & "<br/><br/>Line contents:<br/>[" & inputLine & "]", "FSC Bridge Error", ex,
                                  New List(Of String) From
@@ -542,7 +542,7 @@ Partial Class frmBridge
             Return service.fn_CommitBridge(request)
 
         Catch ex As Exception
-            Log("Error commiting bridge. Details:" & ex.ToString)
+            Logging.Log("Error commiting bridge. Details:" & ex.ToString)
             ' The error is logged and then rethrown with its original stack, so the caller still
             ' sees the failure.
             Throw

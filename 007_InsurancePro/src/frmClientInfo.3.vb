@@ -14,7 +14,6 @@ Partial Friend Class frmClientInfo
 
     Public WithEvents lblLanguage As Label
 
-    Const WM_MOUSEACTIVATE = &H21
 
     <DebuggerStepThrough()>
     Protected Overrides Sub WndProc(ByRef m As Message)
@@ -154,8 +153,8 @@ Partial Friend Class frmClientInfo
                 Case "COLEMAILFOLDER"
                     ' Enum member names show with underscores turned to spaces, so A_B displays as
                     ' "A B".
-                    dgvEmails.Rows(e.RowIndex).Cells(e.ColumnIndex).ToolTipText = CType(e.Value, EmailFolders).ToString.Replace("_", " ")
-                    e.Value = CType(e.Value, EmailFolders).ToString.Replace("_", " ")
+                    dgvEmails.Rows(e.RowIndex).Cells(e.ColumnIndex).ToolTipText = CType(e.Value, Supplemental.EmailFolders).ToString.Replace("_", " ")
+                    e.Value = CType(e.Value, Supplemental.EmailFolders).ToString.Replace("_", " ")
             End Select
         End If
 

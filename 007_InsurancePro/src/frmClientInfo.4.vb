@@ -319,7 +319,7 @@ Partial Friend Class frmClientInfo
         ' failing.
         If LocationOfPolicy Is Nothing Then
             LocationOfPolicy = New AgencyLocation
-            LocationOfPolicy.ID = 0
+            LocationOfPolicy.RecordID = 0
             LocationOfPolicy.AddressLine1 = String.Empty
         End If
         lblLoc.Text = LocationOfPolicy.AddressLine1
@@ -635,7 +635,7 @@ Partial Friend Class frmClientInfo
                                                         ' removes every commission for the policy. Both
                                                         ' happen before the AgencyBuzz sync.
                                                         ExecuteQry("UPDATE clientInfo SET quoteStatus = " & "'Quote'" & " WHERE clientID = " & Me.RecordID)
-                                                        Commissions.DeleteAllCommissionsForPolicy(Me.RecordID, True, "Changed active policy to quote or prospect.")
+                                                        DeleteAllCommissionsForPolicy(Me.RecordID, True, "Changed active policy to quote or prospect.")
 
                                                         '6295 - Sync to AgencyBuzz
                                                         'This was a New Business policy that was changed to Prospect, sync to AgencyBuzz

@@ -272,7 +272,7 @@ Partial Class frmClientInfo
                         If trnferItem IsNot Nothing Then
                             fwt = trnferItem
                         Else
-                            LoadObject(fwt)
+                            DataManager.LoadObject(fwt)
                         End If
 
                         OpenLetter(fwt)
@@ -453,7 +453,7 @@ Partial Class frmClientInfo
             SqlHelper.ExecuteNonQuery(Setup.ServerConfig.ConnectionString, CommandType.Text, "UPDATE clientInfo SET quoteStatus = 'New Business', pmtType = 0 WHERE clientID = @RecordID", New SqlParameter() {New SqlParameter("@RecordID", Me.RecordID)})
             'Save initial commissions for chosen company
             If Not UserOptions.CommissionBasedonAgencyFee Then
-                Dim c As New Commissions(PolicyHolder)
+                Dim c As Commissions = NewCommissions(PolicyHolder)
                 c.SaveInitialCommissions(PolicyHolder)
             End If
             lblStatus.Text = "Active"

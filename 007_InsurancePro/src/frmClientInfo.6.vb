@@ -124,7 +124,7 @@ Partial Friend Class frmClientInfo
                 ds =
                     SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, String.Format(sql, sort),
                                      New SqlClient.SqlParameter("@ObjectType", objectType),
-                                     New SqlClient.SqlParameter("@OwnerType", OwnerTypes.ClientInfo),
+                                     New SqlClient.SqlParameter("@OwnerType", Supplemental.OwnerTypes.ClientInfo),
                                      New SqlClient.SqlParameter("@OwnerID", Me.RecordID),
                                      New SqlClient.SqlParameter("@assoc", Me.PolicyHolder.Policy.InsuredLinkID))
                 If ds.HasRows Then
@@ -234,7 +234,7 @@ Partial Friend Class frmClientInfo
 
         Try
 			' Grab the list
-            Dim lsSupplements As System.Collections.Generic.List(Of BusinessObjects.Supplemental) = TryCast(param, Global.System.Collections.Generic.List(Of Global.InsurancePro.BusinessObjects.Supplemental))
+            Dim lsSupplements As System.Collections.Generic.List(Of BusinessObjects.Supplemental) = TryCast(param, Global.System.Collections.Generic.List(Of BusinessObjects.Supplemental))
 			If lsSupplements IsNot Nothing Then
 				' suppList is the same list the bound BindingList wraps, so LoadObject fills the
 				' very objects the control shows. QueueUpdated inserting or removing through that
@@ -453,7 +453,6 @@ Partial Friend Class frmClientInfo
         CType(CType(result, System.Runtime.Remoting.Messaging.AsyncResult).AsyncDelegate, LoadBasicListAsyncDelegate).EndInvoke(result)
     End Sub
 
-    Private Delegate Sub LoadBasicListAsyncDelegate(ByVal listCtrl As Object)
 
     ''' <summary>
     ''' data is the FavID. tag carries the description and file name joined by "|".

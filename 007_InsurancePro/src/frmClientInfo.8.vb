@@ -624,10 +624,8 @@ Partial Class frmClientInfo
         End Try
     End Sub
 
-    Private Delegate Sub AddListItemDelegate(ByVal item As String, ByVal data As Integer, ByVal tag As Object)
     Private Delegate Sub LoadBasicListAsyncDelegate()
     Private Delegate Sub LoadObjectDetailsAsyncDelegate(ByVal listCtrl As Object, ByVal param As Object)
-    Private Delegate Sub QueueUpdatedDelegate(ByVal QueuingEvent As CSQueueEvent)
     Private Delegate Sub UpdateObjectListUIDelegate(ByVal listCtrl As Object, ByVal index As Integer)
 
 End Class

@@ -215,7 +215,7 @@ Public Class frmConfiguration
         ' The object is cast back to iIPConfiguration and saved under the current login and agency
         ' location.
         Dim config As iIPConfiguration = CType(pgSettings.SelectedObject, iIPConfiguration)
-        config.Save(currentLogin.RecordID, currentAgencyLocation.ID)
+        config.Save(currentLogin.RecordID, currentAgencyLocation.RecordID)
         ' Types are compared by uppercased full name. A saved General or Integration object
         ' becomes the shared UserOptions or IntegrationOptions. Any other type is saved but not
         ' kept.

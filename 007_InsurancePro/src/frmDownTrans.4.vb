@@ -319,7 +319,7 @@ Partial Friend Class frmDownTrans
         Dim insertFields As New Dictionary(Of String, String)
         Dim origPolicy As PolicyHolder = LoadPolicyHolder(lClientid)
         Dim newPolicy As PolicyHolder = RenewPolicy(origPolicy)
-        Dim dbPersist As New ObjectSqlDbPersistence(newPolicy)
+        Dim dbPersist As New ObjectSqlDbPersistence(newPolicy, CurrentIPSystem())
         dbPersist.SaveObject()
         UpdateCurrent(newPolicy.RecordID)
         Return newPolicy.RecordID

@@ -139,7 +139,7 @@ Partial Friend Class frmDownTrans
                                Optional ByVal iEndorsementID As Integer = 0, _
                                Optional ByVal endEndorsement As Endorsement = Nothing)
 
-        Dim ClientComm As New Commissions(ph.RecordID)
+        Dim ClientComm As Commissions = LoadCommissions(ph.RecordID)
         Dim cy As Company = Nothing
         Dim coid As Integer = -1
 
@@ -224,7 +224,7 @@ Partial Friend Class frmDownTrans
 
                 Dim dbl As Double = ph.Policy.AgencyCommissionRate
                 If dbl > 0 Then
-                    valComm.wi = dbvar * dbl
+                    valComm.Commission = dbvar * dbl
                 Else
                     Dim CommRate As Double = 0.0
 
@@ -241,7 +241,7 @@ Partial Friend Class frmDownTrans
                                                        New SqlClient.SqlParameter("coid", cy.companyID), _
                                                        New SqlClient.SqlParameter("poltype", datload("policyType").Value))
 
-                    If CommRate = 0 Then valComm.wi = dbvar * cy.commissionPercent Else valComm.wi = dbvar * CommRate
+                    If CommRate = 0 Then valComm.Commission = dbvar * cy.commissionPercent Else valComm.Commission = dbvar * CommRate
                 End If
                 valComm.EndorsementID = iEndorsementID
                 valComm.IsInitialCommission = IsNewPolicy(datload("TransCode").Value.ToString)
@@ -261,7 +261,7 @@ Partial Friend Class frmDownTrans
                 If comminfo.IsInitialCommission = True Then
                     SqlHelper.ExecuteNonQuery(Setup.ServerConfig.ConnectionString, CommandType.Text, _
                                       "UPDATE clientInfo SET agencyCommission = @comm WHERE clientID = @cid", _
-                                      New SqlClient.SqlParameter("comm", comminfo.wi), _
+                                      New SqlClient.SqlParameter("comm", comminfo.Commission), _
                                       New SqlClient.SqlParameter("cid", comminfo.PolicyID))
                 End If
             End If
@@ -295,12 +295,12 @@ Partial Friend Class frmDownTrans
                             coCalcAgComm.AgentID = ag.RecordID
                             coCalcAgComm.CommissionDate = datload("endEffDate").Value
                             coCalcAgComm.CompanyID = ph.CompanyLinkID
-                            coCalcAgComm.wi = (ag.CommissionPercent * comminfo.wi)
+                            coCalcAgComm.Commission = (ag.CommissionPercent * comminfo.Commission)
                             coCalcAgComm.EndorsementID = iEndorsementID
                             coCalcAgComm.IsInitialCommission = IsNewPolicy(datload("TransCode").Value)
                             coCalcAgComm.Notes = datload("clientNote").Value.ToString
                             coCalcAgComm.PolicyID = ph.RecordID
-                            coCalcAgComm.Premium = comminfo.wi
+                            coCalcAgComm.Premium = comminfo.Commission
                             coCalcAgComm.Transaction = strTransaction
                             coCalcAgComm.SaveWebservice()
                             agCommi = coCalcAgComm
@@ -315,7 +315,7 @@ Partial Friend Class frmDownTrans
                     If agCommi.IsInitialCommission = True Then
                         SqlHelper.ExecuteNonQuery(Setup.ServerConfig.ConnectionString, CommandType.Text, _
                                                   "UPDATE clientInfo SET agentCommission = @comm WHERE clientID = @cid", _
-                                                  New SqlClient.SqlParameter("comm", agCommi.wi), _
+                                                  New SqlClient.SqlParameter("comm", agCommi.Commission), _
                                                   New SqlClient.SqlParameter("cid", agCommi.PolicyID))
                     End If
                 End If

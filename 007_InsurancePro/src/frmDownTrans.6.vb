@@ -246,7 +246,7 @@ Partial Friend Class frmDownTrans
         datAdoNet.RecordSet("agentID") = 0
         ' The only default taken from outside the record. currentAgencyLocation must be set before
         ' a new record is initialized.
-        datAdoNet.RecordSet("agencyID") = currentAgencyLocation.ID
+        datAdoNet.RecordSet("agencyID") = currentAgencyLocation.RecordID
         datAdoNet.RecordSet("premium") = 0
         datAdoNet.RecordSet("companyFee") = 0
         datAdoNet.RecordSet("agencyFee") = 0

@@ -644,7 +644,7 @@ Public Class frmDriverEndorsement
         ' first, CA
         For iCtr = 1 To 142
             ' CA codes 1 through 142 and AZ codes 501 through 734 give 376 entries.
-            sName = AUConstants.ViolNameByCode(iCtr, USState.CA)
+            sName = AUConstants.ViolNameByCode(iCtr, USState.California)
             ' The name is both shown and stored, so the Name field of a violation holds the
             ' display text.
             lst.Add(New ItemWithTag(sName, sName, -1))
@@ -652,7 +652,7 @@ Public Class frmDriverEndorsement
 
         ' last, AZ
         For iCtr = 501 To 734
-            sName = AUConstants.ViolNameByCode(iCtr, USState.AZ)
+            sName = AUConstants.ViolNameByCode(iCtr, USState.Arizona)
             lst.Add(New ItemWithTag(sName, sName, -1))
         Next
 

@@ -426,7 +426,7 @@ Partial Public Class frmEODReconciliation
                     ' Only new deposits get a default date; existing deposits send DateCreated as
                     ' it is.
                     If IsDBNull(bdi.DateCreated) Then
-                        bdi.DateCreated = Now
+                        bdi.DateCreated = DateAndTime.Now
                     End If
                     ' depDate takes DateCreated, which is the time of this save when it was
                     ' defaulted above.

@@ -47,7 +47,7 @@ Partial Class frmEODReconciliation
     Dim lstSweepItems As New List(Of SweepsItem)
 
     Private _EODMemo As String = String.Empty
-    Private _VerifiedStatus As String = String.Empty
+    Friend _VerifiedStatus As String = String.Empty
     Dim lstAttach As New List(Of Supplemental)
     ''' <summary>
     ''' -1 and 1/1/1900 mark that no zone manager or verifier has signed off yet.

@@ -217,7 +217,7 @@ Partial Public Class frmEODReconciliation
             If _reportid > 0 Then
                 LoadGrids(_reportid)
             Else
-                LoadGrids(DateTimePicker1.Value.ToShortDateString)
+                LoadGrids(DateTimePicker1.Value.Date)
             End If
         End If
 

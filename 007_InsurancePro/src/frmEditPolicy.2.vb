@@ -12,7 +12,6 @@ Partial Public Class frmEditPolicy
     ''' <summary>
     ''' Gets/Sets the list of all Agencies
     ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property Agencies() As List(Of ListClasses.AgencyInfo)
         Get
             Return m_lstAgencies
@@ -124,7 +123,6 @@ Partial Public Class frmEditPolicy
     ''' <summary>
     ''' Gets/Sets the list of all Agents 
     ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property Agents() As List(Of ListClasses.AgentInfo)
         Get
             Return m_lstAgents
@@ -136,7 +134,6 @@ Partial Public Class frmEditPolicy
     ''' <summary>
     ''' Gets/Sets the list of all Companies (as list)
     ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property Companies() As List(Of ListClasses.CompanyInfo)
         Get
             Return m_lstCompanies
@@ -148,7 +145,6 @@ Partial Public Class frmEditPolicy
     ''' <summary>
     ''' Gets/Sets the list of Endorsements
     ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property Endorsements() As List(Of Endorsement)
         Get
             Return m_lstEndorsements
@@ -160,7 +156,6 @@ Partial Public Class frmEditPolicy
     ''' <summary>
     ''' Gets/Sets each Endorsement
     ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property Endorsements(ByVal index As Integer) As Endorsement
         Get
             ' Indexed overload of Endorsements. An index outside the list throws rather than
@@ -183,10 +178,6 @@ Partial Public Class frmEditPolicy
         End Get
     End Property
 
-    ''' <summary>
-    ''' DebuggerStepThrough makes the debugger step over these plain accessors.
-    ''' </summary>
-    <System.Diagnostics.DebuggerStepThrough()> _
    Public Property FormLoading() As Boolean
         Get
             Return m_bFormLoading
@@ -195,7 +186,6 @@ Partial Public Class frmEditPolicy
             m_bFormLoading = Value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanAddDrivers() As Boolean
         Get
             ' Only auto policies have drivers. Every other policy type returns False.
@@ -213,7 +203,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property Insured() As Person
         Get
             Return PolicyHolder.Insured
@@ -222,7 +211,6 @@ Partial Public Class frmEditPolicy
             PolicyHolder.Insured = value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanRemoveDrivers() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is AUPolicy Then
@@ -238,7 +226,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanAddOwners() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is HOPolicy Then
@@ -262,7 +249,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanRemoveOwners() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is HOPolicy Then
@@ -286,7 +272,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanAddPersons() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is LIFEPolicy Then
@@ -310,7 +295,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanRemovePersons() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is LIFEPolicy Then
@@ -333,7 +317,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanAddVehicles() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is AUPolicy Then
@@ -349,7 +332,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property CanRemoveVehicles() As Boolean
         Get
             If TypeOf PolicyHolder.Policy Is AUPolicy Then
@@ -365,7 +347,6 @@ Partial Public Class frmEditPolicy
             End If
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public ReadOnly Property IsNewPolicy() As Boolean
         Get
             ' A policy holder whose RecordID still equals the InvalidNum constant is treated as
@@ -373,7 +354,6 @@ Partial Public Class frmEditPolicy
             Return PolicyHolder.RecordID.Equals(PRISATRO.Utilities.PRISATROConstants.InvalidNum)
         End Get
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Public Property IsRenewing() As Boolean
         Get
             Return m_bIsRenewing
@@ -384,7 +364,6 @@ Partial Public Class frmEditPolicy
     End Property
 #End Region
 #Region " LOCKING and UNLOCKING FUNCTIONS "
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Property ChangingEffectiveDate() As Boolean
         Get
             Return m_bChangingEffDate
@@ -393,7 +372,6 @@ Partial Public Class frmEditPolicy
             m_bChangingEffDate = Value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Property ChangingDrivers() As Boolean
         Get
             Return m_bChangingDrivers
@@ -402,7 +380,6 @@ Partial Public Class frmEditPolicy
             m_bChangingDrivers = Value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Property ChangingOwners() As Boolean
         Get
             Return m_bChangingOwners
@@ -411,7 +388,6 @@ Partial Public Class frmEditPolicy
             m_bChangingOwners = Value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Property ChangingContacts() As Boolean
         Get
             Return m_bChangingContacts
@@ -420,7 +396,6 @@ Partial Public Class frmEditPolicy
             m_bChangingContacts = Value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Property ChangingPersons() As Boolean
         Get
             Return m_bChangingPersons
@@ -429,7 +404,6 @@ Partial Public Class frmEditPolicy
             m_bChangingPersons = Value
         End Set
     End Property
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Property ChangingVehicles() As Boolean
         Get
             Return m_bChangingVehicles

@@ -282,7 +282,7 @@ Partial Public Class frmEditPolicy
         Catch ex As Exception
             ' Failures are logged and rolled back, not rethrown, so callers cannot tell
             ' whether the row was added.
-            Log(ex.ToString)
+            Logging.Log(ex.ToString)
             com.Transaction.Rollback()
         Finally
             ' The connection is closed whether or not the insert succeeded.
@@ -547,7 +547,7 @@ Partial Public Class frmEditPolicy
             cboHOLiabilityLimits.DataBindings.Add(New Binding("Text", HO, "LiabLimit", True, DataSourceUpdateMode.OnValidation, 0, "F2"))
             cboHOMedical.DataBindings.Add(New Binding("Text", HO, "MedPayLimit", True, DataSourceUpdateMode.OnValidation, 0, "F2"))
             cboHODeductible.DataBindings.Add(New Binding("Text", HO, "Deductible", True, DataSourceUpdateMode.OnValidation, 0, "F2"))
-            cboHOUsage.DataBindings.Add(New Binding("SelectedItem", HO, "Usage", False, DataSourceUpdateMode.OnValidation, HOPolicy.aw.Primary))
+            cboHOUsage.DataBindings.Add(New Binding("SelectedItem", HO, "Usage", False, DataSourceUpdateMode.OnValidation, HOPolicy.UsageType.Primary))
             cboHOConstruction.DataBindings.Add(New Binding("Text", HO, "Construction", False, DataSourceUpdateMode.OnValidation, "Brick Veneer"))
             ' A null construction year shows as eight years before the current year.
             txtHOYear.DataBindings.Add(New Binding("Text", HO, "YearOfConstruction", True, DataSourceUpdateMode.OnValidation, LocalTime.Date.Year - 8, "d"))

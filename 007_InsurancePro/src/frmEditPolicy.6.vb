@@ -51,12 +51,12 @@ Partial Public Class frmEditPolicy
                     ' deleted drivers is lowered twice. This must run before any RemoveAt below,
                     ' because it works on the original indices.
                     For j As Integer = i To CType(PolicyHolder.Policy, AUPolicy).NumOfDrivers - 1
-                        For Each Violation As PRISATRO.Insurance.AU.Violation In CType(PolicyHolder.Policy, AUPolicy).Drivers(j).Violations
+                        For Each Violation As Violation In CType(PolicyHolder.Policy, AUPolicy).Drivers(j).Violations
                             Violation.DriverLinkID -= 1
                         Next
                     Next
                 Else
-                    For Each Violation As PRISATRO.Insurance.AU.Violation In CType(PolicyHolder.Policy, AUPolicy).Drivers(i).Violations
+                    For Each Violation As Violation In CType(PolicyHolder.Policy, AUPolicy).Drivers(i).Violations
                         ' Every violation of a kept driver gets RecordID -1. This pairs with the
                         ' earlier DELETE of the client's accidentInfo rows.
                         Violation.RecordID = -1

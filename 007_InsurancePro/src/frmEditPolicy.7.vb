@@ -81,9 +81,9 @@ Partial Public Class frmEditPolicy
                     "REL. TO INSURED".PadRight(20) & pol_ins.Relation & Environment.NewLine &
                     "DRIVER LICENSE #".PadRight(20) & pol_ins.DrvLicenseNumber & Environment.NewLine &
                     "Cell PHONE".PadRight(20) & pol_ins.CellPhone & Environment.NewLine &
-                    "EDUCATION LEVEL".PadRight(20) & pol_ins.EdLevel & Environment.NewLine &
-                    "OCCUPATION".PadRight(20) & pol_ins.Occup & Environment.NewLine &
-                    "INDUSTRY".PadRight(20) & pol_ins.OccIndustry & Environment.NewLine & Environment.NewLine & Environment.NewLine & Environment.NewLine &
+                    "EDUCATION LEVEL".PadRight(20) & pol_ins.EducationLevel & Environment.NewLine &
+                    "OCCUPATION".PadRight(20) & pol_ins.Occupation & Environment.NewLine &
+                    "INDUSTRY".PadRight(20) & pol_ins.IndustryDesc & Environment.NewLine & Environment.NewLine & Environment.NewLine & Environment.NewLine &
                     "ORIGINAL OWNER INFO" & Environment.NewLine &
                     "".PadRight(62, "-"c) & Environment.NewLine &
                     "FIRST NAME".PadRight(20) & orig_ins.FirstName & Environment.NewLine &
@@ -94,9 +94,9 @@ Partial Public Class frmEditPolicy
                     "GENDER".PadRight(20) & orig_ins.Sex & Environment.NewLine &
                     "DRIVER LICENSE #".PadRight(20) & orig_ins.DrvLicenseNumber & Environment.NewLine &
                     "Cell PHONE".PadRight(20) & orig_ins.CellPhone & Environment.NewLine &
-                    "EDUCATION LEVEL".PadRight(20) & orig_ins.EdLevel & Environment.NewLine &
-                    "OCCUPATION".PadRight(20) & orig_ins.Occup & Environment.NewLine &
-                    "INDUSTRY".PadRight(20) & orig_ins.OccIndustry & Environment.NewLine
+                    "EDUCATION LEVEL".PadRight(20) & orig_ins.EducationLevel & Environment.NewLine &
+                    "OCCUPATION".PadRight(20) & orig_ins.Occupation & Environment.NewLine &
+                    "INDUSTRY".PadRight(20) & orig_ins.IndustryDesc & Environment.NewLine
                 .PremiumChange = 0
             End With
             ' At most one endorsement for the named insured is appended, either the removal or the
@@ -134,9 +134,9 @@ Partial Public Class frmEditPolicy
                     "GENDER".PadRight(20) & pol_other_ins.Sex & Environment.NewLine &
                     "DRIVER LICENSE #".PadRight(20) & pol_other_ins.DrvLicenseNumber & Environment.NewLine &
                     "CELL PHONE".PadRight(20) & pol_other_ins.CellPhone & Environment.NewLine &
-                    "EDUCATION LEVEL".PadRight(20) & pol_other_ins.EdLevel & Environment.NewLine &
-                    "OCCUPATION".PadRight(20) & pol_other_ins.Occup & Environment.NewLine &
-                    "INDUSTRY".PadRight(20) & pol_other_ins.OccIndustry & Environment.NewLine & Environment.NewLine & Environment.NewLine & Environment.NewLine &
+                    "EDUCATION LEVEL".PadRight(20) & pol_other_ins.EducationLevel & Environment.NewLine &
+                    "OCCUPATION".PadRight(20) & pol_other_ins.Occupation & Environment.NewLine &
+                    "INDUSTRY".PadRight(20) & pol_other_ins.IndustryDesc & Environment.NewLine & Environment.NewLine & Environment.NewLine & Environment.NewLine &
                     "ORIGINAL OTHER INSURED INFO" & Environment.NewLine &
                     "".PadRight(62, "-"c) & Environment.NewLine &
                     "FIRST NAME".PadRight(20) & orig_other_ins.FirstName & Environment.NewLine &
@@ -147,9 +147,9 @@ Partial Public Class frmEditPolicy
                     "GENDER".PadRight(20) & orig_other_ins.Sex & Environment.NewLine &
                     "DRIVER LICENSE #".PadRight(20) & orig_other_ins.DrvLicenseNumber & Environment.NewLine &
                     "Cell PHONE".PadRight(20) & orig_other_ins.CellPhone & Environment.NewLine &
-                    "EDUCATION LEVEL".PadRight(20) & orig_other_ins.EdLevel & Environment.NewLine &
-                    "OCCUPATION".PadRight(20) & orig_other_ins.Occup & Environment.NewLine &
-                    "INDUSTRY".PadRight(20) & orig_other_ins.OccIndustry & Environment.NewLine
+                    "EDUCATION LEVEL".PadRight(20) & orig_other_ins.EducationLevel & Environment.NewLine &
+                    "OCCUPATION".PadRight(20) & orig_other_ins.Occupation & Environment.NewLine &
+                    "INDUSTRY".PadRight(20) & orig_other_ins.IndustryDesc & Environment.NewLine
                 .PremiumChange = 0
             End With
             Endorsements.Add(end1)

@@ -509,7 +509,7 @@ Partial Public Class frmEditPolicy
             changes = Nothing
 
             ' Create the note
-            Dim nt As New INS.Note(Me.PolicyHolder.RecordID, currentLogin.RecordID, noteText.ToString, False)
+            Dim nt As New Note(Me.PolicyHolder.RecordID, currentLogin.RecordID, noteText.ToString)
             ' CompanyLinkID must be set before Save so the saved note carries it.
             nt.CompanyLinkID = Me.PolicyHolder.CompanyLinkID
             nt.Save()

@@ -68,7 +68,7 @@ Partial Public Class frmEditPolicy
             sbLocationIDs.Remove(sbLocationIDs.Length - 1, 1)
             dr = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, "SELECT agencyID, agencyName, agencyAddressLine1, aaLocID FROM agencyInfo WITH (nolock) WHERE agencyID  in (" & sbLocationIDs.ToString & ")")
          Else
-            dr = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, "SELECT agencyID, agencyName, agencyAddressLine1, aaLocID FROM agencyInfo WITH (nolock) WHERE agencyID = @agencyID", New SqlClient.SqlParameter("@agencyID", currentAgencyLocation.ID))
+            dr = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, "SELECT agencyID, agencyName, agencyAddressLine1, aaLocID FROM agencyInfo WITH (nolock) WHERE agencyID = @agencyID", New SqlClient.SqlParameter("@agencyID", currentAgencyLocation.RecordID))
          End If
       Else
          dr = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, "SELECT agencyID, agencyName, agencyAddressLine1, aaLocID FROM agencyInfo WITH (nolock) WHERE Deleted = 0")
@@ -260,7 +260,7 @@ Partial Public Class frmEditPolicy
       End If
 
       ' The HO usage choices come straight from the enum, in its declared order.
-      cboHOUsage.DataSource = [Enum].GetValues(GetType(HOPolicy.aw))
+      cboHOUsage.DataSource = [Enum].GetValues(GetType(HOPolicy.UsageType))
 
       LoadStates(cboState)
       LoadStates(cboDrvStateLicensed)

@@ -17,7 +17,6 @@ Partial Class frmEmail
 
     Public WithEvents IE As System.Windows.Forms.WebBrowser
 
-    Public Property RecordID() As Integer
     Private Sub btnShowContactList_Click(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) Handles btnShowContactList.Click
 

@@ -6,7 +6,7 @@ Partial Friend Class frmEmail
     ''' Loads this account's POP settings into the shared mailman and signs in and out once. On
     ''' failure it logs the reason and returns False without showing any form.
     ''' </summary>
-    Public Function ValidatePOPEmailLogin(emailAccountToCheck As EmailAccount, ByVal mailman As Chilkat.MailMan) As Boolean
+    Public Function ValidatePOPEmailLogin(emailAccountToCheck As IPServicesEmailAccounts.EmailAccount, ByVal mailman As Chilkat.MailMan) As Boolean
         mailman.MailHost = emailAccountToCheck.POP
         mailman.MailPort = emailAccountToCheck.POPPort
         mailman.PopUsername = emailAccountToCheck.UserID

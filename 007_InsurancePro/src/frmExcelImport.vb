@@ -7,10 +7,10 @@ Public Class frmExcelImport
     Private Sub frmExcelImport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dict As New Dictionary(Of String, Integer)
         ' Deleted locations are left out, and entries are added in address order.
-        For Each loc In gCache.AgencyLocations.Where(Function(x) Not x.Deleted).OrderBy(Function(p) p.AddressLine1)
+        For Each loc As AgencyLocation In gCache.AgencyLocations.Where(Function(x) Not x.Deleted).OrderBy(Function(p) p.AddressLine1)
             ' Two active locations with the same AddressLine1 make Add throw, and the form then
             ' fails to load.
-            dict.Add(loc.AddressLine1, loc.ID)
+            dict.Add(loc.AddressLine1, loc.RecordID)
         Next
         Me._UcExcelImport = New ucExcelImport(dict)
         Me._UcExcelImport.IPConnectionString = ServerConfig.ConnectionString

@@ -115,7 +115,7 @@ EventExitSub:
 
         ' The designer's type list is replaced with the distinct policy types stored in
         ' clientInfo, with "All" placed first.
-        Using dtrdata As SqlDataReader = ExecuteReader(ServerConfig.ConnectionString, Data.CommandType.Text, "SELECT DISTINCT policyType FROM clientInfo WITH (nolock)")
+        Using dtrdata As SqlDataReader = ExecuteReader(Setup.ServerConfig.ConnectionString, Data.CommandType.Text, "SELECT DISTINCT policyType FROM clientInfo WITH (nolock)")
             cboType.Items.Clear()
             cboType.Items.Add("All")
             Do While dtrdata.Read
@@ -274,7 +274,7 @@ EventExitSub:
 
         'REMINDER: If you change what's selected, then change it in the ListViewItem creation below
 
-        Using dtrSearch As SqlDataReader = ExecuteReader(ServerConfig.ConnectionString, CommandType.StoredProcedure, "stpSearchForPolicy", SQL.SQLParms.ToArray)
+        Using dtrSearch As SqlDataReader = ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.StoredProcedure, "stpSearchForPolicy", SQL.SQLParms.ToArray)
             Do While dtrSearch.Read
 
                 ' The Last Name sort key uses the first non-blank value in this order: fname1,
@@ -511,9 +511,9 @@ EventExitSub:
             ' The location items come from gCache.FillLocationComboBox and are expected to be
             ' AgencyLocation objects.
             Dim cbiAgencyLoc As AgencyLocation = CType(cboAgencyLocation.SelectedItem, AgencyLocation)
-            If cbiAgencyLoc.ID <> Agent.AllLocations Then
+            If cbiAgencyLoc.RecordID <> Agent.AllLocations Then
                 Dim strLocationID As String = String.Empty
-                If cbiAgencyLoc.ID = 999 Then
+                If cbiAgencyLoc.RecordID = 999 Then
                     ' step through per locations and add to clsAgentLocations
                     With New Text.StringBuilder
                         ' Builds a comma-separated list of the login's non-deleted agency IDs for
@@ -532,7 +532,7 @@ EventExitSub:
 
                     End With
                 Else
-                    strLocationID = cbiAgencyLoc.ID.ToString
+                    strLocationID = cbiAgencyLoc.RecordID.ToString
                 End If
 
                 SQLParms.Add(New SqlParameter("Locations", strLocationID))

@@ -91,7 +91,7 @@ Public Class frmHomeCovEnd
     Private Sub frmHomeCovEnd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The enum list must be the data source before the SelectedItem binding on Usage is added,
         ' or there is no item to select.
-        cboHOUsage.DataSource = [Enum].GetValues(GetType(HOPolicy.enumUsage))
+        cboHOUsage.DataSource = [Enum].GetValues(GetType(HOPolicy.UsageType))
 
         BindHODetailsTabData()
 
@@ -114,7 +114,7 @@ Public Class frmHomeCovEnd
         cboHOMedical.DataBindings.Add(New Binding("Text", oHOPolicy, "MedPayLimit", True, DataSourceUpdateMode.OnValidation, 0, "F2"))
         cboHODeductible.DataBindings.Add(New Binding("Text", oHOPolicy, "Deductible", True, DataSourceUpdateMode.OnValidation, 0, "F2"))
 
-        cboHOUsage.DataBindings.Add(New Binding("SelectedItem", oHOPolicy, "Usage", False, DataSourceUpdateMode.OnValidation, HOPolicy.enumUsage.Primary))
+        cboHOUsage.DataBindings.Add(New Binding("SelectedItem", oHOPolicy, "Usage", False, DataSourceUpdateMode.OnValidation, HOPolicy.UsageType.Primary))
         cboHOConstruction.DataBindings.Add(New Binding("Text", oHOPolicy, "Construction", False, DataSourceUpdateMode.OnValidation, "Brick Veneer"))
         ' A null year shows as eight years before the current local year.
         txtHOYear.DataBindings.Add(New Binding("Text", oHOPolicy, "YearOfConstruction", True, DataSourceUpdateMode.OnValidation, modGlobal.LocalTime().Date.Year - 8, "d"))

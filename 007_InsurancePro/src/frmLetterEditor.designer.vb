@@ -48,7 +48,7 @@ Partial Class frmLetterEditor
         Me.TextBox = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
         Me.lblAgency = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
-        Me.RichTextBoxPrintCtrl1 = New InsurancePro.RichTextBoxPrintControl.RichTextBoxPrintCtrl
+        Me.RichTextBoxPrintCtrl1 = New InsurancePro.RichTextBoxPrintCtrl
         Me.chkLogo = New System.Windows.Forms.CheckBox
         Me.lblPrn = New System.Windows.Forms.Label
         Me._lblAgency_1 = New System.Windows.Forms.Label
@@ -429,7 +429,7 @@ Partial Class frmLetterEditor
 
     End Sub
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
-    Friend WithEvents RichTextBoxPrintCtrl1 As InsurancePro.RichTextBoxPrintControl.RichTextBoxPrintCtrl
+    Friend WithEvents RichTextBoxPrintCtrl1 As InsurancePro.RichTextBoxPrintCtrl
     Public WithEvents _TextBox_1 As System.Windows.Forms.TextBox
     Public WithEvents chkLogo As System.Windows.Forms.CheckBox
     Public WithEvents lblPrn As System.Windows.Forms.Label

@@ -312,8 +312,8 @@ Friend Class frmLetterEditor
         currentLocation = gCache.GetCurrentLocation()
         If Not currentLocation Is Nothing Then
             If Not currentLocation.Logo Is Nothing Then
-                CloudStorage.CSManager.DownloadFile(currentLocation.Logo)
-                LogoPath = CloudStorage.CSManager.GetLocalFilePath(currentLocation.Logo)
+                CloudStorage.CSManager.DownloadFile(AsBusinessObject(currentLocation.Logo))
+                LogoPath = CloudStorage.CSManager.GetLocalFilePath(AsBusinessObject(currentLocation.Logo))
                 pic.Image = LoadImageFromFile(LogoPath)
                 chkLogo.Checked = True
                 pic.Visible = True
@@ -1451,7 +1451,7 @@ Friend Class frmLetterEditor
 
             ' The note text is the letter description followed by " printed.", tied to the client
             ' and the logged-in user.
-            Dim newNote As New Note(_ClientID, currentLogin.RecordID, Me.SourceLetterDescription & " printed.", True)
+            Dim newNote As New Note(_ClientID, currentLogin.RecordID, Me.SourceLetterDescription & " printed.") : newNote.Save()
             ' The mail log row is written only when the user option is on. It records today's date
             ' without a time, an amount of 0, and an empty check number and recipient.
             If UserOptions.LettersAndPaymentsToMailLog Then

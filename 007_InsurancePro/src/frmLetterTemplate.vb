@@ -34,10 +34,10 @@ Friend Class frmLetterTemplate
   Private Function GetLocation() As AgencyLocation
     ' A cache miss causes one refresh and one retry. If the result is still Nothing, the caller
     ' shows an error.
-    Dim loc = gCache.AgencyLocations(currentAgencyLocation.ID)
+    Dim loc = gCache.AgencyLocations(currentAgencyLocation.RecordID)
     If loc Is Nothing Then
       gCache.RefreshAgencyLocationsCache()
-      loc = gCache.AgencyLocations(currentAgencyLocation.ID)
+      loc = gCache.AgencyLocations(currentAgencyLocation.RecordID)
     End If
     Return loc
   End Function

@@ -76,16 +76,16 @@ Friend Class frmLien
 
         selLienID = DataConvert.ToInt32(row("lienID"), 0)
         Dim lh As New LienHolder
-        lh.lienid = selLienID
+        lh.RecordID = selLienID
         lh.LienName = DataConvert.ToString(row("lienName"), String.Empty)
         lh.LienType = DataConvert.ToString(row("lienType"), String.Empty)
-        lh.LienAddress = DataConvert.ToString(row("lienAddress"), String.Empty)
-        lh.LienPhone = DataConvert.ToString(row("lienPhone"), String.Empty)
-        lh.lienFax = DataConvert.ToString(row("lienFax"), String.Empty)
-        lh.lienNotes = DataConvert.ToString(row("lienNotes"), String.Empty)
-        lh.loanNum = DataConvert.ToString(row("loanNum"), String.Empty)
-        lh.vehDesc = DataConvert.ToString(row("vehDesc"), String.Empty)
-        lh.lienClientid = DataConvert.ToInt32(row("clientID"), 0)
+        lh.Address = DataConvert.ToString(row("lienAddress"), String.Empty)
+        lh.Phone = DataConvert.ToString(row("lienPhone"), String.Empty)
+        lh.Fax = DataConvert.ToString(row("lienFax"), String.Empty)
+        lh.Notes = DataConvert.ToString(row("lienNotes"), String.Empty)
+        lh.LoanNumber = DataConvert.ToString(row("loanNum"), String.Empty)
+        lh.VehicleDescription = DataConvert.ToString(row("vehDesc"), String.Empty)
+        lh.ClientID = DataConvert.ToInt32(row("clientID"), 0)
 
         If TypeOf lienForm Is frmXFDLViewer Then
             DirectCast(lienForm, frmXFDLViewer).gotLienInfo(lh)

@@ -370,7 +370,7 @@ Partial Friend Class frmMain
                 currentLogin.RecordID = -1
                 Me.Enabled = True
                 'set default location
-                currentAgencyLocation = gCache.AgencyLocations.OrderBy(Function(x) x.ID).ElementAtOrDefault(0)
+                currentAgencyLocation = gCache.AgencyLocations.OrderBy(Function(x) x.RecordID).ElementAtOrDefault(0)
             End If
         Else
             Me.Enabled = True

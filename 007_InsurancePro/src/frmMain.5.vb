@@ -90,7 +90,7 @@ Partial Friend Class frmMain
             comm1.CompanyID = CInt(rs("companyID"))
             comm1.Transaction = "Monthly Commission"
             comm1.Premium = CDbl(rs("monthlyPayment"))
-            comm1.wi = CDbl(rs("agencyCommission"))
+            comm1.Commission = CDbl(rs("agencyCommission"))
             comm1.CommissionPaid = False
             comm1.CommissionReconciled = False
             comm1.CommissionPaidDate = LocalTime.Date
@@ -116,7 +116,7 @@ Partial Friend Class frmMain
                         comm1.CompanyID = CInt(rs("companyID"))
                         comm1.Transaction = "Monthly Commission"
                         comm1.Premium = DataConvert.ToDouble(rs("agencyCommission"), 0)
-                        comm1.wi = DataConvert.ToDouble(rs("agencyCommission"), 0) * DataConvert.ToDouble(agent1.CommissionPercent, 0)
+                        comm1.Commission = DataConvert.ToDouble(rs("agencyCommission"), 0) * DataConvert.ToDouble(agent1.CommissionPercent, 0)
                         comm1.CommissionPaid = False
                         comm1.CommissionReconciled = False
                         comm1.CommissionPaidDate = LocalTime.Date
@@ -140,7 +140,7 @@ Partial Friend Class frmMain
                         comm1.CompanyID = CInt(rs("companyID"))
                         comm1.Transaction = "Monthly Commission"
                         comm1.Premium = DataConvert.ToDouble(rs("agencyCommission"), 0)
-                        comm1.wi = DataConvert.ToDouble(rs("agencyCommission"), 0) * DataConvert.ToDouble(agent2.CommissionPercent, 0)
+                        comm1.Commission = DataConvert.ToDouble(rs("agencyCommission"), 0) * DataConvert.ToDouble(agent2.CommissionPercent, 0)
                         comm1.CommissionPaid = False
                         comm1.CommissionReconciled = False
                         comm1.CommissionPaidDate = LocalTime.Date

@@ -69,7 +69,7 @@ Public Class frmNewPolicyDialog
 
         'create the policyholder object
         oPolicyHolder = New PolicyHolder(-1, cboPolicyType.Text)
-        oPolicyHolderPersistence = New ObjectSqlDbPersistence(oPolicyHolder)
+        oPolicyHolderPersistence = New ObjectSqlDbPersistence(oPolicyHolder, CurrentIPSystem())
         oPolicyHolderPersistence.LoadObject()
         ' The copy runs after LoadObject, so the existing holder's details are applied on top of
         ' the loaded object.

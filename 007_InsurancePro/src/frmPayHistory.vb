@@ -15,7 +15,7 @@ Friend Class frmPayHistory
         dgv.AllowUserToDeleteRows = False
         dgv.ReadOnly = True
         dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        If txtStartDate.Value.Date = Now.Date AndAlso txtEndDate.Value.Date = Now.Date Then
+        If txtStartDate.Value.Date = DateAndTime.Now.Date AndAlso txtEndDate.Value.Date = DateAndTime.Now.Date Then
             txtStartDate.Value = LocalTime().Date.AddDays(-30)
             txtEndDate.Value = LocalTime().Date
         End If

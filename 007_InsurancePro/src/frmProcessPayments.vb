@@ -636,11 +636,11 @@ Public Class frmProcessPayments
                     If RowAdjustment > 0 Then
                         WithdrawalNotes.Add(
                             New Note(row.Cells("ClientID").Value, ThisAgent.RecordID,
-                                     String.Format("{0} created adjustment to payment {1} of {2:C}.", ThisAgent.Name, row.Cells("PaymentID").Value, RowAdjustment), False))
+                                     String.Format("{0} created adjustment to payment {1} of {2:C}.", ThisAgent.Name, row.Cells("PaymentID").Value, RowAdjustment)))
                     Else
                         WithdrawalNotes.Add(
                             New Note(row.Cells("ClientID").Value, ThisAgent.RecordID,
-                                     String.Format("{0} created a new combined withdrawal for payment {1}.", ThisAgent.Name, row.Cells("PaymentID").Value), False))
+                                     String.Format("{0} created a new combined withdrawal for payment {1}.", ThisAgent.Name, row.Cells("PaymentID").Value)))
                     End If
 
                 End If
@@ -798,7 +798,7 @@ Public Class frmProcessPayments
 
                         WithdrawalNotes.Add(New Note(row.Cells("ClientID").Value, ThisAgent.RecordID,
                                      String.Format("{0} processed payment {1} with an adjustment of {2:C} generating a withdrawal for {3:C} with an id of {4}",
-                                                   ThisAgent.Name, row.Cells("PaymentID").Value, Adjustment, CheckAmount + Adjustment, iWithdrawal), False))
+                                                   ThisAgent.Name, row.Cells("PaymentID").Value, Adjustment, CheckAmount + Adjustment, iWithdrawal)))
                     Else
                         SqlHelper.ExecuteNonQuery(context, CommandType.Text, "UPDATE PaymentInfo SET WithdrawalID = @wid, ProcessedDate = @time WHERE PaymentID = @pid",
                                           New SqlClient.SqlParameter("wid", iWithdrawal),
@@ -808,7 +808,7 @@ Public Class frmProcessPayments
 
                         WithdrawalNotes.Add(New Note(row.Cells("ClientID").Value, ThisAgent.RecordID,
                                      String.Format("{0} processed payment {1} generating a withdrawal for {2:C} with an id of {3}",
-                                                   ThisAgent.Name, row.Cells("PaymentID").Value, CheckAmount + Adjustment, iWithdrawal), False))
+                                                   ThisAgent.Name, row.Cells("PaymentID").Value, CheckAmount + Adjustment, iWithdrawal)))
                     End If
 
                     ' The bank balance is reduced per row by Amount plus Adjustment, against the
@@ -860,7 +860,7 @@ Public Class frmProcessPayments
         ' Logins limited to their location see only payments of the current agency location.
         If currentLogin.AllowAllLocations = False Then
             strQuery.Append("AND paymentInfo.agencyID = @agencyid ")
-            Parameters.Add(New SqlClient.SqlParameter("agencyid", currentAgencyLocation.ID))
+            Parameters.Add(New SqlClient.SqlParameter("agencyid", currentAgencyLocation.RecordID))
         End If
 
         ' Only a positive RecordID narrows the list to one bank.

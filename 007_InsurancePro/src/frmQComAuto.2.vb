@@ -57,8 +57,8 @@ Partial Friend Class frmQComAuto
             lblAgency(8).Text = ThisAgency.Fax
 
             If Not ThisAgency.Logo Is Nothing Then
-                CloudStorage.CSManager.DownloadFile(ThisAgency.Logo)
-                pic.Image = LoadImageFromFile(CloudStorage.CSManager.GetLocalFilePath(ThisAgency.Logo))
+                CloudStorage.CSManager.DownloadFile(AsBusinessObject(ThisAgency.Logo))
+                pic.Image = LoadImageFromFile(CloudStorage.CSManager.GetLocalFilePath(AsBusinessObject(ThisAgency.Logo)))
                 chkLogo.Checked = True
                 chkLogo.Show()
             End If
@@ -182,7 +182,7 @@ Partial Friend Class frmQComAuto
                     .Item("sellDate") = LocalTime.Date
                     .Item("dlyear4Index") = 0
                     .Item("clientEmail") = String.Empty
-                    .Item("agencyID") = currentAgencyLocation.ID
+                    .Item("agencyID") = currentAgencyLocation.RecordID
                     .Item("agentID") = currentLogin.RecordID
 
                     ' ErrNum is set before each field write so that, if the recordset rejects a

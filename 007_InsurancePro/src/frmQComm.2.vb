@@ -57,8 +57,8 @@ Partial Friend Class frmQComm
 			If Not c.Logo Is Nothing Then
 				' The logo is downloaded first so the local file path exists before the image is
 				' loaded.
-				CloudStorage.CSManager.DownloadFile(c.Logo)
-				pic.Image = LoadImageFromFile(CloudStorage.CSManager.GetLocalFilePath(c.Logo))
+				CloudStorage.CSManager.DownloadFile(AsBusinessObject(c.Logo))
+				pic.Image = LoadImageFromFile(CloudStorage.CSManager.GetLocalFilePath(AsBusinessObject(c.Logo)))
 				chkLogo.Checked = True
 				chkLogo.Show()
 			End If
@@ -266,7 +266,7 @@ Partial Friend Class frmQComm
 				rs("policyNum") = String.Empty
 				rs("fileNum") = GetFileNumber(rs("applicantName").ToString, False)
 				rs("agentID") = currentLogin.RecordID
-				rs("agencyID") = currentAgencyLocation.ID
+				rs("agencyID") = currentAgencyLocation.RecordID
 				rs("searchName") = rs("applicantName")
 				' Update returns the new client ID. A value of zero or less means the insert
 				' failed, so bAskNewPolicy is reset and the next save asks again.

@@ -19,7 +19,7 @@ Public Class frmSandBox
         InitializeComponent()
         Dim p1 As New PolicyHolder(-1, "Homeowners")
         Dim p2 As New PolicyHolder(50, "Auto")
-        Dim s1 As New ObjectSqlDbPersistence(p1)
+        Dim s1 As New ObjectSqlDbPersistence(p1, CurrentIPSystem())
         s1.LoadObject()
         ' Reusing s1 on p2 means the next load fills p2, not p1.
         s1.ObjectToPersist = p2

@@ -126,7 +126,7 @@ Partial Friend Class frmSelClients
             strCondition = ""
         End If
         If currentLogin.AllowAllLocations = False Then
-            strSQL.Append(" agencyID = " & currentAgencyLocation.ID & " AND ")
+            strSQL.Append(" agencyID = " & currentAgencyLocation.RecordID & " AND ")
         End If
         Dim strText As String
         Dim rs As IPDataControls.RecordSetSQL
@@ -309,7 +309,7 @@ Partial Friend Class frmSelClients
 
         Try
             If currentLogin.AllowAllLocations = False Then
-                strSQL.Append(" agencyID = " & currentAgencyLocation.ID & " AND ")
+                strSQL.Append(" agencyID = " & currentAgencyLocation.RecordID & " AND ")
             End If
 
             'Loop through the DataGrid and look for a query formula

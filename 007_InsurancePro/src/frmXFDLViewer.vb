@@ -26,7 +26,7 @@ Public Class frmXFDLViewer
     Private _RecordID As Integer = -1
 
     Private _Client As PolicyHolder = Nothing
-    Private _DataObject As New Supplemental
+    Private _DataObject As New BusinessObjects.Supplemental
 
     Public Property RecordID() As Integer
         Get
@@ -44,11 +44,11 @@ Public Class frmXFDLViewer
             _Client = value
         End Set
     End Property
-    Public Property DataObject() As Supplemental
+    Public Property DataObject() As BusinessObjects.Supplemental
         Get
             Return _DataObject
         End Get
-        Set(ByVal value As Supplemental)
+        Set(ByVal value As BusinessObjects.Supplemental)
             _DataObject = value
         End Set
     End Property
@@ -150,7 +150,7 @@ Public Class frmXFDLViewer
         _FileHash = CloudStorage.CSManager.GetMd5Hash(inFilename)
     End Sub
 
-    Public Sub New(ByVal inFilename As String, PH As PolicyHolder, DataObj As Supplemental)
+    Public Sub New(ByVal inFilename As String, PH As PolicyHolder, DataObj As BusinessObjects.Supplemental)
         InitializeComponent()
         filename = inFilename
         _Client = PH
@@ -159,7 +159,7 @@ Public Class frmXFDLViewer
         _FileHash = CloudStorage.CSManager.GetMd5Hash(inFilename)
     End Sub
 
-    Public Sub New(ByVal inFilename As String, DataObj As Supplemental)
+    Public Sub New(ByVal inFilename As String, DataObj As BusinessObjects.Supplemental)
         InitializeComponent()
         filename = inFilename
         _DataObject = DataObj
@@ -433,7 +433,7 @@ Public Class frmXFDLViewer
         Dim NewfilePath As String = CloudStorage.CSManager.GetMonthPath & theGuid.ToString & ".xfdl"
         Avc1.SaveForm(NewfileFullpath)
 
-        Dim dataObj As New Supplemental
+        Dim dataObj As New BusinessObjects.Supplemental
         dataObj.DateCreated = Today
         ' Needs _Client set. A copy is owned by the current Client when it differs from the source
         ' owner, so a form copied from another customer is filed under this one.
@@ -444,9 +444,9 @@ Public Class frmXFDLViewer
         End If
         dataObj.ObjectName = DataObject.ObjectName
         dataObj.DateModified = Today
-        dataObj.OwnerType = Supplemental.OwnerTypes.PolicyHolder
+        dataObj.OwnerType = BusinessObjects.Supplemental.OwnerTypes.PolicyHolder
         dataObj.FileName = NewfilePath
-        dataObj.ObjectType = Supplemental.ObjectTypes.XFDLImage
+        dataObj.ObjectType = BusinessObjects.Supplemental.ObjectTypes.XFDLImage
 
         Dim strPrompt = "Please enter a description for the form:"
         Dim strTitle = "Enter Form Description"
@@ -506,14 +506,14 @@ Public Class frmXFDLViewer
             pdfFile &= "pdf"
         End If
 
-        Dim dataObj As New Supplemental
+        Dim dataObj As New BusinessObjects.Supplemental
         dataObj.DateCreated = LocalTime()
         dataObj.OwnerID = _DataObject.OwnerID
         dataObj.ObjectName = pdfFile
         dataObj.DateModified = LocalTime()
-        dataObj.OwnerType = Supplemental.OwnerTypes.PolicyHolder
+        dataObj.OwnerType = BusinessObjects.Supplemental.OwnerTypes.PolicyHolder
         dataObj.FileName = pdfFile
-        dataObj.ObjectType = Supplemental.ObjectTypes.PDF
+        dataObj.ObjectType = BusinessObjects.Supplemental.ObjectTypes.PDF
 
         Dim strPrompt = "This will save to Scans and Documents" & vbNewLine &
         "Please enter a description for the form:"
@@ -565,8 +565,8 @@ Public Class frmXFDLViewer
         If lh Is Nothing Then Exit Sub
 
         Dim lhAddress As Address = Nothing
-        If lh.LienAddress <> String.Empty Then
-            lhAddress = parseAddress(lh.LienAddress)
+        If lh.Address <> String.Empty Then
+            lhAddress = parseAddress(lh.Address)
         End If
         If Avc1._Pages.ContainsKey("PAGE" & Avc1.CurPage) Then
 
@@ -596,7 +596,7 @@ Public Class frmXFDLViewer
             Else
                 ' Reached when LienAddress was empty or parseAddress returned Nothing; the raw
                 ' text goes into line one, and an empty LienAddress writes an empty line one.
-                Avc1.SetFriendlyFieldValue("AdditionalInterest_MailingAddress_LineOne_A", lh.LienAddress)
+                Avc1.SetFriendlyFieldValue("AdditionalInterest_MailingAddress_LineOne_A", lh.Address)
             End If
             Avc1.SetFriendlyFieldValue("CertificateHolder_FullName_A", lh.LienName)
             If Not lhAddress Is Nothing Then
@@ -612,7 +612,7 @@ Public Class frmXFDLViewer
                 Avc1.SetFriendlyFieldValue("CertificateHolder_MailingAddress_StateOrProvinceCode_A", lhAddress.State)
                 Avc1.SetFriendlyFieldValue("CertificateHolder_MailingAddress_PostalCode_A", lhAddress.Zip)
             Else
-                Avc1.SetFriendlyFieldValue("CertificateHolder_MailingAddress_LineOne_A", lh.LienAddress)
+                Avc1.SetFriendlyFieldValue("CertificateHolder_MailingAddress_LineOne_A", lh.Address)
             End If
 
         End If

@@ -112,7 +112,7 @@ Partial Module modGlobal
                         If TypeOf childCtrl Is Label And childCtrl.Name.StartsWith("Shape") Then
                             Dim pt1 As New Point(PixelsToTwipsX(ctrl.Location.X + sngLeftMargin), PixelsToTwipsY(ctrl.Location.Y + sngTopMargin))
                             Dim pt2 As New Point(PixelsToTwipsX(ctrl.Location.X + sngLeftMargin + ctrl.Width), PixelsToTwipsY(ctrl.Location.Y + sngTopMargin))
-                            Y += DrawlinePdf(gfx, pn, New XPoint(pt1), New XPoint(pt2))
+                            Y += DrawlinePdf(gfx, pn, New XPoint(pt1.X, pt1.Y), New XPoint(pt2.X, pt2.Y))
                         End If
 
                         ' Only LineShape and RectangleShape are drawn; any other shape type in the
@@ -133,7 +133,7 @@ Partial Module modGlobal
                                     Dim sPoint As New Point(CInt(twX1 + sngLeftMargin), CInt(twY1 + sngTopMargin))
                                     Dim ePoint As New Point(CInt(twX2 + sngLeftMargin), CInt(twY2 + sngTopMargin))
 
-                                    Y += DrawlinePdf(g:=gfx, pen:=pn, x:=New XPoint(sPoint), y:=New XPoint(ePoint))
+                                    Y += DrawlinePdf(g:=gfx, pen:=pn, x:=New XPoint(sPoint.X, sPoint.Y), y:=New XPoint(ePoint.X, ePoint.Y))
 
                                 End If
                                 If TypeOf Shp Is RectangleShape Then
@@ -149,7 +149,7 @@ Partial Module modGlobal
 
                         ''Text Font for Label
                         Dim ft As System.Drawing.Font = childCtrl.Font
-                        Dim ftstyle As XFontStyle = XFontStyle.Regular
+                        Dim ftstyle As XFontStyleEx = XFontStyleEx.Regular
                         Dim pdfFontOptions As New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always)
 
                         ' GraphicsUnit.World makes the size read as page units (points), one
@@ -157,7 +157,7 @@ Partial Module modGlobal
                         Dim gdiFont As New System.Drawing.Font(ft.FontFamily.Name, ft.Size - 1, ft.Style, GraphicsUnit.World)
                         ' Rebuilt for every child, so a CheckBox's "x" below uses that CheckBox's
                         ' own font minus one.
-                        Dim pdfFont As New XFont(gdiFont, pdfFontOptions)
+                        Dim pdfFont As New XFont(gdiFont.FontFamily.Name, gdiFont.Size, gdiFont.Style, pdfFontOptions)
 
                         ' String.Contains is case-sensitive, so this filter skips names containing
                         ' "Line"; the top-level filter further down looks for lowercase "line".
@@ -169,19 +169,19 @@ Partial Module modGlobal
                                 Select Case ft.Style
                                     Case FontStyle.Bold
 
-                                        ftstyle = XFontStyle.Bold
+                                        ftstyle = XFontStyleEx.Bold
                                     Case FontStyle.Italic
 
-                                        ftstyle = XFontStyle.Italic
+                                        ftstyle = XFontStyleEx.Italic
                                     Case FontStyle.Regular
 
-                                        ftstyle = XFontStyle.Regular
+                                        ftstyle = XFontStyleEx.Regular
                                     Case FontStyle.Strikeout
 
-                                        ftstyle = XFontStyle.Strikeout
+                                        ftstyle = XFontStyleEx.Strikeout
                                     Case FontStyle.Underline
 
-                                        ftstyle = XFontStyle.Underline
+                                        ftstyle = XFontStyleEx.Underline
                                     Case Else
 
                                 End Select
@@ -281,7 +281,7 @@ Partial Module modGlobal
 
                             pdfFontOptions = New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always)
                             gdiFont = New System.Drawing.Font(gdiFont.FontFamily.Name, gdiFont.Size - 1, gdiFont.Style, GraphicsUnit.World)
-                            pdfFont = New XFont(gdiFont, pdfFontOptions)
+                            pdfFont = New XFont(gdiFont.FontFamily.Name, gdiFont.Size, gdiFont.Style, pdfFontOptions)
 
                             Y = sngTopMargin
                             myPen = New XPen(XColor.FromKnownColor(Color.Transparent.ToKnownColor))
@@ -318,7 +318,7 @@ Partial Module modGlobal
 
                                     ' The image is stretched to the control's size, not drawn at
                                     ' its own pixel size. A 120 x 60 px box becomes 72 x 36 pt.
-                                    Dim img As XImage = XImage.FromGdiPlusImage(pt.Image)
+                                    Dim img As XImage = XImageFromGdiPlusImage(pt.Image)
                                     gfx.DrawImage(img, twX1, twY1, W, H)
                                 End If
 
@@ -337,7 +337,7 @@ Partial Module modGlobal
 
                 ''Text Font for Label
                 Dim ctlFont As System.Drawing.Font = Nothing
-                Dim ctlFontStyle As XFontStyle = XFontStyle.Regular
+                Dim ctlFontStyle As XFontStyleEx = XFontStyleEx.Regular
                 Dim options As New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always)
 
                 myPen = New XPen(XColor.FromKnownColor(Color.Transparent.ToKnownColor))
@@ -422,7 +422,7 @@ Partial Module modGlobal
                             End If
                             options = New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always)
                             Dim gdiFont As New System.Drawing.Font(ctlFont.FontFamily.Name, ctlFont.Size - 1, ctlFont.Style, GraphicsUnit.World)
-                            Dim pdfFont As New XFont(gdiFont, options)
+                            Dim pdfFont As New XFont(gdiFont.FontFamily.Name, gdiFont.Size, gdiFont.Style, options)
                             myPen = New XPen(XColor.FromKnownColor(Color.Transparent.ToKnownColor))
                             myBrush = XBrushes.Black
                             Dim sText As String = ctrl.Text
@@ -463,7 +463,7 @@ Partial Module modGlobal
                                 Dim gdiFont As New System.Drawing.Font(New FontFamily("Courier"), 10, FontStyle.Regular)
                                 Dim pdfFontOptions = New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always)
                                 Dim font2 As New System.Drawing.Font(gdiFont.FontFamily.Name, gdiFont.Size, gdiFont.Style, GraphicsUnit.World)
-                                Dim xFont2 As New XFont(font2, pdfFontOptions)
+                                Dim xFont2 As New XFont(font2.FontFamily.Name, font2.Size, font2.Style, pdfFontOptions)
                                 Y = sngTopMargin
 
 
@@ -482,7 +482,7 @@ Partial Module modGlobal
                                 Dim H As Double = ((pt.Height / intScreenResolution) * 72)
                                 Dim W As Double = ((pt.Width / intScreenResolution) * 72)
 
-                                Dim img As XImage = XImage.FromGdiPlusImage(pt.Image)
+                                Dim img As XImage = XImageFromGdiPlusImage(pt.Image)
                                 gfx.DrawImage(img, twX1, twY1, W, H)
                             End If
 
@@ -521,11 +521,11 @@ Partial Module modGlobal
 
         Dim gdiFont As New System.Drawing.Font(f.FontFamily.Name, f.Size, f.Style, GraphicsUnit.World)
 
-        Dim pdfFont As New XFont(gdiFont, pdfFontOptions)
+        Dim pdfFont As New XFont(gdiFont.FontFamily.Name, gdiFont.Size, gdiFont.Style, pdfFontOptions)
         Dim textPen As New XPen(XColor.FromKnownColor(Color.Transparent.ToKnownColor))
         Dim fontBrush As XBrush = XBrushes.Black
 
-        g.DrawString(content, pdfFont, DirectCast(Brushes.Black, System.Drawing.Brush), x, y)
+        g.DrawString(content, pdfFont, XBrushes.Black, x, y)
 
         'calculate/return new Y position
         Return CSng(g.MeasureString(content, pdfFont).Height)
@@ -536,7 +536,7 @@ Partial Module modGlobal
         Dim gdiFont As New System.Drawing.Font(f.FontFamily.Name, f.Size, f.Style, GraphicsUnit.World)
         Dim pdfImage As XImage = XImage.FromFile(imagepath)
 
-        Dim pdfFont As New XFont(gdiFont, pdfFontOptions)
+        Dim pdfFont As New XFont(gdiFont.FontFamily.Name, gdiFont.Size, gdiFont.Style, pdfFontOptions)
 
         g.DrawImage(pdfImage, x, y, pdfImage.Width, pdfImage.Height)
 

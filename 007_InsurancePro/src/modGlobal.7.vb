@@ -313,7 +313,7 @@ Partial Module modGlobal
             ' Infinity, which is then clamped to iMax.
             Dim newSize As Single = oLabel.Font.Size * CSng(oLabel.Width / width) - 1
             If newSize < iMin Then newSize = iMin Else If newSize > iMax Then newSize = iMax
-            oLabel.Font = New Font(oLabel.Font.FontFamily, newSize, oLabel.Font.Style, GraphicsUnit.Point)
+            oLabel.Font = New System.Drawing.Font(oLabel.Font.FontFamily, newSize, oLabel.Font.Style, GraphicsUnit.Point)
         End Using
     End Sub
 

@@ -553,7 +553,7 @@ Partial Module modGlobal
         If gCache Is Nothing Then gCache = Cache.LoadCache(False)
     End Sub
 
-    Private Function CurrentIPSystem() As IPSystem
+    Friend Function CurrentIPSystem() As IPSystem
         Return New IPSystem With {
             .AccountID = Setup.AccountInfo.AccountID,
             .UniqueID = Setup.AccountInfo.UniqueID.ToString,

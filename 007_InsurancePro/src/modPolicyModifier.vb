@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Module modPolicyModifier
     Public Function RenewPolicy(ByRef m_PolicyHolder As PolicyHolder) As PolicyHolder
         Try
-            Dim ph As New PolicyHolder(-1, m_PolicyHolder.PolicyType), op As New ObjectSqlDbPersistence(ph)
+            Dim ph As New PolicyHolder(-1, m_PolicyHolder.PolicyType), op As New ObjectSqlDbPersistence(ph, CurrentIPSystem())
             op.LoadObject()
             If Not m_PolicyHolder Is Nothing Then
                 ph = m_PolicyHolder.Copy()
@@ -83,15 +83,15 @@ Module modPolicyModifier
                     End If
 
                     If Comp.CommissionPaidMonthly Then
-                        ph.AgencyCommission = Commission.CalculateCommissionFromDownPayment(ph, ph.Policy.AgencyCommissionRate)
+                        ph.AgencyCommission = CalculateCommissionFromDownPayment(ph, ph.Policy.AgencyCommissionRate)
                     Else
-                        ph.AgencyCommission = Commission.CalculateCommission(ph, ph.Policy.EffectiveDate, ph.Policy.ExpirationDate, ph.Policy.AgencyCommissionRate, premium, True, #1/1/1900#)
+                        ph.AgencyCommission = CalculateCommission(ph, ph.Policy.EffectiveDate, ph.Policy.ExpirationDate, ph.Policy.AgencyCommissionRate, premium, True, #1/1/1900#)
                     End If
 
 
                     ' The initial agency commission must be added before agent commissions are
-                    ' computed, because agent percentages are applied to its wi.
-                    ph.Policy.Commissions.AddNewInitialAgencyCommission(ph)
+                    ' computed, because agent percentages are applied to its amount.
+                    ph.Policy.Commissions.AddNewInitialAgencyCommission(ph, gCache.Companies.GetCompany(ph.CompanyLinkID))
 
                     Dim agent = gCache.Agents.GetAgentByID(ph.AgentLinkID), agent2 = gCache.Agents.GetAgentByID(ph.AgentLinkID2)
 

@@ -2,7 +2,7 @@
 ''' Insurer record. Both ID fields start at -1 and every text field starts as an empty string, so a
 ''' new Company needs no null checks on text until a caller assigns Nothing.
 ''' </summary>
-Public Class Company
+<Serializable()> Public Class Company
     Public companyID As Int32 = -1
     Public coName As String = String.Empty
     Public coAddressLine1 As String = String.Empty

@@ -40,6 +40,15 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         public void SetIndex(TextBox o, short index) => BaseSetIndex(o, index);
         public short GetIndex(TextBox o) => BaseGetIndex(o);
 
+        // VB6's Load of a control array element: a new, hidden text box like element 0, in the same container.
+        public void Load(short index)
+        {
+            var model = this[0];
+            var t = new TextBox { Font = model.Font, Size = model.Size, Multiline = model.Multiline, BorderStyle = model.BorderStyle, Visible = false };
+            model.Parent?.Controls.Add(t);
+            SetIndex(t, index);
+        }
+
         protected override void HookUpControlEvents(object o)
         {
             var c = (TextBox)o;

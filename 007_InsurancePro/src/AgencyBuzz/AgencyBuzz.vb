@@ -40,7 +40,7 @@ Namespace AgencyBuzz
             Return True
         End Function
 
-        Public Sub SaveToAgencyBuzz(ByVal ph As InsurancePro.PolicyHolder)
+        Public Sub SaveToAgencyBuzz(ByVal ph As PolicyHolder)
             CheckgCache()
             Try
                 ' Nothing is sent unless a login is configured and the insured has an email
@@ -88,7 +88,7 @@ Namespace AgencyBuzz
                         abFirstName = ph.Insured.FirstName
                         abLastName = ph.Insured.LastName
                         abDOB = ph.Insured.DOB
-                        abOccupation = ph.Insured.Occup
+                        abOccupation = ph.Insured.Occupation
                     Else
                         Select Case ph.PolicyType.ToUpper().Replace(" ", String.Empty)
                             Case "AUTO", "MOTORCYCLE"
@@ -97,7 +97,7 @@ Namespace AgencyBuzz
                                     abFirstName = dP.Drivers(0).FirstName
                                     abLastName = dP.Drivers(0).LastName
                                     abDOB = dP.Drivers(0).DOB
-                                    abOccupation = dP.Drivers(0).Occup
+                                    abOccupation = dP.Drivers(0).Occupation
                                 End If
                             Case "HOMEOWNER", "HOMEOWNERS"
                                 Dim dP As HOPolicy = TryCast(ph.Policy, HOPolicy)
@@ -105,7 +105,7 @@ Namespace AgencyBuzz
                                     abFirstName = dP.Insured.FirstName
                                     abLastName = dP.Insured.LastName
                                     abDOB = dP.Insured.DOB
-                                    abOccupation = dP.Insured.Occup
+                                    abOccupation = dP.Insured.Occupation
                                 End If
                             Case "HEALTH"
                                 Dim dP As HEALTHPolicy = TryCast(ph.Policy, HEALTHPolicy)
@@ -280,7 +280,7 @@ Namespace AgencyBuzz
                             ' For example, a 1-year term paid monthly gives 1 * 12 - 1 = 11.
                             _planID = ph.Policy.Term * 12 - 1
                             Exit Select
-                        Case PRISATRO.Utilities.Duration.Month
+                        Case PRISATRO.Utilities.Duration.Months
                             ' For example, a 6-month term paid monthly gives 5.
                             _planID = ph.Policy.Term - 1
                             Exit Select

@@ -132,6 +132,15 @@ Namespace CloudStorage
         End Sub
 
         ''' <summary>
+        ''' How many transfers are queued and not finished.
+        ''' </summary>
+        Public Shared Function QueuedTransferCount() As Integer
+            SyncLock _Lock
+                Return _Queue.Count
+            End SyncLock
+        End Function
+
+        ''' <summary>
         ''' The queued (unfinished) transfer of this record, or Nothing.
         ''' </summary>
         Public Shared Function FindQueuedFile(ByVal recordID As Integer) As CSFile

@@ -275,7 +275,7 @@ Namespace CloudStorage
         ''' Taken from local time when the instance is created; a deserialized instance keeps its
         ''' saved value.
         ''' </summary>
-        Protected _QueueDate As Date = Now
+        Protected _QueueDate As Date = DateAndTime.Now
         Public Property QueueDate As Date
             Get
                 SyncLock _LockObj

@@ -368,15 +368,15 @@ Namespace IPDataControls
         ''' <summary>
         ''' Writes the current record back: an added record is inserted (only the fields that were
         ''' set) and gets its identity value; a changed one is updated by its key. Values go as
-        ''' parameters.
+        ''' parameters. Returns the record's key (the new identity after an insert), 0 without one.
         ''' </summary>
-        Public Sub Update()
-            If mTable Is Nothing OrElse mPosition < 0 OrElse mPosition >= mTable.Rows.Count Then Exit Sub
+        Public Function Update() As Integer
+            If mTable Is Nothing OrElse mPosition < 0 OrElse mPosition >= mTable.Rows.Count Then Return 0
             Dim row As DataRow = mTable.Rows(mPosition)
-            If row.RowState = DataRowState.Unchanged Then Exit Sub
             Dim tableName As String = GetTableName(mSource)
             If String.IsNullOrEmpty(tableName) Then Throw New InvalidOperationException("The table to update cannot be found in: " & mSource)
             Dim keyCol As DataColumn = GetKeyColumn(tableName)
+            If row.RowState = DataRowState.Unchanged Then Return KeyValue(row, keyCol)
 
             Using cnn As New SqlConnection(mConnectionString)
                 cnn.Open()
@@ -415,7 +415,16 @@ Namespace IPDataControls
                 End Using
             End Using
             row.AcceptChanges()
-        End Sub
+            Return KeyValue(row, keyCol)
+        End Function
+
+        ''' <summary>
+        ''' The record's key (the new identity after an insert), 0 when it has none.
+        ''' </summary>
+        Private Function KeyValue(ByVal row As DataRow, ByVal keyCol As DataColumn) As Integer
+            If keyCol Is Nothing OrElse IsDBNull(row(keyCol)) Then Return 0
+            Return CInt(row(keyCol))
+        End Function
 
         ''' <summary>
         ''' Drops any change to the current record that Update has not written.
