@@ -85,7 +85,7 @@ Public Class BankAccounts
 	''' account by name overall. It returns Nothing only when no accounts are loaded. An
 	''' exception in any step is swallowed and the next step is tried.
 	''' </summary>
-	Public Function GetDefaultBankAccountID(_agent As InsurancePro.Agent, _agency As AgencyLocation) As BankAccount
+	Public Function GetDefaultBankAccountID(_agent As IPCoreLib.Agent, _agency As AgencyLocation) As BankAccount
 
 		' Check specific user's default.
 		Try

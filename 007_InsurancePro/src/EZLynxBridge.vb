@@ -32,7 +32,7 @@ Public Class EZLynxBridge
     ''' here. Add does not send by default, which is why the vendor credentials can be set
     ''' afterwards. Without an agent EZLynxID, the user is prompted for the account name.
     ''' </summary>
-    Public Sub New(ByVal IpIntegrationConf As Setup.ConfigIntegration, ByVal ph As PolicyHolder, ByVal ActingAgent As InsurancePro.Agent)
+    Public Sub New(ByVal IpIntegrationConf As Setup.ConfigIntegration, ByVal ph As PolicyHolder, ByVal ActingAgent As Agent)
         If (Not ActingAgent Is Nothing) AndAlso ActingAgent.EZLynxID.Length > 0 Then
             Me.Username = ActingAgent.EZLynxID
         Else
@@ -47,7 +47,7 @@ Public Class EZLynxBridge
     ''' The base constructor builds the rows before Username is set. Username is only read when the
     ''' XML is built at send time.
     ''' </summary>
-    Public Sub New(ByVal IpIntegrationConf As Setup.ConfigIntegration, ByVal ph() As PolicyHolder, ByVal ActingAgent As InsurancePro.Agent)
+    Public Sub New(ByVal IpIntegrationConf As Setup.ConfigIntegration, ByVal ph() As PolicyHolder, ByVal ActingAgent As Agent)
         MyBase.New(ph)
         If (Not ActingAgent Is Nothing) AndAlso ActingAgent.EZLynxID.Length > 0 Then
             Me.Username = ActingAgent.EZLynxID

@@ -99,10 +99,10 @@ Friend Class frmLogin
             data.IPLogin = currentLogin.Name
             If currentAgencyLocation IsNot Nothing Then data.IPLoginLocationID = currentAgencyLocation.RecordID
             data.Active = True
-            IPLoginData = data
-
             Dim service As IPServicesUserCheck.UserCheck = WebReferenceHelper.GetIPUserCheckAPI(modGlobal.IsTestOrDeveloperMachine())
-            service.LoginPing(IPSERVICES_AUTH, IPLoginData.ToDataTable)
+            service.LoginPing(IPSERVICES_AUTH, data.ToDataTable)
+            ' only a login the service recorded has its logout reported
+            IPLoginData = data
         Catch ex As Exception
             Logging.Log(ex.ToString)
         End Try

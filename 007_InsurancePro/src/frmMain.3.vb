@@ -77,7 +77,7 @@ Partial Friend Class frmMain
             justBridged = True
         End If
 
-        If My.Settings.Show_BrowserOnStartup OrElse firstRunInNewVersion Then Process.Start(My.Settings.URL_BlogSite)
+        If My.Settings.Show_BrowserOnStartup OrElse firstRunInNewVersion Then OpenWebPage(My.Settings.URL_BlogSite)
 
         'indicates form has loaded
         My.Application.IsStarting = False

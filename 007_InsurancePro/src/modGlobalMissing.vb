@@ -429,7 +429,8 @@ Partial Module modGlobal
     Public Sub OpenWebPage(ByVal url As String)
         If String.IsNullOrEmpty(url) Then Exit Sub
         Try
-            Process.Start(New ProcessStartInfo(url) With {.UseShellExecute = True})
+            ' Mono's shell execute finds no handler for an address; xdg-open is the desktop's own
+            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & url & """") Else Process.Start(New ProcessStartInfo(url) With {.UseShellExecute = True})
         Catch ex As Exception
             Logging.Log(String.Format("Unable to open {0}: {1}", url, ex.Message))
             MessageBox.Show("Unable to open " & url & vbCrLf & ex.Message, "InsurancePro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
