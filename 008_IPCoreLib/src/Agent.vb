@@ -109,8 +109,9 @@ Public Class Agent
 
     ''' <summary>
     ''' The agent's signature file (the desktop's saved supplemental). Never loaded or saved with the
-    ''' agent (Save skips it).
+    ''' agent (Save skips it), nor sent by the web services.
     ''' </summary>
+    <System.Xml.Serialization.XmlIgnore()>
     Public Property Signature As PelvoDor.BusinessObjects.Supplemental
 
     ''' <summary>
