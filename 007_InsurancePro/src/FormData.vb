@@ -24,6 +24,17 @@ Friend Module FormData
         Return dt
     End Function
 
+    ''' <summary>
+    ''' Binds data to a grid. Mono's grid sizes its columns to their cells while the binding adds them one by
+    ''' one, before the new row has a cell for each (index out of range): the sizing waits for all the columns.
+    ''' </summary>
+    Friend Sub Bind(ByVal grid As DataGridView, ByVal data As Object)
+        Dim mode As DataGridViewAutoSizeColumnsMode = grid.AutoSizeColumnsMode
+        grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        grid.DataSource = data
+        grid.AutoSizeColumnsMode = mode
+    End Sub
+
     Friend Function Exec(ByVal sql As String, ByVal ParamArray params() As SqlParameter) As Integer
         Return SqlHelper.ExecuteNonQuery(Setup.ServerConfig.ConnectionString, CommandType.Text, sql, params)
     End Function

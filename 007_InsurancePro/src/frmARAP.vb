@@ -31,7 +31,7 @@ Friend Class frmARAP
         sql &= " ORDER BY remDate"
         Try
             _Data = FormData.LoadTable(sql)
-            dgv.DataSource = _Data
+            FormData.Bind(dgv, _Data)
             dgv.Columns("reminderID").Visible = False
             dgv.Columns("remDate").HeaderText = "Due"
             dgv.Columns("ARPDone").HeaderText = "Done"

@@ -18,7 +18,7 @@ Friend Class frmAgency
     Private Sub LoadData()
         Try
             _Data = FormData.LoadTable("SELECT agencyID, agencyName, agencyAddressLine1, agencyAddressLine2, agencyAddressCity, agencyAddressState, agencyAddressZip, agencyPhone1, agencyPhone2, agencyFax, logo, logonRequired FROM agencyInfo WITH (NOLOCK) WHERE Deleted = 0")
-            dgv.DataSource = _Data
+            FormData.Bind(dgv, _Data)
             dgv.Columns("agencyID").Visible = False
             ' offices are opened and closed with the agency locations, not here
             dgv.AllowUserToAddRows = False

@@ -16,7 +16,7 @@ Friend Class frmBank
     Private Sub LoadData()
         Try
             _Data = FormData.LoadTable("SELECT bankID, agencyID, accName, accType, accStartBal, startBalance, endBalance FROM bankAccounts WITH (NOLOCK)")
-            dgv.DataSource = _Data
+            FormData.Bind(dgv, _Data)
             dgv.Columns("bankID").Visible = False
         Catch ex As Exception
             Logging.Log(ex.ToString)

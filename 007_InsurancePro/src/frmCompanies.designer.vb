@@ -27,7 +27,7 @@ Partial Friend Class frmCompanies
 	End Sub
 	'Form overrides dispose to clean up the component list.
 	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
-		If Disposing Then
+		If Disposing AndAlso Not IsDisposed Then ' Mono disposes a closed MDI child twice (its MDI client, then the close)
 			VB6_RemoveADODataBinding()
 			If Not components Is Nothing Then
 				components.Dispose()

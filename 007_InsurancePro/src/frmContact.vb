@@ -16,7 +16,7 @@ Friend Class frmContact
     Private Sub LoadData()
         Try
             _Data = FormData.LoadTable("SELECT contactID, contactName, Category, contactAdd, contactCity, contactState, contactZip, contactPhone1, contactPhone2, contactWork, contactCell, contactEmail1, contactEmail2, contactWeb, contactNotes FROM contacts WITH (NOLOCK) ORDER BY contactName")
-            dgv.DataSource = _Data
+            FormData.Bind(dgv, _Data)
             dgv.Columns("contactID").Visible = False
         Catch ex As Exception
             Logging.Log(ex.ToString)

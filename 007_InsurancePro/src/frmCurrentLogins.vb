@@ -62,8 +62,8 @@ Public Class frmCurrentLogins
             rgv.Invoke(New UpdateGridViewDelegate(AddressOf UpdateGridView), rgv, dbrdr)
         Else
             rgv.Rows.Clear()
-            ' With auto-generation off, LoadFrom fills only the designer columns whose FieldName
-            ' matches. A reader column with no designer column is not shown.
+            ' LoadFrom fills the designer columns whose FieldName matches; a reader column with no
+            ' designer column gets one of its own.
             rgv.MasterGridViewTemplate.AutoGenerateColumns = False
             rgv.MasterGridViewTemplate.LoadFrom(dbrdr)
         End If

@@ -16,7 +16,7 @@ Friend Class frmCustomFld
     Private Sub LoadData()
         Try
             _Data = FormData.LoadTable("SELECT fieldID, typeID, tabID, policyField, fieldFormat FROM policyFields WITH (NOLOCK) ORDER BY typeID, tabID")
-            dgv.DataSource = _Data
+            FormData.Bind(dgv, _Data)
             dgv.Columns("fieldID").Visible = False
         Catch ex As Exception
             Logging.Log(ex.ToString)

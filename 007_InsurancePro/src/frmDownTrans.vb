@@ -119,7 +119,7 @@ Partial Friend Class frmDownTrans
   Dim nametypecode As String = String.Empty
   Dim nameNumber As String = String.Empty
   Dim secondaryname As String = String.Empty
-  Dim dbConn As New OleDb.OleDbConnection
+  Dim dbConn As OleDb.OleDbConnection ' not made here: Mono has no OleDb, and the collector ends the program at an unused connection
   Dim dbCmd As OleDb.OleDbCommand
   Dim dbConn1 As New SqlClient.SqlConnection
   Dim dbCmd1 As SqlClient.SqlCommand

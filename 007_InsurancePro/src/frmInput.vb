@@ -16,17 +16,18 @@ Friend Class frmInput
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ClickedCancel = False
-        Me.Hide()
+        ' ends ShowDialog, the form kept for its text (Mono leaves the other windows disabled after a modal Hide)
+        DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ClickedCancel = True
-        Me.Hide()
+        DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub frmInput_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' closed with the window's X: the same as Cancel
-        If e.CloseReason = CloseReason.UserClosing AndAlso Me.Visible AndAlso Me.Modal Then ClickedCancel = True
+        If e.CloseReason = CloseReason.UserClosing AndAlso Me.Visible AndAlso Me.Modal AndAlso DialogResult <> DialogResult.OK Then ClickedCancel = True
     End Sub
 
 End Class

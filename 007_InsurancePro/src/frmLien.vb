@@ -35,7 +35,7 @@ Friend Class frmLien
         sql &= " ORDER BY lienName"
         Try
             _Data = FormData.LoadTable(sql, params.ToArray)
-            dgv.DataSource = _Data
+            FormData.Bind(dgv, _Data)
             dgv.Columns("lienID").Visible = False
             dgv.Columns("clientID").Visible = False
             dgv.Columns("lienAddress").DefaultCellStyle.WrapMode = DataGridViewTriState.True

@@ -483,6 +483,8 @@ Partial Module modGlobal
                                     ByRef nShowCmd As Integer) As Integer
 
 
+        ' Mono has no user32/shell32 to call: the desktop's own handler (xdg-open) opens the file or address
+        If Environment.OSVersion.Platform = PlatformID.Unix Then OpenWebPage(CStr(sFile)) : Exit Function
         ' ShellExecute returns a value greater than 32 on success. Smaller values are error codes.
         RunShellExecute = ShellExecute(GetDesktopWindow, sTopic, CStr(sFile), CStr(sParams), CStr(sDirectory), nShowCmd)
 

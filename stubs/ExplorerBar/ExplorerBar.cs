@@ -90,9 +90,9 @@ namespace vbAccelerator.Components.Controls
                         Text = item.Text ?? string.Empty,
                         Font = (item as ExplorerBarLinkItem)?.Bold == true ? new Font(Font, FontStyle.Bold) : Font,
                         BackColor = Color.White,
-                        Location = new Point(8, y),
-                        Size = new Size(Math.Max(10, ClientSize.Width - 16), 20),
-                        Padding = new Padding(8, 0, 0, 0),
+                        // indented by place, not by Padding: Mono's LinkLabel drops the first letter of a padded text
+                        Location = new Point(16, y),
+                        Size = new Size(Math.Max(10, ClientSize.Width - 24), 20),
                         TextAlign = ContentAlignment.MiddleLeft,
                         Anchor = AnchorStyles.Left | AnchorStyles.Top | AnchorStyles.Right,
                     };

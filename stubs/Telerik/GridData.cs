@@ -108,7 +108,7 @@ namespace Telerik.WinControls.UI
         }
 
         /// <summary>Adds a row per record of the reader; values go to the columns whose FieldName matches a field.
-        /// With AutoGenerateColumns, fields without a column get one.</summary>
+        /// Fields without a column get one, AutoGenerateColumns or not (frmBridge sets the reader's own columns after it).</summary>
         public void LoadFrom(IDataReader reader)
         {
             if (reader == null) throw new ArgumentNullException(nameof(reader));
@@ -120,7 +120,7 @@ namespace Telerik.WinControls.UI
                 {
                     string name = reader.GetName(i);
                     GridViewDataColumn column = FindByField(name);
-                    if (column == null && AutoGenerateColumns)
+                    if (column == null)
                     {
                         column = CreateColumn(name, reader.GetFieldType(i));
                         Columns.Add(column);

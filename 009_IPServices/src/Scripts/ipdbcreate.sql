@@ -1430,7 +1430,7 @@ CREATE TABLE [dbo].[tblSupplementals] (
     [EmailFolder] nvarchar(255),
     [EmailUIDL] nvarchar(255),
     [Md5] nvarchar(50),
-    [PrivateKey] nvarchar(255),
+    [PrivateKey] varbinary(max),
     [Workstation] nvarchar(100),
     [ipaddress] nvarchar(50),
     [uploadcompleted] bit DEFAULT (0)
