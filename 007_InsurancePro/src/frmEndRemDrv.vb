@@ -22,38 +22,10 @@ Partial Friend Class frmEndRemDrv
         ' A new form is filled from the agency and the client record. Otherwise the saved values
         ' are loaded.
         If NewForm Then
-            FillNewForm()
+            FillEndorsementHeader(TextBox, ClientID)
         Else
             LoadSavedForm()
         End If
-    End Sub
-
-    Private Sub FillNewForm()
-        If currentAgencyLocation IsNot Nothing Then
-            TextBox(0).Text = currentAgencyLocation.Name
-            TextBox(4).Text = currentAgencyLocation.AddressLine1
-            TextBox(5).Text = currentAgencyLocation.City & ", " & currentAgencyLocation.State & " " & currentAgencyLocation.Zip
-            TextBox(1).Text = currentAgencyLocation.Phone1
-            TextBox(2).Text = currentAgencyLocation.Fax
-        End If
-        TextBox(3).Text = ToDisplayDate(LocalTime, "d")
-
-        Dim Sql As String = "SELECT ci.applicantName, ci.addressStreet, ci.addressCity, ci.addressState, ci.addressZip, ci.homePhone, ci.policyNum, ci.policyEffDate, ci.policyExpDate, co.coName" & _
-            " FROM dbo.clientInfo ci WITH (NOLOCK) LEFT JOIN dbo.companyInfo co WITH (NOLOCK) ON co.companyID = ci.companyID" & _
-            " WHERE (ci.Deleted = 0 OR ci.Deleted IS NULL) AND ci.clientID = @clientID;"
-
-        Using Reader As SqlClient.SqlDataReader = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, Sql, New SqlClient.SqlParameter("@clientID", ClientID))
-            ' With no matching client row only the agency fields are filled.
-            If Not Reader.Read() Then Exit Sub
-            TextBox(6).Text = DataConvert.ToString(Reader("applicantName")).Trim
-            TextBox(9).Text = DataConvert.ToString(Reader("addressStreet")).Trim
-            TextBox(10).Text = DataConvert.ToString(Reader("addressCity")).Trim & ", " & DataConvert.ToString(Reader("addressState")).Trim & " " & DataConvert.ToString(Reader("addressZip")).Trim
-            TextBox(7).Text = DataConvert.ToString(Reader("homePhone")).Trim
-            TextBox(8).Text = DataConvert.ToString(Reader("policyNum")).Trim
-            TextBox(11).Text = DataConvert.ToString(Reader("coName")).Trim
-            TextBox(12).Text = ToDisplayDate(Reader("policyEffDate"), "d")
-            TextBox(13).Text = ToDisplayDate(Reader("policyExpDate"), "d")
-        End Using
     End Sub
 
     Private Sub TextBox_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBox.Enter

@@ -114,4 +114,65 @@ Public Module modLegacyACORDForms
             writer.WriteLine(If(SignaturedForm.SignatureID > 0, SignaturedForm.SignatureID.ToString, "NONE"))
         End If
     End Sub
+
+    ''' <summary>
+    ''' Fills a new endorsement page's heading, whose text boxes the endorsement pages share: the agency
+    ''' (0 to 5, with today's date in 3) and the client and policy (6 to 13) from the client record.
+    ''' </summary>
+    Public Sub FillEndorsementHeader(ByVal TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray, ByVal ClientID As Integer)
+        If currentAgencyLocation IsNot Nothing Then
+            TextBox(0).Text = currentAgencyLocation.Name
+            TextBox(4).Text = currentAgencyLocation.AddressLine1
+            TextBox(5).Text = currentAgencyLocation.City & ", " & currentAgencyLocation.State & " " & currentAgencyLocation.Zip
+            TextBox(1).Text = currentAgencyLocation.Phone1
+            TextBox(2).Text = currentAgencyLocation.Fax
+        End If
+        TextBox(3).Text = ToDisplayDate(LocalTime, "d")
+
+        Dim Sql As String = "SELECT ci.applicantName, ci.addressStreet, ci.addressCity, ci.addressState, ci.addressZip, ci.homePhone, ci.policyNum, ci.policyEffDate, ci.policyExpDate, co.coName" & _
+            " FROM dbo.clientInfo ci WITH (NOLOCK) LEFT JOIN dbo.companyInfo co WITH (NOLOCK) ON co.companyID = ci.companyID" & _
+            " WHERE (ci.Deleted = 0 OR ci.Deleted IS NULL) AND ci.clientID = @clientID;"
+
+        Using Reader As SqlClient.SqlDataReader = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, Sql, New SqlClient.SqlParameter("@clientID", ClientID))
+            ' With no matching client row only the agency fields are filled.
+            If Not Reader.Read() Then Exit Sub
+            TextBox(6).Text = DataConvert.ToString(Reader("applicantName")).Trim
+            TextBox(9).Text = DataConvert.ToString(Reader("addressStreet")).Trim
+            TextBox(10).Text = DataConvert.ToString(Reader("addressCity")).Trim & ", " & DataConvert.ToString(Reader("addressState")).Trim & " " & DataConvert.ToString(Reader("addressZip")).Trim
+            TextBox(7).Text = DataConvert.ToString(Reader("homePhone")).Trim
+            TextBox(8).Text = DataConvert.ToString(Reader("policyNum")).Trim
+            TextBox(11).Text = DataConvert.ToString(Reader("coName")).Trim
+            TextBox(12).Text = ToDisplayDate(Reader("policyEffDate"), "d")
+            TextBox(13).Text = ToDisplayDate(Reader("policyExpDate"), "d")
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Fills the excluded driver (15 to 19) of a new exclusion page: the first driver marked excluded on the
+    ''' client record.
+    ''' </summary>
+    Public Sub FillExcludedDriver(ByVal TextBox As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray, ByVal ClientID As Integer)
+        Dim Sql As String = EncryptionPreQuery() & _
+            "SELECT ci.drExclude1, ci.drExclude2, ci.drExclude3, ci.drExclude4, ci.fName1, ci.fName2, ci.fName3, ci.fName4, ci.lName1, ci.lName2, ci.lName3, ci.lName4," & _
+            " ci.dob1, ci.dob2, ci.dob3, ci.dob4, ci.relation1, ci.relation2, ci.relation3, ci.relation4, ci.dlstate1, ci.dlstate2, ci.dlstate3, ci.dlstate4, " & _
+            FieldValueDecryptor("DL1_enc", "dl1", "ci") & ", " & FieldValueDecryptor("DL2_enc", "dl2", "ci") & ", " & _
+            FieldValueDecryptor("DL3_enc", "dl3", "ci") & ", " & FieldValueDecryptor("DL4_enc", "dl4", "ci") & _
+            " FROM dbo.clientInfo ci WITH (NOLOCK)" & _
+            " WHERE (ci.Deleted = 0 OR ci.Deleted IS NULL) AND ci.clientID = @clientID;" & EncryptionPostQuery()
+
+        Using Reader As SqlClient.SqlDataReader = SqlHelper.ExecuteReader(Setup.ServerConfig.ConnectionString, CommandType.Text, Sql, New SqlClient.SqlParameter("@clientID", ClientID))
+            If Not Reader.Read() Then Exit Sub
+            For n As Integer = 1 To 4
+                If DataConvert.ToInt32(Reader("drExclude" & n), 0) <> 0 Then
+                    TextBox(15).Text = Trim(DataConvert.ToString(Reader("fName" & n)).Trim & " " & DataConvert.ToString(Reader("lName" & n)).Trim)
+                    TextBox(16).Text = DataConvert.ToString(Reader("dob" & n)).Trim
+                    TextBox(17).Text = DataConvert.ToString(Reader("relation" & n)).Trim
+                    TextBox(18).Text = DataConvert.ToString(Reader("dl" & n)).Trim
+                    TextBox(19).Text = DataConvert.ToString(Reader("dlstate" & n)).Trim
+                    Exit For
+                End If
+            Next
+        End Using
+    End Sub
+
 End Module
