@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Threading
 Imports System.Windows.Forms
 Imports IPCoreLib
@@ -16,22 +15,18 @@ Imports IPCoreLib
 Public Class DemoDesktop
     Implements IDisposable
 
-    Public Const SqlPort As Integer = 14330
-    Public Const ServicesPort As Integer = 8089
     Public Const AgentName As String = "Desktop Test Agent"
-    Public ReadOnly Demo As String = "Data Source=127.0.0.1," & SqlPort & ";Initial Catalog=IP_IPDemo;User ID=iptest;Password=pw;"
+    Private ReadOnly _Services As New Services
+    Public ReadOnly Demo As String = _Services.SqlConnectionString("IP_IPDemo")
     Public ReadOnly Session As DesktopSession
     Public ReadOnly LastName As String = "Quennell" & Guid.NewGuid().ToString("N").Substring(0, 6)
     Public ReadOnly Client As PolicyHolder
     ''' <summary>The demo agency's (first) location, the agent's and the client's.</summary>
     Public ReadOnly Location As Integer
-    Private ReadOnly _Started As Boolean
     Private ReadOnly _First As Object
     Private ReadOnly _Domain As AppDomain
 
     Public Sub New()
-        _Started = Not Listening(ServicesPort)
-        RunScript("start.sh")
         ' the web pages the program opens (xdg-open) start no browser here
         Environment.SetEnvironmentVariable("BROWSER", "true")
         Using conn As New SqlConnection(Demo)
@@ -45,7 +40,7 @@ Public Class DemoDesktop
             add.Parameters.AddWithValue("@p", "desktop-pw")
             add.ExecuteNonQuery()
         End Using
-        Environment.SetEnvironmentVariable("IP_SQLSERVER", "Data Source=127.0.0.1," & SqlPort & ";User ID=iptest;Password=pw;")
+        Environment.SetEnvironmentVariable("IP_SQLSERVER", "Data Source=127.0.0.1," & _Services.SqlPort & ";User ID=iptest;Password=pw;")
         Client = New PolicyHolder(-1, "Auto")
         Client.Insured.FirstName = "Rita"
         Client.Insured.LastName = LastName
@@ -90,30 +85,7 @@ Public Class DemoDesktop
             undo.Parameters.AddWithValue("@c", Client.RecordID)
             undo.ExecuteNonQuery()
         End Using
-        If _Started Then RunScript("stop.sh")
-    End Sub
-
-    Private Shared Function Listening(port As Integer) As Boolean
-        Try
-            Using c As New TcpClient("127.0.0.1", port)
-                Return True
-            End Using
-        Catch ex As SocketException
-            Return False
-        End Try
-    End Function
-
-    Private Shared Sub RunScript(name As String)
-        Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "009_IPServices"))
-            dir = dir.Parent
-        End While
-        Dim info As New ProcessStartInfo("bash", """" & Path.Combine(dir.FullName, "009_IPServices", name) & """") With {.UseShellExecute = False, .RedirectStandardError = True}
-        Using p = Process.Start(info)
-            Dim errors = p.StandardError.ReadToEnd()
-            p.WaitForExit()
-            If p.ExitCode <> 0 Then Throw New InvalidOperationException(name & " failed: " & errors)
-        End Using
+        _Services.Dispose()
     End Sub
 End Class
 
