@@ -1,9 +1,11 @@
 Imports System.Diagnostics
+Imports System.IO
 Imports System.Net.Sockets
 
 ''' <summary>
 ''' The SQL Server stand-in (stubs/SqlServer) on 127.0.0.1, port IP_SQL_PORT or 14330, started by its start.sh when
-''' nothing listens. Points IPCoreLib's connection strings at it through the IP_SQLSERVER setting.
+''' nothing listens. Points IPCoreLib's connection strings at it through the IP_SQLSERVER setting. Linked into the
+''' other test projects that use the stand-in.
 ''' </summary>
 Public NotInheritable Class SqlServerStandIn
 
@@ -50,13 +52,13 @@ Public NotInheritable Class SqlServerStandIn
         Return batches.First(Function(b) b.Contains("CREATE TABLE [dbo].[" & table & "]"))
     End Function
 
-    Private Shared Sub Run(c As SqlConnection, sql As String)
+    Friend Shared Sub Run(c As SqlConnection, sql As String)
         Using cmd As New SqlCommand(sql, c)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
 
-    Private Shared Function RepositoryRoot() As String
+    Friend Shared Function RepositoryRoot() As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "stubs"))
             dir = dir.Parent
@@ -64,7 +66,7 @@ Public NotInheritable Class SqlServerStandIn
         Return dir.FullName
     End Function
 
-    Private Shared Sub EnsureRunning()
+    Friend Shared Sub EnsureRunning()
         Try
             Using t As New TcpClient()
                 t.Connect("127.0.0.1", Port)

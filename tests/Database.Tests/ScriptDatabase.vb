@@ -1,6 +1,4 @@
-Imports System.Diagnostics
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Text
 
 ''' <summary>
@@ -15,10 +13,9 @@ Public MustInherit Class ScriptDatabase
     Public ReadOnly DatabaseName As String
 
     Protected Sub New(prefix As String)
-        Dim env = Environment.GetEnvironmentVariable("IP_SQL_PORT")
-        Port = If(String.IsNullOrEmpty(env), 14330, Integer.Parse(env))
+        Port = SqlServerStandIn.Port
         DatabaseName = prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
-        EnsureRunning()
+        SqlServerStandIn.EnsureRunning()
         Using c As New SqlConnection(ConnectionStringFor("master"))
             c.Open()
             Run(c, "CREATE DATABASE [" & DatabaseName & "]")
@@ -38,7 +35,7 @@ Public MustInherit Class ScriptDatabase
 
     Public Shared ReadOnly Property ScriptsFolder As String
         Get
-            Return Path.Combine(RepositoryRoot(), "009_IPServices", "src", "Scripts")
+            Return Path.Combine(SqlServerStandIn.RepositoryRoot(), "009_IPServices", "src", "Scripts")
         End Get
     End Property
 
@@ -65,37 +62,7 @@ Public MustInherit Class ScriptDatabase
     End Sub
 
     Protected Shared Sub Run(c As SqlConnection, sql As String)
-        Using cmd As New SqlCommand(sql, c)
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function RepositoryRoot() As String
-        Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "009_IPServices"))
-            dir = dir.Parent
-        End While
-        If dir Is Nothing Then Throw New InvalidOperationException("repository root not found above " & AppDomain.CurrentDomain.BaseDirectory)
-        Return dir.FullName
-    End Function
-
-    Private Function Listening() As Boolean
-        Try
-            Using t As New TcpClient()
-                t.Connect("127.0.0.1", Port)
-                Return True
-            End Using
-        Catch ex As SocketException
-            Return False
-        End Try
-    End Function
-
-    Private Sub EnsureRunning()
-        If Listening() Then Return
-        Dim startScript = Path.Combine(RepositoryRoot(), "stubs", "SqlServer", "start.sh")
-        Using p = Process.Start(New ProcessStartInfo("bash", """" & startScript & """") With {.UseShellExecute = False})
-            p.WaitForExit()
-        End Using
+        SqlServerStandIn.Run(c, sql)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
