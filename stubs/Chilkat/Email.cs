@@ -56,14 +56,8 @@ namespace Chilkat
         /// <summary>Sets the HTML body, keeping the plain-text body, attachments and related files.</summary>
         public void SetHtmlBody(string html) => Rebuild(_message.TextBody, html, Related(), Attachments());
 
-        /// <summary>Sets the body to text of the given content type (text/plain unless it names html).</summary>
-        public void SetTextBody(string bodyText, string contentType)
-        {
-            if (contentType != null && contentType.IndexOf("html", StringComparison.OrdinalIgnoreCase) >= 0)
-                Rebuild(null, bodyText, Related(), Attachments());
-            else
-                Rebuild(bodyText, null, new List<MimePart>(), Attachments());
-        }
+        /// <summary>Sets a plain-text body (the desktop passes "Text" as the content type), keeping the attachments.</summary>
+        public void SetTextBody(string bodyText, string contentType) => Rebuild(bodyText, null, new List<MimePart>(), Attachments());
 
         /// <summary>Adds a file that the HTML body refers to as filenameInHtml.</summary>
         public void AddRelatedFile2(string fileOnDisk, string filenameInHtml)

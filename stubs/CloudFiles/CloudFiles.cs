@@ -14,17 +14,15 @@ namespace com.mosso.cloudfiles
     public class Connection
     {
         private const string MetadataFolderName = ".metadata";
-        private readonly UserCredentials credentials;
 
         public Connection(UserCredentials userCredentials)
         {
             if (userCredentials == null || string.IsNullOrEmpty(userCredentials.Username) || string.IsNullOrEmpty(userCredentials.Api_access_key))
                 throw new UnauthorizedAccessException("Cloud Files: a user name and an API key are required.");
-            credentials = userCredentials;
         }
 
         /// <summary>The folder that holds the containers.</summary>
-        public static string StorageFolder
+        private static string StorageFolder
         {
             get
             {
@@ -52,12 +50,12 @@ namespace com.mosso.cloudfiles
 
         private static string MetadataPath(string containerName, string storageItemName)
         {
-            return Path.Combine(Path.Combine(StorageFolder, MetadataFolderName), containerName, storageItemName);
+            return Path.Combine(StorageFolder, MetadataFolderName, containerName, storageItemName);
         }
 
         private static string ExistingItemPath(string containerName, string storageItemName)
         {
-            string path = Path.Combine(ExistingContainerPath(containerName), Path.GetFileName(storageItemName));
+            string path = Path.Combine(ExistingContainerPath(containerName), storageItemName);
             if (!File.Exists(path)) throw new StorageItemNotFoundException("The requested storage object does not exist: " + containerName + "/" + storageItemName);
             return path;
         }
@@ -74,7 +72,7 @@ namespace com.mosso.cloudfiles
             if (Directory.GetFiles(path).Length > 0)
                 throw new InvalidOperationException("The container is not empty: " + containerName);
             Directory.Delete(path, true);
-            string meta = Path.Combine(Path.Combine(StorageFolder, MetadataFolderName), containerName);
+            string meta = Path.Combine(StorageFolder, MetadataFolderName, containerName);
             if (Directory.Exists(meta)) Directory.Delete(meta, true);
         }
 
@@ -130,9 +128,9 @@ namespace com.mosso.cloudfiles
 
         public StorageItemInformation GetStorageItemInformation(string containerName, string storageItemName)
         {
-            string path = ExistingItemPath(containerName, storageItemName);
+            ExistingItemPath(containerName, storageItemName); // throws when there is no such object
             var info = new StorageItemInformation();
-            string metaPath = MetadataPath(containerName, Path.GetFileName(storageItemName));
+            string metaPath = MetadataPath(containerName, storageItemName);
             if (File.Exists(metaPath))
                 foreach (string line in File.ReadAllLines(metaPath))
                 {
@@ -145,7 +143,7 @@ namespace com.mosso.cloudfiles
         public void DeleteStorageItem(string containerName, string storageItemName)
         {
             File.Delete(ExistingItemPath(containerName, storageItemName));
-            string metaPath = MetadataPath(containerName, Path.GetFileName(storageItemName));
+            string metaPath = MetadataPath(containerName, storageItemName);
             if (File.Exists(metaPath)) File.Delete(metaPath);
         }
     }

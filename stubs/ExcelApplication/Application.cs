@@ -46,26 +46,21 @@ namespace ExcelAutomation
             _app = app;
         }
 
-        /// <summary>Reads the workbook at FileName; its first sheet becomes the active sheet.</summary>
+        /// <summary>Reads the first sheet of the workbook at FileName, which becomes the active sheet.</summary>
         public Workbook Open(string FileName)
         {
-            var sheets = new List<Worksheet>();
+            var rows = new List<object[]>();
             using (var stream = File.Open(FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
             using (var reader = ExcelReaderFactory.CreateReader(stream))
             {
-                do
+                while (reader.Read())
                 {
-                    var rows = new List<object[]>();
-                    while (reader.Read())
-                    {
-                        var row = new object[reader.FieldCount];
-                        for (int i = 0; i < row.Length; i++) row[i] = reader.GetValue(i);
-                        rows.Add(row);
-                    }
-                    sheets.Add(new Worksheet(reader.Name, rows));
-                } while (reader.NextResult());
+                    var row = new object[reader.FieldCount];
+                    for (int i = 0; i < row.Length; i++) row[i] = reader.GetValue(i);
+                    rows.Add(row);
+                }
             }
-            var book = new Workbook(_app, sheets);
+            var book = new Workbook(_app, new Worksheet(rows));
             _app.ActiveWorkbook = book;
             return book;
         }
@@ -75,10 +70,10 @@ namespace ExcelAutomation
     {
         private readonly ApplicationClass _app;
 
-        internal Workbook(ApplicationClass app, List<Worksheet> sheets)
+        internal Workbook(ApplicationClass app, Worksheet sheet)
         {
             _app = app;
-            ActiveSheet = sheets.Count > 0 ? sheets[0] : new Worksheet("Sheet1", new List<object[]>());
+            ActiveSheet = sheet;
         }
 
         internal Worksheet ActiveSheet { get; }
@@ -93,13 +88,10 @@ namespace ExcelAutomation
     {
         private readonly List<object[]> _rows;
 
-        internal Worksheet(string name, List<object[]> rows)
+        internal Worksheet(List<object[]> rows)
         {
-            Name = name;
             _rows = rows;
         }
-
-        public string Name { get; }
 
         /// <summary>The rows from the first to the last that hold a value.</summary>
         public Range UsedRange
@@ -114,7 +106,6 @@ namespace ExcelAutomation
         /// <summary>The value of the cell at 1-based row and column: Double, String, Date or Boolean; Nothing when empty.</summary>
         public object Cells(int row, int column)
         {
-            if (row < 1 || column < 1) throw new ArgumentOutOfRangeException(row < 1 ? nameof(row) : nameof(column));
             if (row > _rows.Count) return null;
             var cells = _rows[row - 1];
             if (column > cells.Length) return null;

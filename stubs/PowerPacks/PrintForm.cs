@@ -10,8 +10,6 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing
 {
     public class PrintForm : Component
     {
-        public PrintForm() { }
-
         public PrintForm(IContainer container)
         {
             if (container != null) container.Add(this);

@@ -39,22 +39,22 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
         public int Width { get; set; }
         public int Height { get; set; }
 
-        /// <summary>1 twips, 2 points, 3 pixels, 4 characters, 5 inches, 6 millimeters, 7 centimeters.</summary>
+        /// <summary>1 twips or 5 inches (the modes the program sets).</summary>
         public short ScaleMode
         {
             get => _scaleMode;
             set
             {
-                if (value < 1 || value > 7) throw new ArgumentOutOfRangeException(nameof(value));
+                if (value != 1 && value != 5) throw new ArgumentOutOfRangeException(nameof(value));
                 _scaleMode = value;
             }
         }
 
         public float ScaleTop => 0f;
-        public float ScaleHeight => FromTwipsY(PaperTwips().Height);
+        public float ScaleHeight => FromTwips(PaperTwips().Height);
 
-        public float CurrentX { get => FromTwipsX(_x); set => _x = ToTwipsX(value); }
-        public float CurrentY { get => FromTwipsY(_y); set => _y = ToTwipsY(value); }
+        public float CurrentX { get => FromTwips(_x); set => _x = ToTwips(value); }
+        public float CurrentY { get => FromTwips(_y); set => _y = ToTwips(value); }
 
         public Font Font { get; set; }
         public string FontName { get => Font.Name; set => Font = new Font(value, Font.Size, Font.Style); }
@@ -96,7 +96,7 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
         /// <summary>Draws a line, or with box a rectangle, from (x1, y1) to (x2, y2); color is an RGB value, -1 the default.</summary>
         public void Line(float x1, float y1, float x2, float y2, int color = -1, bool box = false)
         {
-            float ax = ToTwipsX(x1), ay = ToTwipsY(y1), bx = ToTwipsX(x2), by = ToTwipsY(y2);
+            float ax = ToTwips(x1), ay = ToTwips(y1), bx = ToTwips(x2), by = ToTwips(y2);
             var c = color == -1 ? Color.Black : ColorTranslator.FromOle(color);
             Record(g =>
             {
@@ -119,13 +119,13 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
             if (picture == null) throw new ArgumentNullException(nameof(picture));
             var image = (Image)picture.Clone();
             float resX = PrintForm.Dpi(image.HorizontalResolution), resY = PrintForm.Dpi(image.VerticalResolution);
-            float px = ToTwipsX(x1), py = ToTwipsY(y1);
-            float pw = float.IsNaN(width1) ? image.Width * TwipsPerInch / resX : ToTwipsX(width1);
-            float ph = float.IsNaN(height1) ? image.Height * TwipsPerInch / resY : ToTwipsY(height1);
-            float sx = float.IsNaN(x2) ? 0 : ToTwipsX(x2) * resX / TwipsPerInch;
-            float sy = float.IsNaN(y2) ? 0 : ToTwipsY(y2) * resY / TwipsPerInch;
-            float sw = float.IsNaN(width2) ? image.Width - sx : ToTwipsX(width2) * resX / TwipsPerInch;
-            float sh = float.IsNaN(height2) ? image.Height - sy : ToTwipsY(height2) * resY / TwipsPerInch;
+            float px = ToTwips(x1), py = ToTwips(y1);
+            float pw = float.IsNaN(width1) ? image.Width * TwipsPerInch / resX : ToTwips(width1);
+            float ph = float.IsNaN(height1) ? image.Height * TwipsPerInch / resY : ToTwips(height1);
+            float sx = float.IsNaN(x2) ? 0 : ToTwips(x2) * resX / TwipsPerInch;
+            float sy = float.IsNaN(y2) ? 0 : ToTwips(y2) * resY / TwipsPerInch;
+            float sw = float.IsNaN(width2) ? image.Width - sx : ToTwips(width2) * resX / TwipsPerInch;
+            float sh = float.IsNaN(height2) ? image.Height - sy : ToTwips(height2) * resY / TwipsPerInch;
             Record(g => g.DrawImage(image, new RectangleF(px / 20f, py / 20f, pw / 20f, ph / 20f), new RectangleF(sx, sy, sw, sh), GraphicsUnit.Pixel));
         }
 
@@ -245,27 +245,9 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
             return Orientation == 2 ? new SizeF(size.Height, size.Width) : size;
         }
 
-        private float TwipsPerUnitX() => TwipsPerUnit(true);
-        private float TwipsPerUnitY() => TwipsPerUnit(false);
-
-        private float TwipsPerUnit(bool horizontal)
-        {
-            switch (_scaleMode)
-            {
-                case 2: return 20f;
-                case 3: return 15f;
-                case 4: return horizontal ? 120f : 240f;
-                case 5: return TwipsPerInch;
-                case 6: return TwipsPerInch / 25.4f;
-                case 7: return TwipsPerInch / 2.54f;
-                default: return 1f;
-            }
-        }
-
-        private float ToTwipsX(float v) => v * TwipsPerUnitX();
-        private float ToTwipsY(float v) => v * TwipsPerUnitY();
-        private float FromTwipsX(float v) => v / TwipsPerUnitX();
-        private float FromTwipsY(float v) => v / TwipsPerUnitY();
+        private float TwipsPerUnit => _scaleMode == 5 ? TwipsPerInch : 1f;
+        private float ToTwips(float v) => v * TwipsPerUnit;
+        private float FromTwips(float v) => v / TwipsPerUnit;
     }
 
     /// <summary>The printers installed on this machine.</summary>

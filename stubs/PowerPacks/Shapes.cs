@@ -14,7 +14,7 @@ namespace Microsoft.VisualBasic.PowerPacks
         public string Name { get; set; }
 
         /// <summary>The container that paints the shape.</summary>
-        public ShapeContainer Parent { get; internal set; }
+        internal ShapeContainer Parent { get; set; }
 
         internal abstract void Paint(Graphics g);
 
@@ -39,10 +39,10 @@ namespace Microsoft.VisualBasic.PowerPacks
 
         public Point Location { get => _bounds.Location; set { _bounds.Location = value; Redraw(); } }
         public Size Size { get => _bounds.Size; set { _bounds.Size = value; Redraw(); } }
-        public int Left { get => _bounds.X; set { _bounds.X = value; Redraw(); } }
-        public int Top { get => _bounds.Y; set { _bounds.Y = value; Redraw(); } }
-        public int Width { get => _bounds.Width; set { _bounds.Width = value; Redraw(); } }
-        public int Height { get => _bounds.Height; set { _bounds.Height = value; Redraw(); } }
+        public int Left => _bounds.X;
+        public int Top => _bounds.Y;
+        public int Width => _bounds.Width;
+        public int Height => _bounds.Height;
 
         internal override void Paint(Graphics g) => g.DrawRectangle(Pens.Black, _bounds);
     }

@@ -15,7 +15,6 @@ namespace Microsoft.Reporting.WinForms
 {
     public enum DisplayMode
     {
-        Normal,
         PrintLayout,
     }
 
@@ -81,16 +80,11 @@ namespace Microsoft.Reporting.WinForms
         public bool ShowBackButton { get; set; } = true;
         public bool ShowDocumentMapButton { get; set; } = true;
         public bool ShowParameterPrompts { get; set; } = true;
-        public DisplayMode DisplayMode { get; private set; }
 
         public event EventHandler<RenderingCompleteEventArgs> RenderingComplete;
 
         /// <summary>Shows the report's data and raises RenderingComplete once the viewer is on screen.</summary>
-        public void SetDisplayMode(DisplayMode mode)
-        {
-            DisplayMode = mode;
-            Render();
-        }
+        public void SetDisplayMode(DisplayMode mode) => Render();
 
         /// <summary>Asks for a printer and prints the report's parameters and data rows.</summary>
         public DialogResult PrintDialog()

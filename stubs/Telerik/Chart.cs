@@ -19,15 +19,13 @@ using Telerik.Charting.Styles;
 
 namespace Telerik.Charting.Styles
 {
-    public enum FillType { Solid, Gradient, ComplexGradient, Hatch, Image }
-    public enum GradientFillStyle { Vertical, Horizontal, Center, Linear }
-    public enum AlignedPositions { None, Top, Bottom, Left, Right, Center, TopLeft, TopRight, BottomLeft, BottomRight }
-    public enum AutoTextWrap { Auto, True, False }
+    public enum FillType { Gradient, ComplexGradient }
+    public enum GradientFillStyle { Vertical }
+    public enum AlignedPositions { None, Top }
+    public enum AutoTextWrap { Auto, True }
 
     public class GradientElement
     {
-        public GradientElement() { }
-
         public GradientElement(Color color, float position)
         {
             Color = color;
@@ -49,7 +47,8 @@ namespace Telerik.Charting.Styles
     public class FillSettings
     {
         public GradientElementCollection ComplexGradient { get; } = new GradientElementCollection();
-        public GradientFillStyle GradientMode { get; set; } = GradientFillStyle.Vertical;
+        /// <summary>The program sets only Vertical, the way every gradient here runs.</summary>
+        public GradientFillStyle GradientMode { get; set; }
     }
 
     public class StyleFill
@@ -64,7 +63,7 @@ namespace Telerik.Charting.Styles
         {
             if (r.Width <= 0 || r.Height <= 0) return null;
             var stops = FillSettings.ComplexGradient.OrderBy(g => g.Position).ToList();
-            var mode = FillSettings.GradientMode == GradientFillStyle.Horizontal ? LinearGradientMode.Horizontal : LinearGradientMode.Vertical;
+            var mode = LinearGradientMode.Vertical;
             if ((FillType == FillType.ComplexGradient || MainColor.IsEmpty) && stops.Count >= 2)
             {
                 var brush = new LinearGradientBrush(r, stops[0].Color, stops[stops.Count - 1].Color, mode);
@@ -102,8 +101,6 @@ namespace Telerik.Charting.Styles
     {
         public StyleTextProperties TextProperties { get; } = new StyleTextProperties();
         public AutoTextWrap AutoTextWrap { get; set; }
-        public StyleFill FillStyle { get; } = new StyleFill();
-        public StyleBorder Border { get; } = new StyleBorder();
     }
 
     public class StylePosition
@@ -115,7 +112,6 @@ namespace Telerik.Charting.Styles
     {
         public float RotationAngle { get; set; }
         public StylePosition Position { get; } = new StylePosition();
-        public bool Visible { get; set; } = true;
     }
 
     public class StyleSeriesItemLabel : StyleLabel
@@ -130,13 +126,11 @@ namespace Telerik.Charting.Styles
     {
         public Color Color { get; set; } = Color.LightGray;
         public float Width { get; set; } = 1;
-        public bool Visible { get; set; } = true;
     }
 
     public class StyleTicks
     {
         public Color Color { get; set; } = Color.Gray;
-        public bool Visible { get; set; } = true;
     }
 
     public class StyleAxis
@@ -160,14 +154,12 @@ namespace Telerik.Charting.Styles
     public class StyleDimensions
     {
         public Unit Width { get; } = new Unit(0);
-        public Unit Height { get; } = new Unit(0);
     }
 
     public class StyleChart
     {
         public StyleBorder Border { get; } = new StyleBorder();
         public StyleFill FillStyle { get; } = new StyleFill { MainColor = Color.White };
-        public StyleDimensions Dimensions { get; } = new StyleDimensions();
     }
 
     public class StylePlotArea
@@ -180,7 +172,6 @@ namespace Telerik.Charting.Styles
     public class StyleChartTitle
     {
         public StyleFill FillStyle { get; } = new StyleFill();
-        public StyleBorder Border { get; } = new StyleBorder();
     }
 
     public class StyleSeries
@@ -197,14 +188,13 @@ namespace Telerik.Charting.Styles
 
 namespace Telerik.Charting
 {
-    public enum ChartSeriesType { Bar, Line, Pie, Area, Point, StackedBar, Spline }
-    public enum ChartSeriesLegendDisplayMode { Nothing, SeriesName, ItemLabels }
+    public enum ChartSeriesType { Bar, Line, Pie }
+    public enum ChartSeriesLegendDisplayMode { Nothing, SeriesName }
 
     public class ChartTextBlock
     {
         public string Text { get; set; } = string.Empty;
         public StyleTextBlock Appearance { get; } = new StyleTextBlock();
-        public bool Visible { get; set; } = true;
     }
 
     public class ChartBaseLabel
@@ -241,8 +231,6 @@ namespace Telerik.Charting
 
     public class ChartSeries
     {
-        public ChartSeries() { }
-
         public ChartSeries(string name, ChartSeriesType type)
         {
             Name = name;
@@ -262,21 +250,14 @@ namespace Telerik.Charting
 
     public class ChartSeriesCollection : Collection<ChartSeries>
     {
-        public ChartSeries this[string name] => this.FirstOrDefault(s => s.Name == name);
     }
 
     public class PaletteItem
     {
-        public PaletteItem() { }
+        /// <summary>The charts draw each item in its main colour; the second colour is not shown.</summary>
+        public PaletteItem(Color mainColor, Color secondColor) { MainColor = mainColor; }
 
-        public PaletteItem(Color mainColor, Color secondColor)
-        {
-            MainColor = mainColor;
-            SecondColor = secondColor;
-        }
-
-        public Color MainColor { get; set; }
-        public Color SecondColor { get; set; }
+        public Color MainColor { get; }
     }
 
     public class PaletteItemsCollection : Collection<PaletteItem>
@@ -285,9 +266,8 @@ namespace Telerik.Charting
 
     public class Palette
     {
-        public Palette() { }
-        public Palette(string name) { Name = name; }
-        public string Name { get; set; }
+        /// <summary>The charts take the first palette with items; its name is not shown.</summary>
+        public Palette(string name) { }
         public PaletteItemsCollection Items { get; } = new PaletteItemsCollection();
     }
 
@@ -336,16 +316,14 @@ namespace Telerik.WinControls.UI
 {
     public class ChartItemDataBoundEventArgs : EventArgs
     {
-        public ChartItemDataBoundEventArgs(object dataItem, ChartSeries series, ChartSeriesItem seriesItem)
+        public ChartItemDataBoundEventArgs(object dataItem, ChartSeriesItem seriesItem)
         {
             DataItem = dataItem;
-            ChartSeries = series;
             SeriesItem = seriesItem;
         }
 
         /// <summary>The bound record (a DataRowView for a DataTable source).</summary>
         public object DataItem { get; }
-        public ChartSeries ChartSeries { get; }
         public ChartSeriesItem SeriesItem { get; }
     }
 
@@ -413,7 +391,7 @@ namespace Telerik.WinControls.UI
                         var item = new ChartSeriesItem { Parent = s, YValue = y, XLabel = category, Name = category };
                         item.Label.TextBlock.Text = s.DefaultLabelValue;
                         s.Items.Add(item);
-                        ItemDataBound?.Invoke(this, new ChartItemDataBoundEventArgs(record, s, item));
+                        ItemDataBound?.Invoke(this, new ChartItemDataBoundEventArgs(record, item));
                     }
                 }
             }
@@ -492,7 +470,6 @@ namespace Telerik.WinControls.UI
             }
 
             PlotArea.Appearance.Dimensions.Width.Value = area.Width;
-            PlotArea.Appearance.Dimensions.Height.Value = area.Height;
             var series = Series.Where(s => s.Items.Count > 0).ToList();
             if (series.Count == 0 || area.Width < 20 || area.Height < 20)
             {

@@ -12,27 +12,19 @@ namespace Telerik.WinControls
     /// <summary>Key of a value an element may hold locally; ResetValue drops the local value.</summary>
     public sealed class RadProperty
     {
-        public RadProperty(string name, Type propertyType, object defaultValue)
-        {
-            Name = name;
-            PropertyType = propertyType;
-            DefaultValue = defaultValue;
-        }
+        internal RadProperty(object defaultValue) { DefaultValue = defaultValue; }
 
-        public string Name { get; }
-        public Type PropertyType { get; }
-        public object DefaultValue { get; }
-        public override string ToString() => Name;
+        internal object DefaultValue { get; }
     }
 
     public enum GradientStyles
     {
-        Solid, Linear, Radial, Glass, OfficeGlass, OfficeGlassRect, Gel, Vista
+        Solid, Linear
     }
 
     public class RadElement
     {
-        public static readonly RadProperty PaddingProperty = new RadProperty("Padding", typeof(Padding), Padding.Empty);
+        public static readonly RadProperty PaddingProperty = new RadProperty(Padding.Empty);
 
         private Dictionary<RadProperty, object> values;
         private RadElementCollection children;
@@ -130,9 +122,9 @@ namespace Telerik.WinControls
 
     public class VisualElement : RadElement
     {
-        public static readonly RadProperty BackColorProperty = new RadProperty("BackColor", typeof(Color), Color.Empty);
-        public static readonly RadProperty ForeColorProperty = new RadProperty("ForeColor", typeof(Color), Color.Empty);
-        public static readonly RadProperty FontProperty = new RadProperty("Font", typeof(Font), null);
+        public static readonly RadProperty BackColorProperty = new RadProperty(Color.Empty);
+        public static readonly RadProperty ForeColorProperty = new RadProperty(Color.Empty);
+        public static readonly RadProperty FontProperty = new RadProperty(null);
 
         public virtual Color BackColor
         {
@@ -155,8 +147,8 @@ namespace Telerik.WinControls
 
     public class RadItem : VisualElement
     {
-        public static readonly RadProperty TextProperty = new RadProperty("Text", typeof(string), string.Empty);
-        public static readonly RadProperty ToolTipTextProperty = new RadProperty("ToolTipText", typeof(string), null);
+        public static readonly RadProperty TextProperty = new RadProperty(string.Empty);
+        public static readonly RadProperty ToolTipTextProperty = new RadProperty(null);
 
         public virtual string Text
         {
@@ -185,8 +177,6 @@ namespace Telerik.WinControls
     /// <summary>An editor open in a grid cell.</summary>
     public interface IValueEditor
     {
-        object Value { get; set; }
-        void BeginEdit();
         bool EndEdit();
     }
 }
@@ -195,13 +185,11 @@ namespace Telerik.WinControls.UI
 {
     public class LightVisualElement : RadItem
     {
-        public static readonly RadProperty DrawFillProperty = new RadProperty("DrawFill", typeof(bool), false);
-        public static readonly RadProperty DrawBorderProperty = new RadProperty("DrawBorder", typeof(bool), false);
-        public static readonly RadProperty GradientStyleProperty = new RadProperty("GradientStyle", typeof(GradientStyles), GradientStyles.Linear);
-        public static readonly RadProperty NumberOfColorsProperty = new RadProperty("NumberOfColors", typeof(int), 4);
-        public static readonly RadProperty ImageProperty = new RadProperty("Image", typeof(Image), null);
-        public static readonly RadProperty ImageAlignmentProperty = new RadProperty("ImageAlignment", typeof(ContentAlignment), ContentAlignment.MiddleLeft);
-        public static readonly RadProperty TextAlignmentProperty = new RadProperty("TextAlignment", typeof(ContentAlignment), ContentAlignment.MiddleLeft);
+        public static readonly RadProperty DrawFillProperty = new RadProperty(false);
+        public static readonly RadProperty GradientStyleProperty = new RadProperty(GradientStyles.Linear);
+        public static readonly RadProperty ImageProperty = new RadProperty(null);
+        public static readonly RadProperty ImageAlignmentProperty = new RadProperty(ContentAlignment.MiddleLeft);
+        public static readonly RadProperty TextAlignmentProperty = new RadProperty(ContentAlignment.MiddleLeft);
 
         public bool DrawFill
         {
@@ -209,11 +197,7 @@ namespace Telerik.WinControls.UI
             set => SetValue(DrawFillProperty, value);
         }
 
-        public bool DrawBorder
-        {
-            get => (bool)GetValue(DrawBorderProperty);
-            set => SetValue(DrawBorderProperty, value);
-        }
+        public bool DrawBorder { get; set; }
 
         public GradientStyles GradientStyle
         {
@@ -221,11 +205,7 @@ namespace Telerik.WinControls.UI
             set => SetValue(GradientStyleProperty, value);
         }
 
-        public int NumberOfColors
-        {
-            get => (int)GetValue(NumberOfColorsProperty);
-            set => SetValue(NumberOfColorsProperty, value);
-        }
+        public int NumberOfColors { get; set; } = 4;
 
         public Image Image
         {

@@ -13,36 +13,31 @@ namespace Telerik.WinControls.UI.Export
     /// <summary>How a column's values are typed when the grid is exported to Excel.</summary>
     public enum DisplayFormatType
     {
-        None = 0, Text = 1, GeneralDate = 2, LongDate = 3, MediumDate = 4, ShortDate = 5, LongTime = 6, MediumTime = 7,
-        ShortTime = 8, Standard = 9, Currency = 10, Fixed = 11, Percent = 12, Scientific = 13, YesNo = 14, TrueFalse = 15,
-        OnOff = 16, Custom = 17, General = 18
+        None = 0, Text = 1, MediumTime = 7, Currency = 10
     }
 }
 
 namespace Telerik.WinControls.UI
 {
-    public enum RadSortOrder { Ascending, Descending, None }
+    public enum RadSortOrder { Ascending, None }
 
     public enum GridViewAutoSizeColumnsMode { None, Fill }
 
-    public enum GridViewSelectionMode { FullRowSelect, CellSelect }
+    public enum GridViewSelectionMode { FullRowSelect }
 
     public enum PinnedRowPosition { Top, Bottom }
 
-    public enum TabPositions { Top, Bottom, Left, Right }
+    public enum TabPositions { Top }
 
-    public enum ConditionTypes { None, Equal, NotEqual, StartsWith, EndsWith, Contains, NotContains, Greater, GreaterOrEqual, Less, LessOrEqual, Between, NotBetween }
+    public enum ConditionTypes { None }
 
     [Flags]
-    public enum CustomDataOperation { None = 0, Sorting = 1, Filtering = 2, Grouping = 4 }
+    public enum CustomDataOperation { None = 0, Sorting = 1 }
 
     public class ConditionalFormattingObject
     {
         public string Name { get; set; }
         public ConditionTypes ConditionType { get; set; }
-        public string TValue1 { get; set; }
-        public string TValue2 { get; set; }
-        public bool ApplyToRow { get; set; }
         public Color CellBackColor { get; set; }
         public Color CellForeColor { get; set; }
         public Color RowBackColor { get; set; }
@@ -176,16 +171,6 @@ namespace Telerik.WinControls.UI
         private string fieldName, fieldAlias, formatString;
         private Type dataType;
 
-        public GridViewDataColumn() { }
-
-        public GridViewDataColumn(string uniqueName) { UniqueName = uniqueName; }
-
-        public GridViewDataColumn(string uniqueName, string fieldName)
-        {
-            UniqueName = uniqueName;
-            FieldName = fieldName;
-        }
-
         /// <summary>The field of the data item (or reader column) the cells show.</summary>
         public string FieldName
         {
@@ -253,41 +238,23 @@ namespace Telerik.WinControls.UI
 
     public class GridViewTextBoxColumn : GridViewDataColumn
     {
-        public GridViewTextBoxColumn() { }
-        public GridViewTextBoxColumn(string uniqueName) : base(uniqueName) { }
-        public GridViewTextBoxColumn(string uniqueName, string fieldName) : base(uniqueName, fieldName) { }
-
         public bool Multiline { get; set; }
-        public int MaxLength { get; set; }
         public CharacterCasing ColumnCharacterCasing { get; set; } = CharacterCasing.Normal;
     }
 
     public class GridViewDecimalColumn : GridViewDataColumn
     {
-        public GridViewDecimalColumn() { }
-        public GridViewDecimalColumn(string uniqueName) : base(uniqueName) { }
-        public GridViewDecimalColumn(string uniqueName, string fieldName) : base(uniqueName, fieldName) { }
-
         protected override Type DefaultDataType => typeof(decimal);
         public bool ShowUpDownButtons { get; set; } = true;
-        public int DecimalPlaces { get; set; } = 2;
     }
 
     public class GridViewDateTimeColumn : GridViewDataColumn
     {
-        public GridViewDateTimeColumn() { }
-        public GridViewDateTimeColumn(string uniqueName) : base(uniqueName) { }
-        public GridViewDateTimeColumn(string uniqueName, string fieldName) : base(uniqueName, fieldName) { }
-
         protected override Type DefaultDataType => typeof(DateTime);
     }
 
     public class GridViewCheckBoxColumn : GridViewDataColumn
     {
-        public GridViewCheckBoxColumn() { }
-        public GridViewCheckBoxColumn(string uniqueName) : base(uniqueName) { }
-        public GridViewCheckBoxColumn(string uniqueName, string fieldName) : base(uniqueName, fieldName) { }
-
         protected override Type DefaultDataType => typeof(bool);
     }
 
@@ -295,10 +262,6 @@ namespace Telerik.WinControls.UI
     {
         private object dataSource;
         private string displayMember, valueMember;
-
-        public GridViewComboBoxColumn() { }
-        public GridViewComboBoxColumn(string uniqueName) : base(uniqueName) { }
-        public GridViewComboBoxColumn(string uniqueName, string fieldName) : base(uniqueName, fieldName) { }
 
         /// <summary>The list the editor offers; a new list replaces the choices of every row.</summary>
         public object DataSource
@@ -326,10 +289,6 @@ namespace Telerik.WinControls.UI
         private string defaultText;
         private bool useDefaultText;
 
-        public GridViewCommandColumn() { }
-        public GridViewCommandColumn(string uniqueName) : base(uniqueName) { }
-        public GridViewCommandColumn(string uniqueName, string fieldName) : base(uniqueName, fieldName) { }
-
         public string DefaultText
         {
             get => defaultText ?? string.Empty;
@@ -353,12 +312,6 @@ namespace Telerik.WinControls.UI
 
         public bool Contains(string name) => Find(name) != null;
 
-        public int IndexOf(string name)
-        {
-            var c = Find(name);
-            return c == null ? -1 : IndexOf(c);
-        }
-
         /// <summary>By UniqueName, then FieldName; exact case first.</summary>
         internal GridViewDataColumn Find(string name)
         {
@@ -367,11 +320,6 @@ namespace Telerik.WinControls.UI
             foreach (var c in this) if (string.Equals(c.UniqueName, name, StringComparison.OrdinalIgnoreCase)) return c;
             foreach (var c in this) if (string.Equals(c.FieldName, name, StringComparison.OrdinalIgnoreCase)) return c;
             return null;
-        }
-
-        public void AddRange(params GridViewDataColumn[] columns)
-        {
-            foreach (var c in columns) Add(c);
         }
 
         protected override void InsertItem(int index, GridViewDataColumn item)

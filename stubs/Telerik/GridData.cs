@@ -187,12 +187,11 @@ namespace Telerik.WinControls.UI
         {
             var list = Rows.ToList();
             if (SortExpressions.Count == 0) return list;
-            var fields = new List<KeyValuePair<GridViewDataColumn, bool>>();
+            var fields = new List<GridViewDataColumn>();
             foreach (GridSortField f in SortExpressions)
             {
                 var c = FindByField(f.FieldName) ?? Columns.Find(f.FieldAlias);
-                if (c != null && f.SortOrder != RadSortOrder.None)
-                    fields.Add(new KeyValuePair<GridViewDataColumn, bool>(c, f.SortOrder == RadSortOrder.Descending));
+                if (c != null && f.SortOrder != RadSortOrder.None) fields.Add(c);
             }
             if (fields.Count == 0) return list;
             var indexed = list.Select((r, i) => new { r, i }).ToList();
@@ -200,8 +199,8 @@ namespace Telerik.WinControls.UI
             {
                 foreach (var f in fields)
                 {
-                    int cmp = CompareValues(a.r.Cells[f.Key].Value, b.r.Cells[f.Key].Value);
-                    if (cmp != 0) return f.Value ? -cmp : cmp;
+                    int cmp = CompareValues(a.r.Cells[f].Value, b.r.Cells[f].Value);
+                    if (cmp != 0) return cmp;
                 }
                 return a.i.CompareTo(b.i);
             });
@@ -335,14 +334,6 @@ namespace Telerik.WinControls.UI
     /// <summary>Joins child rows to a parent row: ChildColumnNames values equal the parent's ParentColumnNames values.</summary>
     public class GridViewRelation
     {
-        public GridViewRelation() { }
-
-        public GridViewRelation(GridViewTemplate parentTemplate, GridViewTemplate childTemplate)
-        {
-            ParentTemplate = parentTemplate;
-            ChildTemplate = childTemplate;
-        }
-
         public string RelationName { get; set; }
         public GridViewTemplate ParentTemplate { get; set; }
         public GridViewTemplate ChildTemplate { get; set; }
@@ -597,8 +588,6 @@ namespace Telerik.WinControls.UI
 
         private GridViewColumnCollection Columns => row.ViewTemplate.Columns;
 
-        public int Count => Columns.Count;
-
         public GridViewCellInfo this[int index] => this[Columns[index]];
 
         public GridViewCellInfo this[string name] => this[Columns[name]];
@@ -621,7 +610,7 @@ namespace Telerik.WinControls.UI
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
 
-    public class GridViewSelectedRowsCollection : IEnumerable<GridViewRowInfo>
+    public class GridViewSelectedRowsCollection
     {
         private readonly RadGridView grid;
         internal GridViewSelectedRowsCollection(RadGridView grid) { this.grid = grid; }
@@ -633,9 +622,5 @@ namespace Telerik.WinControls.UI
         public GridViewRowInfo this[int index] => Current[index];
 
         public void Clear() => grid.ClearSelection();
-
-        public IEnumerator<GridViewRowInfo> GetEnumerator() => Current.GetEnumerator();
-
-        IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
 }

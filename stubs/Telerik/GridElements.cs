@@ -210,8 +210,6 @@ namespace Telerik.WinControls.UI
             grid.SuspendView();
         }
 
-        public void EndUpdate() => EndUpdate(true);
-
         public void EndUpdate(bool performUpdate)
         {
             if (updateCount == 0) return;
@@ -236,16 +234,14 @@ namespace Telerik.WinControls.UI
 
     public class GridViewCellEventArgs : EventArgs
     {
-        public GridViewCellEventArgs(GridViewRowInfo row, GridViewColumn column, IValueEditor editor)
+        public GridViewCellEventArgs(GridViewRowInfo row, GridViewColumn column)
         {
             Row = row;
             Column = column;
-            ActiveEditor = editor;
         }
 
         public GridViewRowInfo Row { get; }
         public GridViewColumn Column { get; }
-        public IValueEditor ActiveEditor { get; }
         public int RowIndex => Row?.Index ?? newRowIndex;
         public int ColumnIndex => Column?.Index ?? -1;
         internal int newRowIndex = -1;
@@ -259,16 +255,14 @@ namespace Telerik.WinControls.UI
 
     public class GridViewCellCancelEventArgs : CancelEventArgs
     {
-        public GridViewCellCancelEventArgs(GridViewRowInfo row, GridViewColumn column, IValueEditor editor)
+        public GridViewCellCancelEventArgs(GridViewRowInfo row, GridViewColumn column)
         {
             Row = row;
             Column = column;
-            ActiveEditor = editor;
         }
 
         public GridViewRowInfo Row { get; }
         public GridViewColumn Column { get; }
-        public IValueEditor ActiveEditor { get; }
         public int RowIndex => Row?.Index ?? newRowIndex;
         public int ColumnIndex => Column?.Index ?? -1;
 
@@ -278,14 +272,6 @@ namespace Telerik.WinControls.UI
 
     public class ContextMenuOpeningEventArgs : CancelEventArgs
     {
-        public ContextMenuOpeningEventArgs(RadElement contextMenuProvider, RadDropDownMenu contextMenu)
-        {
-            ContextMenuProvider = contextMenuProvider;
-            ContextMenu = contextMenu;
-        }
-
-        /// <summary>The element right-clicked (a cell element, or null outside the cells).</summary>
-        public RadElement ContextMenuProvider { get; }
         public RadDropDownMenu ContextMenu { get; set; }
     }
 
@@ -301,8 +287,6 @@ namespace Telerik.WinControls.UI
             get => Grid?.EditorValue();
             set => Grid?.SetEditorValue(value);
         }
-
-        public void BeginEdit() => Grid?.BeginEdit();
 
         public bool EndEdit() => Grid?.EndEditor() ?? false;
     }
@@ -335,21 +319,8 @@ namespace Telerik.WinControls.UI
 
     public class CellDefinition
     {
-        public CellDefinition() { }
-
-        public CellDefinition(string uniqueName) { UniqueName = uniqueName; }
-
-        public CellDefinition(string uniqueName, int width, int colSpan, int rowSpan)
-        {
-            UniqueName = uniqueName;
-            Width = width;
-            ColSpan = colSpan;
-            RowSpan = rowSpan;
-        }
-
         public string UniqueName { get; set; }
         public int Width { get; set; }
-        public int ColSpan { get; set; } = 1;
         public int RowSpan { get; set; } = 1;
 
         /// <summary>The row definition that holds the cell, and its index in the template.</summary>

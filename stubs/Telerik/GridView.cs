@@ -22,7 +22,6 @@ namespace Telerik.WinControls.UI
         private TemplateView childView;
         private Splitter childSplitter;
         private bool readOnly;
-        private GridViewSelectionMode selectionMode = GridViewSelectionMode.FullRowSelect;
         private bool enableAlternatingRowColor;
         private bool autoSizeRows;
         private int initCount;
@@ -68,11 +67,8 @@ namespace Telerik.WinControls.UI
             set { readOnly = value; masterView.ApplySettings(); childView?.ApplySettings(); }
         }
 
-        public GridViewSelectionMode SelectionMode
-        {
-            get => selectionMode;
-            set { selectionMode = value; masterView.ApplySettings(); }
-        }
+        /// <summary>The program sets only FullRowSelect, what the DataGridView always uses.</summary>
+        public GridViewSelectionMode SelectionMode { get; set; }
 
         public bool EnableAlternatingRowColor
         {
@@ -169,7 +165,6 @@ namespace Telerik.WinControls.UI
         }
 
         public bool BeginEdit() => masterView.BeginEdit();
-        public bool EndEdit() => EndEditor();
         internal bool EndEditor() => masterView.EndEdit();
         internal object EditorValue() => masterView.EditorValue();
         internal void SetEditorValue(object value) => masterView.SetEditorValue(value);
@@ -741,8 +736,6 @@ namespace Telerik.WinControls.UI
             Grid.AllowUserToResizeRows = t.AllowRowResize;
             Grid.ColumnHeadersVisible = t.ShowColumnHeaders;
             Grid.RowHeadersVisible = t.ShowRowHeaderColumn;
-            Grid.SelectionMode = owner.SelectionMode == GridViewSelectionMode.CellSelect && isMaster
-                ? DataGridViewSelectionMode.CellSelect : DataGridViewSelectionMode.FullRowSelect;
             Grid.AlternatingRowsDefaultCellStyle.BackColor = owner.EnableAlternatingRowColor ? Color.FromArgb(237, 243, 250) : Color.Empty;
             Grid.AutoSizeRowsMode = owner.AutoSizeRows ? DataGridViewAutoSizeRowsMode.AllCells : DataGridViewAutoSizeRowsMode.None;
             Grid.ColumnHeadersHeight = Math.Max(4, owner.GridElement.TableHeaderHeight);
@@ -876,10 +869,7 @@ namespace Telerik.WinControls.UI
         public List<GridViewRowInfo> SelectedRows()
         {
             EnsureSynced();
-            IEnumerable<DataGridViewRow> rows = Grid.SelectionMode == DataGridViewSelectionMode.FullRowSelect
-                ? Grid.SelectedRows.Cast<DataGridViewRow>()
-                : Grid.SelectedCells.Cast<DataGridViewCell>().Select(c => c.OwningRow).Distinct();
-            return rows.OrderBy(r => r.Index).Select(RowOf).Where(r => r != null).ToList();
+            return Grid.SelectedRows.Cast<DataGridViewRow>().OrderBy(r => r.Index).Select(RowOf).Where(r => r != null).ToList();
         }
 
         public void ClearSelection() => Grid.ClearSelection();
@@ -981,7 +971,7 @@ namespace Telerik.WinControls.UI
             if (!isMaster) return;
             var row = e.RowIndex >= 0 && e.RowIndex < Grid.Rows.Count ? RowOf(Grid.Rows[e.RowIndex]) : null;
             var column = ColumnAt(e.ColumnIndex);
-            var args = new GridViewCellEventArgs(row, column, owner.ActiveEditor);
+            var args = new GridViewCellEventArgs(row, column);
             if (row == null && e.RowIndex >= 0) args.newRowIndex = Template.Rows.Count;
             raise((object)ElementAt(e.RowIndex, e.ColumnIndex) ?? owner, args);
         }
@@ -1005,7 +995,7 @@ namespace Telerik.WinControls.UI
             if (!isMaster || e.RowIndex < 0 || !(ColumnAt(e.ColumnIndex) is GridViewCommandColumn column)) return;
             var row = RowOf(Grid.Rows[e.RowIndex]);
             if (row == null) return;
-            owner.RaiseCommandCellClick(row.Cells[column].CellElement, new GridViewCellEventArgs(row, column, null));
+            owner.RaiseCommandCellClick(row.Cells[column].CellElement, new GridViewCellEventArgs(row, column));
         }
 
         private bool valueChangedRaised;
@@ -1017,7 +1007,7 @@ namespace Telerik.WinControls.UI
             if (column == null || column.ReadOnly || owner.ReadOnly || !Template.AllowEditRow) { e.Cancel = true; return; }
             if (!isMaster) return;
             var row = RowOf(Grid.Rows[e.RowIndex]);
-            var args = new GridViewCellCancelEventArgs(row, column, owner.ActiveEditor);
+            var args = new GridViewCellCancelEventArgs(row, column);
             if (row == null) args.newRowIndex = Template.Rows.Count;
             owner.RaiseCellBeginEdit((object)ElementAt(e.RowIndex, e.ColumnIndex) ?? owner, args);
             e.Cancel = args.Cancel;
@@ -1114,7 +1104,7 @@ namespace Telerik.WinControls.UI
             try
             {
                 Grid.CurrentCell = cell;
-                if (Grid.SelectionMode == DataGridViewSelectionMode.FullRowSelect) Grid.Rows[e.RowIndex].Selected = true;
+                Grid.Rows[e.RowIndex].Selected = true;
             }
             catch (InvalidOperationException) { }
         }
@@ -1122,9 +1112,7 @@ namespace Telerik.WinControls.UI
         private void OnMouseUp(object sender, MouseEventArgs e)
         {
             if (e.Button != MouseButtons.Right || !isMaster) return;
-            var hit = Grid.HitTest(e.X, e.Y);
-            var element = hit.ColumnIndex >= 0 ? ElementAt(hit.RowIndex, hit.ColumnIndex) : null;
-            var args = new ContextMenuOpeningEventArgs(element, null);
+            var args = new ContextMenuOpeningEventArgs();
             owner.RaiseContextMenuOpening(owner, args);
             // Cancel only stops the grid's own menu; a ContextMenuStrip set on the grid still opens.
             if (!args.Cancel && args.ContextMenu != null) args.ContextMenu.Show(Grid, e.Location);

@@ -13,18 +13,14 @@ namespace Telerik.WinControls.UI
 
     public class RadMenuItem : RadButtonItem
     {
-        public RadMenuItem() { }
-
         public RadMenuItem(string text) { Text = text; }
 
         public event EventHandler Click;
 
-        internal void PerformClick() => OnClick(EventArgs.Empty);
-
-        protected virtual void OnClick(EventArgs e) => Click?.Invoke(this, e);
+        internal void PerformClick() => Click?.Invoke(this, EventArgs.Empty);
     }
 
-    public class RadDropDownMenu : IDisposable
+    public class RadDropDownMenu
     {
         private ContextMenuStrip strip;
 
@@ -47,12 +43,6 @@ namespace Telerik.WinControls.UI
                 strip.Items.Add(tsi);
             }
             strip.Show(control, location);
-        }
-
-        public void Dispose()
-        {
-            strip?.Dispose();
-            strip = null;
         }
     }
 }

@@ -68,7 +68,7 @@ Namespace Vintasoft.Twain
         Private m_Pages As New List(Of String)
         Private m_NextPage As Integer
         Private m_Acquired As Integer
-        Private ReadOnly m_Buffer As New List(Of Bitmap)
+        Private m_Image As Bitmap
 
         Public Property AppProductName As String
         Public Property AutoBright As Boolean
@@ -165,14 +165,14 @@ Namespace Vintasoft.Twain
         End Function
 
         ''' <summary>
-        ''' Takes the next page into the buffer; False once XferCount pages were taken since OpenDataSource or the folder is used up.
+        ''' Takes the next page into the buffer in place of the one before (the desktop sets MaxImages 1 and AutoCleanBuffer);
+        ''' False once XferCount pages were taken since OpenDataSource or the folder is used up.
         ''' </summary>
         Public Function AcquireModal() As Boolean
             If (XferCount > 0 AndAlso m_Acquired >= XferCount) OrElse m_NextPage >= m_Pages.Count Then Return False
-            If AutoCleanBuffer OrElse m_Buffer.Count >= Math.Max(MaxImages, 1) Then ClearBuffer()
-            Dim page As Bitmap = ScannerFolder.LoadPage(m_Pages(m_NextPage))
-            page.SetResolution(Resolution, Resolution)
-            m_Buffer.Add(page)
+            ClearBuffer()
+            m_Image = ScannerFolder.LoadPage(m_Pages(m_NextPage))
+            m_Image.SetResolution(Resolution, Resolution)
             Log("Acquired " & m_Pages(m_NextPage))
             m_NextPage += 1
             m_Acquired += 1
@@ -180,15 +180,13 @@ Namespace Vintasoft.Twain
         End Function
 
         Public Sub SaveImageToStream(ByVal index As Integer, ByVal stream As Stream, ByVal format As ImageFileFormat)
-            If index < 0 OrElse index >= m_Buffer.Count Then Throw New TwainException("No image at index " & index & " in the buffer.")
-            m_Buffer(index).Save(stream, Imaging.ImageFormat.Bmp)
+            If index <> 0 OrElse m_Image Is Nothing Then Throw New TwainException("No image at index " & index & " in the buffer.")
+            m_Image.Save(stream, Imaging.ImageFormat.Bmp)
         End Sub
 
         Private Sub ClearBuffer()
-            For Each b As Bitmap In m_Buffer
-                b.Dispose()
-            Next
-            m_Buffer.Clear()
+            If m_Image IsNot Nothing Then m_Image.Dispose()
+            m_Image = Nothing
         End Sub
 
         Private Sub Log(ByVal text As String)

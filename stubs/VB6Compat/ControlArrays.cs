@@ -63,7 +63,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         public event EventHandler Enter;
         public event EventHandler Leave;
 
-        public CheckBoxArray() { }
         public CheckBoxArray(IContainer container) : base(container) { }
 
         public CheckBox this[short index] => (CheckBox)BaseGetItem(index);
@@ -98,11 +97,9 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     public class ComboBoxArray : BaseControlArray
     {
         public ComboBoxArray() { }
-        public ComboBoxArray(IContainer container) : base(container) { }
 
         public ComboBox this[short index] => (ComboBox)BaseGetItem(index);
         public void SetIndex(ComboBox o, short index) => BaseSetIndex(o, index);
-        public short GetIndex(ComboBox o) => BaseGetIndex(o);
 
         protected override void HookUpControlEvents(object o) { }
     }
@@ -112,7 +109,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         public event EventHandler Click;
 
         public ButtonArray() { }
-        public ButtonArray(IContainer container) : base(container) { }
 
         public Button this[short index] => (Button)BaseGetItem(index);
         public void SetIndex(Button o, short index) => BaseSetIndex(o, index);
@@ -127,23 +123,13 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     public class PictureBoxArray : BaseControlArray
     {
         public PictureBoxArray() { }
-        public PictureBoxArray(IContainer container) : base(container) { }
-
-        public PictureBox this[short index] => (PictureBox)BaseGetItem(index);
-        public void SetIndex(PictureBox o, short index) => BaseSetIndex(o, index);
-        public short GetIndex(PictureBox o) => BaseGetIndex(o);
 
         protected override void HookUpControlEvents(object o) { }
     }
 
     public class ToolStripMenuItemArray : BaseControlArray
     {
-        public ToolStripMenuItemArray() { }
         public ToolStripMenuItemArray(IContainer container) : base(container) { }
-
-        public ToolStripMenuItem this[short index] => (ToolStripMenuItem)BaseGetItem(index);
-        public void SetIndex(ToolStripMenuItem o, short index) => BaseSetIndex(o, index);
-        public short GetIndex(ToolStripMenuItem o) => BaseGetIndex(o);
 
         protected override void HookUpControlEvents(object o) { }
     }
