@@ -33,8 +33,8 @@ Public Class DemoDesktop
             conn.Open()
             _First = New SqlCommand("SELECT TOP 1 [first] FROM agencyInfo", conn).ExecuteScalar()
             Location = CInt(New SqlCommand("SELECT TOP 1 agencyID FROM agencyInfo WHERE Deleted = 0 ORDER BY agencyID", conn).ExecuteScalar())
-            ' an agent who can log in and set up the agency, the password kept encrypted as the program keeps it; the first-run setup (first = 1) is past
-            Dim add As New SqlCommand(InsurancePro.modGlobal.EncryptionPreQuery() & "INSERT INTO agentInfo (agentName, userID, password_enc, agencyID, agentActive, adminAccess, accessSetupAgency, bLocked, Deleted, DateCreated, DateModified) VALUES (@n, 'desktoptest', " & InsurancePro.modGlobal.FieldValueEncryptor("p") & ", @a, 1, 1, 1, 0, 0, GETDATE(), GETDATE()); UPDATE agencyInfo SET [first] = 0;" & InsurancePro.modGlobal.EncryptionPostQuery(), conn)
+            ' an agent of the location who can log in and set up the agency, the password kept encrypted as the program keeps it; the first-run setup (first = 1) is past
+            Dim add As New SqlCommand(InsurancePro.modGlobal.EncryptionPreQuery() & "INSERT INTO agentInfo (agentName, userID, password_enc, agencyID, agentActive, adminAccess, accessSetupAgency, bLocked, Deleted, DateCreated, DateModified) VALUES (@n, 'desktoptest', " & InsurancePro.modGlobal.FieldValueEncryptor("p") & ", @a, 1, 1, 1, 0, 0, GETDATE(), GETDATE()); INSERT INTO AgentLocations (AgentId, LocationId, Deleted) VALUES (SCOPE_IDENTITY(), @a, 0); UPDATE agencyInfo SET [first] = 0;" & InsurancePro.modGlobal.EncryptionPostQuery(), conn)
             add.Parameters.AddWithValue("@n", AgentName)
             add.Parameters.AddWithValue("@a", Location)
             add.Parameters.AddWithValue("@p", "desktop-pw")
@@ -80,7 +80,7 @@ Public Class DemoDesktop
         unload.Join(60000)
         Using conn As New SqlConnection(Demo)
             conn.Open()
-            Dim undo As New SqlCommand("DELETE FROM agentInfo WHERE userID = 'desktoptest'; UPDATE agencyInfo SET [first] = @f; DELETE FROM tblSupplementals WHERE OwnerID = @c; DELETE FROM clientInfo WHERE clientID = @c", conn)
+            Dim undo As New SqlCommand("DELETE FROM AgentLocations WHERE AgentId IN (SELECT agentID FROM agentInfo WHERE userID = 'desktoptest'); DELETE FROM agentInfo WHERE userID = 'desktoptest'; UPDATE agencyInfo SET [first] = @f; DELETE FROM tblSupplementals WHERE OwnerID = @c; DELETE FROM clientInfo WHERE clientID = @c", conn)
             undo.Parameters.AddWithValue("@f", _First)
             undo.Parameters.AddWithValue("@c", Client.RecordID)
             undo.ExecuteNonQuery()
@@ -250,7 +250,8 @@ Public Class DesktopSession
 
     ''' <summary>
     ''' Find Client, as opened from the main screen: the name typed, Search clicked; each row found as
-    ''' "name|policy number|client ID".
+    ''' "name|policy number|client ID". The first row is then selected and opened with Select; last comes the
+    ''' title of the client screen that shows.
     ''' </summary>
     Public Function FindClients(name As String) As String()
         Return OnScreen(Function()
@@ -258,9 +259,16 @@ Public Class DesktopSession
                             find.Show()
                             find.txtClientName.Text = name
                             find.btnSearch.PerformClick()
-                            Dim rows = find.lvFind.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text & "|" & i.SubItems(6).Text & "|" & CStr(i.Tag)).ToArray()
+                            Dim rows = find.lvFind.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text & "|" & i.SubItems(6).Text & "|" & CStr(i.Tag)).ToList()
+                            If rows.Count > 0 Then
+                                find.lvFind.Items(0).Selected = True
+                                find.btnSelect.PerformClick()
+                                Dim client = Application.OpenForms.OfType(Of InsurancePro.frmClientInfo)().FirstOrDefault()
+                                rows.Add(If(client Is Nothing, "no client screen", client.Text))
+                                If client IsNot Nothing Then client.Close()
+                            End If
                             find.Close()
-                            Return rows
+                            Return rows.ToArray()
                         End Function)
     End Function
 

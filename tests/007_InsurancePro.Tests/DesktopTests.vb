@@ -32,10 +32,11 @@ Public Class DesktopTests
     End Sub
 
     <Fact>
-    Public Sub FindClientFindsTheClientAndPolicyByName()
+    Public Sub FindClientFindsTheClientByNameAndOpensIt()
         Dim rows = desktop.Session.FindClients(desktop.LastName)
 
-        Assert.Equal({StrConv(desktop.Client.ApplicantName, VbStrConv.ProperCase) & "|" & desktop.Client.PolicyNumber & "|" & desktop.Client.RecordID}, rows)
+        Assert.Equal({StrConv(desktop.Client.ApplicantName, VbStrConv.ProperCase) & "|" & desktop.Client.PolicyNumber & "|" & desktop.Client.RecordID,
+                      "Policy Summary - Auto Policy for " & desktop.Client.ApplicantName & " [" & desktop.Client.PolicyNumber & "]"}, rows)
     End Sub
 
     <Fact>
